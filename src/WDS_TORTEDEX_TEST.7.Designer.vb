@@ -1,0 +1,657 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class WDS_TORTEDEX_TEST
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class kadrvacDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddkadrvacRow(ByVal uid As Integer, ByVal unid As String, ByVal codprof As String, ByVal utprof As String, ByVal viddejt As String, ByVal graf As String, ByVal doljnost As String, ByVal placerab As String, ByVal zan As String, ByVal oplatafrom As Integer, ByVal oplatato As Integer, ByVal kolvak As Integer, ByVal obraz As String, ByVal stag As String,  _
+                    ByVal nac As String, ByVal pol As Integer, ByVal vozrastfrom As Integer, ByVal vozrastto As Integer, ByVal dolg_obyaz As String, ByVal dolg_znat As String, ByVal treb_kval As String, ByVal date_add As Date, ByVal date_end As Date, ByVal fl_bolashak As Integer, ByVal oldspec_gr As String, ByVal oldspec_pgr As String, ByVal oldspec_sp As String, ByVal COD_SPEC As String, ByVal COD_KVAL As String,  _
+                    ByVal NAME_KVAL As String, ByVal NAME_SUBSP As String, ByVal FL_VO As Integer, ByVal stagspec As Integer, ByVal notinquiry As String, ByVal urobr As String, ByVal NPP As Integer, ByVal LINE_VER As Long, ByVal url As String, ByVal pou_name As String, ByVal prof_name As String, ByVal stag_let As Long, ByVal stag_mes As Long, ByVal FL_SEL As Long, ByVal deKVAL As String, ByVal deSPEC As String, ByVal prod_hran As String,  _
+                    ByVal DATEIZ As Date, ByVal show_count As Integer, ByVal pou_gorod As String, ByVal pou_region As String) As kadrvacRow
+            Dim rowkadrvacRow As kadrvacRow = CType(Me.NewRow,kadrvacRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, uid, unid, codprof, utprof, viddejt, graf, doljnost, placerab, zan, oplatafrom, oplatato, kolvak, obraz, stag, nac, pol, vozrastfrom, vozrastto, dolg_obyaz, dolg_znat, treb_kval, date_add, date_end, fl_bolashak, oldspec_gr, oldspec_pgr, oldspec_sp, COD_SPEC, COD_KVAL, NAME_KVAL, NAME_SUBSP, FL_VO, stagspec, notinquiry, urobr, NPP, LINE_VER, url, pou_name, prof_name, stag_let, stag_mes, FL_SEL, deKVAL, deSPEC,  _
+                        prod_hran, DATEIZ, show_count, pou_gorod, pou_region}
+            rowkadrvacRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowkadrvacRow)
+            Return rowkadrvacRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindByidvacansy(ByVal idvacansy As Integer) As kadrvacRow
+            Return CType(Me.Rows.Find(New Object() {idvacansy}),kadrvacRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As kadrvacDataTable = CType(MyBase.Clone,kadrvacDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New kadrvacDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnidvacansy = MyBase.Columns("idvacansy")
+            Me.columnuid = MyBase.Columns("uid")
+            Me.columnunid = MyBase.Columns("unid")
+            Me.columncodprof = MyBase.Columns("codprof")
+            Me.columnutprof = MyBase.Columns("utprof")
+            Me.columnviddejt = MyBase.Columns("viddejt")
+            Me.columngraf = MyBase.Columns("graf")
+            Me.columndoljnost = MyBase.Columns("doljnost")
+            Me.columnplacerab = MyBase.Columns("placerab")
+            Me.columnzan = MyBase.Columns("zan")
+            Me.columnoplatafrom = MyBase.Columns("oplatafrom")
+            Me.columnoplatato = MyBase.Columns("oplatato")
+            Me.columnkolvak = MyBase.Columns("kolvak")
+            Me.columnobraz = MyBase.Columns("obraz")
+            Me.columnstag = MyBase.Columns("stag")
+            Me.columnnac = MyBase.Columns("nac")
+            Me.columnpol = MyBase.Columns("pol")
+            Me.columnvozrastfrom = MyBase.Columns("vozrastfrom")
+            Me.columnvozrastto = MyBase.Columns("vozrastto")
+            Me.columndolg_obyaz = MyBase.Columns("dolg_obyaz")
+            Me.columndolg_znat = MyBase.Columns("dolg_znat")
+            Me.columntreb_kval = MyBase.Columns("treb_kval")
+            Me.columndate_add = MyBase.Columns("date_add")
+            Me.columndate_end = MyBase.Columns("date_end")
+            Me.columnfl_bolashak = MyBase.Columns("fl_bolashak")
+            Me.columnoldspec_gr = MyBase.Columns("oldspec_gr")
+            Me.columnoldspec_pgr = MyBase.Columns("oldspec_pgr")
+            Me.columnoldspec_sp = MyBase.Columns("oldspec_sp")
+            Me.columnCOD_SPEC = MyBase.Columns("COD_SPEC")
+            Me.columnCOD_KVAL = MyBase.Columns("COD_KVAL")
+            Me.columnNAME_KVAL = MyBase.Columns("NAME_KVAL")
+            Me.columnNAME_SUBSP = MyBase.Columns("NAME_SUBSP")
+            Me.columnFL_VO = MyBase.Columns("FL_VO")
+            Me.columnstagspec = MyBase.Columns("stagspec")
+            Me.columnnotinquiry = MyBase.Columns("notinquiry")
+            Me.columnurobr = MyBase.Columns("urobr")
+            Me.columnNPP = MyBase.Columns("NPP")
+            Me.columnLINE_VER = MyBase.Columns("LINE_VER")
+            Me.columnurl = MyBase.Columns("url")
+            Me.columnpou_name = MyBase.Columns("pou_name")
+            Me.columnprof_name = MyBase.Columns("prof_name")
+            Me.columnstag_let = MyBase.Columns("stag_let")
+            Me.columnstag_mes = MyBase.Columns("stag_mes")
+            Me.columnFL_SEL = MyBase.Columns("FL_SEL")
+            Me.columndeKVAL = MyBase.Columns("deKVAL")
+            Me.columndeSPEC = MyBase.Columns("deSPEC")
+            Me.columnprod_hran = MyBase.Columns("prod_hran")
+            Me.columnDATEIZ = MyBase.Columns("DATEIZ")
+            Me.columnshow_count = MyBase.Columns("show_count")
+            Me.columnpou_gorod = MyBase.Columns("pou_gorod")
+            Me.columnpou_region = MyBase.Columns("pou_region")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnidvacansy = New Global.System.Data.DataColumn("idvacansy", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnidvacansy)
+            Me.columnuid = New Global.System.Data.DataColumn("uid", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnuid)
+            Me.columnunid = New Global.System.Data.DataColumn("unid", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnunid)
+            Me.columncodprof = New Global.System.Data.DataColumn("codprof", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncodprof)
+            Me.columnutprof = New Global.System.Data.DataColumn("utprof", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnutprof)
+            Me.columnviddejt = New Global.System.Data.DataColumn("viddejt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnviddejt)
+            Me.columngraf = New Global.System.Data.DataColumn("graf", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columngraf)
+            Me.columndoljnost = New Global.System.Data.DataColumn("doljnost", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndoljnost)
+            Me.columnplacerab = New Global.System.Data.DataColumn("placerab", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnplacerab)
+            Me.columnzan = New Global.System.Data.DataColumn("zan", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnzan)
+            Me.columnoplatafrom = New Global.System.Data.DataColumn("oplatafrom", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnoplatafrom)
+            Me.columnoplatato = New Global.System.Data.DataColumn("oplatato", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnoplatato)
+            Me.columnkolvak = New Global.System.Data.DataColumn("kolvak", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnkolvak)
+            Me.columnobraz = New Global.System.Data.DataColumn("obraz", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnobraz)
+            Me.columnstag = New Global.System.Data.DataColumn("stag", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnstag)
+            Me.columnnac = New Global.System.Data.DataColumn("nac", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnac)
+            Me.columnpol = New Global.System.Data.DataColumn("pol", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnpol)
+            Me.columnvozrastfrom = New Global.System.Data.DataColumn("vozrastfrom", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvozrastfrom)
+            Me.columnvozrastto = New Global.System.Data.DataColumn("vozrastto", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvozrastto)
+            Me.columndolg_obyaz = New Global.System.Data.DataColumn("dolg_obyaz", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndolg_obyaz)
+            Me.columndolg_znat = New Global.System.Data.DataColumn("dolg_znat", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndolg_znat)
+            Me.columntreb_kval = New Global.System.Data.DataColumn("treb_kval", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntreb_kval)
+            Me.columndate_add = New Global.System.Data.DataColumn("date_add", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndate_add)
+            Me.columndate_end = New Global.System.Data.DataColumn("date_end", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndate_end)
+            Me.columnfl_bolashak = New Global.System.Data.DataColumn("fl_bolashak", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfl_bolashak)
+            Me.columnoldspec_gr = New Global.System.Data.DataColumn("oldspec_gr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnoldspec_gr)
+            Me.columnoldspec_pgr = New Global.System.Data.DataColumn("oldspec_pgr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnoldspec_pgr)
+            Me.columnoldspec_sp = New Global.System.Data.DataColumn("oldspec_sp", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnoldspec_sp)
+            Me.columnCOD_SPEC = New Global.System.Data.DataColumn("COD_SPEC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCOD_SPEC)
+            Me.columnCOD_KVAL = New Global.System.Data.DataColumn("COD_KVAL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCOD_KVAL)
+            Me.columnNAME_KVAL = New Global.System.Data.DataColumn("NAME_KVAL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNAME_KVAL)
+            Me.columnNAME_SUBSP = New Global.System.Data.DataColumn("NAME_SUBSP", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNAME_SUBSP)
+            Me.columnFL_VO = New Global.System.Data.DataColumn("FL_VO", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFL_VO)
+            Me.columnstagspec = New Global.System.Data.DataColumn("stagspec", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnstagspec)
+            Me.columnnotinquiry = New Global.System.Data.DataColumn("notinquiry", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnotinquiry)
+            Me.columnurobr = New Global.System.Data.DataColumn("urobr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnurobr)
+            Me.columnNPP = New Global.System.Data.DataColumn("NPP", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNPP)
+            Me.columnLINE_VER = New Global.System.Data.DataColumn("LINE_VER", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLINE_VER)
+            Me.columnurl = New Global.System.Data.DataColumn("url", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnurl)
+            Me.columnpou_name = New Global.System.Data.DataColumn("pou_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnpou_name)
+            Me.columnprof_name = New Global.System.Data.DataColumn("prof_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnprof_name)
+            Me.columnstag_let = New Global.System.Data.DataColumn("stag_let", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnstag_let)
+            Me.columnstag_mes = New Global.System.Data.DataColumn("stag_mes", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnstag_mes)
+            Me.columnFL_SEL = New Global.System.Data.DataColumn("FL_SEL", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFL_SEL)
+            Me.columndeKVAL = New Global.System.Data.DataColumn("deKVAL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndeKVAL)
+            Me.columndeSPEC = New Global.System.Data.DataColumn("deSPEC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndeSPEC)
+            Me.columnprod_hran = New Global.System.Data.DataColumn("prod_hran", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnprod_hran)
+            Me.columnDATEIZ = New Global.System.Data.DataColumn("DATEIZ", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDATEIZ)
+            Me.columnshow_count = New Global.System.Data.DataColumn("show_count", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnshow_count)
+            Me.columnpou_gorod = New Global.System.Data.DataColumn("pou_gorod", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnpou_gorod)
+            Me.columnpou_region = New Global.System.Data.DataColumn("pou_region", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnpou_region)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidvacansy}, true))
+            Me.columnidvacansy.AutoIncrement = true
+            Me.columnidvacansy.AllowDBNull = false
+            Me.columnidvacansy.Unique = true
+            Me.columnunid.MaxLength = 13
+            Me.columncodprof.MaxLength = 6
+            Me.columnutprof.MaxLength = 255
+            Me.columnviddejt.MaxLength = 5
+            Me.columngraf.MaxLength = 13
+            Me.columndoljnost.MaxLength = 6
+            Me.columnplacerab.MaxLength = 45
+            Me.columnzan.MaxLength = 13
+            Me.columnkolvak.AllowDBNull = false
+            Me.columnobraz.MaxLength = 8
+            Me.columnstag.MaxLength = 13
+            Me.columnnac.MaxLength = 13
+            Me.columndolg_obyaz.MaxLength = 21845
+            Me.columndolg_znat.MaxLength = 21845
+            Me.columntreb_kval.MaxLength = 21845
+            Me.columnoldspec_gr.MaxLength = 255
+            Me.columnoldspec_pgr.MaxLength = 255
+            Me.columnoldspec_sp.MaxLength = 255
+            Me.columnCOD_SPEC.MaxLength = 10
+            Me.columnCOD_KVAL.MaxLength = 10
+            Me.columnNAME_KVAL.MaxLength = 255
+            Me.columnNAME_SUBSP.MaxLength = 255
+            Me.columnnotinquiry.MaxLength = 255
+            Me.columnurobr.MaxLength = 13
+            Me.columnLINE_VER.AllowDBNull = false
+            Me.columnurl.MaxLength = 21845
+            Me.columnpou_name.MaxLength = 70
+            Me.columnprof_name.AllowDBNull = false
+            Me.columnprof_name.MaxLength = 329
+            Me.columnFL_SEL.AllowDBNull = false
+            Me.columndeKVAL.AllowDBNull = false
+            Me.columndeKVAL.MaxLength = 522
+            Me.columndeSPEC.AllowDBNull = false
+            Me.columndeSPEC.MaxLength = 267
+            Me.columnprod_hran.MaxLength = 10
+            Me.columnpou_gorod.MaxLength = 5
+            Me.columnpou_region.MaxLength = 5
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewkadrvacRow() As kadrvacRow
+            Return CType(Me.NewRow,kadrvacRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New kadrvacRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(kadrvacRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.kadrvacRowChangedEvent) Is Nothing) Then
+                RaiseEvent kadrvacRowChanged(Me, New kadrvacRowChangeEvent(CType(e.Row,kadrvacRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.kadrvacRowChangingEvent) Is Nothing) Then
+                RaiseEvent kadrvacRowChanging(Me, New kadrvacRowChangeEvent(CType(e.Row,kadrvacRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.kadrvacRowDeletedEvent) Is Nothing) Then
+                RaiseEvent kadrvacRowDeleted(Me, New kadrvacRowChangeEvent(CType(e.Row,kadrvacRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.kadrvacRowDeletingEvent) Is Nothing) Then
+                RaiseEvent kadrvacRowDeleting(Me, New kadrvacRowChangeEvent(CType(e.Row,kadrvacRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemovekadrvacRow(ByVal row As kadrvacRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As WDS_TORTEDEX_TEST = New WDS_TORTEDEX_TEST()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "kadrvacDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class modresregDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnNPP As Global.System.Data.DataColumn
+        
+        Private columnFAM As Global.System.Data.DataColumn
+        
+        Private columnIM As Global.System.Data.DataColumn
+        
+        Private columnOT As Global.System.Data.DataColumn
+        
+        Private columnPOL As Global.System.Data.DataColumn
+        
+        Private columnDATERG As Global.System.Data.DataColumn
+        
+        Private columnREGION As Global.System.Data.DataColumn
+        
+        Private columnGOROD As Global.System.Data.DataColumn
+        
+        Private columnADDRESS As Global.System.Data.DataColumn
+        
+        Private columnTEL As Global.System.Data.DataColumn
+        
+        Private columnMOBIL As Global.System.Data.DataColumn
+        
+        Private columnEMAIL As Global.System.Data.DataColumn
+        
+        Private columnFAX As Global.System.Data.DataColumn
+        
+        Private columnEDUCAT As Global.System.Data.DataColumn
+        
+        Private columnUCHSTEP As Global.System.Data.DataColumn
+        
+        Private columnPRIVATE As Global.System.Data.DataColumn
+        
+        Private columnHABITSOFW As Global.System.Data.DataColumn
+        
+        Private columnDOCUMENT As Global.System.Data.DataColumn
+        
+        Private columnLOGIN As Global.System.Data.DataColumn
+        
+        Private columnPASSWD As Global.System.Data.DataColumn
+        
+        Private columnDATEIZ As Global.System.Data.DataColumn
+        
+        Private columnDATEBEG As Global.System.Data.DataColumn
+        
+        Private columnuid As Global.System.Data.DataColumn
+        
+        Private columnCOD_SPEC As Global.System.Data.DataColumn
+        
+        Private columnCOD_KVAL As Global.System.Data.DataColumn
+        
+        Private columnNAME_KVAL As Global.System.Data.DataColumn
+        
+        Private columnNAME_SUBSP As Global.System.Data.DataColumn
+        
+        Private columnFL_VO As Global.System.Data.DataColumn
+        
+        Private columnicq As Global.System.Data.DataColumn
+        
+        Private columnagent As Global.System.Data.DataColumn
+        
+        Private columnskype As Global.System.Data.DataColumn
+        
+        Private columnLINE_VER As Global.System.Data.DataColumn
+        
+        Private columnurl As Global.System.Data.DataColumn
+        
+        Private columnnamepol As Global.System.Data.DataColumn
+        
+        Private columnnamekr As Global.System.Data.DataColumn
+        
+        Private columnuchet_npp As Global.System.Data.DataColumn
+        
+        Private columndescript As Global.System.Data.DataColumn
+        
+        Private columnfl_show_sex_age As Global.System.Data.DataColumn
+        
+        Private columnistochnpp As Global.System.Data.DataColumn
+        
+        Private columnFL_SEL As Global.System.Data.DataColumn
+        
+        Private columndeKVAL As Global.System.Data.DataColumn
+        
+        Private columndeSPEC As Global.System.Data.DataColumn
+        
+        Private columnadrwww As Global.System.Data.DataColumn
+        
+        Private columnavatar As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "modresreg"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NPPColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNPP
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FAMColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFAM
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IMColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIM
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property OTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property POLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPOL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DATERGColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDATERG
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property REGIONColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnREGION
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property GORODColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGOROD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ADDRESSColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnADDRESS
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TELColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTEL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MOBILColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMOBIL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property EMAILColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEMAIL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FAXColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFAX
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property EDUCATColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEDUCAT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UCHSTEPColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUCHSTEP
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PRIVATEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPRIVATE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HABITSOFWColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHABITSOFW
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DOCUMENTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDOCUMENT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LOGINColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLOGIN
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PASSWDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPASSWD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DATEIZColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDATEIZ
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+        Public Event modresregRowChanging As modresregRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+        Public Event modresregRowChanged As modresregRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+        Public Event modresregRowDeleting As modresregRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+        Public Event modresregRowDeleted As modresregRowChangeEventHandler
+        
+    End Class
+    
+End Class

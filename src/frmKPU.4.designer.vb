@@ -1,0 +1,52 @@
+Partial Class frmKPU
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Public WithEvents txtSkype As System.Windows.Forms.TextBox
+    Public WithEvents txtAgent As System.Windows.Forms.TextBox
+    Public WithEvents txtICQ As System.Windows.Forms.TextBox
+    Public WithEvents Label17 As System.Windows.Forms.Label
+    Public WithEvents Label15 As System.Windows.Forms.Label
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Public WithEvents txtFax As System.Windows.Forms.TextBox
+    Public WithEvents Label12 As System.Windows.Forms.Label
+    Public WithEvents txtAdres As System.Windows.Forms.TextBox
+    Public WithEvents Label18 As System.Windows.Forms.Label
+    Public WithEvents txtMail As System.Windows.Forms.TextBox
+    Public WithEvents Label19 As System.Windows.Forms.Label
+    Public WithEvents Label20 As System.Windows.Forms.Label
+    Public WithEvents txtPhone As System.Windows.Forms.TextBox
+    Public WithEvents txtMobil As System.Windows.Forms.TextBox
+    Public WithEvents Label22 As System.Windows.Forms.Label
+    Public WithEvents Label27 As System.Windows.Forms.Label
+    Public WithEvents Label16 As System.Windows.Forms.Label
+    Public WithEvents Label24 As System.Windows.Forms.Label
+    Public WithEvents Label23 As System.Windows.Forms.Label
+    Public WithEvents txtPrivate As System.Windows.Forms.TextBox
+    Public WithEvents txtDok As System.Windows.Forms.TextBox
+    Public WithEvents txtTrud As System.Windows.Forms.TextBox
+    Public WithEvents Frame5 As System.Windows.Forms.GroupBox
+    Public WithEvents lblCODAB As System.Windows.Forms.Label
+    Public WithEvents Label25 As System.Windows.Forms.Label
+    Public WithEvents _Label37_2 As System.Windows.Forms.Label
+    Public WithEvents Label26 As System.Windows.Forms.Label
+    Public WithEvents Label28 As System.Windows.Forms.Label
+    Public WithEvents txtDescript As System.Windows.Forms.TextBox
+    Public WithEvents lblDescript As System.Windows.Forms.Label
+    Public WithEvents txtNamePol As System.Windows.Forms.TextBox
+    Public WithEvents Label30 As System.Windows.Forms.Label
+    Public WithEvents txtNamekr As System.Windows.Forms.TextBox
+    Public WithEvents Label31 As System.Windows.Forms.Label
+    Public WithEvents Label55 As System.Windows.Forms.Label
+    Public WithEvents txtAdrwww As System.Windows.Forms.TextBox
+    Public WithEvents Label32 As System.Windows.Forms.Label
+    Public WithEvents txturl As System.Windows.Forms.TextBox
+    Public WithEvents Label45 As System.Windows.Forms.Label
+    Public WithEvents Label35 As System.Windows.Forms.Label
+    Public WithEvents txtAvatar As System.Windows.Forms.TextBox
+    Public WithEvents Label36 As System.Windows.Forms.Label
+    Public WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Public WithEvents Label37 As System.Windows.Forms.Label
+    Public WithEvents Label33 As System.Windows.Forms.Label
+    Public WithEvents Label34 As System.Windows.Forms.Label
+End Class
