@@ -7,6 +7,176 @@ Partial Public Class WDS_TORTEDEX_TEST
         Private tablekartpou As kartpouDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablekartpou = CType(Me.Table,kartpouDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NPP() As Integer
+            Get
+                Return CType(Me(Me.tablekartpou.NPPColumn),Integer)
+            End Get
+            Set
+                Me(Me.tablekartpou.NPPColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property uid() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablekartpou.uidColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'uid' in table 'kartpou' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablekartpou.uidColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property namepol() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablekartpou.namepolColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'namepol' in table 'kartpou' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablekartpou.namepolColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property namekr() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablekartpou.namekrColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'namekr' in table 'kartpou' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablekartpou.namekrColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property viddejt() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablekartpou.viddejtColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'viddejt' in table 'kartpou' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablekartpou.viddejtColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property _region() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablekartpou.regionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'region' in table 'kartpou' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablekartpou.regionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property gorod() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablekartpou.gorodColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'gorod' in table 'kartpou' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablekartpou.gorodColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property address() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablekartpou.addressColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'address' in table 'kartpou' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablekartpou.addressColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property fax() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablekartpou.faxColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'fax' in table 'kartpou' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablekartpou.faxColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property familyk() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablekartpou.familykColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'familyk' in table 'kartpou' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablekartpou.familykColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property namek() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablekartpou.namekColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'namek' in table 'kartpou' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablekartpou.namekColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property otchk() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablekartpou.otchkColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'otchk' in table 'kartpou' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablekartpou.otchkColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property phonek() As String
             Get
                 Try 

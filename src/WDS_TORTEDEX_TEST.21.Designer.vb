@@ -692,6 +692,184 @@ Partial Public Class WDS_TORTEDEX_TEST
     End Class
     
     '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class inyazRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableinyaz As inyazDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableinyaz = CType(Me.Table,inyazDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NPP() As UInteger
+            Get
+                Return CType(Me(Me.tableinyaz.NPPColumn),UInteger)
+            End Get
+            Set
+                Me(Me.tableinyaz.NPPColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property CODVAC() As UInteger
+            Get
+                Return CType(Me(Me.tableinyaz.CODVACColumn),UInteger)
+            End Get
+            Set
+                Me(Me.tableinyaz.CODVACColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property LANG() As String
+            Get
+                Return CType(Me(Me.tableinyaz.LANGColumn),String)
+            End Get
+            Set
+                Me(Me.tableinyaz.LANGColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property LEVEL() As String
+            Get
+                Return CType(Me(Me.tableinyaz.LEVELColumn),String)
+            End Get
+            Set
+                Me(Me.tableinyaz.LEVELColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DATEIZ() As Date
+            Get
+                Return CType(Me(Me.tableinyaz.DATEIZColumn),Date)
+            End Get
+            Set
+                Me(Me.tableinyaz.DATEIZColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DATEBEG() As Date
+            Get
+                Return CType(Me(Me.tableinyaz.DATEBEGColumn),Date)
+            End Get
+            Set
+                Me(Me.tableinyaz.DATEBEGColumn) = value
+            End Set
+        End Property
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class inyazresRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableinyazres As inyazresDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableinyazres = CType(Me.Table,inyazresDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NPP() As UInteger
+            Get
+                Return CType(Me(Me.tableinyazres.NPPColumn),UInteger)
+            End Get
+            Set
+                Me(Me.tableinyazres.NPPColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property CODRES() As UInteger
+            Get
+                Return CType(Me(Me.tableinyazres.CODRESColumn),UInteger)
+            End Get
+            Set
+                Me(Me.tableinyazres.CODRESColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property LANG() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableinyazres.LANGColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'LANG' in table 'inyazres' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableinyazres.LANGColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property LEVEL() As String
+            Get
+                Return CType(Me(Me.tableinyazres.LEVELColumn),String)
+            End Get
+            Set
+                Me(Me.tableinyazres.LEVELColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DATEIZ() As Date
+            Get
+                Return CType(Me(Me.tableinyazres.DATEIZColumn),Date)
+            End Get
+            Set
+                Me(Me.tableinyazres.DATEIZColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DATEBEG() As Date
+            Get
+                Return CType(Me(Me.tableinyazres.DATEBEGColumn),Date)
+            End Get
+            Set
+                Me(Me.tableinyazres.DATEBEGColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property uid() As UInteger
+            Get
+                Return CType(Me(Me.tableinyazres.uidColumn),UInteger)
+            End Get
+            Set
+                Me(Me.tableinyazres.uidColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsLANGNull() As Boolean
+            Return Me.IsNull(Me.tableinyazres.LANGColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetLANGNull()
+            Me(Me.tableinyazres.LANGColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+    End Class
+    
+    '''<summary>
     '''Row event argument class
     '''</summary>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
