@@ -96,7 +96,7 @@ Namespace WDS_TORTEDEX_TESTTableAdapters
             Return command
         End Function
 
-        Protected Sub EnlistInTransaction(ByVal transaction As Global.MySql.Data.MySqlClient.MySqlTransaction)
+        Protected Friend Sub EnlistInTransaction(ByVal transaction As Global.MySql.Data.MySqlClient.MySqlTransaction)
             Me.Connection = transaction.Connection
             Me.Adapter.InsertCommand.Transaction = transaction
             Me.Adapter.DeleteCommand.Transaction = transaction
