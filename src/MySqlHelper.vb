@@ -10,6 +10,18 @@ Public NotInheritable Class MySqlHelper
     End Sub
 
     Private Shared Function PrepareCommand(ByVal connection As MySqlConnection, ByVal transaction As MySqlTransaction, ByVal commandType As CommandType, ByVal commandText As String, ByVal commandParameters() As MySqlParameter) As MySqlCommand
+        If commandType = CommandType.StoredProcedure Then
+            ' A procedure is called with its parameters in the order given, as CALL name(...), so that
+            ' no reading of the procedure's definition is needed.
+            Dim names As New List(Of String)
+            If Not commandParameters Is Nothing Then
+                For Each p As MySqlParameter In commandParameters
+                    names.Add("@" & p.ParameterName.TrimStart("@"c, "?"c))
+                Next
+            End If
+            commandText = "CALL " & commandText & "(" & String.Join(", ", names.ToArray) & ")"
+            commandType = CommandType.Text
+        End If
         Dim command As New MySqlCommand(commandText, connection, transaction)
         command.CommandType = commandType
         If Not commandParameters Is Nothing Then

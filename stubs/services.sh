@@ -26,7 +26,7 @@ start_db() {
         fi
         mariadbd --user=root --datadir="$DATA" --socket="$SOCK" --pid-file="$PIDFILE" \
             --port=3306 --bind-address=127.0.0.1 --skip-name-resolve \
-            --old-mode=NO_NULL_COLLATION_IDS,UTF8_IS_UTF8MB3 --character-set-server=utf8mb4 --collation-server=utf8mb4_general_ci \
+            --old-mode=NO_NULL_COLLATION_IDS --character-set-server=utf8mb4 --collation-server=utf8mb4_general_ci \
             --log-error="$BASE/mysqld.err" >/dev/null 2>&1 &
         for i in $(seq 1 60); do db_up && break; sleep 1; done
         db_up || { echo "MariaDB did not start, see $BASE/mysqld.err" >&2; exit 1; }
