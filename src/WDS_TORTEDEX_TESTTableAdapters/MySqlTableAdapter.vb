@@ -82,13 +82,15 @@ Namespace WDS_TORTEDEX_TESTTableAdapters
             Dim command As New Global.MySql.Data.MySqlClient.MySqlCommand(commandText, Me.Connection)
             command.CommandType = Global.System.Data.CommandType.Text
             For Each column As String In columns
-                Dim param As New Global.MySql.Data.MySqlClient.MySqlParameter("@" & column, Nothing)
+                Dim param As New Global.MySql.Data.MySqlClient.MySqlParameter()
+                param.ParameterName = "@" & column
                 param.SourceColumn = column
                 param.IsNullable = true
                 command.Parameters.Add(param)
             Next
             If byOriginalKey Then
-                Dim param As New Global.MySql.Data.MySqlClient.MySqlParameter("@Original_" & Me._keyColumn, Nothing)
+                Dim param As New Global.MySql.Data.MySqlClient.MySqlParameter()
+                param.ParameterName = "@Original_" & Me._keyColumn
                 param.SourceColumn = Me._keyColumn
                 param.SourceVersion = Global.System.Data.DataRowVersion.Original
                 command.Parameters.Add(param)
