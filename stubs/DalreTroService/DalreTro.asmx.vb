@@ -76,9 +76,9 @@ Public Class DalreTro
     End Function
 
     <WebMethod()> _
-    Public Function SprprfFillFree(ByVal sSqlExpresion As String) As WDS_CL
+    Public Function SprprfFillFree(ByVal sSqlExpresion As String) As DalreTroService.WDS_CL
         If Not sSqlExpresion.ToUpper.Substring(0, 6) = "SELECT" Then Return Nothing
-        Dim DS As New WDS_CL
+        Dim DS As New DalreTroService.WDS_CL
         DS.EnforceConstraints = False
         MySqlHelper.FillDataset(ConnectionString, CommandType.Text, sSqlExpresion, DS, New String() {"sprprf"})
         Return DS
