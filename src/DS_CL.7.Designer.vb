@@ -7,6 +7,182 @@ Partial Public Class DS_CL
         Private tablecl_total As cl_totalDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablecl_total = CType(Me.Table,cl_totalDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property COD() As String
+            Get
+                Return CType(Me(Me.tablecl_total.CODColumn),String)
+            End Get
+            Set
+                Me(Me.tablecl_total.CODColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property CODUOZ() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecl_total.CODUOZColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CODUOZ' in table 'cl_total' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecl_total.CODUOZColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PREFIX() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecl_total.PREFIXColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PREFIX' in table 'cl_total' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecl_total.PREFIXColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ORDERNUM() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecl_total.ORDERNUMColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ORDERNUM' in table 'cl_total' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecl_total.ORDERNUMColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property SHORT_NAME() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecl_total.SHORT_NAMEColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SHORT_NAME' in table 'cl_total' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecl_total.SHORT_NAMEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NAME_RUS() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecl_total.NAME_RUSColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NAME_RUS' in table 'cl_total' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecl_total.NAME_RUSColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NAME_KAZ() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecl_total.NAME_KAZColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NAME_KAZ' in table 'cl_total' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecl_total.NAME_KAZColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PRIZN_ZAG() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tablecl_total.PRIZN_ZAGColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PRIZN_ZAG' in table 'cl_total' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecl_total.PRIZN_ZAGColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DATEIZ() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablecl_total.DATEIZColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DATEIZ' in table 'cl_total' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecl_total.DATEIZColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property SYSNAME() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecl_total.SYSNAMEColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SYSNAME' in table 'cl_total' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecl_total.SYSNAMEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property upsize_ts() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablecl_total.upsize_tsColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'upsize_ts' in table 'cl_total' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecl_total.upsize_tsColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCODUOZNull() As Boolean
+            Return Me.IsNull(Me.tablecl_total.CODUOZColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetCODUOZNull()
+            Me(Me.tablecl_total.CODUOZColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPREFIXNull() As Boolean
+            Return Me.IsNull(Me.tablecl_total.PREFIXColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPREFIXNull()
+            Me(Me.tablecl_total.PREFIXColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsORDERNUMNull() As Boolean
             Return Me.IsNull(Me.tablecl_total.ORDERNUMColumn)
         End Function
