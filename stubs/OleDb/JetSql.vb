@@ -100,10 +100,10 @@ Namespace Global.System.Data.OleDb
             Return t IsNot Nothing AndAlso t.Kind = TokenKind.Word AndAlso String.Equals(t.Text, sWord, StringComparison.OrdinalIgnoreCase)
         End Function
 
-        ' Jet SQL to SQLite SQL: positional "?" become @p0, @p1...; "+" next to a string literal
-        ' joins strings; @@IDENTITY; SELECT TOP n; the Jet functions that clash with SQLite keywords
-        ' (IsNull, Left, Right) are renamed to the ones JetFunctions registers; the index DDL of the
-        ' reindex maps to SQLite indexes.
+        ' Jet SQL to SQLite SQL: positional "?" become @p0, @p1...; "+" joins strings; @@IDENTITY;
+        ' SELECT TOP n; the Jet functions that clash with SQLite keywords (IsNull, Left, Right) are
+        ' renamed to the ones JetFunctions registers; the index DDL of the reindex maps to SQLite
+        ' indexes.
         Public Function Translate(ByVal sql As String) As String
             Dim m As Match = rxDropConstraint.Match(sql)
             If m.Success Then Return "DROP INDEX " & SqliteIndexName(m.Groups(1).Value, m.Groups(2).Value, True)
@@ -122,9 +122,8 @@ Namespace Global.System.Data.OleDb
                     t.Text = "@p" & iParam.ToString()
                     iParam += 1
                 ElseIf t.Kind = TokenKind.Other AndAlso t.Text = "+" Then
-                    Dim tPrev As Token = NextSolid(tokens, i, -1)
-                    Dim tNext As Token = NextSolid(tokens, i, 1)
-                    If (tPrev IsNot Nothing AndAlso tPrev.Kind = TokenKind.Literal) OrElse (tNext IsNot Nothing AndAlso tNext.Kind = TokenKind.Literal) Then t.Text = "||"
+                    ' Jet joins strings with "+"; the program adds no numbers with it in SQL.
+                    t.Text = "||"
                 ElseIf IsWord(t, "@@IDENTITY") Then
                     t.Text = "last_insert_rowid()"
                 ElseIf IsWord(t, "ISNULL") OrElse IsWord(t, "LEFT") OrElse IsWord(t, "RIGHT") Then
