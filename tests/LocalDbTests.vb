@@ -1,0 +1,106 @@
+''' <summary>
+''' The local database (DalreTro104.MDB) as the program uses it: through OleDbHelper, clsParam, the
+''' table adapters of the DS_* datasets and the forms and modules that join them.
+''' </summary>
+Public Class LocalDbTests
+
+    Private Const OFFICE As String = "1901"
+
+    ' Closes the message boxes a path under test opens, and keeps their texts.
+    Private ReadOnly m_Messages As New List(Of String)
+    Private WithEvents m_Closer As Timer
+
+    Private Sub CloseMessageBoxes(ByVal sender As Object, ByVal e As EventArgs) Handles m_Closer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.GetType().Name = "MessageBoxForm" Then
+                Dim fText As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                m_Messages.Add(If(fText Is Nothing, f.Text, CStr(fText.GetValue(f))))
+                f.Close()
+            End If
+        Next
+    End Sub
+
+    Private Sub StartClosingMessageBoxes()
+        m_Messages.Clear()
+        m_Closer = New Timer With {.Interval = 200}
+        m_Closer.Start()
+    End Sub
+
+    Private Sub StopClosingMessageBoxes()
+        m_Closer.Stop()
+        m_Closer.Dispose()
+    End Sub
+
+    Private Function Scalar(ByVal sql As String, ByVal ParamArray values() As Object) As Object
+        Dim ta As New DS_CLTableAdapters.cl_totalTableAdapter
+        Dim conn = ta.Connection
+        conn.Open()
+        Try
+            Dim cmd = conn.CreateCommand()
+            cmd.CommandText = sql
+            For Each v As Object In values
+                Dim p = cmd.CreateParameter()
+                p.Value = v
+                cmd.Parameters.Add(p)
+            Next
+            Return cmd.ExecuteScalar()
+        Finally
+            conn.Close()
+        End Try
+    End Function
+
+    ' The login reads the version of the file it is pointed at (a path as the login form builds it,
+    ' with its password) before anything else, and the header shows it through clsParam.
+    <Test> Public Sub LoginReadsLocalDatabaseVersion()
+        Dim sPath As String = Application.StartupPath & "\DalreTro104.MDB"
+        Dim sVers As String = Utils.NzStr(OleDbHelper.ExecuteScalar( _
+            "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & sPath & ";Jet OLEDB:Database Password=;", _
+            CommandType.Text, "SELECT PARDECODE FROM TABNASTR WHERE PARCOD = 'VERS'"))
+        Check.Equal("1.04", sVers, "version read by the login")
+        Dim oParam As New clsParam
+        Check.Equal("1.04", CStr(oParam(mdlConst.enTAB_NASTR.PAR_BD_VERSION)), "version read through clsParam")
+    End Sub
+
+    ' A setting that has no row yet in TABNASTR gets one, and reads back.
+    <Test> Public Sub ClsParamStoresAMissingSetting()
+        Dim oParam As New clsParam
+        OleDbHelper.ExecuteNonQuery(obj_Shared.ConnectionString, CommandType.Text, "DELETE FROM TABNASTR WHERE ParCod = 'UOZ'")
+        Try
+            Check.That(String.IsNullOrEmpty(CStr(oParam(mdlConst.enTAB_NASTR.PAR_NUM_CZ))), "no office before it is set")
+            oParam(mdlConst.enTAB_NASTR.PAR_NUM_CZ) = "19011"
+            Check.Equal("19011", CStr(oParam(mdlConst.enTAB_NASTR.PAR_NUM_CZ)), "office after it is set")
+            Check.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM TABNASTR WHERE ParCod = 'UOZ'")), "one row for the setting")
+        Finally
+            oParam(mdlConst.enTAB_NASTR.PAR_NUM_CZ) = OFFICE
+        End Try
+    End Sub
+
+    ' The office settings window saves what is typed into CL_TOTAL ($90 rows of the office).
+    <Test> Public Sub OfficeSettingsAreSavedIntoClTotal()
+        obj_Shared.oService = New DalreTroService.DalreTro
+        obj_Shared.oService.Url = "http://localhost:8085/DalreTro.asmx"
+        Dim f As New frmUO_Settings_local
+        StartClosingMessageBoxes()
+        Try
+            f.Show()
+            Application.DoEvents()
+            Dim cmb As ComboBox = CType(f.Controls.Find("cmbELNOLIN", True)(0), ComboBox)
+            cmb.SelectedValue = "19011"
+            CType(f.Controls.Find("txtDir", True)(0), TextBox).Text = "Директор Сарыарки"
+            CType(f.Controls.Find("txtEmail", True)(0), TextBox).Text = "cz@saryarka.kz"
+            CType(f.Controls.Find("bSave", True)(0), Button).PerformClick()
+            Application.DoEvents()
+            Check.Equal("Директор Сарыарки", Utils.NzStr(Scalar("SELECT NAME_RUS FROM CL_TOTAL WHERE COD = ?", "19011$90DIR")), "director saved; messages: " & String.Join("; ", m_Messages))
+            Check.Equal("cz@saryarka.kz", Utils.NzStr(Scalar("SELECT NAME_RUS FROM CL_TOTAL WHERE COD = ?", "19011$90EMAIL")), "e-mail saved")
+            Check.Equal("19011", obj_Shared.DefaultSettings_CODUOZ, "office chosen in the window")
+            Check.That(m_Messages.Any(Function(m) m.Contains("Сохранено")), "the window says it has saved: " & String.Join("; ", m_Messages))
+        Finally
+            StopClosingMessageBoxes()
+            f.Close()
+            obj_Shared.DefaultSettings_CODUOZ = OFFICE
+            Scalar("DELETE FROM CL_TOTAL WHERE CODUOZ = ?", "19011")
+            obj_Shared.RefreshCL_TOTALCache()
+        End Try
+    End Sub
+
+End Class
