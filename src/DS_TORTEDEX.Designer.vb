@@ -671,6 +671,8 @@ Partial Public Class DS_TORTEDEX
             Me.columnCODUOZ.AllowDBNull = false
             Me.columnCODUOZ.MaxLength = 5
             Me.columnCODREP.AutoIncrement = true
+            Me.columnCODREP.AutoIncrementSeed = -1
+            Me.columnCODREP.AutoIncrementStep = -1
             Me.columnCODREP.AllowDBNull = false
             Me.columnNAME.MaxLength = 50
             Me.columnCODAB.MaxLength = 13

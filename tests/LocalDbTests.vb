@@ -5,6 +5,8 @@
 Public Class LocalDbTests
 
     Private Const OFFICE As String = "1901"
+    ' OleDbSchemaGuid.Indexes (the name is both in System.Data and in the program's OleDb stand-in).
+    Private Shared ReadOnly SCHEMA_INDEXES As New Guid("c8b5222e-5cf3-11ce-ade5-00aa0044773d")
 
     ' Closes the message boxes a path under test opens, and keeps their texts.
     Private ReadOnly m_Messages As New List(Of String)
@@ -100,6 +102,71 @@ Public Class LocalDbTests
             obj_Shared.DefaultSettings_CODUOZ = OFFICE
             Scalar("DELETE FROM CL_TOTAL WHERE CODUOZ = ?", "19011")
             obj_Shared.RefreshCL_TOTALCache()
+        End Try
+    End Sub
+
+    ' The reindex drops and makes again the keys and indexes of the local tables.
+    <Test> Public Sub ReindexRebuildsKeysAndIndexes()
+        Dim ta As New DS_CLTableAdapters.cl_totalTableAdapter
+        Dim conn = ta.Connection
+        conn.Open()
+        Try
+            Check.That(Utils.DoReindex(conn), "reindex succeeds")
+            Dim dt As DataTable = conn.GetOleDbSchemaTable(SCHEMA_INDEXES, New Object() {Nothing, Nothing, Nothing, Nothing, "KARTPOU"})
+            Dim pk As DataRow = dt.Select("INDEX_NAME = 'PK_KARTPOU'").FirstOrDefault()
+            Check.That(pk IsNot Nothing AndAlso CBool(pk("PRIMARY_KEY")), "KARTPOU has its primary key again")
+            Check.Equal(2, dt.Select("INDEX_NAME = 'KARTPOU_COD'").Length, "KARTPOU_COD covers NUMPOU and COD_CZ")
+            Check.That(CBool(dt.Select("INDEX_NAME = 'KARTPOU_COD'")(0)("UNIQUE")), "KARTPOU_COD is unique")
+        Finally
+            conn.Close()
+        End Try
+    End Sub
+
+    ' A key the data breaks is reported, written into the message report, and the reindex says so.
+    <Test> Public Sub ReindexReportsAKeyTheDataBreaks()
+        Scalar("ALTER TABLE [CLOKED_SEC] DROP CONSTRAINT PK_CLOKED_SEC")
+        Scalar("INSERT INTO CLOKED_SEC (SEC, name_sec) VALUES ('A', 'Повтор')")
+        Dim ta As New DS_CLTableAdapters.cl_totalTableAdapter
+        Dim conn = ta.Connection
+        conn.Open()
+        StartClosingMessageBoxes()
+        Try
+            Dim lMemos As Integer = CInt(Scalar("SELECT COUNT(*) FROM REPORTMEMO"))
+            Check.That(Not Utils.DoReindex(conn), "reindex fails")
+            Check.That(m_Messages.Any(Function(m) m.Contains("CLOKED_SEC")), "the failed table is shown: " & String.Join("; ", m_Messages))
+            Check.Equal(lMemos + 1, CInt(Scalar("SELECT COUNT(*) FROM REPORTMEMO")), "one message written")
+            Check.That(Utils.NzStr(Scalar("SELECT [TEXT] FROM REPORTMEMO WHERE NAME = 'Переиндексация БД' ORDER BY CODREP DESC")).Contains("PK_CLOKED_SEC"), "the message names the key")
+            Check.That(conn.GetOleDbSchemaTable(SCHEMA_INDEXES, New Object() {Nothing, Nothing, Nothing, Nothing, "SPRPRF"}).Select("INDEX_NAME = 'PK_SPRPRF'").Length = 1, "the other tables are reindexed")
+        Finally
+            StopClosingMessageBoxes()
+            conn.Close()
+            Scalar("DELETE FROM CLOKED_SEC WHERE name_sec = 'Повтор'")
+            Scalar("ALTER TABLE [CLOKED_SEC] ADD CONSTRAINT [PK_CLOKED_SEC] PRIMARY KEY (SEC)")
+        End Try
+    End Sub
+
+    ' New messages of the message report get their keys from the database when saved.
+    <Test> Public Sub MessageReportSaveGivesNewRowsTheirKeys()
+        Dim dt As DS_TORTEDEX.REPORTMEMODataTable = TestService.REPORTMEMOFillFree("SELECT * FROM REPORTMEMO")
+        For Each sName As String In New String() {"Первое", "Второе"}
+            Dim r As DS_TORTEDEX.REPORTMEMORow = dt.NewREPORTMEMORow()
+            r.CODUOZ = OFFICE
+            r.NAME = sName
+            r.DATEIZ = Now
+            r.TEXT = "Сообщение " & sName
+            dt.AddREPORTMEMORow(r)
+        Next
+        Dim sMessage As String = Nothing
+        Dim saved As DS_TORTEDEX.REPORTMEMODataTable = TestService.REPORTMEMOTableUpdate(CType(dt.GetChanges(), DS_TORTEDEX.REPORTMEMODataTable), sMessage)
+        Try
+            For Each sName As String In New String() {"Первое", "Второе"}
+                Dim r As DS_TORTEDEX.REPORTMEMORow = saved.Select("NAME = '" & sName & "'")(0)
+                Check.Equal(CInt(Scalar("SELECT CODREP FROM REPORTMEMO WHERE NAME = ?", sName)), r.CODREP, "key of " & sName)
+            Next
+            Dim back As DS_TORTEDEX.REPORTMEMODataTable = TestService.REPORTMEMOFillFree("SELECT * FROM REPORTMEMO WHERE NAME = 'Второе'")
+            Check.Equal("Сообщение Второе", back(0).TEXT, "text read back")
+        Finally
+            Scalar("DELETE FROM REPORTMEMO WHERE NAME IN ('Первое', 'Второе')")
         End Try
     End Sub
 

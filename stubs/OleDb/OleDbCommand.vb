@@ -336,7 +336,9 @@ Namespace Global.System.Data.OleDb
 
         Public Overrides Function ExecuteScalar() As Object
             Using cmd As SqliteCommand = ToSqlite()
-                Return cmd.ExecuteScalar()
+                Dim v As Object = cmd.ExecuteScalar()
+                If TypeOf v Is Long Then Return CInt(v)
+                Return v
             End Using
         End Function
 

@@ -57,13 +57,13 @@ Namespace Global.System.Data.OleDb
 
         Default Public Overrides ReadOnly Property Item(ByVal ordinal As Integer) As Object
             Get
-                Return _inner.GetValue(ordinal)
+                Return GetValue(ordinal)
             End Get
         End Property
 
         Default Public Overrides ReadOnly Property Item(ByVal name As String) As Object
             Get
-                Return _inner.GetValue(_inner.GetOrdinal(name))
+                Return GetValue(_inner.GetOrdinal(name))
             End Get
         End Property
 
@@ -95,16 +95,24 @@ Namespace Global.System.Data.OleDb
             Return _inner.GetDataTypeName(ordinal)
         End Function
 
+        ' Jet has no 64-bit integers: SQLite's integers (INTEGER keys, COUNT(*)) come as Jet's Long.
         Public Overrides Function GetFieldType(ByVal ordinal As Integer) As Type
-            Return _inner.GetFieldType(ordinal)
+            Dim t As Type = _inner.GetFieldType(ordinal)
+            Return If(t Is GetType(Long), GetType(Integer), t)
         End Function
 
         Public Overrides Function GetValue(ByVal ordinal As Integer) As Object
-            Return _inner.GetValue(ordinal)
+            Dim v As Object = _inner.GetValue(ordinal)
+            If TypeOf v Is Long Then Return CInt(v)
+            Return v
         End Function
 
         Public Overrides Function GetValues(ByVal values As Object()) As Integer
-            Return _inner.GetValues(values)
+            Dim n As Integer = Math.Min(values.Length, _inner.FieldCount)
+            For i As Integer = 0 To n - 1
+                values(i) = GetValue(i)
+            Next
+            Return n
         End Function
 
         Public Overrides Function IsDBNull(ByVal ordinal As Integer) As Boolean
