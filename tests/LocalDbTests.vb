@@ -170,4 +170,64 @@ Public Class LocalDbTests
         End Try
     End Sub
 
+    ' The classifier lists the windows bind to come from the local classifiers.
+    <Test> Public Sub ClassifierCachesReadTheLocalClassifiers()
+        obj_Shared.RefreshCL_TOTALCache()
+        Check.Equal(7, obj_Shared.CL_TOTAL("$91").Count, "storage periods")
+        Check.Equal("1 неделя", CStr(obj_Shared.CL_TOTAL("$91")(0)("NAME_RUS")), "first storage period")
+        Check.That(obj_Shared.CL_ELNOLIN().Cast(Of DataRowView)().Any(Function(r) CStr(r("CODUOZ")) = OFFICE), "the office is in the offices list")
+        Check.Equal("ЦЗ г. Астана", Utils.Get_CODUOZ_Name(OFFICE), "office name")
+        Check.That(obj_Shared.CL_OKED().FindByCodOKED("62.01") IsNot Nothing, "activity 62.01")
+        Check.That(obj_Shared.CL_STRAN().Cast(Of DataRowView)().Any(Function(r) CStr(r("name_rus")) = "Казахстан"), "countries")
+    End Sub
+
+    ' The classifiers window lists the classes a user may browse, labelled with their number.
+    <Test> Public Sub ClassifiersWindowListsTheClasses()
+        Dim f As New frmCL_TOTAL
+        Try
+            f.Show()
+            Application.DoEvents()
+            Dim cmb As ComboBox = CType(f.Controls.Find("cmbClass", True)(0), ComboBox)
+            Dim labels As List(Of String) = cmb.Items.Cast(Of DataRowView)().Select(Function(r) CStr(r("deCl_RNAME"))).ToList()
+            Check.That(labels.Contains("Пол  (04)"), "class $04 labelled: " & String.Join(", ", labels))
+            Check.That(Not labels.Any(Function(l) l.StartsWith("Параметры")), "classes without V are not offered")
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    ' The activity picker's search finds names whatever the case of the letters typed.
+    <Test> Public Sub ActivityPickerSearchIgnoresCase()
+        Dim ta As New DS_CLTableAdapters.clokedTableAdapter
+        Dim dt As New DS_CL.clokedDataTable
+        ta.FillByName(dt, "%ПРОГРАММИРОВАНИЕ%")
+        Check.That(dt.Rows.Count >= 2 AndAlso dt.FindByCodOKED("62.01") IsNot Nothing, "activities found: " & dt.Rows.Count)
+    End Sub
+
+    ' Every register group's search window offers the fields of its central table.
+    <Test> Public Sub SearchWindowOffersFieldsForEveryGroup()
+        For Each sGroup As String In New String() {"POU", "POU1", "POU2", "POU3", "VAK", "SOISK", "SOISK1", "SOISK2", "SOISK3", "RES"}
+            Dim f As New frmSearch
+            f.m_sGroupName = sGroup
+            f.m_sTempTab = "TMP" & sGroup & CStr(f.Handle)
+            f.SEC_TMP = "TMPTMP" & CStr(f.Handle)
+            f.m_bAdd = False
+            Try
+                f.Show()
+                Application.DoEvents()
+                Check.That(f.fgQ.Rows - f.fgQ.FixedRows >= 3, sGroup & " offers its fields: " & (f.fgQ.Rows - f.fgQ.FixedRows))
+            Finally
+                f.Close()
+            End Try
+        Next
+        Check.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM ZAPRDATA WHERE NOT EXISTS (SELECT * FROM DB_FIELD WHERE DB_FIELD.DBLINK_COD = ZAPRDATA.BASE_ALIAS AND DB_FIELD.NAME_FIELD = ZAPRDATA.NAME_FIELD)")), "every condition row names a field")
+    End Sub
+
+    ' The employer's Excel form is read as a database (its clcz sheet) for the office recoding.
+    <Test> Public Sub ExcelFormSheetIsReadAsATable()
+        Dim dt As DataTable = Utils.LoadExcelTable(IO.Path.Combine(Application.StartupPath, "..", "..", "data", "excelform.xls"), "clcz", "Microsoft.Jet.OLEDB.4.0", "Excel 8.0;IMEX=1;HDR=YES;")
+        Check.That(dt IsNot Nothing AndAlso dt.Columns.Contains("COD"), "sheet with its header row")
+        Check.Equal("1901", CStr(dt.Rows(0)("COD")), "first office code")
+    End Sub
+
 End Class
