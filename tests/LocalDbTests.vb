@@ -33,6 +33,8 @@ Public Class LocalDbTests
         m_Closer.Dispose()
     End Sub
 
+    ' Runs one statement on the local database with its "?" values, on an adapter's connection
+    ' (the OleDb type names are ambiguous here, see above).
     Private Function Scalar(ByVal sql As String, ByVal ParamArray values() As Object) As Object
         Dim ta As New DS_CLTableAdapters.cl_totalTableAdapter
         Dim conn = ta.Connection
