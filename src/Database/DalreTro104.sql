@@ -405,7 +405,8 @@ INSERT INTO CL_TOTAL (COD, CODUOZ, PREFIX, ORDERNUM, SHORT_NAME, NAME_RUS, NAME_
  ('1901$90NAMER', '1901', '$90', NULL, 'NAMER', 'Центр занятости г. Астана', 'Центр занятости г. Астана', 0, '2010-01-01 00:00:00', NULL),
  ('1901$90DIR', '1901', '$90', NULL, 'DIR', 'Директор Центра занятости', 'Директор Центра занятости', 0, '2010-01-01 00:00:00', NULL),
  ('1901$90PHONE', '1901', '$90', NULL, 'PHONE', '+7 7172 00-00-00', '+7 7172 00-00-00', 0, '2010-01-01 00:00:00', NULL),
- ('1901$90ADRCZ', '1901', '$90', NULL, 'ADRCZ', 'г. Астана, ул. Примерная, 1', 'г. Астана, ул. Примерная, 1', 0, '2010-01-01 00:00:00', NULL);
+ ('1901$90ADRCZ', '1901', '$90', NULL, 'ADRCZ', 'г. Астана, ул. Примерная, 1', 'г. Астана, ул. Примерная, 1', 0, '2010-01-01 00:00:00', NULL),
+ ('1901$90EMAIL', '1901', '$90', NULL, 'EMAIL', 'cz@astana.kz', 'cz@astana.kz', 0, '2010-01-01 00:00:00', NULL);
 
 -- Offices: 5-character codes (the settings window refuses other lengths); '1901' is the office of
 -- the central seed's users; '19   ' and '75   ' are region headings.
