@@ -27,21 +27,12 @@ Module SP
     ' get number of TWIPS per horizontal screen pixel
     Public Function TwipsPerPixelX() As Double
 
-        ' make call to GetDC to get the display device context
-        ' use HWND_DESKTOP to get the desktop device context
-        Dim lngDC As Integer
-        lngDC = GetDC(HWND_DESKTOP)
-
-        ' next, get the screen x resolution
-        ' divide 1440 (twips per inch) by resolution
+        ' divide 1440 (twips per inch) by the screen x resolution
         Dim intTwipsPerPixelX As Single
         ' LOGPIXELSX is the GDI index for logical pixels per inch, so at 96 per inch this gives
         ' 1440 / 96 = 15 twips per pixel. A zero result gives Infinity, not an error, since /
         ' divides as floating point.
-        intTwipsPerPixelX = (1440 / GetDeviceCaps(lngDC, LOGPIXELSX))
-
-        ' finally, release the device context handle
-        ReleaseDC(HWND_DESKTOP, lngDC)
+        intTwipsPerPixelX = (1440 / LogPixels(LOGPIXELSX))
 
         TwipsPerPixelX = intTwipsPerPixelX
 
@@ -49,19 +40,27 @@ Module SP
 
     ' get number of twips per vertical screen pixel
     Public Function TwipsPerPixelY() As Double
-        ' make call to GetDC to get the display device context
-        Dim lngDC As Integer
-        lngDC = GetDC(HWND_DESKTOP)
-
-        ' next, get the screen y resolution
-        ' divide 1440 (twips per inch) by resolution
+        ' divide 1440 (twips per inch) by the screen y resolution
         Dim intTwipsPerPixelY As Single
-        intTwipsPerPixelY = (1440 / GetDeviceCaps(lngDC, LOGPIXELSY))
-
-        ' finally, release the device context handle
-        ReleaseDC(HWND_DESKTOP, lngDC)
+        intTwipsPerPixelY = (1440 / LogPixels(LOGPIXELSY))
 
         TwipsPerPixelY = intTwipsPerPixelY
+    End Function
+
+    ' logical pixels per inch of the desktop (LOGPIXELSX or LOGPIXELSY)
+    Private Function LogPixels(ByVal nIndex As Integer) As Single
+        Try
+            ' use HWND_DESKTOP to get the desktop device context, and release it afterwards
+            Dim lngDC As Integer
+            lngDC = GetDC(HWND_DESKTOP)
+            LogPixels = GetDeviceCaps(lngDC, nIndex)
+            ReleaseDC(HWND_DESKTOP, lngDC)
+        Catch ex As Exception When TypeOf ex Is DllNotFoundException OrElse TypeOf ex Is EntryPointNotFoundException
+            ' no user32/gdi32 on this system: the same resolution from GDI+
+            Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromHwnd(IntPtr.Zero)
+                LogPixels = IIf(nIndex = LOGPIXELSX, g.DpiX, g.DpiY)
+            End Using
+        End Try
     End Function
 
     ' convert pixels to twips
