@@ -514,6 +514,9 @@ L1:     DeleteIndexes = False
         Dim oParam As clsParam
         Dim sUOZCODE As String
 
+        ' Before sign-in (office settings opened from the login) there is no service yet; the
+        ' login writes the header once signed in.
+        If obj_Shared.oService Is Nothing Then Exit Sub
         ' The Uri constructor throws UriFormatException if the service URL is not absolute.
         Dim oHostUri As New Uri(obj_Shared.oService.Url)
         sUOZCODE = obj_Shared.DefaultSettings_CODUOZ + "   " + obj_Shared.DefaultSettings_CODUOZ_Name

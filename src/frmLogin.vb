@@ -110,14 +110,16 @@ Friend Class frmLogin
             End If
 
             Login(txtUserID.Text, txtPassword.Text)
-            oService = New DalreTroService.DalreTro
-            oService.Url = tbServPath.Text
+            ' The client becomes the shared one only once signed in, so Cancel after a refused
+            ' sign-in still ends the program.
+            Dim oSrv As New DalreTroService.DalreTro
+            oSrv.Url = tbServPath.Text
 
             Dim CODUOZ As String = Nothing
             Dim RDBVER As String = "*.**" ' <-- версия удалённой базы данных
             Dim Report_Server As String = Nothing
             Dim UID As String = tbServUser.Text
-            Dim ServVERS As String = oService.HelloWorld(UID, tbServPass.Text, CODUOZ, RDBVER, Report_Server)
+            Dim ServVERS As String = oSrv.HelloWorld(UID, tbServPass.Text, CODUOZ, RDBVER, Report_Server)
 
             If ServVERS = Nothing Then
                 MsgBox("Web-сервис не отвечает", MsgBoxStyle.Information)
@@ -164,6 +166,7 @@ Friend Class frmLogin
                 Exit Sub
             End If
 
+            oService = oSrv
             My.MySettings.Default.Service_Connection_path = tbServPath.Text
             My.MySettings.Default.Service_Connection_user = tbServUser.Text
             set_RegSetting("Service_Connection_pass", , tbServPass.Text)
