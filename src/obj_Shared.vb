@@ -28,7 +28,7 @@ Module obj_Shared
 
     Public oService As DalreTroService.DalreTro
 
-    Public DefaultSettings_UID As Integer
+    Public DefaultSettings_UID As String
     Public IsFullAccess As Boolean
 
     Private m_CL_TOTAL As DataTable
