@@ -11,14 +11,6 @@ Partial Public Class frmSearch
     '   для текущей записи запроса по команде GET_FAKTORS
     '=========================================================================================================
 
-    Private Const COL_CLASS As Int32 = 10
-    Private Const COL_PREFIX As Int32 = 11
-    Private Const COL_NPP As Int32 = 12
-
-    Private Const WIDTH_REL As Int32 = 460
-    Private Const WIDTH_NOT As Int32 = 330
-    Private Const WIDTH_SIGN As Int32 = 1245
-
     'собираемая строка классификатора для пояснения к условию отбора
     'собираемая строка классификатора для пояснения к условию отбора
 

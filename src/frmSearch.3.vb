@@ -14,10 +14,6 @@ Partial Public Class frmSearch
     Inherits System.Windows.Forms.Form
 
 
-    '## Manual Column Defination
-    Const COL_CLASS As Int32 = 10
-    Const COL_PREFIX As Int32 = 11
-
     Private d As Boolean
 
     Private Sub cmdTempCombo_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdTempCombo.Click

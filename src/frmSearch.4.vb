@@ -190,21 +190,21 @@ Partial Public Class frmSearch
         If lTab = 0 Then       'Значения
             ' Zero-width columns hold values without showing them. Widths are given in twips and
             ' converted to pixels.
-            lvwList.Columns.Add("", "Код", SP.TwipsToPixelsX(1245))
-            lvwList.Columns.Add("", "Значение", SP.TwipsToPixelsX(0))
-            lvwList.Columns.Add("", "COD", SP.TwipsToPixelsX(0))
-            lvwList.Columns.Add("", "В/C", SP.TwipsToPixelsX(1245))
+            lvwList.Columns.Add("", "Код", CInt(SP.TwipsToPixelsX(1245)))
+            lvwList.Columns.Add("", "Значение", CInt(SP.TwipsToPixelsX(0)))
+            lvwList.Columns.Add("", "COD", CInt(SP.TwipsToPixelsX(0)))
+            lvwList.Columns.Add("", "В/C", CInt(SP.TwipsToPixelsX(1245)))
         ElseIf lTab = 1 Then            'установка полей
-            lvwList.Columns.Add("", "     Таблица", SP.TwipsToPixelsX(3000))
-            lvwList.Columns.Add("", "Наименование поля", SP.TwipsToPixelsX(0))
+            lvwList.Columns.Add("", "     Таблица", CInt(SP.TwipsToPixelsX(3000)))
+            lvwList.Columns.Add("", "Наименование поля", CInt(SP.TwipsToPixelsX(0)))
         ElseIf lTab = 2 Then         'ввод значений
-            lvwList.Columns.Add("", "N", SP.TwipsToPixelsX(300))
+            lvwList.Columns.Add("", "N", CInt(SP.TwipsToPixelsX(300)))
             ' The name column fills the rest of the list after the 300-twip number column.
-            lvwList.Columns.Add("", "Наименование поля", SP.TwipsToPixelsX(CDbl(SP.PixelsToTwipsX(lvwList.Width)) - 300))
+            lvwList.Columns.Add("", "Наименование поля", CInt(SP.TwipsToPixelsX(CDbl(SP.PixelsToTwipsX(lvwList.Width)) - 300)))
             lvwFields.Columns.Clear()
-            lvwFields.Columns.Add("", "Код", SP.TwipsToPixelsX(0))
-            lvwFields.Columns.Add("", "     Таблица", SP.TwipsToPixelsX(0))
-            lvwFields.Columns.Add("", "Наименование поля", SP.TwipsToPixelsX(CDbl(SP.PixelsToTwipsX(lvwFields.Width)) - 330))
+            lvwFields.Columns.Add("", "Код", CInt(SP.TwipsToPixelsX(0)))
+            lvwFields.Columns.Add("", "     Таблица", CInt(SP.TwipsToPixelsX(0)))
+            lvwFields.Columns.Add("", "Наименование поля", CInt(SP.TwipsToPixelsX(CDbl(SP.PixelsToTwipsX(lvwFields.Width)) - 330)))
         End If
     End Sub
 

@@ -6,11 +6,6 @@ Imports Microsoft.Office.Interop
 Partial Public Class frmSearch
 	Inherits System.Windows.Forms.Form
 	
-	''' <summary>
-	''' Sign column width when the НЕ column is hidden: 915 + 330 = 1245.
-	''' </summary>
-	Const WIDTH_SIGN As Integer = 915 + WIDTH_NOT
-	
 	Private Sub txtMore_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtMore.KeyDown
 		
 		Dim KeyCode As Short = eventArgs.KeyCode

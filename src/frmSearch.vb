@@ -161,6 +161,8 @@ Partial Public Class frmSearch
     Private lRowHeight As Integer
     Private lFirstVisibleRow As Integer
     Private bFilterOn As Boolean
+    Private c_PreviousTab As Integer
+    Private b_DontProcess As Boolean
     ''' <summary>
     ''' Created with the form, so it is never Nothing before first use.
     ''' </summary>
