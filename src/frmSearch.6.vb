@@ -163,6 +163,7 @@ Partial Public Class frmSearch
 		frmWhat.m_strGroupName = m_sGroupName
 		frmWhat.m_objDummy = objResultingTable 'Выходной параметр WhatOpen. 0 - Не открывать, 1 - Таблица, 2 - Карточка
 		frmWhat.ShowDialog()
+		m_bAdd = frmWhat.m_bAdd
 		If m_bAdd Then
 			If VB.InStr(1, Me.Text, " (Продолжение поиска)") = 0 Then
 				Me.Text = Me.Text & " (Продолжение поиска)"

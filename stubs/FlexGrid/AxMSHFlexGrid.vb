@@ -360,27 +360,27 @@ Namespace Global.AxMSHierarchicalFlexGridLib
             End Set
         End Property
 
-        Public Function get_TextMatrix(ByVal Row As Integer, ByVal Col As Integer) As String
+        Public Shadows Function get_TextMatrix(ByVal Row As Integer, ByVal Col As Integer) As String
             Return TextMatrix(Row, Col)
         End Function
 
-        Public Sub set_TextMatrix(ByVal Row As Integer, ByVal Col As Integer, ByVal value As String)
+        Public Shadows Sub set_TextMatrix(ByVal Row As Integer, ByVal Col As Integer, ByVal value As String)
             TextMatrix(Row, Col) = value
         End Sub
 
-        Public Function get_ColWidth(ByVal index As Integer, Optional ByVal number As Integer = 0) As Integer
+        Public Shadows Function get_ColWidth(ByVal index As Integer, Optional ByVal number As Integer = 0) As Integer
             Return ColWidth(index)
         End Function
 
-        Public Sub set_ColWidth(ByVal index As Integer, ByVal number As Integer, ByVal value As Integer)
+        Public Shadows Sub set_ColWidth(ByVal index As Integer, ByVal number As Integer, ByVal value As Integer)
             ColWidth(index) = value
         End Sub
 
-        Public Function get_RowHeight(ByVal index As Integer) As Integer
+        Public Shadows Function get_RowHeight(ByVal index As Integer) As Integer
             Return RowHeight(index)
         End Function
 
-        Public Sub set_RowHeight(ByVal index As Integer, ByVal value As Integer)
+        Public Shadows Sub set_RowHeight(ByVal index As Integer, ByVal value As Integer)
             RowHeight(index) = value
         End Sub
 
