@@ -141,7 +141,4 @@ Partial Class frmKPU
     Friend WithEvents cmbprod_hran_arc As System.Windows.Forms.DataGridViewComboBoxColumn
     Friend WithEvents NPP As System.Windows.Forms.DataGridViewTextBoxColumn
 
-    Private m_sGroupName As String
-    Private m_IsDS_KPUChanged As Boolean
-    Public m_Stack As System.Collections.Stack
 End Class

@@ -3,58 +3,6 @@ Imports PelreTec.DalreTroService
 Partial Friend Class frmKPU
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents DS_KPU As WDS_TORTEDEX 'ВЕБСЕРВИС
-    Friend WithEvents KARTKPUBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents cmbSex As System.Windows.Forms.ComboBox
-    Friend WithEvents txtLastName As System.Windows.Forms.TextBox
-    Friend WithEvents txtPatronomicName As System.Windows.Forms.TextBox
-    Friend WithEvents txtFirstName As System.Windows.Forms.TextBox
-    Friend WithEvents cmbGorod As System.Windows.Forms.ComboBox
-    Friend WithEvents cmbCODUROBR As System.Windows.Forms.ComboBox
-    Friend WithEvents txtdeKVAL As System.Windows.Forms.TextBox
-    Friend WithEvents txtSUBSP As System.Windows.Forms.TextBox
-    Public WithEvents txtSkype As System.Windows.Forms.TextBox
-    Public WithEvents txtAgent As System.Windows.Forms.TextBox
-    Public WithEvents txtICQ As System.Windows.Forms.TextBox
-    Public WithEvents txtFax As System.Windows.Forms.TextBox
-    Public WithEvents txtAdres As System.Windows.Forms.TextBox
-    Public WithEvents txtMail As System.Windows.Forms.TextBox
-    Public WithEvents txtPhone As System.Windows.Forms.TextBox
-    Public WithEvents txtMobil As System.Windows.Forms.TextBox
-    Friend WithEvents JAZBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents txtNAME_KVAL As System.Windows.Forms.TextBox
-    Friend WithEvents lblObl As System.Windows.Forms.Label
-    Public WithEvents txtNamePol As System.Windows.Forms.TextBox
-    Public WithEvents txtNamekr As System.Windows.Forms.TextBox
-    Public WithEvents txtAdrwww As System.Windows.Forms.TextBox
-    Friend WithEvents cmbType As System.Windows.Forms.ComboBox
-    Public WithEvents txtAvatar As System.Windows.Forms.TextBox
-    Friend WithEvents cmbAutoRegion As System.Windows.Forms.ComboBox
-    Friend WithEvents cmbGragdan As System.Windows.Forms.ComboBox
-    Friend WithEvents RESUMEBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents ARCHIV_RESBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
-    Friend WithEvents UTPROFDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents cmbGraf As System.Windows.Forms.DataGridViewComboBoxColumn
-    Friend WithEvents cmbPostojan As System.Windows.Forms.DataGridViewComboBoxColumn
-    Friend WithEvents cmbprod_hran As System.Windows.Forms.DataGridViewComboBoxColumn
-    Public WithEvents lblNameInfo As System.Windows.Forms.Label
-    Friend WithEvents UTPROFDataGridViewTextBoxColumn_arc As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents cmbGraf_arc As System.Windows.Forms.DataGridViewComboBoxColumn
-    Friend WithEvents cmbPostojan_arc As System.Windows.Forms.DataGridViewComboBoxColumn
-    Friend WithEvents txtMinZarp_arc As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents txtStaglet_arc As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents txtStagMes_arc As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents txtKolRes_arc As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents DATEBEGDataGridViewTextBoxColumn_arc As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents cmbprod_hran_arc As System.Windows.Forms.DataGridViewComboBoxColumn
-    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
-    Friend WithEvents cmbLANG As System.Windows.Forms.DataGridViewComboBoxColumn
-    Friend WithEvents cmbVLJAZ As System.Windows.Forms.DataGridViewComboBoxColumn
-    Friend WithEvents cmbSex2 As System.Windows.Forms.ComboBox
-    Friend WithEvents cmbRegion As System.Windows.Forms.ComboBox
-    Friend WithEvents NPP As System.Windows.Forms.DataGridViewTextBoxColumn
-
 #Region "Переменные модуля"
 
     Dim m_sGroupName As String

@@ -2,6 +2,7 @@ Partial Class frmResume
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents RESUMEBindingSource As System.Windows.Forms.BindingSource
+    Private components As System.ComponentModel.IContainer
     Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
     Friend WithEvents BindingNavigator1 As System.Windows.Forms.BindingNavigator
     Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel

@@ -11,7 +11,7 @@ Partial Friend Class frmResume
     Friend WithEvents txtFirstName As System.Windows.Forms.TextBox
 
     Private m_IsDS_RESUMEChanged As Boolean = False
-    Private m_Stack As New Stack
+    Public m_Stack As New Stack
 
     Private Property IsDS_RESUMEChanged() As Boolean
         Get
