@@ -310,17 +310,16 @@ Partial Friend Class frmCardVacancies
             Exit Function
         End If
 
-        ' Day codes add 7, 14 or 21 days. Every month code adds one calendar month, so a card
-        ' placed on the 31st ends on the last day of a shorter next month. An unknown code blocks
-        ' the save.
+        ' Day codes add 7, 14 or 21 days, month codes 1, 2, 3 or 6 calendar months. An unknown code
+        ' blocks the save.
         Select Case KARTVAK_Row.prod_hran
             Case "00000$911N" : KARTVAK_Row.date_end = DateAdd(DateInterval.Day, 7, KARTVAK_Row.date_add)
             Case "00000$912N" : KARTVAK_Row.date_end = DateAdd(DateInterval.Day, 14, KARTVAK_Row.date_add)
             Case "00000$913N" : KARTVAK_Row.date_end = DateAdd(DateInterval.Day, 21, KARTVAK_Row.date_add)
             Case "00000$911M" : KARTVAK_Row.date_end = DateAdd(DateInterval.Month, 1, KARTVAK_Row.date_add)
-            Case "00000$912M" : KARTVAK_Row.date_end = DateAdd(DateInterval.Month, 1, KARTVAK_Row.date_add)
-            Case "00000$913M" : KARTVAK_Row.date_end = DateAdd(DateInterval.Month, 1, KARTVAK_Row.date_add)
-            Case "00000$916M" : KARTVAK_Row.date_end = DateAdd(DateInterval.Month, 1, KARTVAK_Row.date_add)
+            Case "00000$912M" : KARTVAK_Row.date_end = DateAdd(DateInterval.Month, 2, KARTVAK_Row.date_add)
+            Case "00000$913M" : KARTVAK_Row.date_end = DateAdd(DateInterval.Month, 3, KARTVAK_Row.date_add)
+            Case "00000$916M" : KARTVAK_Row.date_end = DateAdd(DateInterval.Month, 6, KARTVAK_Row.date_add)
             Case Else
                 MsgBox("ошибочный интервал")
                 Exit Function

@@ -73,7 +73,7 @@ Partial Class frmKPU
                     Dim row As DalreTroService.WDS_TORTEDEX.modresregRow = DS_KPUToRestore.Item(0)
                     ' _REGION and namepol are copied without a null test, matching the fields that
                     ' CheckedBeforeMassOperation requires for SOISK3.
-                    KARTKPU_Row._REGION = CType(row._REGION, Decimal)
+                    KARTKPU_Row._REGION = CType(row._REGION, String)
                     KARTKPU_Row.namepol = CType(row.namepol, String)
                     If row.IsnamekrNull = False Then KARTKPU_Row.namekr = CType(row.namekr, String)
                     If row.IsdescriptNull = False Then KARTKPU_Row.descript = CType(row.descript, String)

@@ -510,7 +510,7 @@ Partial Friend Class frmKPU
         ' iterating; DataTable.Copy keeps row states, so rows already deleted in an earlier click
         ' are skipped and not counted again.
         For Each row In CType(DS_KPU.archiv_res.Copy(), DalreTroService.WDS_TORTEDEX.archiv_resDataTable)
-            If row.RowState <> DataRowState.Deleted AndAlso row.FL_SEL = 1 Then
+            If row.RowState <> DataRowState.Deleted AndAlso row.FL_SEL <> 0 Then
                 ' Deleting the archive row marks it for restoring; the restore happens only when
                 ' the card is saved. FindByNPP needs NPP to be the primary key of archiv_res.
                 DS_KPU.archiv_res.FindByNPP(row.NPP).Delete()
