@@ -1,0 +1,3 @@
+Public Class frmPrintDoc
+
+End Class
