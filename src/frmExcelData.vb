@@ -912,6 +912,8 @@ ExitSub:
 
     Public Sub DetectExcel()
         Dim wHwnd As Integer
+        ' Only Windows has user32 and an Excel main window to look for.
+        If Environment.OSVersion.Platform <> PlatformID.Win32NT Then Exit Sub
         wHwnd = FindWindow("XLMAIN", 0)
         ' When no Excel main window exists, no message is sent.
         If wHwnd = 0 Then Exit Sub

@@ -18,16 +18,21 @@ Public Class frmOKdata
     Private Const F_8_LITSO As Integer = 8
 
 #End Region
+    ' What differs for the other newspaper made from this form (frmVaoData).
+    Protected S_DIR_EXCEL_DATA As String = "S_DIR_EXCEL_OK_DATA"
+    Protected sSMI As String = "Отдел кадров"
+    Protected sAvatar As String = "ok.jpg"
+
     Private Sub cmdOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOpen.Click
 
         Dim ofd As OpenFileDialog = New OpenFileDialog()
         ' The folder saved in the registry is used only if it still exists. When the current path
         ' points to an existing file, that file's folder is used instead.
-        If Not IsEmptyString(RegSetting("S_DIR_EXCEL_OK_DATA", Nothing)) AndAlso DirExists(RegSetting("S_DIR_EXCEL_OK_DATA", Nothing)) Then
+        If Not IsEmptyString(RegSetting(S_DIR_EXCEL_DATA, Nothing)) AndAlso DirExists(RegSetting(S_DIR_EXCEL_DATA, Nothing)) Then
             If Not IsEmptyString(txtStatDataPath.Text) AndAlso FileExists(txtStatDataPath.Text) Then
                 ofd.InitialDirectory = GetDirFromPath(txtStatDataPath.Text)
             Else
-                ofd.InitialDirectory = RegSetting("S_DIR_EXCEL_OK_DATA", Nothing)
+                ofd.InitialDirectory = RegSetting(S_DIR_EXCEL_DATA, Nothing)
             End If
         Else
             ofd.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
@@ -38,7 +43,7 @@ Public Class frmOKdata
 
             If FileExists(outFileName) Then
                 txtStatDataPath.Text = outFileName
-                RegSetting("S_DIR_EXCEL_OK_DATA") = GetDirFromPath(txtStatDataPath.Text)
+                RegSetting(S_DIR_EXCEL_DATA) = GetDirFromPath(txtStatDataPath.Text)
             Else
                 MsgBoxRK("Файл не найден", "Файл табылған жоқ")
             End If
@@ -338,19 +343,19 @@ Public Class frmOKdata
             Exit Function
         End If
         drkadrvac.codprof = skadrvac_gorod
-        druchet_info.namekr = "Вакансия опубликована в СМИ ""Отдел кадров"""
+        druchet_info.namekr = "Вакансия опубликована в СМИ """ & sSMI & """"
         druchet_info.namepol = druchet_info.namekr
         druchet_info.istochpol = druchet_info.namepol
         druchet_info.istochkr = druchet_info.namekr
         druchet_info._region = druchet_info.gorod
-        druchet_info.avatar = "ok.jpg"
+        druchet_info.avatar = sAvatar
         dsWDS_TORTEDEX.uchet_info.Adduchet_infoRow(druchet_info)
         dsWDS_TORTEDEX.kadrvac.AddkadrvacRow(drkadrvac)
         bRetVal = True
         Return bRetVal
     End Function
 
-    Private Function ReCodeOK(ByVal sCod As String, ByVal dtCL_OK_VAK As DS_CL.CL_OK_VAKDataTable, ByVal sCODUOZ As String) As String
+    Protected Overridable Function ReCodeOK(ByVal sCod As String, ByVal dtCL_OK_VAK As DS_CL.CL_OK_VAKDataTable, ByVal sCODUOZ As String) As String
         Dim sRetVal As String = Nothing
         Try
             ' A missing key or a null GOJOB throws. The error is caught here, and the function
@@ -367,7 +372,7 @@ Public Class frmOKdata
         Dim drv() = dtCLCZ.Select("OK = '" & Replace(sREGION, "'", "''") & "'")
         Dim sRetVal As String = Nothing
         If drv.Length > 0 Then
-            sRetVal = drv(0).CODUOZ
+            sRetVal = drv(0)("CODUOZ")
         Else
             MsgBox("Не могу перекодировать код региона " & sREGION)
         End If
