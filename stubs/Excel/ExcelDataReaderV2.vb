@@ -35,9 +35,11 @@ Namespace Global.Excel
                     dt.Columns.Add("Column" & i, GetType(Object))
                 Next
                 While oReader.Read()
-                    Dim oValues(oReader.FieldCount - 1) As Object
-                    oReader.GetValues(oValues)
-                    dt.Rows.Add(oValues)
+                    Dim oRow As DataRow = dt.NewRow()
+                    For i As Integer = 0 To oReader.FieldCount - 1
+                        If oReader.GetValue(i) IsNot Nothing Then oRow(i) = oReader.GetValue(i)
+                    Next
+                    dt.Rows.Add(oRow)
                 End While
                 ds.Tables.Add(dt)
             Loop While oReader.NextResult()
