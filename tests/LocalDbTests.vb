@@ -81,6 +81,8 @@ Public Class LocalDbTests
 
     ' The office settings window saves what is typed into CL_TOTAL ($90 rows of the office).
     <Test> Public Sub OfficeSettingsAreSavedIntoClTotal()
+        ' The window's save writes the header, which names the service's host.
+        Dim oService As DalreTroService.DalreTro = obj_Shared.oService
         obj_Shared.oService = New DalreTroService.DalreTro
         obj_Shared.oService.Url = "http://localhost:8085/DalreTro.asmx"
         Dim f As New frmUO_Settings_local
@@ -101,6 +103,7 @@ Public Class LocalDbTests
         Finally
             StopClosingMessageBoxes()
             f.Close()
+            obj_Shared.oService = oService
             obj_Shared.DefaultSettings_CODUOZ = OFFICE
             Scalar("DELETE FROM CL_TOTAL WHERE CODUOZ = ?", "19011")
             obj_Shared.RefreshCL_TOTALCache()
