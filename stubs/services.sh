@@ -46,7 +46,7 @@ start_host() {
     if host_up; then return; fi
     (cd "$HOSTDIR" && dotnet build -v q -nologo DalreTroHost.vbproj >"$BASE/host-build.log" 2>&1) \
         || { echo "The service host did not build, see $BASE/host-build.log" >&2; exit 1; }
-    (cd "$HOSTDIR" && MONO_IOMAP=all nohup mono bin/DalreTroHost.exe 8085 >"$BASE/host.log" 2>&1 & echo $! >"$HOSTPID")
+    (cd "$HOSTDIR" || exit 1; MONO_IOMAP=all nohup mono bin/DalreTroHost.exe 8085 >"$BASE/host.log" 2>&1 & echo $! >"$HOSTPID")
     for i in $(seq 1 60); do host_up && break; sleep 1; done
     host_up || { echo "The service host did not answer, see $BASE/host.log" >&2; exit 1; }
 }
