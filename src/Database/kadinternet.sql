@@ -306,10 +306,10 @@ INSERT INTO archiv_vac (idvacansy, uid, NPP, codprof, utprof, viddejt, kolvak, d
 INSERT INTO inyaz (NPP, CODVAC, LANG, `LEVEL`, DATEIZ, DATEBEG) VALUES
  (1, 1, 'EN', '2', '2010-03-01', '2010-03-01');
 
-INSERT INTO modresreg (NPP, FAM, IM, OT, POL, DATERG, REGION, GOROD, ADDRESS, TEL, EMAIL, EDUCAT, LOGIN, PASSWD, DATEIZ, DATEBEG, uid, COD_SPEC, COD_KVAL, LINE_VER, namepol, namekr, fl_show_sex_age) VALUES
- (1, 'Нурланов', 'Асхат', 'Маратович', '1', '1985-04-12', '19', '1901', 'ул. Бейбитшилик, 20', '+7 701 1111111', 'askhat@mail.kz', '1', 'askhat', '1', '2010-03-05', '2010-03-05', 1, '0501', '0501', 0, NULL, NULL, 1),
- (2, 'Петрова', 'Мария', 'Ивановна', '2', '1990-09-01', '19', '1901', 'ул. Победы, 7', '+7 701 2222222', 'maria@mail.kz', '2', 'maria', '1', '2010-03-06', '2010-03-06', 1, '0502', '0502', 0, NULL, NULL, 1),
- (3, 'Смагулов', 'Ержан', NULL, NULL, NULL, '19', '1901', 'ул. Абая, 5', '+7 7172 333333', 'info@rabota.kz', NULL, '620300000003', '2', '2010-03-07', '2010-03-07', 2, NULL, NULL, 0, 'ТОО "Кадровое агентство Работа"', 'КА Работа', 0);
+INSERT INTO modresreg (NPP, FAM, IM, OT, POL, DATERG, REGION, GOROD, ADDRESS, TEL, EMAIL, EDUCAT, LOGIN, PASSWD, DATEIZ, DATEBEG, uid, COD_SPEC, COD_KVAL, LINE_VER, namepol, namekr, fl_show_sex_age, FL_VO) VALUES
+ (1, 'Нурланов', 'Асхат', 'Маратович', '1', '1985-04-12', '19', '1901', 'ул. Бейбитшилик, 20', '+7 701 1111111', 'askhat@mail.kz', '1', 'askhat', '1', '2010-03-05', '2010-03-05', 1, '0501', '0501', 0, NULL, NULL, 1, 0),
+ (2, 'Петрова', 'Мария', 'Ивановна', '2', '1990-09-01', '19', '1901', 'ул. Победы, 7', '+7 701 2222222', 'maria@mail.kz', '2', 'maria', '1', '2010-03-06', '2010-03-06', 1, '0502', '0502', 0, NULL, NULL, 1, 0),
+ (3, 'Смагулов', 'Ержан', NULL, NULL, NULL, '19', '1901', 'ул. Абая, 5', '+7 7172 333333', 'info@rabota.kz', NULL, '620300000003', '2', '2010-03-07', '2010-03-07', 2, NULL, NULL, 0, 'ТОО "Кадровое агентство Работа"', 'КА Работа', 0, 0);
 
 INSERT INTO resume (NPP, CODREG, UTPROF, COD, MANY, TYPEJ, SHEDULE, STAG, TEXTRES, DATEIZ, DATEBEG, DATEEND, REGION, uid, COD_SPEC, COD_KVAL, LINE_VER, kolres, show_count) VALUES
  (1, 1, 'Программист', '213101', '200000', '1', '1', 60, 'Опыт разработки пять лет', '2010-03-05', '2010-03-05', '2010-06-05', '19', 1, '0501', '0501', 0, 1, 0),
