@@ -16,7 +16,14 @@ HOSTDIR="$ROOT/stubs/DalreTroService"
 URL=http://localhost:8085/DalreTro.asmx
 
 db_up() { mariadb -uroot --socket="$SOCK" -e "SELECT 1" >/dev/null 2>&1; }
-host_up() { curl -s -o /dev/null -m 5 -w "%{http_code}" "$URL" 2>/dev/null | grep -q 200; }
+host_up() {
+    local status
+    { exec 3<>/dev/tcp/127.0.0.1/8085; } 2>/dev/null || return 1
+    printf 'GET /DalreTro.asmx HTTP/1.0\r\nHost: localhost:8085\r\n\r\n' >&3
+    read -r -t 60 status <&3
+    exec 3<&-
+    [[ "$status" == *" 200 "* ]]
+}
 
 start_db() {
     mkdir -p "$BASE"
