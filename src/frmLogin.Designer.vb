@@ -76,7 +76,7 @@ Partial Class frmLogin
         '
         'OpenFileDialog1
         '
-        Me.OpenFileDialog1.Filter = "MS Access|*.mdb"
+        Me.OpenFileDialog1.Filter = "MS Access|*.mdb;*.MDB"
         '
         'LogoPictureBox
         '

@@ -105,7 +105,8 @@ Friend Class frmLogin
                     My.MySettings.Default.Set_DalreTro_ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source="
                     set_RegSetting("PathToDataBase", , "")
                     Application.Exit()
-
+                    ' Ends here, as Cancel does in FormClosed: no sign-in without an office.
+                    End
                 End If
             End If
 
