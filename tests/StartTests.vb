@@ -109,7 +109,8 @@ Public Class StartTests
         File.Copy(m_DbPath, sOld)
         Try
             UseDatabase(sOld)
-            OleDbHelper.ExecuteNonQuery(obj_Shared.ConnectionString, CommandType.Text, "UPDATE TABNASTR SET PARDECODE = '1.03' WHERE PARCOD = 'VERS'")
+            Dim oParam As New clsParam
+            oParam(mdlConst.enTAB_NASTR.PAR_BD_VERSION) = "1.03"
             UseDatabase(m_DbPath)
             Dim texts As List(Of String) = Nothing
             Dim frm As frmLogin = SignIn(sOld, "operator", "operator", texts)
