@@ -2,8 +2,8 @@ Imports System.IO
 Imports System.Reflection
 
 ''' <summary>
-''' Start, sign-in and settings: the login dialog's branches, the TABNASTR parameters and the
-''' office settings' checks, driven through the program's own forms.
+''' Start, sign-in and settings: the login dialog's branches and the office settings' checks, driven
+''' through the program's own forms.
 ''' </summary>
 Public Class StartTests
     Private Const SERVICE_URL As String = "http://localhost:8085/DalreTro.asmx"
@@ -80,6 +80,7 @@ Public Class StartTests
     <Test()> Public Sub SignInRefusedWithAWrongPassword()
         UseDatabase(m_DbPath)
         obj_Shared.DefaultSettings_CODUOZ = OFFICE
+        Dim oSignedIn As DalreTroService.DalreTro = obj_Shared.oService
         obj_Shared.oService = Nothing
         Dim texts As List(Of String) = Nothing
         Dim frm As frmLogin = SignIn(m_DbPath, "operator", "wrong", texts)
@@ -89,6 +90,7 @@ Public Class StartTests
             Check.That(obj_Shared.oService Is Nothing, "no service client after a refused sign-in")
         Finally
             CloseLogin(frm)
+            obj_Shared.oService = oSignedIn
         End Try
     End Sub
 
