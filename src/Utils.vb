@@ -725,7 +725,7 @@ L1:     DeleteIndexes = False
     End Function
 
     Public Function BindingSourceCurrentRow(ByVal BS As System.Windows.Forms.BindingSource) As DataRow
-        If Not BS.Current Is Nothing Then
+        If BS.Position >= 0 AndAlso Not BS.Current Is Nothing Then
             ' Current must be a DataRowView, or the cast throws. A BindingSource with no current
             ' item gives Nothing.
             Return CType(BS.Current, DataRowView).Row

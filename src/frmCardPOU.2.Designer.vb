@@ -478,7 +478,7 @@ Partial Class frmCardPOU
         '
         resources.ApplyResources(Me.CheckBox2, "CheckBox2")
         Me.CheckBox2.BackColor = System.Drawing.SystemColors.Control
-        Me.CheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.KARTPOUBindingSource, "fairgrounds", True))
+        Me.CheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.KARTPOUBindingSource, "fairgrounds", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.UseVisualStyleBackColor = False
         '
@@ -1047,7 +1047,7 @@ Partial Class frmCardPOU
         '
         resources.ApplyResources(Me.chkUnvisible, "chkUnvisible")
         Me.chkUnvisible.BackColor = System.Drawing.Color.LightYellow
-        Me.chkUnvisible.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.KARTPOUBindingSource, "fl_visible", True))
+        Me.chkUnvisible.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.KARTPOUBindingSource, "fl_visible", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.chkUnvisible.ForeColor = System.Drawing.Color.Black
         Me.chkUnvisible.Name = "chkUnvisible"
         Me.chkUnvisible.UseVisualStyleBackColor = False
@@ -1315,7 +1315,7 @@ Partial Class frmCardPOU
         '
         resources.ApplyResources(Me.chkNoVisible, "chkNoVisible")
         Me.chkNoVisible.BackColor = System.Drawing.SystemColors.Window
-        Me.chkNoVisible.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.KARTPOUBindingSource, "fl_visible", True))
+        Me.chkNoVisible.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.KARTPOUBindingSource, "fl_visible", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.chkNoVisible.Name = "chkNoVisible"
         Me.chkNoVisible.UseVisualStyleBackColor = False
         '
@@ -1323,7 +1323,7 @@ Partial Class frmCardPOU
         '
         resources.ApplyResources(Me.chkYarmarka, "chkYarmarka")
         Me.chkYarmarka.BackColor = System.Drawing.SystemColors.Control
-        Me.chkYarmarka.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.KARTPOUBindingSource, "fairgrounds", True))
+        Me.chkYarmarka.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.KARTPOUBindingSource, "fairgrounds", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.chkYarmarka.Name = "chkYarmarka"
         Me.chkYarmarka.UseVisualStyleBackColor = False
         '

@@ -17,6 +17,8 @@ Partial Friend Class frmCardVacancies
             If obj_Shared.g_WEB_SERVICE = obj_Shared.WEB_SERVICE.Yes Then
                 DS_VAK1.Merge(obj_Shared.oService.inyazFillByCODVAC(KARTVAK_Row.idvacansy))
             End If
+            ' The grid may start its blank new row while the rows load; that row is not the user's.
+            JAZBindingSource.CancelEdit()
         End If
         If KARTVAKBindingSource.Count > 0 Then
             ' Visibility switches only when it does not match the code: these two codes show

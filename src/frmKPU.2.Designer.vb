@@ -1197,7 +1197,7 @@ Partial Class frmKPU
         '
         Me.chkSexVozr.AutoSize = True
         Me.chkSexVozr.BackColor = System.Drawing.Color.Transparent
-        Me.chkSexVozr.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.KARTKPUBindingSource, "fl_show_sex_age", True))
+        Me.chkSexVozr.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.KARTKPUBindingSource, "fl_show_sex_age", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.chkSexVozr.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.chkSexVozr.Location = New System.Drawing.Point(417, 125)
         Me.chkSexVozr.Name = "chkSexVozr"
@@ -1633,7 +1633,7 @@ Partial Class frmKPU
         '
         Me.chkSexVozr2.AutoSize = True
         Me.chkSexVozr2.BackColor = System.Drawing.Color.Transparent
-        Me.chkSexVozr2.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.KARTKPUBindingSource, "fl_show_sex_age", True))
+        Me.chkSexVozr2.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.KARTKPUBindingSource, "fl_show_sex_age", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.chkSexVozr2.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.chkSexVozr2.Location = New System.Drawing.Point(424, 36)
         Me.chkSexVozr2.Name = "chkSexVozr2"
@@ -2474,7 +2474,7 @@ Partial Class frmKPU
         '
         Me.chkUnvisible.AutoSize = True
         Me.chkUnvisible.BackColor = System.Drawing.Color.LightYellow
-        Me.chkUnvisible.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.KARTKPUBindingSource, "FL_VO", True))
+        Me.chkUnvisible.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.KARTKPUBindingSource, "FL_VO", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.chkUnvisible.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.chkUnvisible.ForeColor = System.Drawing.Color.Black
         Me.chkUnvisible.ImeMode = System.Windows.Forms.ImeMode.NoControl

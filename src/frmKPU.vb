@@ -189,6 +189,8 @@ Partial Friend Class frmKPU
 
                         'Иностранные языки
                         Me.DS_KPU.Merge(oService.resume_inyazres_sel_by_CODREG(KARTKPU_Row.NPP))
+                        ' The grid may start its blank new row while the rows load; that row is not the user's.
+                        Me.JAZBindingSource.CancelEdit()
 
                         ' The archive is fetched here only when its tab is open. Otherwise it is
                         ' loaded when that tab is first selected.

@@ -1,0 +1,249 @@
+Imports System.Reflection
+Imports MySql.Data.MySqlClient
+
+''' <summary>
+''' The cards of employers, vacancies, seekers and resumes, opened on rows from the service as the
+''' search window opens them, saved through the service into the central database.
+''' </summary>
+Public Class CardsTests
+
+    Private m_Messages As New List(Of String)
+    Private m_Answers As New Queue(Of DialogResult)
+    Private WithEvents m_Timer As Timer
+
+    Public Sub New()
+        obj_Shared.oService = New DalreTroService.DalreTro
+        obj_Shared.oService.Url = "http://localhost:8085/DalreTro.asmx"
+        obj_Shared.g_WEB_SERVICE = obj_Shared.WEB_SERVICE.Yes
+        obj_Shared.DefaultSettings_UID = 1
+    End Sub
+
+#Region "Helpers"
+
+    ''' <summary>Answers each message box the card shows: the queued answers first, then Yes.</summary>
+    Private Sub m_Timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles m_Timer.Tick
+        For Each f As Form In Application.OpenForms
+            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                m_Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                f.DialogResult = If(m_Answers.Count > 0, m_Answers.Dequeue(), DialogResult.Yes)
+                Exit For
+            End If
+        Next
+    End Sub
+
+    Private Sub StartAnswering(ByVal ParamArray answers() As DialogResult)
+        m_Messages.Clear()
+        m_Answers = New Queue(Of DialogResult)(answers)
+        m_Timer = New Timer With {.Interval = 100}
+        m_Timer.Start()
+    End Sub
+
+    Private Sub StopAnswering()
+        m_Timer.Stop()
+        m_Timer = Nothing
+    End Sub
+
+    Private ReadOnly Property Said() As String
+        Get
+            Return String.Join(" | ", m_Messages)
+        End Get
+    End Property
+
+    Private Function Central(ByVal sSql As String, ByVal ParamArray values() As Object) As Object
+        Dim pars As New List(Of MySqlParameter)
+        For i As Integer = 0 To values.Length - 1
+            pars.Add(New MySqlParameter("@p" & i, values(i)))
+        Next
+        Using conn As New MySqlConnection(My.Settings.kadinternetConnectionString1)
+            conn.Open()
+            Using cmd As New MySqlCommand(sSql, conn)
+                cmd.Parameters.AddRange(pars.ToArray())
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    Private Shared Function Find(Of T As Control)(ByVal f As Form, ByVal sName As String) As T
+        Return CType(f.Controls.Find(sName, True)(0), T)
+    End Function
+
+    Private Shared Sub Click(ByVal f As Form, ByVal sButton As String)
+        Find(Of Button)(f, sButton).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Sub Type(ByVal f As Form, ByVal sBox As String, ByVal sText As String)
+        Dim box As Control = Find(Of Control)(f, sBox)
+        box.Text = sText
+        box.DataBindings(0).WriteValue()
+    End Sub
+
+    ''' <summary>An employer card on one row, opened as the search window opens it.</summary>
+    Private Function OpenEmployer(ByVal iNPP As Integer, ByVal sGroup As String) As frmCardPOU
+        Dim ds As DalreTroService.WDS_TORTEDEX = obj_Shared.oService.uchet_infoFillFree("SELECT uchet_info.*, 0 AS FL_SEL FROM uchet_info WHERE NPP = " & iNPP)
+        Dim f As New frmCardPOU(ds.uchet_info, sGroup)
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>A vacancy card on one row, opened as the search window opens it.</summary>
+    Private Function OpenVacancy(ByVal iIdVacansy As Integer) As frmCardVacancies
+        Dim f As New frmCardVacancies(obj_Shared.oService.kadrvacFillFree("SELECT * FROM v_kadrvac WHERE idvacansy = " & iIdVacansy).kadrvac, "VAK")
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>A seeker card on one row, opened as the search window opens it.</summary>
+    Private Function OpenSeeker(ByVal iNPP As Integer) As frmKPU
+        Dim f As New frmKPU(obj_Shared.oService.modresregFillFree("SELECT modresreg.*, 0 AS FL_SEL FROM modresreg WHERE NPP = " & iNPP).modresreg, "SOISK1")
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>A resume card on one row, opened as the search window opens it.</summary>
+    Private Function OpenResume(ByVal iNPP As Integer) As frmResume
+        Dim f As New frmResume(obj_Shared.oService.tabresumeFillFree("SELECT resume.*, 0 AS FL_SEL FROM resume WHERE NPP = " & iNPP).tabresume)
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+#End Region
+
+    ' An edited employer is saved through the service, and the card opened anew shows the change.
+    <Test> Public Sub EmployerCardSaveReachesTheDatabase()
+        Dim sName As String = "ТОО ""Проверка " & Now.Ticks & """"
+        Dim sOld As String = CStr(Central("SELECT namepol FROM uchet_info WHERE NPP = 1"))
+        Dim sOldGorod As String = CStr(Central("SELECT gorod FROM uchet_info WHERE NPP = 1"))
+        StartAnswering()
+        Dim f As frmCardPOU = OpenEmployer(1, "POU1")
+        Try
+            Type(f, "txtNameFull", sName)
+            f.KARTPOU_Row.gorod = "19011"
+            Click(f, "cmdSave")
+            Check.Equal(sName, Central("SELECT namepol FROM uchet_info WHERE NPP = 1"), "full name in the central database; messages: " & Said)
+            Check.Equal("19011", Central("SELECT gorod FROM uchet_info WHERE NPP = 1"), "region in the central database")
+            f.Close()
+            f = OpenEmployer(1, "POU1")
+            Check.Equal(sName, Find(Of TextBox)(f, "txtNameFull").Text, "full name on the card opened anew")
+        Finally
+            f.Close()
+            StopAnswering()
+            Central("UPDATE uchet_info SET namepol = @p0, gorod = @p1 WHERE NPP = 1", sOld, sOldGorod)
+        End Try
+    End Sub
+
+    ' A card whose full name is left empty is refused by the card's own check.
+    <Test> Public Sub EmployerCardWithoutFullNameIsRefused()
+        Dim sOld As String = CStr(Central("SELECT namepol FROM uchet_info WHERE NPP = 2"))
+        StartAnswering(DialogResult.OK, DialogResult.No)
+        Dim f As frmCardPOU = OpenEmployer(2, "POU1")
+        Try
+            Type(f, "txtNameFull", "")
+            f.KARTPOU_Row.gorod = "19011"
+            Click(f, "cmdSave")
+            Check.That(Said.Contains("Не заполнено поле Наименование предприятия полное"), "the card names the empty field: " & Said)
+            Check.Equal(sOld, Central("SELECT namepol FROM uchet_info WHERE NPP = 2"), "full name kept in the central database")
+        Finally
+            f.Close()
+            StopAnswering()
+        End Try
+    End Sub
+
+    ' An edited vacancy is saved through the service; its storage code "3 months" sets the end date
+    ' three months after the placement date.
+    <Test> Public Sub VacancyCardSaveReachesTheDatabase()
+        Dim iOld As Integer = CInt(Central("SELECT kolvak FROM kadrvac WHERE idvacansy = 1"))
+        Dim dEnd As Date = CDate(Central("SELECT date_end FROM kadrvac WHERE idvacansy = 1"))
+        StartAnswering()
+        Dim f As frmCardVacancies = OpenVacancy(1)
+        Try
+            Check.Equal("00000$913M", f.KARTVAK_Row.prod_hran, "storage code of the vacancy")
+            Type(f, "txtVsego", "7")
+            Click(f, "cmdSave")
+            Check.Equal(7, CInt(Central("SELECT kolvak FROM kadrvac WHERE idvacansy = 1")), "places in the central database; messages: " & Said)
+            Check.Equal(DateAdd(DateInterval.Month, 3, f.KARTVAK_Row.date_add), CDate(Central("SELECT date_end FROM kadrvac WHERE idvacansy = 1")), "end date three months on")
+            f.Close()
+            f = OpenVacancy(1)
+            Check.Equal("7", Find(Of TextBox)(f, "txtVsego").Text, "places on the card opened anew")
+        Finally
+            f.Close()
+            StopAnswering()
+            Central("UPDATE kadrvac SET kolvak = @p0, date_end = @p1 WHERE idvacansy = 1", iOld, dEnd)
+        End Try
+    End Sub
+
+    ' A vacancy with no places is refused by the card's own check.
+    <Test> Public Sub VacancyCardWithoutPlacesIsRefused()
+        StartAnswering(DialogResult.OK, DialogResult.No)
+        Dim f As frmCardVacancies = OpenVacancy(2)
+        Try
+            Type(f, "txtVsego", "0")
+            Click(f, "cmdSave")
+            Check.That(Said.Contains("Не заполнено поле Имеется мест."), "the card names the empty field: " & Said)
+            Check.Equal(3, CInt(Central("SELECT kolvak FROM kadrvac WHERE idvacansy = 2")), "places kept in the central database")
+        Finally
+            f.Close()
+            StopAnswering()
+        End Try
+    End Sub
+
+    ' An edited seeker is saved through the service.
+    <Test> Public Sub SeekerCardSaveReachesTheDatabase()
+        Dim sAddress As String = "ул. Проверки, " & Now.Second
+        Dim sOld As String = Utils.NzStr(Central("SELECT ADDRESS FROM modresreg WHERE NPP = 1"))
+        StartAnswering()
+        Dim f As frmKPU = OpenSeeker(1)
+        Try
+            Type(f, "txtAdres", sAddress)
+            Click(f, "cmdSave")
+            Check.Equal(sAddress, Central("SELECT ADDRESS FROM modresreg WHERE NPP = 1"), "address in the central database; messages: " & Said)
+            f.Close()
+            f = OpenSeeker(1)
+            Check.Equal(sAddress, Find(Of TextBox)(f, "txtAdres").Text, "address on the card opened anew")
+        Finally
+            f.Close()
+            StopAnswering()
+            Central("UPDATE modresreg SET ADDRESS = @p0 WHERE NPP = 1", sOld)
+        End Try
+    End Sub
+
+    ' A seeker without a surname is refused by the card's own check.
+    <Test> Public Sub SeekerCardWithoutSurnameIsRefused()
+        StartAnswering(DialogResult.OK, DialogResult.No)
+        Dim f As frmKPU = OpenSeeker(2)
+        Try
+            Type(f, "txtLastName", "")
+            Click(f, "cmdSave")
+            Check.That(Said.Contains("Не заполнено поле Фамилия."), "the card names the empty field: " & Said)
+            Check.Equal("Петрова", Central("SELECT FAM FROM modresreg WHERE NPP = 2"), "surname kept in the central database")
+        Finally
+            f.Close()
+            StopAnswering()
+        End Try
+    End Sub
+
+    ' An edited resume is saved through the service, its end date following the storage code.
+    <Test> Public Sub ResumeCardSaveReachesTheDatabase()
+        Dim sProf As String = "Программист " & Now.Second
+        Dim sOld As String = CStr(Central("SELECT UTPROF FROM resume WHERE NPP = 1"))
+        Dim dEnd As Date = CDate(Central("SELECT DATEEND FROM resume WHERE NPP = 1"))
+        StartAnswering()
+        Dim f As frmResume = OpenResume(1)
+        Try
+            Type(f, "txtUtoch", sProf)
+            f.RESUME_Row.prod_hran = "00000$916M"
+            Click(f, "cmdSave")
+            Check.Equal(sProf, Central("SELECT UTPROF FROM resume WHERE NPP = 1"), "profession in the central database; messages: " & Said)
+            Check.Equal(DateAdd(DateInterval.Month, 6, f.RESUME_Row.DATEBEG), CDate(Central("SELECT DATEEND FROM resume WHERE NPP = 1")), "end date six months on")
+        Finally
+            f.Close()
+            StopAnswering()
+            Central("UPDATE resume SET UTPROF = @p0, DATEEND = @p1 WHERE NPP = 1", sOld, dEnd)
+        End Try
+    End Sub
+
+End Class
