@@ -18,9 +18,9 @@ Public Class frmCL_TOTAL
             & "WHERE InStr([SYSNAME],'V')>0 " _
             & "ORDER BY CL_PREFIX "
         ds = OleDbHelper.ExecuteDataset(obj_Shared.ConnectionString, CommandType.Text, s)
-        Me.cmbClass.DataSource = ds.Tables(0)
         Me.cmbClass.ValueMember = "CL_PREFIX"
         Me.cmbClass.DisplayMember = "deCl_RNAME"
+        Me.cmbClass.DataSource = ds.Tables(0)
     End Sub
 
     Private Sub cmbClass_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbClass.SelectedIndexChanged

@@ -113,6 +113,7 @@ Partial Class frmGetDolg
         Me.DataGridView3.AutoGenerateColumns = False
         Me.DataGridView3.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView3.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CODDataGridViewTextBoxColumn, Me.NAIMDataGridViewTextBoxColumn})
+        Me.DataGridView3.AllowUserToAddRows = False
         Me.DataGridView3.DataSource = Me.cldoljBindingSource
         Me.DataGridView3.Location = New System.Drawing.Point(3, 54)
         Me.DataGridView3.Name = "DataGridView3"

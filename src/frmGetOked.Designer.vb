@@ -134,6 +134,7 @@ Partial Class frmGetOked
         Me.DataGridView3.AutoGenerateColumns = False
         Me.DataGridView3.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView3.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.NameokedDataGridViewTextBoxColumn})
+        Me.DataGridView3.AllowUserToAddRows = False
         Me.DataGridView3.DataSource = Me.CLOKEDBindingSource
         Me.DataGridView3.Location = New System.Drawing.Point(3, 54)
         Me.DataGridView3.Name = "DataGridView3"

@@ -136,6 +136,7 @@ Partial Class frmGetPou
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.NamepolDataGridViewTextBoxColumn, Me.NamekrDataGridViewTextBoxColumn, Me.deVIDDEJT, Me.AddressDataGridViewTextBoxColumn, Me.PhonekDataGridViewTextBoxColumn, Me.GorodDataGridViewTextBoxColumn})
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.DataSource = Me.POU_BindingSource
         Me.DataGridView1.Location = New System.Drawing.Point(6, 47)
         Me.DataGridView1.Name = "DataGridView1"

@@ -112,6 +112,7 @@ Partial Class frmGetProf
         Me.DataGridView3.AutoGenerateColumns = False
         Me.DataGridView3.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView3.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.NAMEKRRDataGridViewTextBoxColumn})
+        Me.DataGridView3.AllowUserToAddRows = False
         Me.DataGridView3.DataSource = Me.SprPrf_BindingSource
         Me.DataGridView3.Location = New System.Drawing.Point(3, 54)
         Me.DataGridView3.Name = "DataGridView3"

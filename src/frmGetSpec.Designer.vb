@@ -114,6 +114,7 @@ Partial Class frmGetSpec
         Me.DataGridView3.AutoGenerateColumns = False
         Me.DataGridView3.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView3.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CODSPECDataGridViewTextBoxColumn, Me.NAMESPECRDataGridViewTextBoxColumn, Me.NAMEKVAL_R})
+        Me.DataGridView3.AllowUserToAddRows = False
         Me.DataGridView3.DataSource = Me.CL_SPEC_BindingSource
         Me.DataGridView3.Location = New System.Drawing.Point(3, 54)
         Me.DataGridView3.Name = "DataGridView3"
