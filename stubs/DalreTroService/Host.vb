@@ -65,6 +65,19 @@ Friend Class ListenerWorkerRequest
         _context = context
     End Sub
 
+    ' Pages in subfolders (ReportServer/Pages): the base class would take all after the first "/" as path info.
+    Public Overrides Function GetFilePath() As String
+        Return _context.Request.Url.AbsolutePath
+    End Function
+
+    Public Overrides Function GetPathInfo() As String
+        Return ""
+    End Function
+
+    Public Overrides Function GetFilePathTranslated() As String
+        Return IO.Path.Combine(GetAppPathTranslated(), Uri.UnescapeDataString(_context.Request.Url.AbsolutePath.TrimStart("/"c)))
+    End Function
+
     Public Overrides Function GetHttpVerbName() As String
         Return _context.Request.HttpMethod
     End Function
