@@ -63,7 +63,6 @@ Partial Class frmReportMemo
         '
         Me.REPORTMEMOBindingSource.DataMember = "REPORTMEMO"
         Me.REPORTMEMOBindingSource.DataSource = Me.DS_CL1
-        Me.REPORTMEMOBindingSource.Sort = "DATEIZ desc"
         '
         'REPORTMEMOBindingNavigator
         '
@@ -291,6 +290,8 @@ Partial Class frmReportMemo
         Me.Text = "Сообщения"
         CType(Me.DS_CL1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.REPORTMEMOBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Mono's BindingSource sorts only once its list is bound, after EndInit.
+        Me.REPORTMEMOBindingSource.Sort = "DATEIZ desc"
         CType(Me.REPORTMEMOBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
         Me.REPORTMEMOBindingNavigator.ResumeLayout(False)
         Me.REPORTMEMOBindingNavigator.PerformLayout()
