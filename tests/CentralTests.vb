@@ -26,7 +26,7 @@ Public Class CentralTests
 
     Private Function NewCard(ByVal ds As DalreTroService.WDS_TORTEDEX, ByVal npp As Integer, ByVal source As String) As DalreTroService.WDS_TORTEDEX.uchet_infoRow
         Dim r As DalreTroService.WDS_TORTEDEX.uchet_infoRow = ds.uchet_info.Newuchet_infoRow
-        r.NPP = npp : r.uid = 1 : r.pou_type = "3" : r._region = "19" : r.gorod = "1901" : r.rnn = m_Mark
+        r.NPP = npp : r.uid = 1 : r.pou_type = "3" : r._region = "19011" : r.gorod = "19011" : r.rnn = m_Mark
         r.namepol = source : r.namekr = source : r.istochpol = source
         r.LINE_VER = 0 : r.FL_SEL = 0 : r.fairgrounds = 0 : r.fl_visible = 1
         ds.uchet_info.Adduchet_infoRow(r)
@@ -35,7 +35,7 @@ Public Class CentralTests
 
     Private Function NewSeeker(ByVal ds As DalreTroService.WDS_TORTEDEX, ByVal npp As Integer, ByVal agency As String) As DalreTroService.WDS_TORTEDEX.modresregRow
         Dim r As DalreTroService.WDS_TORTEDEX.modresregRow = ds.modresreg.NewmodresregRow
-        r.NPP = npp : r.FAM = m_Mark : r.IM = "Тест" : r.PASSWD = "2" : r.uid = 1 : r.GOROD = "1901" : r._REGION = "19"
+        r.NPP = npp : r.FAM = m_Mark : r.IM = "Тест" : r.PASSWD = "2" : r.uid = 1 : r.GOROD = "19011" : r._REGION = "19"
         r.namepol = agency : r.LINE_VER = 0 : r.FL_SEL = 0 : r.fl_show_sex_age = 0
         ds.modresreg.AddmodresregRow(r)
         Return r

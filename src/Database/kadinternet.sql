@@ -154,7 +154,14 @@ SELECT archiv_vac.*, uchet_info.namekr AS pou_name,
   archiv_vac.stagspec DIV 12 AS stag_let, archiv_vac.stagspec MOD 12 AS stag_mes, 0 AS FL_SEL,
   concat(ifnull(KVAL.codspec,''), ' ', ifnull(KVAL.NAMEKVAL_R, ''), ' ', ifnull(archiv_vac.NAME_KVAL, '')) AS deKVAL,
   concat(ifnull(SPEC.codspec,''), '  ', ifnull(SPEC.NAMESPEC_R,'')) AS deSPEC,
-  NULL AS prod_hran, uchet_info.gorod AS pou_gorod, uchet_info.region AS pou_region
+  CASE WHEN datediff(archiv_vac.date_end, archiv_vac.date_add) > 168 THEN '00000$916M'
+       WHEN datediff(archiv_vac.date_end, archiv_vac.date_add) > 84 THEN '00000$913M'
+       WHEN datediff(archiv_vac.date_end, archiv_vac.date_add) > 31 THEN '00000$912M'
+       WHEN datediff(archiv_vac.date_end, archiv_vac.date_add) <= 7 THEN '00000$911N'
+       WHEN datediff(archiv_vac.date_end, archiv_vac.date_add) <= 14 THEN '00000$912N'
+       WHEN datediff(archiv_vac.date_end, archiv_vac.date_add) <= 21 THEN '00000$913N'
+       ELSE '00000$911M' END AS prod_hran,
+  uchet_info.gorod AS pou_gorod, uchet_info.region AS pou_region
 FROM archiv_vac
 LEFT JOIN uchet_info ON archiv_vac.NPP = uchet_info.NPP
 LEFT JOIN cl_spec AS SPEC ON SPEC.CODSPEC = archiv_vac.COD_SPEC
@@ -175,7 +182,14 @@ SELECT resume.*, concat(ifnull(cloked.NAME_KR_R,''), ' -->', ifnull(sprprf.NAME_
   0 AS FL_SEL, resume.STAG DIV 12 AS stag_let, resume.STAG MOD 12 AS stag_mes,
   concat(ifnull(KVAL.codspec,''), ' ', ifnull(KVAL.NAMEKVAL_R, ''), ' ', ifnull(resume.NAME_KVAL, '')) AS deKVAL,
   concat(ifnull(SPEC.codspec,''), '  ', ifnull(SPEC.NAMESPEC_R,'')) AS deSPEC,
-  NULL AS prod_hran, concat(ifnull(modresreg.FAM,''), ' ', ifnull(modresreg.IM,''), ' ', ifnull(modresreg.OT, '')) AS FIO,
+  CASE WHEN datediff(resume.DATEEND, resume.DATEBEG) > 168 THEN '00000$916M'
+       WHEN datediff(resume.DATEEND, resume.DATEBEG) > 84 THEN '00000$913M'
+       WHEN datediff(resume.DATEEND, resume.DATEBEG) > 31 THEN '00000$912M'
+       WHEN datediff(resume.DATEEND, resume.DATEBEG) <= 7 THEN '00000$911N'
+       WHEN datediff(resume.DATEEND, resume.DATEBEG) <= 14 THEN '00000$912N'
+       WHEN datediff(resume.DATEEND, resume.DATEBEG) <= 21 THEN '00000$913N'
+       ELSE '00000$911M' END AS prod_hran,
+  concat(ifnull(modresreg.FAM,''), ' ', ifnull(modresreg.IM,''), ' ', ifnull(modresreg.OT, '')) AS FIO,
   modresreg.GOROD AS modresreg_gorod, modresreg.REGION AS modresreg_region
 FROM resume
 LEFT JOIN modresreg ON modresreg.NPP = resume.CODREG
@@ -189,7 +203,14 @@ SELECT archiv_res.*, concat(ifnull(cloked.NAME_KR_R,''), ' -->', ifnull(sprprf.N
   0 AS FL_SEL, archiv_res.STAG DIV 12 AS stag_let, archiv_res.STAG MOD 12 AS stag_mes,
   concat(ifnull(KVAL.codspec,''), ' ', ifnull(KVAL.NAMEKVAL_R, ''), ' ', ifnull(archiv_res.NAME_KVAL, '')) AS deKVAL,
   concat(ifnull(SPEC.codspec,''), '  ', ifnull(SPEC.NAMESPEC_R,'')) AS deSPEC,
-  NULL AS prod_hran, concat(ifnull(modresreg.FAM,''), ' ', ifnull(modresreg.IM,''), ' ', ifnull(modresreg.OT, '')) AS FIO,
+  CASE WHEN datediff(archiv_res.DATEEND, archiv_res.DATEBEG) > 168 THEN '00000$916M'
+       WHEN datediff(archiv_res.DATEEND, archiv_res.DATEBEG) > 84 THEN '00000$913M'
+       WHEN datediff(archiv_res.DATEEND, archiv_res.DATEBEG) > 31 THEN '00000$912M'
+       WHEN datediff(archiv_res.DATEEND, archiv_res.DATEBEG) <= 7 THEN '00000$911N'
+       WHEN datediff(archiv_res.DATEEND, archiv_res.DATEBEG) <= 14 THEN '00000$912N'
+       WHEN datediff(archiv_res.DATEEND, archiv_res.DATEBEG) <= 21 THEN '00000$913N'
+       ELSE '00000$911M' END AS prod_hran,
+  concat(ifnull(modresreg.FAM,''), ' ', ifnull(modresreg.IM,''), ' ', ifnull(modresreg.OT, '')) AS FIO,
   modresreg.GOROD AS modresreg_gorod, modresreg.REGION AS modresreg_region
 FROM archiv_res
 LEFT JOIN modresreg ON modresreg.NPP = archiv_res.CODREG
@@ -289,11 +310,11 @@ INSERT INTO cl_spec (CODSPEC, NAMESPEC_R, NAMESPEC_K, NAMEKVAL_R, NAMEKVAL_K) VA
  ('0502', 'Торговля', 'Сауда', 'Продавец', 'Сатушы');
 
 INSERT INTO uchet_info (NPP, uid, namepol, namekr, viddejt, region, gorod, address, familyk, namek, otchk, phonek, emailk, rnn, dateiz, datebeg, pou_type, fl_visible, LINE_VER) VALUES
- (1, 1, 'ТОО "Астана Софт"', 'Астана Софт', '62010', '19', '1901', 'пр. Республики, 1', 'Ахметов', 'Серик', 'Болатович', '+7 7172 111111', 'hr@astanasoft.kz', '620300000001', '2010-02-01', '2010-02-01', '1', 1, 0),
- (2, 1, 'ТОО "Торговый дом Есиль"', 'ТД Есиль', '47110', '19', '1901', 'ул. Кенесары, 10', 'Иванова', 'Анна', 'Петровна', '+7 7172 222222', 'shop@esil.kz', '620300000002', '2010-02-02', '2010-02-02', '1', 1, 0),
- (3, 2, 'ТОО "Кадровое агентство Работа"', 'КА Работа', '78100', '19', '1901', 'ул. Абая, 5', 'Смагулов', 'Ержан', NULL, '+7 7172 333333', 'info@rabota.kz', '620300000003', '2010-02-03', '2010-02-03', '2', 1, 0);
+ (1, 1, 'ТОО "Астана Софт"', 'Астана Софт', '62010', '19', '19011', 'пр. Республики, 1', 'Ахметов', 'Серик', 'Болатович', '+7 7172 111111', 'hr@astanasoft.kz', '620300000001', '2010-02-01', '2010-02-01', '1', 1, 0),
+ (2, 1, 'ТОО "Торговый дом Есиль"', 'ТД Есиль', '47110', '19', '19011', 'ул. Кенесары, 10', 'Иванова', 'Анна', 'Петровна', '+7 7172 222222', 'shop@esil.kz', '620300000002', '2010-02-02', '2010-02-02', '1', 1, 0),
+ (3, 2, 'ТОО "Кадровое агентство Работа"', 'КА Работа', '78100', '19', '19011', 'ул. Абая, 5', 'Смагулов', 'Ержан', NULL, '+7 7172 333333', 'info@rabota.kz', '620300000003', '2010-02-03', '2010-02-03', '2', 1, 0);
 INSERT INTO uchet_info (NPP, uid, namepol, namekr, viddejt, region, gorod, phonek, rnn, dateiz, datebeg, pou_type, fl_visible, LINE_VER, istochpol, istochkr) VALUES
- (4, 1, 'ТОО "Медиа Холдинг"', 'Медиа Холдинг', '58130', '19', '1901', '+7 7172 444444', '620300000004', '2010-02-04', '2010-02-04', '3', 1, 0, 'Газета "Вечерняя Астана"', 'Вечерняя Астана');
+ (4, 1, 'ТОО "Медиа Холдинг"', 'Медиа Холдинг', '58130', '19011', '19011', '+7 7172 444444', '620300000004', '2010-02-04', '2010-02-04', '3', 1, 0, 'Газета "Вечерняя Астана"', 'Вечерняя Астана');
 
 INSERT INTO kadrvac (idvacansy, uid, NPP, codprof, utprof, viddejt, graf, doljnost, placerab, zan, oplatafrom, oplatato, kolvak, obraz, stag, pol, vozrastfrom, vozrastto, dolg_obyaz, treb_kval, date_add, date_end, COD_SPEC, COD_KVAL, stagspec, LINE_VER, DATEIZ, show_count) VALUES
  (1, 1, 1, '213101', 'Программист', '62010', '1', '213101', 'Астана', '1', 150000, 250000, 2, '1', '2', 0, 22, 45, 'Разработка программ', 'Знание Visual Basic', '2010-03-01', '2010-06-01', '0501', '0501', 24, 0, '2010-03-01', 0),
@@ -307,9 +328,9 @@ INSERT INTO inyaz (NPP, CODVAC, LANG, `LEVEL`, DATEIZ, DATEBEG) VALUES
  (1, 1, 'EN', '2', '2010-03-01', '2010-03-01');
 
 INSERT INTO modresreg (NPP, FAM, IM, OT, POL, DATERG, REGION, GOROD, ADDRESS, TEL, EMAIL, EDUCAT, LOGIN, PASSWD, DATEIZ, DATEBEG, uid, COD_SPEC, COD_KVAL, LINE_VER, namepol, namekr, fl_show_sex_age, FL_VO) VALUES
- (1, 'Нурланов', 'Асхат', 'Маратович', '1', '1985-04-12', '19', '1901', 'ул. Бейбитшилик, 20', '+7 701 1111111', 'askhat@mail.kz', '1', 'askhat', '1', '2010-03-05', '2010-03-05', 1, '0501', '0501', 0, NULL, NULL, 1, 0),
- (2, 'Петрова', 'Мария', 'Ивановна', '2', '1990-09-01', '19', '1901', 'ул. Победы, 7', '+7 701 2222222', 'maria@mail.kz', '2', 'maria', '1', '2010-03-06', '2010-03-06', 1, '0502', '0502', 0, NULL, NULL, 1, 0),
- (3, 'Смагулов', 'Ержан', NULL, NULL, NULL, '19', '1901', 'ул. Абая, 5', '+7 7172 333333', 'info@rabota.kz', NULL, '620300000003', '2', '2010-03-07', '2010-03-07', 2, NULL, NULL, 0, 'ТОО "Кадровое агентство Работа"', 'КА Работа', 0, 0);
+ (1, 'Нурланов', 'Асхат', 'Маратович', '1', '1985-04-12', '19', '19011', 'ул. Бейбитшилик, 20', '+7 701 1111111', 'askhat@mail.kz', '1', 'askhat', '1', '2010-03-05', '2010-03-05', 1, '0501', '0501', 0, NULL, NULL, 1, 0),
+ (2, 'Петрова', 'Мария', 'Ивановна', '2', '1990-09-01', '19', '19011', 'ул. Победы, 7', '+7 701 2222222', 'maria@mail.kz', '2', 'maria', '1', '2010-03-06', '2010-03-06', 1, '0502', '0502', 0, NULL, NULL, 1, 0),
+ (3, 'Смагулов', 'Ержан', NULL, NULL, NULL, '19', '19011', 'ул. Абая, 5', '+7 7172 333333', 'info@rabota.kz', NULL, '620300000003', '2', '2010-03-07', '2010-03-07', 2, NULL, NULL, 0, 'ТОО "Кадровое агентство Работа"', 'КА Работа', 0, 0);
 
 INSERT INTO resume (NPP, CODREG, UTPROF, COD, MANY, TYPEJ, SHEDULE, STAG, TEXTRES, DATEIZ, DATEBEG, DATEEND, REGION, uid, COD_SPEC, COD_KVAL, LINE_VER, kolres, show_count) VALUES
  (1, 1, 'Программист', '213101', '200000', '1', '1', 60, 'Опыт разработки пять лет', '2010-03-05', '2010-03-05', '2010-06-05', '19', 1, '0501', '0501', 0, 1, 0),

@@ -2,8 +2,9 @@
 ' src/DalreTroService/DalreTro.vb calls: the same web methods, names and parameters, working on the
 ' central MariaDB database. Where the program's module TestService holds the server-side work, the
 ' web method calls it. HelloWorld is a plain sign-in stand-in: it checks the user and password
-' against the central users table and answers the service version, the user's id and office, the
-' database version and the report-server address of this host.
+' against the central users table and answers the service version, the user's id, the office whose
+' login is the user's (none: the program keeps its own), the database version and the report-server
+' address of this host.
 Imports System.Web.Services
 Imports PelreTec
 Imports PelreTec.DalreTroService
@@ -26,7 +27,6 @@ Public Class DalreTro
         Dim uid As Object = MySqlHelper.ExecuteScalar(ConnectionString, CommandType.Text, "SELECT uid FROM users WHERE name = @name AND pass = MD5(@pass) AND status = 1", New MySqlParameter("@name", Param1), New MySqlParameter("@pass", Param2))
         If uid Is Nothing Then Return "Param1"
         Param3 = Utils.NzStr(MySqlHelper.ExecuteScalar(ConnectionString, CommandType.Text, "SELECT CODUOZ FROM clcz WHERE LOGIN = @login", New MySqlParameter("@login", Param1)))
-        If Param3 = vbNullString Then Param3 = Utils.NzStr(MySqlHelper.ExecuteScalar(ConnectionString, CommandType.Text, "SELECT gorod FROM uchet_info WHERE uid = @uid LIMIT 1", New MySqlParameter("@uid", uid)))
         Param1 = uid.ToString
         Param4 = TestService.ReturnScalar("SELECT ParDecode from tabnastr WHERE ParCod = 'VERS'")
         sReportServerURL = "http://" & Context.Request.Url.Authority & "/ReportServer/Pages/ReportViewer.aspx?"
