@@ -50,12 +50,14 @@ Public Class CentralTests
 
     <Test()> Public Sub FillFreeRunsOnlySelect()
         Dim svc As DalreTroService.DalreTro = Service()
+        Dim places As String = Scalar("SELECT SUM(kolvak) FROM kadrvac")
+        Dim seekers As String = Scalar("SELECT COUNT(*) FROM modresreg")
         Check.That(svc.kadrvacFillFree("SELECT * FROM kadrvac").kadrvac.Count > 0, "a SELECT fills the vacancies")
         Check.That(svc.kadrvacFillFree("UPDATE kadrvac SET kolvak = 0") Is Nothing, "an UPDATE is refused")
         Check.That(svc.modresregFillFree("DELETE FROM modresreg") Is Nothing, "a DELETE is refused")
         Check.That(svc.tabresumeFillFree("DROP TABLE resume") Is Nothing, "a DROP is refused")
-        Check.Equal("0", Scalar("SELECT COUNT(*) FROM kadrvac WHERE kolvak = 0"), "the refused UPDATE did not run")
-        Check.That(CInt(Scalar("SELECT COUNT(*) FROM modresreg")) > 0, "the refused DELETE did not run")
+        Check.Equal(places, Scalar("SELECT SUM(kolvak) FROM kadrvac"), "the refused UPDATE did not run")
+        Check.Equal(seekers, Scalar("SELECT COUNT(*) FROM modresreg"), "the refused DELETE did not run")
     End Sub
 
     <Test()> Public Sub KadrvacUpdateSavesNewVacancyWithItsLanguage()
