@@ -18,7 +18,7 @@ Public Class CentralTests
 
     Private Function NewVacancy(ByVal ds As DalreTroService.WDS_TORTEDEX, ByVal id As Integer, ByVal employer As Integer) As DalreTroService.WDS_TORTEDEX.kadrvacRow
         Dim r As DalreTroService.WDS_TORTEDEX.kadrvacRow = ds.kadrvac.NewkadrvacRow
-        r.idvacansy = id : r.NPP = employer : r.uid = 1 : r.kolvak = 1 : r.codprof = "213101" : r.utprof = m_Mark
+        r.idvacansy = id : r.NPP = employer : r.uid = 1 : r.kolvak = 1 : r.codprof = "201" : r.utprof = m_Mark
         r.LINE_VER = 0 : r.FL_SEL = 0 : r.prof_name = "" : r.deKVAL = "" : r.deSPEC = ""
         ds.kadrvac.AddkadrvacRow(r)
         Return r
