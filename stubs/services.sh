@@ -31,6 +31,7 @@ start_db() {
         if [ ! -d "$DATA/mysql" ]; then
             mariadb-install-db --user=root --datadir="$DATA" --auth-root-authentication-method=socket >"$BASE/install.log" 2>&1
         fi
+        # NO_NULL_COLLATION_IDS: MySql.Data 6.9 reads every collation's id and fails on the NULL ones.
         mariadbd --user=root --datadir="$DATA" --socket="$SOCK" --pid-file="$PIDFILE" \
             --port=3306 --bind-address=127.0.0.1 --skip-name-resolve \
             --old-mode=NO_NULL_COLLATION_IDS --character-set-server=utf8mb4 --collation-server=utf8mb4_general_ci \
@@ -40,8 +41,8 @@ start_db() {
     fi
     mariadb -uroot --socket="$SOCK" --default-character-set=utf8mb4 < "$ROOT/src/Database/kadinternet.sql"
     mariadb -uroot --socket="$SOCK" --default-character-set=utf8mb4 < "$ROOT/src/Database/dalretro.sql"
-    # MySql.Data 6.9 reads the server's notes (SHOW WARNINGS) and cannot decode their utf8mb3 text:
-    # notes such as a date's time part dropped are not kept.
+    # sql_notes = 0: MySql.Data 6.9 reads the server's notes (SHOW WARNINGS) and cannot decode their
+    # utf8mb3 text, so notes such as "a date's time part dropped" are not kept.
     mariadb -uroot --socket="$SOCK" -e "
         CREATE USER IF NOT EXISTS 'pelretec'@'localhost' IDENTIFIED BY 'pelretec';
         CREATE USER IF NOT EXISTS 'pelretec'@'127.0.0.1' IDENTIFIED BY 'pelretec';
