@@ -98,9 +98,10 @@ Partial Public Class frmSearch
                 sExpr = sExpr & VB.IIf(bNot, "(NOT", vbNullString) & "(IFNULL(" & adoRS("base_alias") & "." & adoRS("NAME_FIELD") & _
                                                 ",'') LIKE  N'" & sCondition & "')" & VB.IIf(bNot, ")", vbNullString)
             Else
-                ' ZNAKZAPROS is written into the SQL as the operator. bNot is False on this
-                ' path because it is set only in the LIKE branch. COND_1 is escaped again from
-                ' the raw value here, so "*" stays a literal character.
+                ' ZNAKZAPROS is written into the SQL as the operator, so only FL_NOT negates
+                ' it. COND_1 is escaped again from the raw value here, so "*" stays a literal
+                ' character.
+                bNot = CBool(adoRS("FL_NOT"))
                 sExpr = sExpr & VB.IIf(bNot, "(NOT", vbNullString) & "(IFNULL(" & adoRS("base_alias") & "." & adoRS("NAME_FIELD") & ",'') " & _
                                      adoRS("ZNAKZAPROS") & " N'" & SqlText(adoRS("COND_1")) & "')" & VB.IIf(bNot, ")", vbNullString)
             End If

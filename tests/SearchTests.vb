@@ -1,0 +1,223 @@
+Imports System.Data.OleDb
+Imports System.Reflection
+
+''' <summary>
+''' The search window (frmSearch) opened as the Картотеки menu opens it: conditions typed into its
+''' grid, the SQL its search builds and counts through the service, and the field scheme and sort
+''' it keeps for the next window.
+''' </summary>
+Public Class SearchTests
+
+    Private WithEvents m_Timer As Timer
+    Private m_sSql As String
+    Private m_lCount As Integer
+    Private m_Messages As New List(Of String)
+
+    Public Sub New()
+        obj_Shared.oService = New DalreTroService.DalreTro
+        obj_Shared.oService.Url = "http://localhost:8085/DalreTro.asmx"
+        obj_Shared.g_WEB_SERVICE = obj_Shared.WEB_SERVICE.Yes
+        obj_Shared.DefaultSettings_UID = 1
+    End Sub
+
+#Region "Helpers"
+
+    ''' <summary>Opens the window for a group the way frmMain's menu does, with the user's saved conditions dropped first.</summary>
+    Private Function OpenSearch(ByVal sGroup As String) As frmSearch
+        Local("DELETE FROM ZAPRDATA WHERE COD_GROUP = ? AND CODINSP = ?", sGroup, User())
+        Local("DELETE FROM SORTDATA WHERE COD_GROUP = ? AND CODINSP = ?", sGroup, User())
+        Return Reopen(sGroup)
+    End Function
+
+    Private Function Reopen(ByVal sGroup As String) As frmSearch
+        Dim frm As New frmSearch
+        frm.m_sGroupName = sGroup
+        frm.m_sTempTab = "TMP" + sGroup + CStr(frm.Handle)
+        frm.SEC_TMP = "TMPTMP" + CStr(frm.Handle)
+        frm.m_bAdd = False
+        frm.Show()
+        Application.DoEvents()
+        Return frm
+    End Function
+
+    Private Shared Function User() As String
+        Return Strings.Left(Environment.UserName, 13)
+    End Function
+
+    Private Shared Sub Local(ByVal sSql As String, ByVal ParamArray values() As Object)
+        Dim pars As New List(Of OleDbParameter)
+        For Each v As Object In values
+            pars.Add(New OleDbParameter("@p" & pars.Count, v))
+        Next
+        OleDbHelper.ExecuteNonQuery(obj_Shared.ConnectionString, CommandType.Text, sSql, pars.ToArray())
+    End Sub
+
+    Private Shared Function RowOf(ByVal frm As frmSearch, ByVal sField As String, Optional ByVal nth As Integer = 1) As Integer
+        For r As Integer = 1 To frm.fgQ.Rows - 1
+            If frm.fgQ.get_TextMatrix(r, 9) = sField Then
+                nth -= 1
+                If nth = 0 Then Return r
+            End If
+        Next
+        Return -1
+    End Function
+
+    ''' <summary>Types a value into the condition cell of a field's line and presses Enter, as the user does.</summary>
+    Private Shared Sub TypeValue(ByVal frm As frmSearch, ByVal sField As String, ByVal sValue As String, Optional ByVal nth As Integer = 1)
+        frm.fgQ.Row = RowOf(frm, sField, nth)
+        frm.fgQ.Col = 6
+        frm.MSHFlexGridEdit(frm.fgQ, frm.txtEdit, Keys.Space)
+        frm.txtEdit.Text = sValue
+        frm.txtEdit_KeyDown(frm.txtEdit, New KeyEventArgs(Keys.Enter))
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Runs the search; the "what to open" dialog is answered with a new query, after its SQL and count are read.</summary>
+    Private Function Find(ByVal frm As frmSearch) As String
+        m_sSql = Nothing
+        m_lCount = -1
+        m_Messages.Clear()
+        m_Timer = New Timer With {.Interval = 100}
+        m_Timer.Start()
+        frm.cmdFind.PerformClick()
+        m_Timer.Stop()
+        Return m_sSql
+    End Function
+
+    Private Sub m_Timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles m_Timer.Tick
+        For Each f As Form In Application.OpenForms
+            If TypeOf f Is frmWhatOpen AndAlso f.Visible Then
+                Dim frmWhat As frmWhatOpen = DirectCast(f, frmWhatOpen)
+                m_sSql = frmWhat.m_strSql & frmWhat.m_strOrderBy
+                m_lCount = frmWhat.m_intRec
+                frmWhat.cmdFind.PerformClick()
+                Exit For
+            ElseIf f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                m_Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                f.DialogResult = DialogResult.OK
+                Exit For
+            End If
+        Next
+    End Sub
+
+#End Region
+
+    <Test()> Public Sub FindCountsTextNumberAndDateConditions()
+        Dim frm As frmSearch = OpenSearch("VAK")
+        Try
+            Check.That(RowOf(frm, "doljnost") > 0 And RowOf(frm, "namekr") > 0, "the grid holds the group's fields from the local search metadata")
+            TypeValue(frm, "doljnost", "522001")
+            TypeValue(frm, "oplatafrom", "60000")
+            TypeValue(frm, "date_add", "02.03.2010")
+            Dim sSql As String = Find(frm)
+            Check.Equal("", String.Join(" | ", m_Messages), "no message")
+            Check.That(sSql.StartsWith("SELECT DISTINCT kadrvac.* FROM kadrvac"), "the select of the vacancy register: " & sSql)
+            Check.That(sSql.Contains("(IFNULL(kadrvac.doljnost,'') = N'522001')"), "the text condition: " & sSql)
+            Check.That(sSql.Contains("(kadrvac.oplatafrom = 60000)"), "the number condition: " & sSql)
+            Check.That(sSql.Contains("STR_TO_DATE('02.03.2010', "), "the date condition: " & sSql)
+            Check.Equal(1, m_lCount, "vacancies with that position, pay and date")
+
+            TypeValue(frm, "doljnost", "000000")
+            Find(frm)
+            Check.Equal(0, m_lCount, "no vacancy with that position")
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Test()> Public Sub NotNegatesATextCondition()
+        Dim frm As frmSearch = OpenSearch("VAK")
+        Try
+            TypeValue(frm, "doljnost", "522001")
+            frm.cmdNot.PerformClick()
+            Dim sSql As String = Find(frm)
+            Check.That(sSql.Contains("(NOT(IFNULL(kadrvac.doljnost,'') = N'522001'))"), "the condition is negated: " & sSql)
+            Check.That(m_lCount >= 1, "the vacancy with another position is found")
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Test()> Public Sub AddedLineJoinsWithOrThenAnd()
+        Dim frm As frmSearch = OpenSearch("VAK")
+        Try
+            frm.fgQ.Row = RowOf(frm, "oplatafrom")
+            frm.cmdAddLine.PerformClick()
+            TypeValue(frm, "oplatafrom", "60000", 1)
+            TypeValue(frm, "oplatafrom", "150000", 2)
+            Dim sSql As String = Find(frm)
+            Check.That(sSql.Contains("(kadrvac.oplatafrom = 60000) OR (kadrvac.oplatafrom = 150000)") Or sSql.Contains("(kadrvac.oplatafrom = 150000) OR (kadrvac.oplatafrom = 60000)"), "a new line is joined with OR: " & sSql)
+            Check.Equal(2, m_lCount, "vacancies with either pay")
+
+            frm.fgQ.Col = 2
+            frm.MSHFlexGridEdit(frm.fgQ, frm.txtEdit, Keys.Space)
+            frm.optAnd.Checked = True
+            sSql = Find(frm)
+            Check.That(sSql.Contains(" AND (kadrvac.oplatafrom = "), "the relation is changed to AND: " & sSql)
+            Check.Equal(0, m_lCount, "no vacancy has both pays")
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Test()> Public Sub ClassifierCodeComparesTheCode()
+        ' A classifier field of the vacancy register: the profession code, decoded by sprprf.
+        Local("INSERT INTO DB_FIELD (DBLINK_COD, NAME_FIELD, NAME_POLN, FIELD_TYPE, CL_NAME, MASK_LEN, FIELD_DEC, BASE_ALIAS, MAY_POISK, MAY_SORT) " & _
+              "SELECT 'kadrvac', 'codprof', 'Код профессии', 'C', 'sprprf', 6, 0, 'kadrvac', 1, 0 FROM DB_LIST WHERE BASE_ALIAS = 'kadrvac' " & _
+              "AND NOT EXISTS (SELECT * FROM DB_FIELD WHERE DBLINK_COD = 'kadrvac' AND NAME_FIELD = 'codprof')")
+        Dim frm As frmSearch = OpenSearch("VAK")
+        Try
+            frm.fgQ.Row = RowOf(frm, "codprof")
+            frm.fgQ.Col = 5
+            frm.MSHFlexGridEdit(frm.fgQ, frm.txtEdit, Keys.Space)
+            Check.Equal("K", frm.fgQ.get_TextMatrix(frm.fgQ.Row, 5), "the line is switched to the code")
+            TypeValue(frm, "codprof", "213101")
+            Dim sSql As String = Find(frm)
+            Check.That(sSql.Contains("(kadrvac.codprof = '213101')"), "the code is compared on the register: " & sSql)
+            Check.Equal(1, m_lCount, "vacancies of that profession")
+
+            frm.fgQ.Col = 5
+            frm.MSHFlexGridEdit(frm.fgQ, frm.txtEdit, Keys.Space)
+            TypeValue(frm, "codprof", "Программист")
+            sSql = Find(frm)
+            Check.That(sSql.Contains("LEFT OUTER JOIN sprprf codprof1 ON kadrvac.codprof = codprof1.COD"), "the classifier is joined: " & sSql)
+            Check.Equal(1, m_lCount, "vacancies whose profession has that name")
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Test()> Public Sub SchemeAndSortAreKeptForTheNextWindow()
+        Dim frm As frmSearch = OpenSearch("VAK")
+        Try
+            frm.SSTab1.SelectedIndex = 1
+            frm.lvwList.Items("uchet_infophonek").Checked = False
+            frm.cmdSaveShem.PerformClick()
+            frm.SSTab1.SelectedIndex = 2
+            For Each sKey As String In New String() {"kadrvacoplatafrom", "kadrvacdate_add"}
+                frm.lvwFields.Items(sKey).Focused = True
+                frm.cmdAddSort.PerformClick()
+            Next
+            frm.lvwList.Items(1).Focused = True
+            frm.cmdUp.PerformClick()
+            frm.cmdSaveSort.PerformClick()
+        Finally
+            frm.Close()
+        End Try
+
+        frm = Reopen("VAK")
+        Try
+            Check.Equal(-1, RowOf(frm, "phonek"), "the unchecked field is left out of the grid")
+            Check.That(RowOf(frm, "address") > 0, "the checked fields stay")
+            Check.That(frm.picSort.Visible, "the sort mark is shown")
+            Dim sSql As String = Find(frm)
+            Check.That(sSql.EndsWith(" ORDER BY kadrvac.date_add,kadrvac.oplatafrom"), "the search is ordered by the saved sort: " & sSql)
+            frm.SSTab1.SelectedIndex = 2
+            Check.Equal("kadrvacdate_add", frm.lvwList.Items(0).Name, "first sort field")
+            Check.Equal("kadrvacoplatafrom", frm.lvwList.Items(1).Name, "second sort field")
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+End Class
