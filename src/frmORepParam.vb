@@ -114,7 +114,7 @@ Public Class frmORepParam
             Me.mskDATE_N.Text = CStr(Nothing)
         End If
     End Sub
-    Private Sub mskDATE_K_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub mskDATE_K_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles mskDATE_K.KeyPress
         Dim KeyAscii As Short = Asc(e.KeyChar)
         If KeyAscii = 27 Then
             Me.mskDATE_K.Text = CStr(Nothing)
@@ -141,7 +141,7 @@ Public Class frmORepParam
 
     End Sub
 
-    Private Sub mskDATE_K_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub mskDATE_K_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles mskDATE_K.Validating
         ErrorProvider1.SetError(Me.mskDATE_K, Nothing)
         If Replace(mskDATE_K.Text, " ", Nothing).Length = 2 Then
             ErrorProvider1.Clear()
@@ -178,7 +178,7 @@ Public Class frmORepParam
         cmbGr.ValueMember = "COD"
 
         If cmbSort.Visible Then cmbSort.SelectedValue = "COD"
-        If cmbGr.Visible Then cmbGr.SelectedValue = 1
+        If cmbGr.Visible Then cmbGr.SelectedValue = "1"
 
         If chkArhiv.Visible Then
             chkArhiv.Checked = False
