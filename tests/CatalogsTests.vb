@@ -90,8 +90,9 @@ Public Class CatalogsTests
     ' save through TestService; the local database holds the edit and not the deleted row.
     <Test> Public Sub MessageReportSavesEditAndDelete()
         Dim sIns As String = "INSERT INTO REPORTMEMO (CODUOZ, NAME, DATEIZ, [TEXT]) VALUES ('1901', ?, ?, ?)"
+        Execute("DELETE FROM REPORTMEMO WHERE NAME IN ('Старое', 'Новое')")
         Execute(sIns, "Старое", New Date(2020, 1, 1), "удалить")
-        Execute(sIns, "Новое", New Date(2030, 1, 1), "исходный текст")
+        Execute(sIns, "Новое", New Date(2099, 1, 1), "исходный текст")
 
         Dim f As New frmReportMemo(TestService.REPORTMEMOFillFree("SELECT * FROM REPORTMEMO "))
         f.Show()
