@@ -411,10 +411,10 @@ INSERT INTO CL_TOTAL (COD, CODUOZ, PREFIX, ORDERNUM, SHORT_NAME, NAME_RUS, NAME_
 -- Offices: 5-character codes (the settings window refuses other lengths); '1901' is the office of
 -- the central seed's users; '19   ' and '75   ' are region headings.
 INSERT INTO CLCZ (CODUOZ, NAME_KR_R, NAME_RUS, NAME_KAZ, OBL, DATEIZ, uid, GOJOB, OK) VALUES
- ('19   ', 'г. Астана', 'г. Астана', 'Астана қ.', '19', '2010-01-01 00:00:00', NULL, 'Астана', 'Астана'),
+ ('19   ', 'г. Астана', 'г. Астана', 'Астана қ.', '19', '2010-01-01 00:00:00', NULL, NULL, NULL),
  ('1901', 'ЦЗ г. Астана', 'ЦЗ г. Астана', 'Астана қ. ХОО', '19', '2010-01-01 00:00:00', 1, 'Астана', 'Астана'),
  ('19011', 'ЦЗ р-на Сарыарка', 'ЦЗ района Сарыарка г. Астана', 'Астана қ. Сарыарқа ауданының ХОО', '19', '2010-01-01 00:00:00', NULL, 'Сарыарка', 'Сарыарка'),
- ('75   ', 'г. Алматы', 'г. Алматы', 'Алматы қ.', '75', '2010-01-01 00:00:00', NULL, 'Алматы', 'Алматы'),
+ ('75   ', 'г. Алматы', 'г. Алматы', 'Алматы қ.', '75', '2010-01-01 00:00:00', NULL, NULL, NULL),
  ('75011', 'ЦЗ г. Алматы', 'ЦЗ г. Алматы', 'Алматы қ. ХОО', '75', '2010-01-01 00:00:00', NULL, 'Алматы', 'Алматы');
 
 INSERT INTO CLOKED_SEC (SEC, name_sec, name_kaz) VALUES
