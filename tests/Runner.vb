@@ -96,10 +96,15 @@ Public Module Runner
         Finish()
     End Sub
 
+    ' Ends the process without running finalizers: under Mono a form's finalizer run at exit can throw
+    ' (the X11 connection is gone by then) and turn the exit code into 255.
+    Private Declare Sub ExitProcess Lib "libc" Alias "_exit" (ByVal status As Integer)
+
     Private Sub Finish()
         Console.WriteLine(m_Passed & " passed, " & m_Failed & " failed")
         Console.Out.Flush()
-        Environment.Exit(If(m_Failed > 0, 1, 0))
+        Console.Error.Flush()
+        ExitProcess(If(m_Failed > 0, 1, 0))
     End Sub
 
     ''' <summary>A test that waits longer than the limit (for example on a modal message box) fails the run.</summary>
