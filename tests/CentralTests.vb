@@ -83,9 +83,15 @@ Public Class CentralTests
         NewVacancy(ds, -1, 2)
         Dim sError As String = Nothing
         Dim saved As DalreTroService.WDS_TORTEDEX = Service.KadrvacUpdate(ds, sError)
-        saved.kadrvac(0).pou_name = "ТД Есиль " & m_Mark
-        Service.KadrvacUpdate(saved, sError)
-        Check.Equal("ТД Есиль " & m_Mark, Scalar("SELECT namekr FROM uchet_info WHERE NPP = 2"), "the employer's short name follows the vacancy's")
+        Dim sOld As String = saved.kadrvac(0).pou_name
+        Try
+            saved.kadrvac(0).pou_name = sOld & " " & m_Mark
+            saved = Service.KadrvacUpdate(saved, sError)
+            Check.Equal(sOld & " " & m_Mark, Scalar("SELECT namekr FROM uchet_info WHERE NPP = 2"), "the employer's short name follows the vacancy's")
+        Finally
+            saved.kadrvac(0).pou_name = sOld
+            Service.KadrvacUpdate(saved, sError)
+        End Try
     End Sub
 
     <Test()> Public Sub HeaderUpdateRenamesEveryCardOfTheSource()
