@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 Imports System.Reflection
 
 ''' <summary>
@@ -24,8 +23,8 @@ Public Class SearchTests
 
     ''' <summary>Opens the window for a group the way frmMain's menu does, with the user's saved conditions dropped first.</summary>
     Private Function OpenSearch(ByVal sGroup As String) As frmSearch
-        Local("DELETE FROM ZAPRDATA WHERE COD_GROUP = ? AND CODINSP = ?", sGroup, User())
-        Local("DELETE FROM SORTDATA WHERE COD_GROUP = ? AND CODINSP = ?", sGroup, User())
+        Local("DELETE FROM ZAPRDATA WHERE COD_GROUP = '" & sGroup & "' AND CODINSP = '" & User() & "'")
+        Local("DELETE FROM SORTDATA WHERE COD_GROUP = '" & sGroup & "' AND CODINSP = '" & User() & "'")
         Return Reopen(sGroup)
     End Function
 
@@ -44,12 +43,9 @@ Public Class SearchTests
         Return Strings.Left(Environment.UserName, 13)
     End Function
 
-    Private Shared Sub Local(ByVal sSql As String, ByVal ParamArray values() As Object)
-        Dim pars As New List(Of OleDbParameter)
-        For Each v As Object In values
-            pars.Add(New OleDbParameter("@p" & pars.Count, v))
-        Next
-        OleDbHelper.ExecuteNonQuery(obj_Shared.ConnectionString, CommandType.Text, sSql, pars.ToArray())
+    ' The OleDb parameter type is ambiguous here (System.Data and the program's stand-in), so values are written in.
+    Private Shared Sub Local(ByVal sSql As String)
+        OleDbHelper.ExecuteNonQuery(obj_Shared.ConnectionString, CommandType.Text, sSql)
     End Sub
 
     Private Shared Function RowOf(ByVal frm As frmSearch, ByVal sField As String, Optional ByVal nth As Integer = 1) As Integer
@@ -103,18 +99,23 @@ Public Class SearchTests
 #End Region
 
     <Test()> Public Sub FindCountsTextNumberAndDateConditions()
+        ' Dates are written with "." on the users' machines, as the editor's date mask writes them.
+        Dim oCulture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Dim oDotted As Globalization.CultureInfo = CType(Globalization.CultureInfo.InvariantCulture.Clone(), Globalization.CultureInfo)
+        oDotted.DateTimeFormat.DateSeparator = "."
+        Threading.Thread.CurrentThread.CurrentCulture = oDotted
         Dim frm As frmSearch = OpenSearch("VAK")
         Try
             Check.That(RowOf(frm, "doljnost") > 0 And RowOf(frm, "namekr") > 0, "the grid holds the group's fields from the local search metadata")
-            TypeValue(frm, "doljnost", "522001")
-            TypeValue(frm, "oplatafrom", "60000")
-            TypeValue(frm, "date_add", "02.03.2010")
+            TypeValue(frm, "doljnost", "021001")
+            TypeValue(frm, "oplatafrom", "120000")
+            TypeValue(frm, "date_add", "03.03.2010")
             Dim sSql As String = Find(frm)
             Check.Equal("", String.Join(" | ", m_Messages), "no message")
             Check.That(sSql.StartsWith("SELECT DISTINCT kadrvac.* FROM kadrvac"), "the select of the vacancy register: " & sSql)
-            Check.That(sSql.Contains("(IFNULL(kadrvac.doljnost,'') = N'522001')"), "the text condition: " & sSql)
-            Check.That(sSql.Contains("(kadrvac.oplatafrom = 60000)"), "the number condition: " & sSql)
-            Check.That(sSql.Contains("STR_TO_DATE('02.03.2010', "), "the date condition: " & sSql)
+            Check.That(sSql.Contains("(IFNULL(kadrvac.doljnost,'') = N'021001')"), "the text condition: " & sSql)
+            Check.That(sSql.Contains("(kadrvac.oplatafrom = 120000)"), "the number condition: " & sSql)
+            Check.That(sSql.Contains("STR_TO_DATE('03.03.2010', "), "the date condition: " & sSql)
             Check.Equal(1, m_lCount, "vacancies with that position, pay and date")
 
             TypeValue(frm, "doljnost", "000000")
@@ -122,16 +123,17 @@ Public Class SearchTests
             Check.Equal(0, m_lCount, "no vacancy with that position")
         Finally
             frm.Close()
+            Threading.Thread.CurrentThread.CurrentCulture = oCulture
         End Try
     End Sub
 
     <Test()> Public Sub NotNegatesATextCondition()
         Dim frm As frmSearch = OpenSearch("VAK")
         Try
-            TypeValue(frm, "doljnost", "522001")
+            TypeValue(frm, "doljnost", "021001")
             frm.cmdNot.PerformClick()
             Dim sSql As String = Find(frm)
-            Check.That(sSql.Contains("(NOT(IFNULL(kadrvac.doljnost,'') = N'522001'))"), "the condition is negated: " & sSql)
+            Check.That(sSql.Contains("(NOT(IFNULL(kadrvac.doljnost,'') = N'021001'))"), "the condition is negated: " & sSql)
             Check.That(m_lCount >= 1, "the vacancy with another position is found")
         Finally
             frm.Close()
@@ -143,10 +145,10 @@ Public Class SearchTests
         Try
             frm.fgQ.Row = RowOf(frm, "oplatafrom")
             frm.cmdAddLine.PerformClick()
-            TypeValue(frm, "oplatafrom", "60000", 1)
+            TypeValue(frm, "oplatafrom", "90000", 1)
             TypeValue(frm, "oplatafrom", "150000", 2)
             Dim sSql As String = Find(frm)
-            Check.That(sSql.Contains("(kadrvac.oplatafrom = 60000) OR (kadrvac.oplatafrom = 150000)") Or sSql.Contains("(kadrvac.oplatafrom = 150000) OR (kadrvac.oplatafrom = 60000)"), "a new line is joined with OR: " & sSql)
+            Check.That(sSql.Contains("(kadrvac.oplatafrom = 90000) OR (kadrvac.oplatafrom = 150000)") Or sSql.Contains("(kadrvac.oplatafrom = 150000) OR (kadrvac.oplatafrom = 90000)"), "a new line is joined with OR: " & sSql)
             Check.Equal(2, m_lCount, "vacancies with either pay")
 
             frm.fgQ.Col = 2
@@ -171,14 +173,14 @@ Public Class SearchTests
             frm.fgQ.Col = 5
             frm.MSHFlexGridEdit(frm.fgQ, frm.txtEdit, Keys.Space)
             Check.Equal("K", frm.fgQ.get_TextMatrix(frm.fgQ.Row, 5), "the line is switched to the code")
-            TypeValue(frm, "codprof", "213101")
+            TypeValue(frm, "codprof", "202")
             Dim sSql As String = Find(frm)
-            Check.That(sSql.Contains("(kadrvac.codprof = '213101')"), "the code is compared on the register: " & sSql)
-            Check.Equal(1, m_lCount, "vacancies of that profession")
+            Check.That(sSql.Contains("(kadrvac.codprof = '202')"), "the code is compared on the register: " & sSql)
+            Check.Equal(1, m_lCount, "vacancies of that profession " & String.Join(" | ", m_Messages))
 
             frm.fgQ.Col = 5
             frm.MSHFlexGridEdit(frm.fgQ, frm.txtEdit, Keys.Space)
-            TypeValue(frm, "codprof", "Программист")
+            TypeValue(frm, "codprof", "Бухгалтер")
             sSql = Find(frm)
             Check.That(sSql.Contains("LEFT OUTER JOIN sprprf codprof1 ON kadrvac.codprof = codprof1.COD"), "the classifier is joined: " & sSql)
             Check.Equal(1, m_lCount, "vacancies whose profession has that name")
