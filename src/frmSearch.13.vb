@@ -287,6 +287,7 @@ RespFail:
             CloseRS(rsQ)
             Cursor.Current = Cursors.Default
         Catch ex As System.Exception
+            CloseRS(rsQ)
             Cursor.Current = Cursors.Default
             MessageBox.Show(ex.Message)
 

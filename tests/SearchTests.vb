@@ -48,6 +48,16 @@ Public Class SearchTests
         OleDbHelper.ExecuteNonQuery(obj_Shared.ConnectionString, CommandType.Text, sSql)
     End Sub
 
+    ''' <summary>A count straight from the central database, which the other tests also add vacancies to.</summary>
+    Private Shared Function Central(ByVal sSql As String) As Integer
+        Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.kadinternetConnectionString1)
+            conn.Open()
+            Using cmd As New MySql.Data.MySqlClient.MySqlCommand(sSql, conn)
+                Return CInt(cmd.ExecuteScalar())
+            End Using
+        End Using
+    End Function
+
     Private Shared Function RowOf(ByVal frm As frmSearch, ByVal sField As String, Optional ByVal nth As Integer = 1) As Integer
         For r As Integer = 1 To frm.fgQ.Rows - 1
             If frm.fgQ.get_TextMatrix(r, 9) = sField Then
@@ -134,7 +144,7 @@ Public Class SearchTests
             frm.cmdNot.PerformClick()
             Dim sSql As String = Find(frm)
             Check.That(sSql.Contains("(NOT(IFNULL(kadrvac.doljnost,'') = N'021001'))"), "the condition is negated: " & sSql)
-            Check.That(m_lCount >= 1, "the vacancy with another position is found")
+            Check.Equal(Central("SELECT COUNT(*) FROM kadrvac WHERE IFNULL(doljnost, '') <> '021001'"), m_lCount, "vacancies with another position")
         Finally
             frm.Close()
         End Try
@@ -149,7 +159,7 @@ Public Class SearchTests
             TypeValue(frm, "oplatafrom", "150000", 2)
             Dim sSql As String = Find(frm)
             Check.That(sSql.Contains("(kadrvac.oplatafrom = 90000) OR (kadrvac.oplatafrom = 150000)") Or sSql.Contains("(kadrvac.oplatafrom = 150000) OR (kadrvac.oplatafrom = 90000)"), "a new line is joined with OR: " & sSql)
-            Check.Equal(2, m_lCount, "vacancies with either pay")
+            Check.Equal(Central("SELECT COUNT(*) FROM kadrvac WHERE oplatafrom IN (90000, 150000)"), m_lCount, "vacancies with either pay")
 
             frm.fgQ.Col = 2
             frm.MSHFlexGridEdit(frm.fgQ, frm.txtEdit, Keys.Space)
@@ -176,14 +186,14 @@ Public Class SearchTests
             TypeValue(frm, "codprof", "202")
             Dim sSql As String = Find(frm)
             Check.That(sSql.Contains("(kadrvac.codprof = '202')"), "the code is compared on the register: " & sSql)
-            Check.Equal(1, m_lCount, "vacancies of that profession " & String.Join(" | ", m_Messages))
+            Check.Equal(Central("SELECT COUNT(*) FROM kadrvac WHERE codprof = '202'"), m_lCount, "vacancies of that profession")
 
             frm.fgQ.Col = 5
             frm.MSHFlexGridEdit(frm.fgQ, frm.txtEdit, Keys.Space)
             TypeValue(frm, "codprof", "Бухгалтер")
             sSql = Find(frm)
             Check.That(sSql.Contains("LEFT OUTER JOIN sprprf codprof1 ON kadrvac.codprof = codprof1.COD"), "the classifier is joined: " & sSql)
-            Check.Equal(1, m_lCount, "vacancies whose profession has that name")
+            Check.Equal(Central("SELECT COUNT(*) FROM kadrvac INNER JOIN sprprf ON kadrvac.codprof = sprprf.COD WHERE sprprf.NAME_KR_R = 'Бухгалтер'"), m_lCount, "vacancies whose profession has that name")
         Finally
             frm.Close()
         End Try
