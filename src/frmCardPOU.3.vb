@@ -344,7 +344,7 @@ Partial Friend Class frmCardPOU
             tblKARTPOU = New WDS_TORTEDEX.uchet_infoDataTable
             tblKARTPOU.ImportRow(KARTPOU_Row)
 
-            KARTPOUBindingSource.AddNew()
+            KARTPOUBindingSource.Position = KARTPOUBindingSource.IndexOf(KARTPOUBindingSource.AddNew())
             KARTPOU_Row.datebeg = Date.Now()
             KARTPOU_Row.uid = obj_Shared.DefaultSettings_UID
             KARTPOU_Row.LINE_VER = 0

@@ -74,7 +74,7 @@ Partial Friend Class frmCardVacancies
             Dim sCODPRPR As String = Nothing
             Dim sCODSPECR As String = Nothing
             Dim sugr_cod As String = Nothing
-            KARTVAKBindingSource.AddNew()
+            KARTVAKBindingSource.Position = KARTVAKBindingSource.IndexOf(KARTVAKBindingSource.AddNew())
             KARTVAK_Row.date_add = Now
             KARTVAK_Row.uid = obj_Shared.DefaultSettings_UID
             KARTVAK_Row.LINE_VER = 0

@@ -28,7 +28,7 @@ Partial Class frmKPU
             ' previous card and not the new blank one.
             DS_KPUToRestore.ImportRow(KARTKPU_Row)
 
-            KARTKPUBindingSource.AddNew()
+            KARTKPUBindingSource.Position = KARTKPUBindingSource.IndexOf(KARTKPUBindingSource.AddNew())
             KARTKPU_Row.DATEBEG = Date.Now
             KARTKPU_Row.uid = obj_Shared.DefaultSettings_UID
             KARTKPU_Row.LINE_VER = 0

@@ -357,7 +357,7 @@ Partial Friend Class frmKPU
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
         ' AddNew must come before the defaults, because gdPROFUserAddedRow writes to the new
         ' current row.
-        RESUMEBindingSource.AddNew()
+        RESUMEBindingSource.Position = RESUMEBindingSource.IndexOf(RESUMEBindingSource.AddNew())
         gdPROFUserAddedRow()
     End Sub
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
@@ -573,7 +573,7 @@ Partial Friend Class frmKPU
     End Sub
 #Region "Обработка кнопок на форме"
     Private Sub cmdProfAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProfAdd.Click
-        RESUMEBindingSource.AddNew()
+        RESUMEBindingSource.Position = RESUMEBindingSource.IndexOf(RESUMEBindingSource.AddNew())
         gdPROFUserAddedRow()
     End Sub
 

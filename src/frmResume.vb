@@ -455,7 +455,7 @@ Partial Friend Class frmResume
             DS_RESUME.EnforceConstraints = False
             Dim tabresume As New WDS_TORTEDEX
 
-            RESUMEBindingSource.AddNew()
+            RESUMEBindingSource.Position = RESUMEBindingSource.IndexOf(RESUMEBindingSource.AddNew())
 
             ' This is the new row's NPP, kept so the row can be found again after EndEdit.
             nRowPosition = RESUME_Row.NPP

@@ -199,6 +199,7 @@ Public Class CardsTests
         Dim f As frmKPU = OpenSeeker(1)
         Try
             Type(f, "txtAdres", sAddress)
+            f.KARTKPU_Row.GOROD = "19011"
             Click(f, "cmdSave")
             Check.Equal(sAddress, Central("SELECT ADDRESS FROM modresreg WHERE NPP = 1"), "address in the central database; messages: " & Said)
             f.Close()
@@ -207,19 +208,22 @@ Public Class CardsTests
         Finally
             f.Close()
             StopAnswering()
-            Central("UPDATE modresreg SET ADDRESS = @p0 WHERE NPP = 1", sOld)
+            Central("UPDATE modresreg SET ADDRESS = @p0, GOROD = '1901' WHERE NPP = 1", sOld)
         End Try
     End Sub
 
-    ' A seeker without a surname is refused by the card's own check.
+    ' A new seeker card saved without a surname is refused by the card's own check.
     <Test> Public Sub SeekerCardWithoutSurnameIsRefused()
+        Dim iCount As Integer = CInt(Central("SELECT COUNT(*) FROM modresreg"))
         StartAnswering(DialogResult.OK, DialogResult.No)
         Dim f As frmKPU = OpenSeeker(2)
         Try
-            Type(f, "txtLastName", "")
+            Click(f, "cmdAdd")
+            Type(f, "txtFirstName", "Айгуль")
+            f.KARTKPU_Row.GOROD = "19011"
             Click(f, "cmdSave")
             Check.That(Said.Contains("Не заполнено поле Фамилия."), "the card names the empty field: " & Said)
-            Check.Equal("Петрова", Central("SELECT FAM FROM modresreg WHERE NPP = 2"), "surname kept in the central database")
+            Check.Equal(iCount, CInt(Central("SELECT COUNT(*) FROM modresreg")), "no seeker added to the central database")
         Finally
             f.Close()
             StopAnswering()
