@@ -250,4 +250,31 @@ Public Class CardsTests
         End Try
     End Sub
 
+    ' Select all marks the seeker's archived professions (-1); restore takes every marked one, and
+    ' the save brings it back among the seeker's professions.
+    <Test> Public Sub SeekerArchiveSelectAllRestoresOnSave()
+        Dim iArchived As Integer = CInt(Central("SELECT COUNT(*) FROM archiv_res WHERE CODREG = 1"))
+        Check.That(iArchived > 0, "the seeker has archived professions")
+        StartAnswering()
+        Dim f As frmKPU = OpenSeeker(1)
+        Try
+            f.KARTKPU_Row.GOROD = "19011"
+            Dim tabs As TabControl = Find(Of TabControl)(f, "TabControl1")
+            tabs.SelectedTab = tabs.TabPages("TabPage6")
+            Application.DoEvents()
+            Click(f, "btnSel_All")
+            Click(f, "btnRestArch")
+            Check.That(Said.Contains("дополнительно " & iArchived & " желаемых"), "every marked row is restored: " & Said)
+            Click(f, "cmdSave")
+            Check.Equal(0, CInt(Central("SELECT COUNT(*) FROM archiv_res WHERE CODREG = 1")), "archive emptied; messages: " & Said)
+            Check.Equal(iArchived, CInt(Central("SELECT COUNT(*) FROM resume WHERE CODREG = 1 AND DATEBEG < '2010-01-01'")), "the archived professions are the seeker's again")
+        Finally
+            f.Close()
+            StopAnswering()
+            Central("INSERT INTO archiv_res SELECT * FROM resume WHERE CODREG = 1 AND DATEBEG < '2010-01-01'")
+            Central("DELETE FROM resume WHERE CODREG = 1 AND DATEBEG < '2010-01-01'")
+            Central("UPDATE modresreg SET GOROD = '1901' WHERE NPP = 1")
+        End Try
+    End Sub
+
 End Class
