@@ -16,7 +16,14 @@ HOSTDIR="$ROOT/stubs/DalreTroService"
 URL=http://localhost:8085/DalreTro.asmx
 
 db_up() { mariadb -uroot --socket="$SOCK" -e "SELECT 1" >/dev/null 2>&1; }
-host_up() { curl -s -o /dev/null -m 5 -w "%{http_code}" "$URL" 2>/dev/null | grep -q 200; }
+host_up() {
+    local status
+    { exec 3<>/dev/tcp/127.0.0.1/8085; } 2>/dev/null || return 1
+    printf 'GET /DalreTro.asmx HTTP/1.0\r\nHost: localhost:8085\r\n\r\n' >&3
+    read -r -t 60 status <&3
+    exec 3<&-
+    [[ "$status" == *" 200 "* ]]
+}
 
 start_db() {
     mkdir -p "$BASE"
@@ -24,6 +31,7 @@ start_db() {
         if [ ! -d "$DATA/mysql" ]; then
             mariadb-install-db --user=root --datadir="$DATA" --auth-root-authentication-method=socket >"$BASE/install.log" 2>&1
         fi
+        # NO_NULL_COLLATION_IDS: MySql.Data 6.9 reads every collation's id and fails on the NULL ones.
         mariadbd --user=root --datadir="$DATA" --socket="$SOCK" --pid-file="$PIDFILE" \
             --port=3306 --bind-address=127.0.0.1 --skip-name-resolve \
             --old-mode=NO_NULL_COLLATION_IDS --character-set-server=utf8mb4 --collation-server=utf8mb4_general_ci \
@@ -33,20 +41,22 @@ start_db() {
     fi
     mariadb -uroot --socket="$SOCK" --default-character-set=utf8mb4 < "$ROOT/src/Database/kadinternet.sql"
     mariadb -uroot --socket="$SOCK" --default-character-set=utf8mb4 < "$ROOT/src/Database/dalretro.sql"
+    # sql_notes = 0: MySql.Data 6.9 reads the server's notes (SHOW WARNINGS) and cannot decode their
+    # utf8mb3 text, so notes such as "a date's time part dropped" are not kept.
     mariadb -uroot --socket="$SOCK" -e "
         CREATE USER IF NOT EXISTS 'pelretec'@'localhost' IDENTIFIED BY 'pelretec';
         CREATE USER IF NOT EXISTS 'pelretec'@'127.0.0.1' IDENTIFIED BY 'pelretec';
         GRANT ALL ON kadinternet.* TO 'pelretec'@'localhost', 'pelretec'@'127.0.0.1';
         GRANT ALL ON dalretro.* TO 'pelretec'@'localhost', 'pelretec'@'127.0.0.1';
-        GRANT SELECT ON mysql.proc TO 'pelretec'@'localhost', 'pelretec'@'127.0.0.1';
-        FLUSH PRIVILEGES;"
+        FLUSH PRIVILEGES;
+        SET GLOBAL sql_notes = 0;"
 }
 
 start_host() {
     if host_up; then return; fi
     (cd "$HOSTDIR" && dotnet build -v q -nologo DalreTroHost.vbproj >"$BASE/host-build.log" 2>&1) \
         || { echo "The service host did not build, see $BASE/host-build.log" >&2; exit 1; }
-    (cd "$HOSTDIR" && MONO_IOMAP=all nohup mono bin/DalreTroHost.exe 8085 >"$BASE/host.log" 2>&1 & echo $! >"$HOSTPID")
+    (cd "$HOSTDIR" || exit 1; MONO_IOMAP=all nohup mono bin/DalreTroHost.exe 8085 >"$BASE/host.log" 2>&1 & echo $! >"$HOSTPID")
     for i in $(seq 1 60); do host_up && break; sleep 1; done
     host_up || { echo "The service host did not answer, see $BASE/host.log" >&2; exit 1; }
 }

@@ -12,7 +12,7 @@ CREATE TABLE uchet_info (
   region VARCHAR(5) NULL, gorod VARCHAR(5) NULL, address VARCHAR(100) NULL, fax VARCHAR(30) NULL,
   familyk VARCHAR(30) NULL, namek VARCHAR(30) NULL, otchk VARCHAR(30) NULL, phonek VARCHAR(60) NULL,
   mobilk VARCHAR(60) NULL, emailk VARCHAR(60) NULL, rnn VARCHAR(100) NULL, outnum INT NULL,
-  adrwww VARCHAR(200) NULL, descript TEXT NULL, dateiz DATETIME NULL, datebeg DATETIME NULL,
+  adrwww VARCHAR(200) NULL, descript TEXT NULL, dateiz DATE NULL, datebeg DATE NULL,
   pou_type VARCHAR(1) NULL, icq VARCHAR(255) NULL, agent VARCHAR(255) NULL, skype VARCHAR(255) NULL,
   LINE_VER BIGINT NOT NULL DEFAULT 0, url TEXT NULL, fairgrounds INT NOT NULL DEFAULT 0, fl_visible INT NOT NULL DEFAULT 0,
   istochnpp INT NULL, istochkr VARCHAR(70) NULL, istochpol VARCHAR(150) NULL, avatar VARCHAR(255) NULL
@@ -26,11 +26,11 @@ CREATE TABLE kadrvac (
   zan VARCHAR(13) NULL, oplatafrom INT NULL, oplatato INT NULL, kolvak INT NOT NULL DEFAULT 1,
   obraz VARCHAR(13) NULL, stag VARCHAR(13) NULL, nac VARCHAR(13) NULL, pol INT NULL,
   vozrastfrom INT NULL, vozrastto INT NULL, dolg_obyaz TEXT NULL, dolg_znat TEXT NULL, treb_kval TEXT NULL,
-  date_add DATETIME NULL, date_end DATETIME NULL, fl_bolashak INT NULL, oldspec_gr VARCHAR(255) NULL,
+  date_add DATE NULL, date_end DATE NULL, fl_bolashak INT NULL, oldspec_gr VARCHAR(255) NULL,
   oldspec_pgr VARCHAR(255) NULL, oldspec_sp VARCHAR(255) NULL, COD_SPEC VARCHAR(10) NULL,
   COD_KVAL VARCHAR(10) NULL, NAME_KVAL VARCHAR(255) NULL, NAME_SUBSP VARCHAR(255) NULL, FL_VO INT NULL,
   stagspec INT NULL, notinquiry VARCHAR(255) NULL, urobr VARCHAR(13) NULL,
-  LINE_VER BIGINT NOT NULL DEFAULT 0, url TEXT NULL, DATEIZ DATETIME NULL, show_count INT NULL,
+  LINE_VER BIGINT NOT NULL DEFAULT 0, url TEXT NULL, DATEIZ DATE NULL, show_count INT NULL,
   KEY (NPP)
 ) ENGINE=InnoDB;
 CREATE TABLE archiv_vac LIKE kadrvac;
@@ -39,12 +39,12 @@ ALTER TABLE archiv_vac MODIFY idvacansy INT NOT NULL;
 -- Languages of a vacancy (CODVAC = kadrvac.idvacansy) and of a seeker (CODRES = modresreg.NPP)
 CREATE TABLE inyaz (
   NPP INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY, CODVAC INT UNSIGNED NOT NULL,
-  LANG VARCHAR(13) NOT NULL, `LEVEL` VARCHAR(2) NOT NULL, DATEIZ DATETIME NOT NULL, DATEBEG DATETIME NOT NULL,
+  LANG VARCHAR(13) NOT NULL, `LEVEL` VARCHAR(2) NOT NULL, DATEIZ DATE NOT NULL, DATEBEG DATE NOT NULL,
   KEY (CODVAC)
 ) ENGINE=InnoDB;
 CREATE TABLE inyazres (
   NPP INT UNSIGNED NOT NULL AUTO_INCREMENT PRIMARY KEY, CODRES INT UNSIGNED NOT NULL,
-  LANG VARCHAR(13) NULL, `LEVEL` VARCHAR(2) NOT NULL, DATEIZ DATETIME NOT NULL, DATEBEG DATETIME NOT NULL,
+  LANG VARCHAR(13) NULL, `LEVEL` VARCHAR(2) NOT NULL, DATEIZ DATE NOT NULL, DATEBEG DATE NOT NULL,
   uid INT UNSIGNED NOT NULL, KEY (CODRES)
 ) ENGINE=InnoDB;
 
@@ -55,7 +55,7 @@ CREATE TABLE modresreg (
   REGION VARCHAR(5) NULL, GOROD VARCHAR(5) NULL, ADDRESS VARCHAR(100) NULL, TEL VARCHAR(60) NULL,
   MOBIL VARCHAR(60) NULL, EMAIL VARCHAR(60) NULL, FAX VARCHAR(30) NULL, EDUCAT VARCHAR(10) NULL,
   UCHSTEP VARCHAR(2) NULL, PRIVATE TEXT NULL, HABITSOFW TEXT NULL, DOCUMENT TEXT NULL,
-  LOGIN VARCHAR(100) NULL, PASSWD VARCHAR(30) NULL, DATEIZ DATETIME NULL, DATEBEG DATETIME NULL, uid INT NULL,
+  LOGIN VARCHAR(100) NULL, PASSWD VARCHAR(30) NULL, DATEIZ DATE NULL, DATEBEG DATE NULL, uid INT NULL,
   COD_SPEC VARCHAR(10) NULL, COD_KVAL VARCHAR(10) NULL, NAME_KVAL VARCHAR(255) NULL,
   NAME_SUBSP VARCHAR(255) NULL, FL_VO INT NULL, icq VARCHAR(255) NULL, agent VARCHAR(255) NULL,
   skype VARCHAR(255) NULL, LINE_VER BIGINT NOT NULL DEFAULT 0, url TEXT NULL, namepol VARCHAR(150) NULL,
@@ -67,7 +67,7 @@ CREATE TABLE resume (
   NPP INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   CODREG INT NULL, UTPROF VARCHAR(255) NULL, COD VARCHAR(6) NULL, MANY VARCHAR(8) NULL,
   PLACEOE VARCHAR(2) NULL, TYPEJ VARCHAR(13) NULL, SHEDULE VARCHAR(13) NULL, STAG INT NULL,
-  TEXTRES TEXT NULL, KEEPING VARCHAR(2) NULL, DATEIZ DATETIME NULL, DATEBEG DATETIME NULL, DATEEND DATETIME NULL,
+  TEXTRES TEXT NULL, KEEPING VARCHAR(2) NULL, DATEIZ DATE NULL, DATEBEG DATE NULL, DATEEND DATE NULL,
   REGION VARCHAR(5) NULL, `group` VARCHAR(100) NULL, pgroup VARCHAR(100) NULL, prof VARCHAR(100) NULL,
   uid INT NULL, COD_SPEC VARCHAR(10) NULL, COD_KVAL VARCHAR(10) NULL, NAME_SUBSP VARCHAR(255) NULL,
   NAME_KVAL VARCHAR(255) NULL, FL_VO INT NULL, LINE_VER BIGINT NOT NULL DEFAULT 0, url TEXT NULL,
@@ -80,11 +80,11 @@ ALTER TABLE archiv_res MODIFY NPP INT NOT NULL;
 CREATE TABLE kolvakres (
   ID_VAKRES INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   NPP INT NOT NULL, REC_TYPE INT NULL, DATE_SVED DATE NULL, KOLVAK INT NULL, KOLRES INT NULL,
-  CODPROF VARCHAR(6) NULL, PRIM TEXT NULL, DATEIZ DATETIME NULL, LINE_VER BIGINT NOT NULL DEFAULT 0, KEY (NPP)
+  CODPROF VARCHAR(6) NULL, PRIM TEXT NULL, DATEIZ DATE NULL, LINE_VER BIGINT NOT NULL DEFAULT 0, KEY (NPP)
 ) ENGINE=InnoDB;
 CREATE TABLE koldatsved (
   ID_DATESVED INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  NPP INT NULL, DATE_SVED DATE NULL, REC_TYPE INT NULL, DATEIZ DATETIME NULL, LINE_VER BIGINT NOT NULL DEFAULT 0
+  NPP INT NULL, DATE_SVED DATE NULL, REC_TYPE INT NULL, DATEIZ DATE NULL, LINE_VER BIGINT NOT NULL DEFAULT 0
 ) ENGINE=InnoDB;
 
 -- Settings and classifiers
@@ -154,7 +154,14 @@ SELECT archiv_vac.*, uchet_info.namekr AS pou_name,
   archiv_vac.stagspec DIV 12 AS stag_let, archiv_vac.stagspec MOD 12 AS stag_mes, 0 AS FL_SEL,
   concat(ifnull(KVAL.codspec,''), ' ', ifnull(KVAL.NAMEKVAL_R, ''), ' ', ifnull(archiv_vac.NAME_KVAL, '')) AS deKVAL,
   concat(ifnull(SPEC.codspec,''), '  ', ifnull(SPEC.NAMESPEC_R,'')) AS deSPEC,
-  NULL AS prod_hran, uchet_info.gorod AS pou_gorod, uchet_info.region AS pou_region
+  CASE WHEN datediff(archiv_vac.date_end, archiv_vac.date_add) > 168 THEN '00000$916M'
+       WHEN datediff(archiv_vac.date_end, archiv_vac.date_add) > 84 THEN '00000$913M'
+       WHEN datediff(archiv_vac.date_end, archiv_vac.date_add) > 31 THEN '00000$912M'
+       WHEN datediff(archiv_vac.date_end, archiv_vac.date_add) <= 7 THEN '00000$911N'
+       WHEN datediff(archiv_vac.date_end, archiv_vac.date_add) <= 14 THEN '00000$912N'
+       WHEN datediff(archiv_vac.date_end, archiv_vac.date_add) <= 21 THEN '00000$913N'
+       ELSE '00000$911M' END AS prod_hran,
+  uchet_info.gorod AS pou_gorod, uchet_info.region AS pou_region
 FROM archiv_vac
 LEFT JOIN uchet_info ON archiv_vac.NPP = uchet_info.NPP
 LEFT JOIN cl_spec AS SPEC ON SPEC.CODSPEC = archiv_vac.COD_SPEC
@@ -175,7 +182,14 @@ SELECT resume.*, concat(ifnull(cloked.NAME_KR_R,''), ' -->', ifnull(sprprf.NAME_
   0 AS FL_SEL, resume.STAG DIV 12 AS stag_let, resume.STAG MOD 12 AS stag_mes,
   concat(ifnull(KVAL.codspec,''), ' ', ifnull(KVAL.NAMEKVAL_R, ''), ' ', ifnull(resume.NAME_KVAL, '')) AS deKVAL,
   concat(ifnull(SPEC.codspec,''), '  ', ifnull(SPEC.NAMESPEC_R,'')) AS deSPEC,
-  CASE WHEN datediff(resume.DATEEND, resume.DATEBEG) > 168 THEN '00000$916M' WHEN datediff(resume.DATEEND, resume.DATEBEG) > 84 THEN '00000$913M' WHEN datediff(resume.DATEEND, resume.DATEBEG) > 31 THEN '00000$912M' WHEN datediff(resume.DATEEND, resume.DATEBEG) <= 7 THEN '00000$911N' WHEN datediff(resume.DATEEND, resume.DATEBEG) <= 14 THEN '00000$912N' WHEN datediff(resume.DATEEND, resume.DATEBEG) <= 21 THEN '00000$913N' ELSE '00000$911M' END AS prod_hran, concat(ifnull(modresreg.FAM,''), ' ', ifnull(modresreg.IM,''), ' ', ifnull(modresreg.OT, '')) AS FIO,
+  CASE WHEN datediff(resume.DATEEND, resume.DATEBEG) > 168 THEN '00000$916M'
+       WHEN datediff(resume.DATEEND, resume.DATEBEG) > 84 THEN '00000$913M'
+       WHEN datediff(resume.DATEEND, resume.DATEBEG) > 31 THEN '00000$912M'
+       WHEN datediff(resume.DATEEND, resume.DATEBEG) <= 7 THEN '00000$911N'
+       WHEN datediff(resume.DATEEND, resume.DATEBEG) <= 14 THEN '00000$912N'
+       WHEN datediff(resume.DATEEND, resume.DATEBEG) <= 21 THEN '00000$913N'
+       ELSE '00000$911M' END AS prod_hran,
+  concat(ifnull(modresreg.FAM,''), ' ', ifnull(modresreg.IM,''), ' ', ifnull(modresreg.OT, '')) AS FIO,
   modresreg.GOROD AS modresreg_gorod, modresreg.REGION AS modresreg_region
 FROM resume
 LEFT JOIN modresreg ON modresreg.NPP = resume.CODREG
@@ -189,7 +203,14 @@ SELECT archiv_res.*, concat(ifnull(cloked.NAME_KR_R,''), ' -->', ifnull(sprprf.N
   0 AS FL_SEL, archiv_res.STAG DIV 12 AS stag_let, archiv_res.STAG MOD 12 AS stag_mes,
   concat(ifnull(KVAL.codspec,''), ' ', ifnull(KVAL.NAMEKVAL_R, ''), ' ', ifnull(archiv_res.NAME_KVAL, '')) AS deKVAL,
   concat(ifnull(SPEC.codspec,''), '  ', ifnull(SPEC.NAMESPEC_R,'')) AS deSPEC,
-  NULL AS prod_hran, concat(ifnull(modresreg.FAM,''), ' ', ifnull(modresreg.IM,''), ' ', ifnull(modresreg.OT, '')) AS FIO,
+  CASE WHEN datediff(archiv_res.DATEEND, archiv_res.DATEBEG) > 168 THEN '00000$916M'
+       WHEN datediff(archiv_res.DATEEND, archiv_res.DATEBEG) > 84 THEN '00000$913M'
+       WHEN datediff(archiv_res.DATEEND, archiv_res.DATEBEG) > 31 THEN '00000$912M'
+       WHEN datediff(archiv_res.DATEEND, archiv_res.DATEBEG) <= 7 THEN '00000$911N'
+       WHEN datediff(archiv_res.DATEEND, archiv_res.DATEBEG) <= 14 THEN '00000$912N'
+       WHEN datediff(archiv_res.DATEEND, archiv_res.DATEBEG) <= 21 THEN '00000$913N'
+       ELSE '00000$911M' END AS prod_hran,
+  concat(ifnull(modresreg.FAM,''), ' ', ifnull(modresreg.IM,''), ' ', ifnull(modresreg.OT, '')) AS FIO,
   modresreg.GOROD AS modresreg_gorod, modresreg.REGION AS modresreg_region
 FROM archiv_res
 LEFT JOIN modresreg ON modresreg.NPP = archiv_res.CODREG
@@ -258,7 +279,7 @@ BEGIN
 END //
 DELIMITER ;
 
--- Seed
+-- Seed (classifier codes as in the local database's seed)
 INSERT INTO tabnastr (ParCod, ParName, ParDecode) VALUES ('VERS', 'Версия базы данных', '1.04');
 
 INSERT INTO users (uid, name, pass, mail, created, access, login, status, timezone, language, init) VALUES
@@ -266,62 +287,67 @@ INSERT INTO users (uid, name, pass, mail, created, access, login, status, timezo
  (2, 'clerk', MD5('clerk'), 'clerk@localhost', 0, 0, 0, 1, '21600', 'ru', 'clerk@localhost');
 
 INSERT INTO clcz (CODUOZ, NAME_KR_R, NAME_RUS, NAME_KAZ, OBL, uid, PHONE, GOROD, uid_work, LOGIN) VALUES
- ('1901', 'ЦЗ г. Астана', 'Центр занятости г. Астана', 'Астана қ. жұмыспен қамту орталығы', '19', 1, '+7 7172 000000', '1901', 1, 'operator');
+ ('1901', 'ЦЗ г. Астана', 'Центр занятости г. Астана', 'Астана қ. жұмыспен қамту орталығы', '19', 1, '+7 7172 000000', '19011', 1, 'operator');
 
-INSERT INTO cl_total (COD, CODUOZ, PREFIX, ORDERNUM, SHORT_NAME, NAME_RUS, NAME_KAZ, PRIZN_ZAG, DATEIZ) VALUES
- ('1', '1901', 'POL', '1', 'муж', 'Мужской', 'Ер', 0, '2010-01-01'),
- ('2', '1901', 'POL', '2', 'жен', 'Женский', 'Әйел', 0, '2010-01-01'),
- ('1', '1901', 'OBRAZ', '1', 'высшее', 'Высшее', 'Жоғары', 0, '2010-01-01'),
- ('2', '1901', 'OBRAZ', '2', 'среднее', 'Среднее специальное', 'Орта арнаулы', 0, '2010-01-01');
+INSERT INTO cl_total (COD, CODUOZ, PREFIX, ORDERNUM, SHORT_NAME, NAME_RUS, NAME_KAZ, PRIZN_ZAG, DATEIZ, SYSNAME) VALUES
+ ('00000$041', '00000', '$04', '1', '1', 'Мужской', 'Ер', 0, '2010-01-01', 'V'),
+ ('00000$042', '00000', '$04', '2', '2', 'Женский', 'Әйел', 0, '2010-01-01', 'V'),
+ ('00000$24В', '00000', '$24', '1', 'В', 'Высшее', 'Жоғары', 0, '2010-01-01', 'V'),
+ ('00000$24СП', '00000', '$24', '3', 'СП', 'Среднее профессиональное', 'Орта кәсіптік', 0, '2010-01-01', 'V'),
+ ('00000$551', '00000', '$55', '1', '1', 'Постоянная', 'Тұрақты', 0, '2010-01-01', 'V'),
+ ('00000$591', '00000', '$59', '1', '1', 'Полный рабочий день', 'Толық жұмыс күні', 0, '2010-01-01', 'V');
 
 INSERT INTO cloked (CodOKED, SEC, name_oked, ID) VALUES
- ('62010', 'J', 'Разработка программного обеспечения', '1'),
- ('47110', 'G', 'Розничная торговля', '2');
+ ('62', 'J', 'Компьютерное программирование и консультации', '1'),
+ ('62.01', 'J', 'Компьютерное программирование', '2');
 
 INSERT INTO sprprf (COD, TEXT_R, TEXT_K, NAME_KR_R, NAME_KR_K, PRSOS, DATEIZ, OFTEN) VALUES
- ('213100', 'Программисты', 'Бағдарламашылар', 'Программисты', 'Бағдарламашылар', '1', '2010-01-01', 1),
- ('213101', 'Программист', 'Бағдарламашы', 'Программист', 'Бағдарламашы', '1', '2010-01-01', 1),
- ('522000', 'Продавцы', 'Сатушылар', 'Продавцы', 'Сатушылар', '1', '2010-01-01', 1),
- ('522001', 'Продавец', 'Сатушы', 'Продавец', 'Сатушы', '1', '2010-01-01', 1);
+ ('100', 'Руководители', 'Басшылар', 'Руководители', 'Басшылар', NULL, '2010-01-01', 0),
+ ('101', 'Директор', 'Директор', 'Директор', 'Директор', NULL, '2010-01-01', 1),
+ ('102', 'Заместитель директора', 'Директордың орынбасары', 'Заместитель директора', 'Директордың орынбасары', NULL, '2010-01-01', 0),
+ ('200', 'Специалисты', 'Мамандар', 'Специалисты', 'Мамандар', NULL, '2010-01-01', 0),
+ ('201', 'Программист', 'Бағдарламашы', 'Программист', 'Бағдарламашы', NULL, '2010-01-01', 1),
+ ('202', 'Бухгалтер', 'Бухгалтер', 'Бухгалтер', 'Бухгалтер', NULL, '2010-01-01', 1);
 
 INSERT INTO cl_spec (CODSPEC, NAMESPEC_R, NAMESPEC_K, NAMEKVAL_R, NAMEKVAL_K) VALUES
- ('0501', 'Вычислительная техника', 'Есептеу техникасы', 'Инженер-программист', 'Инженер-бағдарламашы'),
- ('0502', 'Торговля', 'Сауда', 'Продавец', 'Сатушы');
+ ('1201012', 'Программное обеспечение', 'Бағдарламалық қамтамасыз ету', 'Техник-программист', 'Техник-бағдарламашы'),
+ ('5В070300', 'Информационные системы', 'Ақпараттық жүйелер', NULL, NULL);
 
-INSERT INTO uchet_info (NPP, uid, namepol, namekr, viddejt, region, gorod, address, familyk, namek, otchk, phonek, emailk, rnn, dateiz, datebeg, pou_type, fl_visible, LINE_VER) VALUES
- (1, 1, 'ТОО "Астана Софт"', 'Астана Софт', '62010', '19', '1901', 'пр. Республики, 1', 'Ахметов', 'Серик', 'Болатович', '+7 7172 111111', 'hr@astanasoft.kz', '620300000001', '2010-02-01', '2010-02-01', '1', 1, 0),
- (2, 1, 'ТОО "Торговый дом Есиль"', 'ТД Есиль', '47110', '19', '1901', 'ул. Кенесары, 10', 'Иванова', 'Анна', 'Петровна', '+7 7172 222222', 'shop@esil.kz', '620300000002', '2010-02-02', '2010-02-02', '1', 1, 0),
- (3, 2, 'ТОО "Кадровое агентство Работа"', 'КА Работа', '78100', '19', '1901', 'ул. Абая, 5', 'Смагулов', 'Ержан', NULL, '+7 7172 333333', 'info@rabota.kz', '620300000003', '2010-02-03', '2010-02-03', '2', 1, 0);
-INSERT INTO uchet_info (NPP, uid, namepol, namekr, viddejt, region, gorod, phonek, rnn, dateiz, datebeg, pou_type, fl_visible, LINE_VER, istochpol, istochkr) VALUES
- (4, 1, 'ТОО "Медиа Холдинг"', 'Медиа Холдинг', '58130', '19', '1901', '+7 7172 444444', '620300000004', '2010-02-04', '2010-02-04', '3', 1, 0, 'Газета "Вечерняя Астана"', 'Вечерняя Астана');
+-- Employers (pou_type 1), an agency (2) and a media card (3) with its source
+INSERT INTO uchet_info (NPP, uid, namepol, namekr, viddejt, region, gorod, address, familyk, namek, otchk, phonek, emailk, rnn, dateiz, datebeg, pou_type, fl_visible, LINE_VER, istochpol, istochkr) VALUES
+ (1, 1, 'ТОО "Астана Софт"', 'Астана Софт', '200', '19', '19011', 'пр. Республики, 1', 'Ахметов', 'Серик', 'Болатович', '+7 7172 111111', 'hr@astanasoft.kz', '620300000001', '2010-02-01', '2010-02-01', '1', 1, 0, NULL, NULL),
+ (2, 1, 'ТОО "Торговый дом Есиль"', 'ТД Есиль', '100', '19', '19011', 'ул. Кенесары, 10', 'Иванова', 'Анна', 'Петровна', '+7 7172 222222', 'shop@esil.kz', '620300000002', '2010-02-02', '2010-02-02', '1', 1, 0, NULL, NULL),
+ (3, 2, 'ТОО "Кадровое агентство Работа"', 'КА Работа', '100', '19', '19011', 'ул. Абая, 5', 'Смагулов', 'Ержан', NULL, '+7 7172 333333', 'info@rabota.kz', '620300000003', '2010-02-03', '2010-02-03', '2', 1, 0, NULL, NULL),
+ (4, 1, 'ТОО "Медиа Холдинг"', 'Медиа Холдинг', '200', '19011', '19011', 'ул. Бейбитшилик, 2', 'Ким', 'Ольга', NULL, '+7 7172 444444', 'media@vecher.kz', '620300000004', '2010-02-04', '2010-02-04', '3', 1, 0, 'Газета "Вечерняя Астана"', 'Вечерняя Астана');
 
-INSERT INTO kadrvac (idvacansy, uid, NPP, codprof, utprof, viddejt, graf, doljnost, placerab, zan, oplatafrom, oplatato, kolvak, obraz, stag, pol, vozrastfrom, vozrastto, dolg_obyaz, treb_kval, date_add, date_end, COD_SPEC, COD_KVAL, stagspec, LINE_VER, DATEIZ, show_count) VALUES
- (1, 1, 1, '213101', 'Программист', '62010', '1', '213101', 'Астана', '1', 150000, 250000, 2, '1', '2', 0, 22, 45, 'Разработка программ', 'Знание Visual Basic', '2010-03-01', '2010-06-01', '0501', '0501', 24, 0, '2010-03-01', 0),
- (2, 1, 2, '522001', 'Продавец', '47110', '2', '522001', 'Астана', '1', 60000, 80000, 3, '2', '1', 0, 18, 50, 'Работа с покупателями', NULL, '2010-03-02', '2010-03-20', '0502', '0502', 6, 0, '2010-03-02', 0),
- (3, 1, 4, '522001', 'Продавец-консультант', '47110', '1', '522001', 'Астана', '1', 70000, 90000, 1, '2', '1', 0, 18, 40, 'Консультации покупателей', NULL, '2010-03-03', '2010-04-03', '0502', '0502', 12, 0, '2010-03-03', 0);
+INSERT INTO kadrvac (idvacansy, uid, NPP, codprof, utprof, viddejt, graf, doljnost, placerab, zan, oplatafrom, oplatato, kolvak, obraz, stag, pol, vozrastfrom, vozrastto, dolg_obyaz, treb_kval, date_add, date_end, COD_SPEC, COD_KVAL, stagspec, urobr, LINE_VER, DATEIZ, show_count) VALUES
+ (1, 1, 1, '201', 'Программист', '200', '00000$591', '021001', 'Астана', '00000$551', 150000, 250000, 2, '00000$24В', NULL, 0, 22, 45, 'Разработка программ', 'Знание Visual Basic', '2010-03-01', '2010-06-01', '1201012', '1201012', 24, '00000$24В', 0, '2010-03-01', 0),
+ (2, 1, 2, '202', 'Бухгалтер', '100', '00000$591', NULL, 'Астана', '00000$551', 90000, 120000, 3, '00000$24СП', NULL, 0, 20, 50, 'Учёт и отчётность', NULL, '2010-03-02', '2010-03-20', NULL, NULL, 6, '00000$24СП', 0, '2010-03-02', 0),
+ (3, 1, 4, '201', 'Программист 1С', '200', '00000$591', '021001', 'Астана', '00000$551', 120000, 180000, 1, '00000$24В', NULL, 0, 20, 40, 'Сопровождение 1С', NULL, '2010-03-03', '2010-04-03', '5В070300', NULL, 12, '00000$24В', 0, '2010-03-03', 0);
 
-INSERT INTO archiv_vac (idvacansy, uid, NPP, codprof, utprof, viddejt, kolvak, date_add, date_end, COD_SPEC, stagspec, LINE_VER, DATEIZ) VALUES
- (100, 1, 1, '213101', 'Программист 1С', '62010', 1, '2009-05-01', '2009-07-01', '0501', 12, 0, '2009-07-01');
+INSERT INTO archiv_vac (idvacansy, uid, NPP, codprof, utprof, viddejt, graf, zan, kolvak, date_add, date_end, COD_SPEC, stagspec, LINE_VER, DATEIZ) VALUES
+ (100, 1, 1, '201', 'Программист (архив)', '200', '00000$591', '00000$551', 1, '2009-05-01', '2009-07-01', '1201012', 12, 0, '2009-07-01');
 
 INSERT INTO inyaz (NPP, CODVAC, LANG, `LEVEL`, DATEIZ, DATEBEG) VALUES
- (1, 1, 'EN', '2', '2010-03-01', '2010-03-01');
+ (1, 1, '00000$463', '2', '2010-03-01', '2010-03-01');
 
-INSERT INTO modresreg (NPP, FAM, IM, OT, POL, DATERG, REGION, GOROD, ADDRESS, TEL, EMAIL, EDUCAT, LOGIN, PASSWD, DATEIZ, DATEBEG, uid, COD_SPEC, COD_KVAL, LINE_VER, namepol, namekr, fl_show_sex_age) VALUES
- (1, 'Нурланов', 'Асхат', 'Маратович', '1', '1985-04-12', '19', '1901', 'ул. Бейбитшилик, 20', '+7 701 1111111', 'askhat@mail.kz', '1', 'askhat', '1', '2010-03-05', '2010-03-05', 1, '0501', '0501', 0, NULL, NULL, 1),
- (2, 'Петрова', 'Мария', 'Ивановна', '2', '1990-09-01', '19', '1901', 'ул. Победы, 7', '+7 701 2222222', 'maria@mail.kz', '2', 'maria', '1', '2010-03-06', '2010-03-06', 1, '0502', '0502', 0, NULL, NULL, 1),
- (3, 'Смагулов', 'Ержан', NULL, NULL, NULL, '19', '1901', 'ул. Абая, 5', '+7 7172 333333', 'info@rabota.kz', NULL, '620300000003', '2', '2010-03-07', '2010-03-07', 2, NULL, NULL, 0, 'ТОО "Кадровое агентство Работа"', 'КА Работа', 0);
+-- Job seekers (PASSWD 1 direct, 2 by an agency) with their resumes and languages
+INSERT INTO modresreg (NPP, FAM, IM, OT, POL, DATERG, REGION, GOROD, ADDRESS, TEL, EMAIL, EDUCAT, LOGIN, PASSWD, DATEIZ, DATEBEG, uid, COD_SPEC, COD_KVAL, LINE_VER, namepol, namekr, fl_show_sex_age, FL_VO) VALUES
+ (1, 'Нурланов', 'Асхат', 'Маратович', '00000$041', '1985-04-12', '19', '19011', 'ул. Бейбитшилик, 20', '+7 701 1111111', 'askhat@mail.kz', '00000$24В', 'askhat', '1', '2010-03-05', '2010-03-05', 1, '1201012', '1201012', 0, NULL, NULL, 1, 0),
+ (2, 'Петрова', 'Мария', 'Ивановна', '00000$042', '1990-09-01', '19', '19011', 'ул. Победы, 7', '+7 701 2222222', 'maria@mail.kz', '00000$24СП', 'maria', '1', '2010-03-06', '2010-03-06', 1, NULL, NULL, 0, NULL, NULL, 1, 0),
+ (3, 'Смагулов', 'Ержан', NULL, NULL, NULL, '19', '19011', 'ул. Абая, 5', '+7 7172 333333', 'info@rabota.kz', NULL, '620300000003', '2', '2010-03-07', '2010-03-07', 2, NULL, NULL, 0, 'ТОО "Кадровое агентство Работа"', 'КА Работа', 0, 0);
 
 INSERT INTO resume (NPP, CODREG, UTPROF, COD, MANY, TYPEJ, SHEDULE, STAG, TEXTRES, DATEIZ, DATEBEG, DATEEND, REGION, uid, COD_SPEC, COD_KVAL, LINE_VER, kolres, show_count) VALUES
- (1, 1, 'Программист', '213101', '200000', '1', '1', 60, 'Опыт разработки пять лет', '2010-03-05', '2010-03-05', '2010-06-05', '19', 1, '0501', '0501', 0, 1, 0),
- (2, 2, 'Продавец', '522001', '70000', '1', '2', 24, 'Опыт продаж два года', '2010-03-06', '2010-03-06', '2010-06-06', '19', 1, '0502', '0502', 0, 1, 0);
+ (1, 1, 'Программист', '201', '200000', '00000$551', '00000$591', 60, 'Опыт разработки пять лет', '2010-03-05', '2010-03-05', '2010-06-05', '19', 1, '1201012', '1201012', 0, 1, 0),
+ (2, 2, 'Бухгалтер', '202', '100000', '00000$551', '00000$591', 24, 'Опыт учёта два года', '2010-03-06', '2010-03-06', '2010-06-06', '19', 1, NULL, NULL, 0, 1, 0);
 
 INSERT INTO archiv_res (NPP, CODREG, UTPROF, COD, STAG, DATEIZ, DATEBEG, DATEEND, REGION, uid, LINE_VER) VALUES
- (100, 1, 'Оператор ЭВМ', '213101', 36, '2009-01-10', '2009-01-10', '2009-04-10', '19', 1, 0);
+ (100, 1, 'Оператор ЭВМ', '201', 36, '2009-01-10', '2009-01-10', '2009-04-10', '19', 1, 0);
 
 INSERT INTO inyazres (NPP, CODRES, LANG, `LEVEL`, DATEIZ, DATEBEG, uid) VALUES
- (1, 1, 'EN', '3', '2010-03-05', '2010-03-05', 1);
+ (1, 1, '00000$463', '1', '2010-03-05', '2010-03-05', 1);
 
 INSERT INTO kolvakres (ID_VAKRES, NPP, REC_TYPE, DATE_SVED, KOLVAK, KOLRES, CODPROF, DATEIZ, LINE_VER) VALUES
- (1, 1, 1, '2010-03-01', 2, 0, '213101', '2010-03-01', 0);
+ (1, 1, 1, '2010-03-01', 2, 0, '201', '2010-03-01', 0);
 INSERT INTO koldatsved (ID_DATESVED, NPP, DATE_SVED, REC_TYPE, DATEIZ, LINE_VER) VALUES
  (1, 1, '2010-03-01', 1, '2010-03-01', 0);
