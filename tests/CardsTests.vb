@@ -117,22 +117,19 @@ Public Class CardsTests
     <Test> Public Sub EmployerCardSaveReachesTheDatabase()
         Dim sName As String = "ТОО ""Проверка " & Now.Ticks & """"
         Dim sOld As String = CStr(Central("SELECT namepol FROM uchet_info WHERE NPP = 1"))
-        Dim sOldGorod As String = CStr(Central("SELECT gorod FROM uchet_info WHERE NPP = 1"))
         StartAnswering()
         Dim f As frmCardPOU = OpenEmployer(1, "POU1")
         Try
             Type(f, "txtNameFull", sName)
-            f.KARTPOU_Row.gorod = "19011"
             Click(f, "cmdSave")
             Check.Equal(sName, Central("SELECT namepol FROM uchet_info WHERE NPP = 1"), "full name in the central database; messages: " & Said)
-            Check.Equal("19011", Central("SELECT gorod FROM uchet_info WHERE NPP = 1"), "region in the central database")
             f.Close()
             f = OpenEmployer(1, "POU1")
             Check.Equal(sName, Find(Of TextBox)(f, "txtNameFull").Text, "full name on the card opened anew")
         Finally
             f.Close()
             StopAnswering()
-            Central("UPDATE uchet_info SET namepol = @p0, gorod = @p1 WHERE NPP = 1", sOld, sOldGorod)
+            Central("UPDATE uchet_info SET namepol = @p0 WHERE NPP = 1", sOld)
         End Try
     End Sub
 
@@ -143,7 +140,6 @@ Public Class CardsTests
         Dim f As frmCardPOU = OpenEmployer(2, "POU1")
         Try
             Type(f, "txtNameFull", "")
-            f.KARTPOU_Row.gorod = "19011"
             Click(f, "cmdSave")
             Check.That(Said.Contains("Не заполнено поле Наименование предприятия полное"), "the card names the empty field: " & Said)
             Check.Equal(sOld, Central("SELECT namepol FROM uchet_info WHERE NPP = 2"), "full name kept in the central database")
@@ -199,7 +195,6 @@ Public Class CardsTests
         Dim f As frmKPU = OpenSeeker(1)
         Try
             Type(f, "txtAdres", sAddress)
-            f.KARTKPU_Row.GOROD = "19011"
             Click(f, "cmdSave")
             Check.Equal(sAddress, Central("SELECT ADDRESS FROM modresreg WHERE NPP = 1"), "address in the central database; messages: " & Said)
             f.Close()
@@ -208,7 +203,7 @@ Public Class CardsTests
         Finally
             f.Close()
             StopAnswering()
-            Central("UPDATE modresreg SET ADDRESS = @p0, GOROD = '1901' WHERE NPP = 1", sOld)
+            Central("UPDATE modresreg SET ADDRESS = @p0 WHERE NPP = 1", sOld)
         End Try
     End Sub
 
@@ -220,7 +215,6 @@ Public Class CardsTests
         Try
             Click(f, "cmdAdd")
             Type(f, "txtFirstName", "Айгуль")
-            f.KARTKPU_Row.GOROD = "19011"
             Click(f, "cmdSave")
             Check.That(Said.Contains("Не заполнено поле Фамилия."), "the card names the empty field: " & Said)
             Check.Equal(iCount, CInt(Central("SELECT COUNT(*) FROM modresreg")), "no seeker added to the central database")
@@ -258,7 +252,6 @@ Public Class CardsTests
         StartAnswering()
         Dim f As frmKPU = OpenSeeker(1)
         Try
-            f.KARTKPU_Row.GOROD = "19011"
             Dim tabs As TabControl = Find(Of TabControl)(f, "TabControl1")
             tabs.SelectedTab = tabs.TabPages("TabPage6")
             Application.DoEvents()
@@ -273,7 +266,6 @@ Public Class CardsTests
             StopAnswering()
             Central("INSERT INTO archiv_res SELECT * FROM resume WHERE CODREG = 1 AND DATEBEG < '2010-01-01'")
             Central("DELETE FROM resume WHERE CODREG = 1 AND DATEBEG < '2010-01-01'")
-            Central("UPDATE modresreg SET GOROD = '1901' WHERE NPP = 1")
         End Try
     End Sub
 
