@@ -280,12 +280,20 @@ Partial Friend Class frmKPU
         ' does not fire it. The constructor loads the first record itself.
         AddHandler Me.KARTKPUBindingSource.PositionChanged, AddressOf KARTKPUBindingSource_PositionChanged
         AddHandler DS_KPU.modresreg.RowChanging, AddressOf DS_KPUChanging
+        AddHandler DS_KPU.modresreg.ColumnChanging, AddressOf DS_KPUColumnChanging
 
 #If EB_NEW = 0 Then
         ' Tab visibility is adjusted only when EB_NEW is 0 at compile time.
         KpuTabVisible(Me, m_sGroupName)
 #End If
 
+    End Sub
+
+    ''' <summary>
+    ''' An emptied text box stores DBNull, as the checks of the required fields expect.
+    ''' </summary>
+    Private Sub DS_KPUColumnChanging(ByVal sender As Object, ByVal e As System.Data.DataColumnChangeEventArgs)
+        If TypeOf e.ProposedValue Is String AndAlso CStr(e.ProposedValue) = "" Then e.ProposedValue = DBNull.Value
     End Sub
 
     Private Sub DS_KPUChanging(ByVal sender As Object, ByVal e As System.Data.DataRowChangeEventArgs)
@@ -334,6 +342,7 @@ Partial Friend Class frmKPU
         ' detached to stop it calling into a closed form.
         RemoveHandler Me.KARTKPUBindingSource.PositionChanged, AddressOf KARTKPUBindingSource_PositionChanged
         RemoveHandler DS_KPU.modresreg.RowChanging, AddressOf DS_KPUChanging
+        RemoveHandler DS_KPU.modresreg.ColumnChanging, AddressOf DS_KPUColumnChanging
     End Sub
 
     Private Sub CLS()

@@ -208,7 +208,7 @@ Public Class CardsTests
     End Sub
 
     ' A new seeker card saved without a surname is refused by the card's own check.
-    <Test> Public Sub SeekerCardWithoutSurnameIsRefused()
+    <Test> Public Sub SeekerCardAddedWithoutSurnameIsRefused()
         Dim iCount As Integer = CInt(Central("SELECT COUNT(*) FROM modresreg"))
         StartAnswering(DialogResult.OK, DialogResult.No)
         Dim f As frmKPU = OpenSeeker(2)
@@ -218,6 +218,21 @@ Public Class CardsTests
             Click(f, "cmdSave")
             Check.That(Said.Contains("Не заполнено поле Фамилия."), "the card names the empty field: " & Said)
             Check.Equal(iCount, CInt(Central("SELECT COUNT(*) FROM modresreg")), "no seeker added to the central database")
+        Finally
+            f.Close()
+            StopAnswering()
+        End Try
+    End Sub
+
+    ' A seeker whose surname is erased is refused by the card's own check.
+    <Test> Public Sub SeekerCardWithErasedSurnameIsRefused()
+        StartAnswering(DialogResult.OK, DialogResult.No)
+        Dim f As frmKPU = OpenSeeker(2)
+        Try
+            Type(f, "txtLastName", "")
+            Click(f, "cmdSave")
+            Check.That(Said.Contains("Не заполнено поле Фамилия."), "the card names the empty field: " & Said)
+            Check.Equal("Петрова", Central("SELECT FAM FROM modresreg WHERE NPP = 2"), "surname kept in the central database")
         Finally
             f.Close()
             StopAnswering()
