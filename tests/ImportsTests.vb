@@ -85,6 +85,10 @@ Public Class ImportsTests
     ' the vacancies and resumes sheets become kadrvac and resume rows with their profession codes.
     <Test> Public Sub ExcelFormImportSendsEmployerVacanciesAndResumes()
         SignIn()
+        ' The check sum hashes the cells as text of the current regional settings (the form's dates);
+        ' the one stored in excelform.xls was computed with the invariant settings.
+        Dim oCulture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.InvariantCulture
         Dim f As frmExcelData = Open(Of frmExcelData)()
         Try
             f.txtStatDataPath.Text = DataFile("excelform.xls")
@@ -105,6 +109,7 @@ Public Class ImportsTests
             Check.Equal(2, res.Rows.Count, "two resumes")
             Check.Equal("8322", CStr(res.Rows(0)("COD")), "resume profession code")
         Finally
+            Threading.Thread.CurrentThread.CurrentCulture = oCulture
             f.Close()
             CentralExec("DELETE r FROM resume r JOIN modresreg m ON m.NPP = r.CODREG WHERE m.LOGIN = @p0", FORM_BIN)
             CentralExec("DELETE FROM modresreg WHERE LOGIN = @p0", FORM_BIN)
