@@ -83,19 +83,20 @@ Public Class ImportsTests
 
     ' Employer's form: the check sum matches, the organisation becomes a card and a modresreg row,
     ' the vacancies and resumes sheets become kadrvac and resume rows with their profession codes.
+    ' The same form imported again finds the card and replaces that date's vacancies and resumes.
     <Test> Public Sub ExcelFormImportSendsEmployerVacanciesAndResumes()
         SignIn()
-        ' The check sum hashes the cells as text of the current regional settings (the form's dates);
-        ' the one stored in excelform.xls was computed with the invariant settings.
+        ' The check sum hashes the cells as text, and the lookup of a date's rows writes the date, in
+        ' the regional settings the program is made for (dd.MM.yyyy).
         Dim oCulture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.InvariantCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ru-RU")
         Dim f As frmExcelData = Open(Of frmExcelData)()
         Try
             f.txtStatDataPath.Text = DataFile("excelform.xls")
             f.cmbPeriod.SelectedValue = "00000$911M"
             Dim sShown As String = Run(Sub() f.cmdImportData.PerformClick())
             Check.That(sShown.Contains("Импорт успешно завершён"), "the import reports success: " & sShown)
-            Check.Equal("A26D4D46", f.txtCheckSum.Text, "check sum of the form")
+            Check.Equal("E6438EF7", f.txtCheckSum.Text, "check sum of the form")
             Check.Equal("ТОО Тестовая", f.txtNAME_KR.Text, "the form's employer shown")
 
             Dim card As DataTable = Central("SELECT NPP, namekr, gorod, viddejt FROM uchet_info WHERE rnn = @p0 AND pou_type = '2' AND region = @p1", FORM_BIN, OFFICE)
@@ -108,6 +109,12 @@ Public Class ImportsTests
             Dim res As DataTable = Central("SELECT r.COD, r.kolres FROM resume r JOIN modresreg m ON m.NPP = r.CODREG WHERE m.LOGIN = @p0 AND m.PASSWD = '2' ORDER BY r.COD", FORM_BIN)
             Check.Equal(2, res.Rows.Count, "two resumes")
             Check.Equal("8322", CStr(res.Rows(0)("COD")), "resume profession code")
+
+            sShown = Run(Sub() f.cmdImportData.PerformClick())
+            Check.That(sShown.Contains("Импорт успешно завершён"), "the second import reports success: " & sShown)
+            Check.Equal(1, Central("SELECT NPP FROM uchet_info WHERE rnn = @p0", FORM_BIN).Rows.Count, "the card is found again")
+            Check.Equal(2, Central("SELECT idvacansy FROM kadrvac WHERE NPP = @p0", card.Rows(0)("NPP")).Rows.Count, "the date's vacancies replaced")
+            Check.Equal(2, Central("SELECT r.NPP FROM resume r JOIN modresreg m ON m.NPP = r.CODREG WHERE m.LOGIN = @p0", FORM_BIN).Rows.Count, "the date's resumes replaced")
         Finally
             Threading.Thread.CurrentThread.CurrentCulture = oCulture
             f.Close()
