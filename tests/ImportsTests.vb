@@ -75,7 +75,7 @@ Public Class ImportsTests
         Global.MySql.Data.MySqlClient.MySqlHelper.ExecuteNonQuery(Global.PelreTec.My.MySettings.Default.kadinternetConnectionString, sql, params)
     End Sub
 
-    ' Removes what an import made: the sources (by a column's values) with their vacancies and resumes.
+    ' Removes what an import made: the sources (chosen by a condition on uchet_info) and their vacancies.
     Private Sub DeleteImported(ByVal sWhere As String, ByVal ParamArray values() As Object)
         CentralExec("DELETE kadrvac FROM kadrvac JOIN uchet_info u ON u.NPP = kadrvac.NPP WHERE u." & sWhere, values)
         CentralExec("DELETE FROM uchet_info WHERE " & sWhere, values)
