@@ -113,7 +113,7 @@ Public Module Runner
             Thread.Sleep(1000)
             Dim name As String = m_Current
             If name IsNot Nothing AndAlso DateTime.Now.Subtract(m_Started).TotalSeconds > TIMEOUT_SECONDS Then
-                Console.WriteLine("FAIL " & name & ": no end after " & TIMEOUT_SECONDS & " seconds (a modal window left open?)")
+                Console.WriteLine("FAIL " & name & ": no end after " & TIMEOUT_SECONDS & " seconds (a modal window left open?); the tests after it did not run")
                 m_Failed += 1
                 Finish()
             End If
