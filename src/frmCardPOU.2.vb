@@ -132,6 +132,14 @@ Partial Friend Class frmCardPOU
 
     End Sub
 
+    ''' <summary>
+    ''' A field written back with the value it already had leaves the row unchanged.
+    ''' </summary>
+    Private Sub DS_POUChanged(ByVal sender As Object, ByVal e As System.Data.DataRowChangeEventArgs)
+        If e.Action = DataRowAction.Change AndAlso e.Row.RowState = DataRowState.Modified AndAlso _
+           e.Row.Table.Columns.Cast(Of DataColumn).All(Function(c) String.Concat(e.Row(c, DataRowVersion.Original)) = String.Concat(e.Row(c))) Then e.Row.RejectChanges()
+    End Sub
+
     Private Sub DS_POUChanging(ByVal sender As System.Object, ByVal e As System.Data.DataRowChangeEventArgs)
         IsDS_POUChanged = True
     End Sub
@@ -147,6 +155,7 @@ Partial Friend Class frmCardPOU
         ' This handler must be removed in FormClosed. With a shared dataset, the caller's table
         ' would otherwise keep calling into a closed form.
         AddHandler DS_POU1.uchet_info.RowChanging, AddressOf DS_POUChanging
+        AddHandler DS_POU1.uchet_info.RowChanged, AddressOf DS_POUChanged
         PouTabVisible(Me, m_sGroupName)
     End Sub
 
@@ -159,6 +168,7 @@ Partial Friend Class frmCardPOU
         m_Stack.Pop()
         KARTPOUBindingSource.Filter = Nothing
         RemoveHandler DS_POU1.uchet_info.RowChanging, AddressOf DS_POUChanging
+        RemoveHandler DS_POU1.uchet_info.RowChanged, AddressOf DS_POUChanged
     End Sub
 
     Private Sub SetMaxLen()

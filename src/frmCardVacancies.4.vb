@@ -144,9 +144,18 @@ Partial Friend Class frmCardVacancies
         ' Both handlers are removed in FormClosed, which keeps adds and removes paired.
         AddHandler KARTVAKBindingSource.PositionChanged, AddressOf KARTVAKBindingSource_PositionChanged
         AddHandler DS_VAK1.kadrvac.RowChanging, AddressOf DS_VAKChanging
+        AddHandler DS_VAK1.kadrvac.RowChanged, AddressOf DS_VAKChanged
         VakTabVisible(Me, m_sGroupName)
 
     End Sub
+    ''' <summary>
+    ''' A field written back with the value it already had leaves the row unchanged.
+    ''' </summary>
+    Private Sub DS_VAKChanged(ByVal sender As Object, ByVal e As System.Data.DataRowChangeEventArgs)
+        If e.Action = DataRowAction.Change AndAlso e.Row.RowState = DataRowState.Modified AndAlso _
+           e.Row.Table.Columns.Cast(Of DataColumn).All(Function(c) String.Concat(e.Row(c, DataRowVersion.Original)) = String.Concat(e.Row(c))) Then e.Row.RejectChanges()
+    End Sub
+
     Private Sub DS_VAKChanging(ByVal sender As Object, ByVal e As System.Data.DataRowChangeEventArgs)
         IsDS_VAKChanged = True
     End Sub
@@ -156,6 +165,7 @@ Partial Friend Class frmCardVacancies
         KARTVAKBindingSource.Filter = Nothing
         RemoveHandler KARTVAKBindingSource.PositionChanged, AddressOf KARTVAKBindingSource_PositionChanged
         RemoveHandler DS_VAK1.kadrvac.RowChanging, AddressOf DS_VAKChanging
+        RemoveHandler DS_VAK1.kadrvac.RowChanged, AddressOf DS_VAKChanged
         btnGetPou.Enabled = False
         txtPou.BackColor = Color.White
         txtPou.ForeColor = Color.Black

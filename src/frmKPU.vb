@@ -280,6 +280,7 @@ Partial Friend Class frmKPU
         ' does not fire it. The constructor loads the first record itself.
         AddHandler Me.KARTKPUBindingSource.PositionChanged, AddressOf KARTKPUBindingSource_PositionChanged
         AddHandler DS_KPU.modresreg.RowChanging, AddressOf DS_KPUChanging
+        AddHandler DS_KPU.modresreg.RowChanged, AddressOf DS_KPUChanged
         AddHandler DS_KPU.modresreg.ColumnChanging, AddressOf DS_KPUColumnChanging
 
 #If EB_NEW = 0 Then
@@ -294,6 +295,14 @@ Partial Friend Class frmKPU
     ''' </summary>
     Private Sub DS_KPUColumnChanging(ByVal sender As Object, ByVal e As System.Data.DataColumnChangeEventArgs)
         If TypeOf e.ProposedValue Is String AndAlso CStr(e.ProposedValue) = "" Then e.ProposedValue = DBNull.Value
+    End Sub
+
+    ''' <summary>
+    ''' A field written back with the value it already had leaves the row unchanged.
+    ''' </summary>
+    Private Sub DS_KPUChanged(ByVal sender As Object, ByVal e As System.Data.DataRowChangeEventArgs)
+        If e.Action = DataRowAction.Change AndAlso e.Row.RowState = DataRowState.Modified AndAlso _
+           e.Row.Table.Columns.Cast(Of DataColumn).All(Function(c) String.Concat(e.Row(c, DataRowVersion.Original)) = String.Concat(e.Row(c))) Then e.Row.RejectChanges()
     End Sub
 
     Private Sub DS_KPUChanging(ByVal sender As Object, ByVal e As System.Data.DataRowChangeEventArgs)
@@ -342,6 +351,7 @@ Partial Friend Class frmKPU
         ' detached to stop it calling into a closed form.
         RemoveHandler Me.KARTKPUBindingSource.PositionChanged, AddressOf KARTKPUBindingSource_PositionChanged
         RemoveHandler DS_KPU.modresreg.RowChanging, AddressOf DS_KPUChanging
+        RemoveHandler DS_KPU.modresreg.RowChanged, AddressOf DS_KPUChanged
         RemoveHandler DS_KPU.modresreg.ColumnChanging, AddressOf DS_KPUColumnChanging
     End Sub
 

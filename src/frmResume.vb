@@ -128,12 +128,21 @@ Partial Friend Class frmResume
         SetMaxLen()
         AddHandler RESUMEBindingSource.PositionChanged, AddressOf RESUMEBindingSource_PositionChanged
         AddHandler DS_RESUME.tabresume.RowChanging, AddressOf DS_RESUMEChanging
+        AddHandler DS_RESUME.tabresume.RowChanged, AddressOf DS_RESUMEChanged
         Dim frm As Form
         For Each frm In m_Stack.ToArray
             If TypeOf frm Is frmCardPOU Then
                 GrBoxSpec.Visible = False
             End If
         Next
+    End Sub
+
+    ''' <summary>
+    ''' A field written back with the value it already had leaves the row unchanged.
+    ''' </summary>
+    Private Sub DS_RESUMEChanged(ByVal sender As Object, ByVal e As System.Data.DataRowChangeEventArgs)
+        If e.Action = DataRowAction.Change AndAlso e.Row.RowState = DataRowState.Modified AndAlso _
+           e.Row.Table.Columns.Cast(Of DataColumn).All(Function(c) String.Concat(e.Row(c, DataRowVersion.Original)) = String.Concat(e.Row(c))) Then e.Row.RejectChanges()
     End Sub
 
     Private Sub DS_RESUMEChanging(ByVal sender As Object, ByVal e As System.Data.DataRowChangeEventArgs)
@@ -156,6 +165,7 @@ Partial Friend Class frmResume
         RESUMEBindingSource.Filter = Nothing
         RemoveHandler RESUMEBindingSource.PositionChanged, AddressOf RESUMEBindingSource_PositionChanged
         RemoveHandler DS_RESUME.tabresume.RowChanging, AddressOf DS_RESUMEChanging
+        RemoveHandler DS_RESUME.tabresume.RowChanged, AddressOf DS_RESUMEChanged
     End Sub
 
 
