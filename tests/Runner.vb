@@ -75,6 +75,7 @@ Public Module Runner
 
         For Each m As MethodInfo In tests
             Dim name As String = m.DeclaringType.Name & "." & m.Name
+            Dim before As New List(Of Form)(Application.OpenForms.Cast(Of Form)())
             m_Started = DateTime.Now
             m_Current = name
             Try
@@ -92,6 +93,7 @@ Public Module Runner
                 m_Failed += 1
             End Try
             m_Current = Nothing
+            DisposeLeftForms(before)
         Next
         Finish()
     End Sub
@@ -105,6 +107,22 @@ Public Module Runner
         Console.Out.Flush()
         Console.Error.Flush()
         ExitProcess(If(m_Failed > 0, 1, 0))
+    End Sub
+
+    ''' <summary>
+    ''' Disposes the forms a test left open, without their closing events (which may ask to save), so
+    ''' that they do not stand in the next test's way.
+    ''' </summary>
+    Private Sub DisposeLeftForms(ByVal before As List(Of Form))
+        For Each frm As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
+            If before.Contains(frm) Then Continue For
+            Try
+                frm.Dispose()
+            Catch ex As Exception
+                Console.WriteLine("  (a form left open did not close: " & ex.Message & ")")
+            End Try
+        Next
+        Application.DoEvents()
     End Sub
 
     ''' <summary>A test that waits longer than the limit (for example on a modal message box) fails the run.</summary>
