@@ -2,6 +2,8 @@
 -- The build makes bin/.../DalreTro104.MDB from this file with the sqlite3 command.
 -- Index names carry their table ("TABLE$NAME", and "TABLE$PK$NAME" for the index that stands for
 -- the primary key constraint), because SQLite names an index database-wide and Jet per table.
+-- WAL journal: as in Jet, one connection may write while another still reads.
+PRAGMA journal_mode=WAL;
 
 PRAGMA encoding = 'UTF-8';
 

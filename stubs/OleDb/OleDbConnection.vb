@@ -94,10 +94,6 @@ Namespace Global.System.Data.OleDb
                 JetFunctions.Register()
                 _sqlite = New SqliteConnection("Data Source=" & sPath & ";Version=3;FailIfMissing=True")
                 _sqlite.Open()
-                ' Jet lets one connection write while another still reads; SQLite does so in WAL mode.
-                Using cmd As New SqliteCommand("PRAGMA journal_mode=WAL", _sqlite)
-                    cmd.ExecuteNonQuery()
-                End Using
             End If
             _state = ConnectionState.Open
         End Sub
