@@ -34,8 +34,13 @@ Public Class SearchTests
         frm.m_sTempTab = "TMP" + sGroup + CStr(frm.Handle)
         frm.SEC_TMP = "TMPTMP" + CStr(frm.Handle)
         frm.m_bAdd = False
+        m_Messages.Clear()
+        m_Timer = New Timer With {.Interval = 100}
+        m_Timer.Start()
         frm.Show()
         Application.DoEvents()
+        m_Timer.Stop()
+        Check.Equal("", String.Join(" | ", m_Messages), "the window opens without a message")
         Return frm
     End Function
 
@@ -101,6 +106,10 @@ Public Class SearchTests
             ElseIf f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                 m_Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 f.DialogResult = DialogResult.OK
+                Exit For
+            ElseIf TypeOf f Is ThreadExceptionDialog AndAlso f.Visible Then
+                m_Messages.Add(f.Text)
+                f.DialogResult = DialogResult.Ignore
                 Exit For
             End If
         Next
