@@ -74,13 +74,16 @@ Public Class SearchTests
     End Function
 
     ''' <summary>Types a value into the condition cell of a field's line and presses Enter, as the user does.</summary>
-    Private Shared Sub TypeValue(ByVal frm As frmSearch, ByVal sField As String, ByVal sValue As String, Optional ByVal nth As Integer = 1)
+    Private Sub TypeValue(ByVal frm As frmSearch, ByVal sField As String, ByVal sValue As String, Optional ByVal nth As Integer = 1)
         frm.fgQ.Row = RowOf(frm, sField, nth)
         frm.fgQ.Col = 6
         frm.MSHFlexGridEdit(frm.fgQ, frm.txtEdit, Keys.Space)
         frm.txtEdit.Text = sValue
+        m_Timer = New Timer With {.Interval = 100}
+        m_Timer.Start()
         frm.txtEdit_KeyDown(frm.txtEdit, New KeyEventArgs(Keys.Enter))
         Application.DoEvents()
+        m_Timer.Stop()
     End Sub
 
     ''' <summary>Runs the search; the "what to open" dialog is answered with a new query, after its SQL and count are read.</summary>
@@ -143,6 +146,18 @@ Public Class SearchTests
         Finally
             frm.Close()
             Threading.Thread.CurrentThread.CurrentCulture = oCulture
+        End Try
+    End Sub
+
+    <Test()> Public Sub BadDateIsRefused()
+        Dim frm As frmSearch = OpenSearch("VAK")
+        Try
+            TypeValue(frm, "date_end", "31.13.2010")
+            Check.Equal("Ошибочная дата !", String.Join(" | ", m_Messages), "the message")
+            Check.Equal("", frm.fgQ.get_TextMatrix(frm.fgQ.Row, 6), "the date is not taken")
+            frm.txtEdit_KeyDown(frm.txtEdit, New KeyEventArgs(Keys.Escape))
+        Finally
+            frm.Close()
         End Try
     End Sub
 
