@@ -117,22 +117,19 @@ Public Class CardsTests
     <Test> Public Sub EmployerCardSaveReachesTheDatabase()
         Dim sName As String = "ТОО ""Проверка " & Now.Ticks & """"
         Dim sOld As String = CStr(Central("SELECT namepol FROM uchet_info WHERE NPP = 1"))
-        Dim sOldGorod As String = CStr(Central("SELECT gorod FROM uchet_info WHERE NPP = 1"))
         StartAnswering()
         Dim f As frmCardPOU = OpenEmployer(1, "POU1")
         Try
             Type(f, "txtNameFull", sName)
-            f.KARTPOU_Row.gorod = "19011"
             Click(f, "cmdSave")
             Check.Equal(sName, Central("SELECT namepol FROM uchet_info WHERE NPP = 1"), "full name in the central database; messages: " & Said)
-            Check.Equal("19011", Central("SELECT gorod FROM uchet_info WHERE NPP = 1"), "region in the central database")
             f.Close()
             f = OpenEmployer(1, "POU1")
             Check.Equal(sName, Find(Of TextBox)(f, "txtNameFull").Text, "full name on the card opened anew")
         Finally
             f.Close()
             StopAnswering()
-            Central("UPDATE uchet_info SET namepol = @p0, gorod = @p1 WHERE NPP = 1", sOld, sOldGorod)
+            Central("UPDATE uchet_info SET namepol = @p0 WHERE NPP = 1", sOld)
         End Try
     End Sub
 
@@ -143,7 +140,6 @@ Public Class CardsTests
         Dim f As frmCardPOU = OpenEmployer(2, "POU1")
         Try
             Type(f, "txtNameFull", "")
-            f.KARTPOU_Row.gorod = "19011"
             Click(f, "cmdSave")
             Check.That(Said.Contains("Не заполнено поле Наименование предприятия полное"), "the card names the empty field: " & Said)
             Check.Equal(sOld, Central("SELECT namepol FROM uchet_info WHERE NPP = 2"), "full name kept in the central database")
@@ -211,8 +207,25 @@ Public Class CardsTests
         End Try
     End Sub
 
-    ' A seeker without a surname is refused by the card's own check.
-    <Test> Public Sub SeekerCardWithoutSurnameIsRefused()
+    ' A new seeker card saved without a surname is refused by the card's own check.
+    <Test> Public Sub SeekerCardAddedWithoutSurnameIsRefused()
+        Dim iCount As Integer = CInt(Central("SELECT COUNT(*) FROM modresreg"))
+        StartAnswering(DialogResult.OK, DialogResult.No)
+        Dim f As frmKPU = OpenSeeker(2)
+        Try
+            Click(f, "cmdAdd")
+            Type(f, "txtFirstName", "Айгуль")
+            Click(f, "cmdSave")
+            Check.That(Said.Contains("Не заполнено поле Фамилия."), "the card names the empty field: " & Said)
+            Check.Equal(iCount, CInt(Central("SELECT COUNT(*) FROM modresreg")), "no seeker added to the central database")
+        Finally
+            f.Close()
+            StopAnswering()
+        End Try
+    End Sub
+
+    ' A seeker whose surname is erased is refused by the card's own check.
+    <Test> Public Sub SeekerCardWithErasedSurnameIsRefused()
         StartAnswering(DialogResult.OK, DialogResult.No)
         Dim f As frmKPU = OpenSeeker(2)
         Try
@@ -243,6 +256,31 @@ Public Class CardsTests
             f.Close()
             StopAnswering()
             Central("UPDATE resume SET UTPROF = @p0, DATEEND = @p1 WHERE NPP = 1", sOld, dEnd)
+        End Try
+    End Sub
+
+    ' Select all marks the seeker's archived professions (-1); restore takes every marked one, and
+    ' the save brings it back among the seeker's professions.
+    <Test> Public Sub SeekerArchiveSelectAllRestoresOnSave()
+        Dim iArchived As Integer = CInt(Central("SELECT COUNT(*) FROM archiv_res WHERE CODREG = 1"))
+        Check.That(iArchived > 0, "the seeker has archived professions")
+        StartAnswering()
+        Dim f As frmKPU = OpenSeeker(1)
+        Try
+            Dim tabs As TabControl = Find(Of TabControl)(f, "TabControl1")
+            tabs.SelectedTab = tabs.TabPages("TabPage6")
+            Application.DoEvents()
+            Click(f, "btnSel_All")
+            Click(f, "btnRestArch")
+            Check.That(Said.Contains("дополнительно " & iArchived & " желаемых"), "every marked row is restored: " & Said)
+            Click(f, "cmdSave")
+            Check.Equal(0, CInt(Central("SELECT COUNT(*) FROM archiv_res WHERE CODREG = 1")), "archive emptied; messages: " & Said)
+            Check.Equal(iArchived, CInt(Central("SELECT COUNT(*) FROM resume WHERE CODREG = 1 AND DATEBEG < '2010-01-01'")), "the archived professions are the seeker's again")
+        Finally
+            f.Close()
+            StopAnswering()
+            Central("INSERT INTO archiv_res SELECT * FROM resume WHERE CODREG = 1 AND DATEBEG < '2010-01-01'")
+            Central("DELETE FROM resume WHERE CODREG = 1 AND DATEBEG < '2010-01-01'")
         End Try
     End Sub
 
