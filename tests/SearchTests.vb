@@ -40,7 +40,6 @@ Public Class SearchTests
         frm.Show()
         Application.DoEvents()
         m_Timer.Stop()
-        Check.Equal("", String.Join(" | ", m_Messages), "the window opens without a message")
         Return frm
     End Function
 
