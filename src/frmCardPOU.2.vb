@@ -48,7 +48,10 @@ Partial Friend Class frmCardPOU
         ' constraint errors.
         DS_POU1.EnforceConstraints = False
 
-        KARTPOUBindingSource.DataSource = BS
+        ' The card reads the list's table with the list's filter: a binding source over another one
+        ' does not see that one's filter under Mono.
+        KARTPOUBindingSource.DataSource = CType(BS.List, DataView).Table
+        KARTPOUBindingSource.Filter = BS.Filter
         ' The card opens on the caller's current row.
         KARTPOUBindingSource.Position = BS.Position
 

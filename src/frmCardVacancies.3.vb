@@ -98,7 +98,10 @@ Partial Friend Class frmCardVacancies
         ' Constraints are off so rows can be edited without related rows being present.
         DS_VAK1.EnforceConstraints = False
 
-        KARTVAKBindingSource.DataSource = BS
+        ' The card reads the list's table with the list's filter: a binding source over another one
+        ' does not see that one's filter under Mono.
+        KARTVAKBindingSource.DataSource = CType(BS.List, DataView).Table
+        KARTVAKBindingSource.Filter = BS.Filter
         ' Copying the position opens the card on the vacancy the caller had selected.
         KARTVAKBindingSource.Position = BS.Position
 

@@ -139,5 +139,12 @@ Partial Friend Class frmCardVacancies
     ''' on it.
     ''' </summary>
     Public m_Stack As New System.Collections.Stack
+    ''' <summary>
+    ''' Validates every field, so that a value still being typed reaches its row before the card
+    ''' checks for changes (ContainerControl.Validate is not implemented under Mono).
+    ''' </summary>
+    Public Shadows Function Validate() As Boolean
+        Return ValidateChildren()
+    End Function
 
 End Class

@@ -3,6 +3,15 @@ Public Class frmCardVak_tab
 
     Dim m_sGroupName As String  'наименование группы  буфер DataGridView1
     Public m_Stack As New Stack
+    ''' <summary>
+    ''' Commits a mark just ticked in the grid before the marked rows are read
+    ''' (ContainerControl.Validate is not implemented under Mono).
+    ''' </summary>
+    Public Shadows Function Validate() As Boolean
+        DataGridView1.EndEdit()
+        KARTVAKBindingSource.EndEdit()
+        Return True
+    End Function
 
     Private ReadOnly Property KARTVAK_Row() As PelreTec.DalreTroService.WDS_TORTEDEX.kadrvacRow
         Get

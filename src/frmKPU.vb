@@ -12,6 +12,13 @@ Partial Friend Class frmKPU
     Dim m_IsDS_KPUChanged As Boolean = False
 
     Public m_Stack As New Collections.Stack
+    ''' <summary>
+    ''' Validates every field, so that a value still being typed reaches its row before the card
+    ''' checks for changes (ContainerControl.Validate is not implemented under Mono).
+    ''' </summary>
+    Public Shadows Function Validate() As Boolean
+        Return ValidateChildren()
+    End Function
 
 #End Region
 
@@ -81,7 +88,10 @@ Partial Friend Class frmKPU
         ' Constraints stay off so the detail tables can be cleared and merged separately from
         ' modresreg.
         DS_KPU.EnforceConstraints = False
-        Me.KARTKPUBindingSource.DataSource = BS
+        ' The card reads the list's table with the list's filter: a binding source over another one
+        ' does not see that one's filter under Mono.
+        Me.KARTKPUBindingSource.DataSource = CType(BS.List, DataView).Table
+        Me.KARTKPUBindingSource.Filter = BS.Filter
         Me.KARTKPUBindingSource.Position = BS.Position
 
         Me.JAZBindingSource.DataSource = DS_KPU

@@ -8,6 +8,15 @@ Friend Class frmKPU_tabl
     ''' same stack.
     ''' </summary>
     Public m_Stack As New Stack
+    ''' <summary>
+    ''' Commits a mark just ticked in the grid before the marked rows are read
+    ''' (ContainerControl.Validate is not implemented under Mono).
+    ''' </summary>
+    Public Shadows Function Validate() As Boolean
+        dgvKPU.EndEdit()
+        KARTKPUBindingSource.EndEdit()
+        Return True
+    End Function
 
     Private SearchTable As modresregDataTable
     Private m_sGroupName As String

@@ -7,6 +7,15 @@ Imports ClassShared
 Friend Class frmOrg_view
     Inherits System.Windows.Forms.Form
     Public m_Stack As New Stack
+    ''' <summary>
+    ''' Commits a mark just ticked in the grid before the marked rows are read
+    ''' (ContainerControl.Validate is not implemented under Mono).
+    ''' </summary>
+    Public Shadows Function Validate() As Boolean
+        dgvPOU.EndEdit()
+        KartpouBindingSource.EndEdit()
+        Return True
+    End Function
     Private SearchTable As DalreTroService.WDS_TORTEDEX.uchet_infoDataTable
     Private m_sGroupName As String
     Public enDB_LOCATION As DB_LOCATION = DB_LOCATION.WEB

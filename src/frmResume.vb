@@ -12,6 +12,13 @@ Partial Friend Class frmResume
 
     Private m_IsDS_RESUMEChanged As Boolean = False
     Public m_Stack As New Stack
+    ''' <summary>
+    ''' Validates every field, so that a value still being typed reaches its row before the card
+    ''' checks for changes (ContainerControl.Validate is not implemented under Mono).
+    ''' </summary>
+    Public Shadows Function Validate() As Boolean
+        Return ValidateChildren()
+    End Function
 
     Private Property IsDS_RESUMEChanged() As Boolean
         Get
@@ -49,7 +56,10 @@ Partial Friend Class frmResume
         DS_RESUME = DS
         ' Constraints are off because single rows and subsets are merged into this dataset.
         DS_RESUME.EnforceConstraints = False
-        RESUMEBindingSource.DataSource = BS
+        ' The card reads the list's table with the list's filter: a binding source over another one
+        ' does not see that one's filter under Mono.
+        RESUMEBindingSource.DataSource = CType(BS.List, DataView).Table
+        RESUMEBindingSource.Filter = BS.Filter
         RESUMEBindingSource.Position = BS.Position
         KPUBindingSource.DataSource = DS_RESUME
     End Sub

@@ -1,6 +1,15 @@
 Imports System.ComponentModel
 Public Class frmResume_tab
     Public m_Stack As New Stack
+    ''' <summary>
+    ''' Commits a mark just ticked in the grid before the marked rows are read
+    ''' (ContainerControl.Validate is not implemented under Mono).
+    ''' </summary>
+    Public Shadows Function Validate() As Boolean
+        DataGridView1.EndEdit()
+        RESUMEBindingSource.EndEdit()
+        Return True
+    End Function
     ' Текущая строка связанного набора данных
     Private ReadOnly Property RESUME_Row() As DalreTroService.WDS_TORTEDEX.tabresumeRow
         Get
