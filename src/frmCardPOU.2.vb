@@ -148,6 +148,7 @@ Partial Friend Class frmCardPOU
     End Sub
 
     Private Sub frmCardPOU_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+        EmptyTextAsNull(Me)
         ' This is paired with the Pop in FormClosed.
         m_Stack.Push(Me)
 

@@ -135,6 +135,7 @@ Partial Friend Class frmCardVacancies
         txtPou.MaxLength = DS_VAK1.kadrvac.pou_nameColumn.MaxLength
     End Sub
     Private Sub frmCardVacancies_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+        EmptyTextAsNull(Me)
         DS_VAK1.EnforceConstraints = False
 
 

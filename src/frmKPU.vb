@@ -13,12 +13,32 @@ Partial Friend Class frmKPU
 
     Public m_Stack As New Collections.Stack
     ''' <summary>
-    ''' Validates every field, so that a value still being typed reaches its row before the card
-    ''' checks for changes (ContainerControl.Validate is not implemented under Mono).
+    ''' Writes the field being typed in to its row before the card checks for changes, as
+    ''' Validate does in Windows Forms (ContainerControl.Validate is not implemented under Mono).
     ''' </summary>
     Public Shadows Function Validate() As Boolean
-        Return ValidateChildren()
+        If ActiveControl Is Nothing Then Return True
+        Try
+            For Each b As Binding In ActiveControl.DataBindings
+                b.WriteValue()
+            Next
+        Catch ex As Exception
+            Return False
+        End Try
+        Return True
     End Function
+    ''' <summary>
+    ''' An emptied box stores DBNull, as in Windows Forms (Mono parses the empty text, which a
+    ''' number or date column refuses).
+    ''' </summary>
+    Private Sub EmptyTextAsNull(ByVal c As Control)
+        For Each b As Binding In c.DataBindings
+            AddHandler b.Parse, Sub(s, e) If TypeOf e.Value Is String AndAlso CStr(e.Value) = "" Then e.Value = DBNull.Value
+        Next
+        For Each ch As Control In c.Controls
+            EmptyTextAsNull(ch)
+        Next
+    End Sub
 
 #End Region
 
@@ -280,6 +300,7 @@ Partial Friend Class frmKPU
     End Sub
 
     Private Sub frmKPU_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+        EmptyTextAsNull(Me)
 
         DS_KPU.EnforceConstraints = False
         m_Stack.Push(Me)
@@ -291,20 +312,12 @@ Partial Friend Class frmKPU
         AddHandler Me.KARTKPUBindingSource.PositionChanged, AddressOf KARTKPUBindingSource_PositionChanged
         AddHandler DS_KPU.modresreg.RowChanging, AddressOf DS_KPUChanging
         AddHandler DS_KPU.modresreg.RowChanged, AddressOf DS_KPUChanged
-        AddHandler DS_KPU.modresreg.ColumnChanging, AddressOf DS_KPUColumnChanging
 
 #If EB_NEW = 0 Then
         ' Tab visibility is adjusted only when EB_NEW is 0 at compile time.
         KpuTabVisible(Me, m_sGroupName)
 #End If
 
-    End Sub
-
-    ''' <summary>
-    ''' An emptied text box stores DBNull, as the checks of the required fields expect.
-    ''' </summary>
-    Private Sub DS_KPUColumnChanging(ByVal sender As Object, ByVal e As System.Data.DataColumnChangeEventArgs)
-        If TypeOf e.ProposedValue Is String AndAlso CStr(e.ProposedValue) = "" Then e.ProposedValue = DBNull.Value
     End Sub
 
     ''' <summary>
@@ -362,7 +375,6 @@ Partial Friend Class frmKPU
         RemoveHandler Me.KARTKPUBindingSource.PositionChanged, AddressOf KARTKPUBindingSource_PositionChanged
         RemoveHandler DS_KPU.modresreg.RowChanging, AddressOf DS_KPUChanging
         RemoveHandler DS_KPU.modresreg.RowChanged, AddressOf DS_KPUChanged
-        RemoveHandler DS_KPU.modresreg.ColumnChanging, AddressOf DS_KPUColumnChanging
     End Sub
 
     Private Sub CLS()

@@ -13,12 +13,32 @@ Partial Friend Class frmResume
     Private m_IsDS_RESUMEChanged As Boolean = False
     Public m_Stack As New Stack
     ''' <summary>
-    ''' Validates every field, so that a value still being typed reaches its row before the card
-    ''' checks for changes (ContainerControl.Validate is not implemented under Mono).
+    ''' Writes the field being typed in to its row before the card checks for changes, as
+    ''' Validate does in Windows Forms (ContainerControl.Validate is not implemented under Mono).
     ''' </summary>
     Public Shadows Function Validate() As Boolean
-        Return ValidateChildren()
+        If ActiveControl Is Nothing Then Return True
+        Try
+            For Each b As Binding In ActiveControl.DataBindings
+                b.WriteValue()
+            Next
+        Catch ex As Exception
+            Return False
+        End Try
+        Return True
     End Function
+    ''' <summary>
+    ''' An emptied box stores DBNull, as in Windows Forms (Mono parses the empty text, which a
+    ''' number or date column refuses).
+    ''' </summary>
+    Private Sub EmptyTextAsNull(ByVal c As Control)
+        For Each b As Binding In c.DataBindings
+            AddHandler b.Parse, Sub(s, e) If TypeOf e.Value Is String AndAlso CStr(e.Value) = "" Then e.Value = DBNull.Value
+        Next
+        For Each ch As Control In c.Controls
+            EmptyTextAsNull(ch)
+        Next
+    End Sub
 
     Private Property IsDS_RESUMEChanged() As Boolean
         Get
@@ -133,6 +153,7 @@ Partial Friend Class frmResume
     ''' GrBoxSpec is hidden whenever a frmCardPOU is on m_Stack.
     ''' </summary>
     Private Sub frmRESUME_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+        EmptyTextAsNull(Me)
         DS_RESUME.EnforceConstraints = False
         m_Stack.Push(Me)
         SetMaxLen()

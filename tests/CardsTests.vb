@@ -16,6 +16,8 @@ Public Class CardsTests
         obj_Shared.oService.Url = "http://localhost:8085/DalreTro.asmx"
         obj_Shared.g_WEB_SERVICE = obj_Shared.WEB_SERVICE.Yes
         obj_Shared.DefaultSettings_UID = 1
+        ' The cards' date boxes (mask 00.00.0000) expect the Russian regional settings of the office.
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ru-RU")
     End Sub
 
 #Region "Helpers"
@@ -281,6 +283,49 @@ Public Class CardsTests
             StopAnswering()
             Central("INSERT INTO archiv_res SELECT * FROM resume WHERE CODREG = 1 AND DATEBEG < '2010-01-01'")
             Central("DELETE FROM resume WHERE CODREG = 1 AND DATEBEG < '2010-01-01'")
+        End Try
+    End Sub
+
+    ' A name typed on the card and not yet left asks to be saved when the navigator moves on.
+    <Test> Public Sub LeavingAChangedCardAsksToSave()
+        Dim sOld As String = CStr(Central("SELECT namekr FROM uchet_info WHERE NPP = 1"))
+        StartAnswering(DialogResult.No)
+        Dim ds As DalreTroService.WDS_TORTEDEX = obj_Shared.oService.uchet_infoFillFree("SELECT uchet_info.*, 0 AS FL_SEL FROM uchet_info WHERE NPP IN (1, 2) ORDER BY NPP")
+        Dim f As New frmCardPOU(ds.uchet_info, "POU1")
+        f.Show()
+        Application.DoEvents()
+        Try
+            f.ActiveControl = Find(Of TextBox)(f, "txtNameShort")
+            f.ActiveControl.Text = "Другое имя"
+            f.BindingNavigatorMoveNextItem.PerformClick()
+            Application.DoEvents()
+            Check.That(Said.Contains("Сохранить изменения?"), "the card asks to save: " & Said)
+            Check.Equal(2, f.KARTPOU_Row.NPP, "the card moved on after No")
+            Check.Equal(sOld, Central("SELECT namekr FROM uchet_info WHERE NPP = 1"), "nothing saved after No")
+        Finally
+            f.Close()
+            StopAnswering()
+        End Try
+    End Sub
+
+    ' From a list, the card opens on the marked rows only.
+    <Test> Public Sub ListOpensTheCardOnTheMarkedRows()
+        StartAnswering()
+        Dim f As New frmResume_tab(obj_Shared.oService.tabresumeFillFree("SELECT resume.*, 1 AS FL_SEL FROM resume WHERE NPP IN (1, 2) ORDER BY NPP").tabresume)
+        f.Show()
+        Application.DoEvents()
+        Dim card As frmResume = Nothing
+        Try
+            Click(f, "btnUnSel_ALL")
+            f.DS_RESUME.tabresume.FindByNPP(2).FL_SEL = -1
+            Click(f, "btnEdit")
+            card = Application.OpenForms.OfType(Of frmResume)().Last()
+            Check.Equal(1, card.RESUMEBindingSource.Count, "one marked row on the card")
+            Check.Equal(2, card.RESUME_Row.NPP, "the marked resume")
+        Finally
+            If card IsNot Nothing Then card.Close()
+            f.Close()
+            StopAnswering()
         End Try
     End Sub
 
