@@ -107,7 +107,7 @@ Public Class CardsTests
 
     ''' <summary>A resume card on one row, opened as the search window opens it.</summary>
     Private Function OpenResume(ByVal iNPP As Integer) As frmResume
-        Dim f As New frmResume(obj_Shared.oService.tabresumeFillFree("SELECT resume.*, 0 AS FL_SEL FROM resume WHERE NPP = " & iNPP).tabresume)
+        Dim f As New frmResume(obj_Shared.oService.tabresumeFillFree("SELECT * FROM v_resume WHERE NPP = " & iNPP).tabresume)
         f.Show()
         Application.DoEvents()
         Return f
@@ -246,6 +246,7 @@ Public Class CardsTests
         Dim sProf As String = "Программист " & Now.Second
         Dim sOld As String = CStr(Central("SELECT UTPROF FROM resume WHERE NPP = 1"))
         Dim dEnd As Date = CDate(Central("SELECT DATEEND FROM resume WHERE NPP = 1"))
+        Dim iStag As Integer = CInt(Central("SELECT STAG FROM resume WHERE NPP = 1"))
         StartAnswering()
         Dim f As frmResume = OpenResume(1)
         Try
@@ -254,6 +255,7 @@ Public Class CardsTests
             Click(f, "cmdSave")
             Check.Equal(sProf, Central("SELECT UTPROF FROM resume WHERE NPP = 1"), "profession in the central database; messages: " & Said)
             Check.Equal(DateAdd(DateInterval.Month, 6, f.RESUME_Row.DATEBEG), CDate(Central("SELECT DATEEND FROM resume WHERE NPP = 1")), "end date six months on")
+            Check.Equal(iStag, CInt(Central("SELECT STAG FROM resume WHERE NPP = 1")), "experience kept")
         Finally
             f.Close()
             StopAnswering()
