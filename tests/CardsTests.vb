@@ -10,14 +10,13 @@ Public Class CardsTests
     Private m_Messages As New List(Of String)
     Private m_Answers As New Queue(Of DialogResult)
     Private WithEvents m_Timer As Timer
+    Private m_Culture As Globalization.CultureInfo
 
     Public Sub New()
         obj_Shared.oService = New DalreTroService.DalreTro
         obj_Shared.oService.Url = "http://localhost:8085/DalreTro.asmx"
         obj_Shared.g_WEB_SERVICE = obj_Shared.WEB_SERVICE.Yes
         obj_Shared.DefaultSettings_UID = 1
-        ' The cards' date boxes (mask 00.00.0000) expect the Russian regional settings of the office.
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ru-RU")
     End Sub
 
 #Region "Helpers"
@@ -34,6 +33,9 @@ Public Class CardsTests
     End Sub
 
     Private Sub StartAnswering(ByVal ParamArray answers() As DialogResult)
+        ' The cards' date boxes (mask 00.00.0000) expect the office's Russian regional settings.
+        m_Culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ru-RU")
         m_Messages.Clear()
         m_Answers = New Queue(Of DialogResult)(answers)
         m_Timer = New Timer With {.Interval = 100}
@@ -43,6 +45,7 @@ Public Class CardsTests
     Private Sub StopAnswering()
         m_Timer.Stop()
         m_Timer = Nothing
+        Threading.Thread.CurrentThread.CurrentCulture = m_Culture
     End Sub
 
     Private ReadOnly Property Said() As String
