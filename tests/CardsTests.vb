@@ -10,6 +10,7 @@ Public Class CardsTests
     Private m_Messages As New List(Of String)
     Private m_Answers As New Queue(Of DialogResult)
     Private WithEvents m_Timer As Timer
+    Private m_Culture As Globalization.CultureInfo
 
     Public Sub New()
         obj_Shared.oService = New DalreTroService.DalreTro
@@ -32,6 +33,9 @@ Public Class CardsTests
     End Sub
 
     Private Sub StartAnswering(ByVal ParamArray answers() As DialogResult)
+        ' The cards' date boxes (mask 00.00.0000) expect the office's Russian regional settings.
+        m_Culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ru-RU")
         m_Messages.Clear()
         m_Answers = New Queue(Of DialogResult)(answers)
         m_Timer = New Timer With {.Interval = 100}
@@ -41,6 +45,7 @@ Public Class CardsTests
     Private Sub StopAnswering()
         m_Timer.Stop()
         m_Timer = Nothing
+        Threading.Thread.CurrentThread.CurrentCulture = m_Culture
     End Sub
 
     Private ReadOnly Property Said() As String
@@ -105,7 +110,7 @@ Public Class CardsTests
 
     ''' <summary>A resume card on one row, opened as the search window opens it.</summary>
     Private Function OpenResume(ByVal iNPP As Integer) As frmResume
-        Dim f As New frmResume(obj_Shared.oService.tabresumeFillFree("SELECT resume.*, 0 AS FL_SEL FROM resume WHERE NPP = " & iNPP).tabresume)
+        Dim f As New frmResume(obj_Shared.oService.tabresumeFillFree("SELECT * FROM v_resume WHERE NPP = " & iNPP).tabresume)
         f.Show()
         Application.DoEvents()
         Return f
@@ -244,6 +249,7 @@ Public Class CardsTests
         Dim sProf As String = "Программист " & Now.Second
         Dim sOld As String = CStr(Central("SELECT UTPROF FROM resume WHERE NPP = 1"))
         Dim dEnd As Date = CDate(Central("SELECT DATEEND FROM resume WHERE NPP = 1"))
+        Dim iStag As Integer = CInt(Central("SELECT STAG FROM resume WHERE NPP = 1"))
         StartAnswering()
         Dim f As frmResume = OpenResume(1)
         Try
@@ -252,6 +258,7 @@ Public Class CardsTests
             Click(f, "cmdSave")
             Check.Equal(sProf, Central("SELECT UTPROF FROM resume WHERE NPP = 1"), "profession in the central database; messages: " & Said)
             Check.Equal(DateAdd(DateInterval.Month, 6, f.RESUME_Row.DATEBEG), CDate(Central("SELECT DATEEND FROM resume WHERE NPP = 1")), "end date six months on")
+            Check.Equal(iStag, CInt(Central("SELECT STAG FROM resume WHERE NPP = 1")), "experience kept")
         Finally
             f.Close()
             StopAnswering()
@@ -281,6 +288,49 @@ Public Class CardsTests
             StopAnswering()
             Central("INSERT INTO archiv_res SELECT * FROM resume WHERE CODREG = 1 AND DATEBEG < '2010-01-01'")
             Central("DELETE FROM resume WHERE CODREG = 1 AND DATEBEG < '2010-01-01'")
+        End Try
+    End Sub
+
+    ' A name typed on the card and not yet left asks to be saved when the navigator moves on.
+    <Test> Public Sub LeavingAChangedCardAsksToSave()
+        Dim sOld As String = CStr(Central("SELECT namekr FROM uchet_info WHERE NPP = 1"))
+        StartAnswering(DialogResult.No)
+        Dim ds As DalreTroService.WDS_TORTEDEX = obj_Shared.oService.uchet_infoFillFree("SELECT uchet_info.*, 0 AS FL_SEL FROM uchet_info WHERE NPP IN (1, 2) ORDER BY NPP")
+        Dim f As New frmCardPOU(ds.uchet_info, "POU1")
+        f.Show()
+        Application.DoEvents()
+        Try
+            f.ActiveControl = Find(Of TextBox)(f, "txtNameShort")
+            f.ActiveControl.Text = "Другое имя"
+            f.BindingNavigatorMoveNextItem.PerformClick()
+            Application.DoEvents()
+            Check.That(Said.Contains("Сохранить изменения?"), "the card asks to save: " & Said)
+            Check.Equal(2, f.KARTPOU_Row.NPP, "the card moved on after No")
+            Check.Equal(sOld, Central("SELECT namekr FROM uchet_info WHERE NPP = 1"), "nothing saved after No")
+        Finally
+            f.Close()
+            StopAnswering()
+        End Try
+    End Sub
+
+    ' From a list, the card opens on the marked rows only.
+    <Test> Public Sub ListOpensTheCardOnTheMarkedRows()
+        StartAnswering()
+        Dim f As New frmResume_tab(obj_Shared.oService.tabresumeFillFree("SELECT resume.*, 1 AS FL_SEL FROM resume WHERE NPP IN (1, 2) ORDER BY NPP").tabresume)
+        f.Show()
+        Application.DoEvents()
+        Dim card As frmResume = Nothing
+        Try
+            Click(f, "btnUnSel_ALL")
+            f.DS_RESUME.tabresume.FindByNPP(2).FL_SEL = -1
+            Click(f, "btnEdit")
+            card = Application.OpenForms.OfType(Of frmResume)().Last()
+            Check.Equal(1, card.RESUMEBindingSource.Count, "one marked row on the card")
+            Check.Equal(2, card.RESUME_Row.NPP, "the marked resume")
+        Finally
+            If card IsNot Nothing Then card.Close()
+            f.Close()
+            StopAnswering()
         End Try
     End Sub
 
