@@ -156,11 +156,11 @@ Public Class Form1
             Case "00000$911M" '1 месяц
                 newRowkadrvac.date_end = DateAdd(DateInterval.Month, 1, newRowkadrvac.date_add)
             Case "00000$912M" '2 месяц
-                newRowkadrvac.date_end = DateAdd(DateInterval.Month, 1, newRowkadrvac.date_add)
+                newRowkadrvac.date_end = DateAdd(DateInterval.Month, 2, newRowkadrvac.date_add)
             Case "00000$913M" '3 месяц
-                newRowkadrvac.date_end = DateAdd(DateInterval.Month, 1, newRowkadrvac.date_add)
+                newRowkadrvac.date_end = DateAdd(DateInterval.Month, 3, newRowkadrvac.date_add)
             Case "00000$916M" '6 месяц
-                newRowkadrvac.date_end = DateAdd(DateInterval.Month, 1, newRowkadrvac.date_add)
+                newRowkadrvac.date_end = DateAdd(DateInterval.Month, 6, newRowkadrvac.date_add)
             Case Else
                 MsgBox("ошибочный интервал")
                 Exit Function

@@ -325,11 +325,11 @@ Public Class frmOKdata
             Case "00000$911M"
                 drkadrvac.date_end = DateAdd(DateInterval.Month, 1, drkadrvac.date_add)
             Case "00000$912M"
-                drkadrvac.date_end = DateAdd(DateInterval.Month, 1, drkadrvac.date_add)
+                drkadrvac.date_end = DateAdd(DateInterval.Month, 2, drkadrvac.date_add)
             Case "00000$913M"
-                drkadrvac.date_end = DateAdd(DateInterval.Month, 1, drkadrvac.date_add)
+                drkadrvac.date_end = DateAdd(DateInterval.Month, 3, drkadrvac.date_add)
             Case "00000$916M"
-                drkadrvac.date_end = DateAdd(DateInterval.Month, 1, drkadrvac.date_add)
+                drkadrvac.date_end = DateAdd(DateInterval.Month, 6, drkadrvac.date_add)
             ' An unknown period code shows this message once for every row.
             Case Else
                 MsgBox("ошибочный интервал")

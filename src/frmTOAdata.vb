@@ -231,7 +231,7 @@ L_EXIT:
         taSaveKADRVAC.kolvak = 1
         taSaveKADRVAC.uid = obj_Shared.DefaultSettings_UID
 
-        ' The N codes give 7, 14 or 21 days and every M code gives one month. Adding a month to 31
+        ' The N codes give 7, 14 or 21 days and the M codes 1, 2, 3 or 6 months. Adding a month to 31
         ' January gives the last day of February. An unknown code shows a message for each row and
         ' skips that row.
         Select Case CStr(cmbPeriod.SelectedValue)
@@ -244,11 +244,11 @@ L_EXIT:
             Case "00000$911M"
                 taSaveKADRVAC.date_end = DateAdd(DateInterval.Month, 1, taSaveKADRVAC.date_add)
             Case "00000$912M"
-                taSaveKADRVAC.date_end = DateAdd(DateInterval.Month, 1, taSaveKADRVAC.date_add)
+                taSaveKADRVAC.date_end = DateAdd(DateInterval.Month, 2, taSaveKADRVAC.date_add)
             Case "00000$913M"
-                taSaveKADRVAC.date_end = DateAdd(DateInterval.Month, 1, taSaveKADRVAC.date_add)
+                taSaveKADRVAC.date_end = DateAdd(DateInterval.Month, 3, taSaveKADRVAC.date_add)
             Case "00000$916M"
-                taSaveKADRVAC.date_end = DateAdd(DateInterval.Month, 1, taSaveKADRVAC.date_add)
+                taSaveKADRVAC.date_end = DateAdd(DateInterval.Month, 6, taSaveKADRVAC.date_add)
             Case Else
                 MsgBox("ошибочный интервал")
                 GoTo L_EXIT
