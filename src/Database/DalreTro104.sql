@@ -499,6 +499,8 @@ INSERT INTO CLSTRAN (loid, cod, coduoz, prefix, ordernum, short_name, name_rus, 
 
 -- Search metadata. Each register group searches its main central table; the vacancy and resume
 -- groups also reach the employer and the seeker through a join.
+-- A field with CL_NAME is decoded by that classifier (cl_total by CL_PREFIX), in the codes the
+-- central rows carry; FIELD_TYPE 'L' is a yes/no field.
 INSERT INTO DB_LIST (BASE_ALIAS, RUS_KR) VALUES
  ('uchet_info', 'Работодатель'),
  ('kadrvac', 'Вакансия'),
@@ -543,7 +545,23 @@ INSERT INTO DB_FIELD (DBLINK_COD, NAME_FIELD, NAME_POLN, FIELD_TYPE, CL_NAME, CL
  ('resume', 'UTPROF', 'Желаемая профессия', 'C', NULL, NULL, 255, 0, 'resume', 1, 1),
  ('resume', 'TEXTRES', 'Текст резюме', 'M', NULL, NULL, 0, 0, 'resume', 1, 0),
  ('resume', 'DATEBEG', 'Дата начала', 'D', NULL, NULL, 10, 0, 'resume', 1, 1),
- ('resume', 'DATEEND', 'Дата окончания', 'D', NULL, NULL, 10, 0, 'resume', 1, 1);
+ ('resume', 'DATEEND', 'Дата окончания', 'D', NULL, NULL, 10, 0, 'resume', 1, 1),
+ ('uchet_info', 'viddejt', 'Вид деятельности', 'C', 'cloked', NULL, 6, 0, 'uchet_info', 1, 0),
+ ('uchet_info', 'pou_type', 'Тип работодателя', 'C', 'clpou_type', NULL, 1, 0, 'uchet_info', 1, 0),
+ ('uchet_info', 'fl_visible', 'Не показывать на портале', 'L', NULL, NULL, 1, 0, 'uchet_info', 1, 0),
+ ('kadrvac', 'NPP', 'Работодатель', 'C', 'uchet_info', NULL, 11, 0, 'kadrvac', 1, 0),
+ ('kadrvac', 'codprof', 'Код профессии', 'C', 'sprprf', NULL, 6, 0, 'kadrvac', 1, 0),
+ ('kadrvac', 'COD_SPEC', 'Специальность', 'C', 'cl_spec', NULL, 10, 0, 'kadrvac', 1, 0),
+ ('kadrvac', 'obraz', 'Образование', 'C', 'cl_total', '$24', 13, 0, 'kadrvac', 1, 0),
+ ('kadrvac', 'zan', 'Постоянство работы', 'C', 'cl_total', '$55', 13, 0, 'kadrvac', 1, 0),
+ ('kadrvac', 'graf', 'График работы', 'C', 'cl_total', '$59', 13, 0, 'kadrvac', 1, 0),
+ ('modresreg', 'POL', 'Пол', 'C', 'cl_total', '$04', 13, 0, 'modresreg', 1, 0),
+ ('modresreg', 'EDUCAT', 'Образование', 'C', 'cl_total', '$24', 10, 0, 'modresreg', 1, 0),
+ ('modresreg', 'COD_SPEC', 'Специальность', 'C', 'cl_spec', NULL, 10, 0, 'modresreg', 1, 0),
+ ('modresreg', 'FL_VO', 'Не показывать резюме на портале', 'L', NULL, NULL, 1, 0, 'modresreg', 1, 0),
+ ('resume', 'COD', 'Код профессии', 'C', 'sprprf', NULL, 6, 0, 'resume', 1, 0),
+ ('resume', 'TYPEJ', 'Постоянство работы', 'C', 'cl_total', '$55', 13, 0, 'resume', 1, 0),
+ ('resume', 'SHEDULE', 'График работы', 'C', 'cl_total', '$59', 13, 0, 'resume', 1, 0);
 
 -- Keys and indexes, as the reindex (Utils.DoReindex) makes them
 CREATE UNIQUE INDEX [CL_CLASS$PK$PK_CL_CLASS] ON [CL_CLASS] (Cl_PREFIX);
