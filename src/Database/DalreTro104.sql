@@ -423,13 +423,16 @@ INSERT INTO CLOKED_SEC (SEC, name_sec, name_kaz) VALUES
  ('A', 'Сельское, лесное и рыбное хозяйство', 'Ауыл, орман және балық шаруашылығы'),
  ('J', 'Информация и связь', 'Ақпарат және байланыс');
 
+-- Activities down to the six-character codes the activity picker lets one choose (62.010 under 62.01).
 INSERT INTO CLOKED (CodOKED, SEC, name_oked, name_kaz) VALUES
  ('01', 'A', 'Растениеводство и животноводство', 'Өсімдік шаруашылығы және мал шаруашылығы'),
  ('01.1', 'A', 'Выращивание одно- или двухлетних культур', 'Бір немесе екі жылдық дақылдарды өсіру'),
  ('01.11', 'A', 'Выращивание зерновых и зернобобовых культур', 'Дәнді және бұршақ дақылдарын өсіру'),
+ ('01.110', 'A', 'Выращивание зерновых и зернобобовых культур', 'Дәнді және бұршақ дақылдарын өсіру'),
  ('62', 'J', 'Компьютерное программирование и консультации', 'Компьютерлік бағдарламалау және кеңес беру'),
  ('62.0', 'J', 'Компьютерное программирование и консультации', 'Компьютерлік бағдарламалау және кеңес беру'),
- ('62.01', 'J', 'Компьютерное программирование', 'Компьютерлік бағдарламалау');
+ ('62.01', 'J', 'Компьютерное программирование', 'Компьютерлік бағдарламалау'),
+ ('62.010', 'J', 'Компьютерное программирование', 'Компьютерлік бағдарламалау');
 
 INSERT INTO CL_SPEC (NUMPP, PREFIX, CODMSKO, CODGKZ, CODSPEC, NAMESPEC_R, NAMEKVAL_R, NAMESPEC_K, NAMEKVAL_K, PRIM) VALUES
  ('1', 'S', NULL, NULL, '12', 'Информатика и вычислительная техника', NULL, 'Информатика және есептеу техникасы', NULL, NULL),
@@ -499,6 +502,8 @@ INSERT INTO CLSTRAN (loid, cod, coduoz, prefix, ordernum, short_name, name_rus, 
 
 -- Search metadata. Each register group searches its main central table; the vacancy and resume
 -- groups also reach the employer and the seeker through a join.
+-- A field with CL_NAME is decoded by that classifier (cl_total by CL_PREFIX), in the codes the
+-- central rows carry; FIELD_TYPE 'L' is a yes/no field.
 INSERT INTO DB_LIST (BASE_ALIAS, RUS_KR) VALUES
  ('uchet_info', 'Работодатель'),
  ('kadrvac', 'Вакансия'),
@@ -543,7 +548,23 @@ INSERT INTO DB_FIELD (DBLINK_COD, NAME_FIELD, NAME_POLN, FIELD_TYPE, CL_NAME, CL
  ('resume', 'UTPROF', 'Желаемая профессия', 'C', NULL, NULL, 255, 0, 'resume', 1, 1),
  ('resume', 'TEXTRES', 'Текст резюме', 'M', NULL, NULL, 0, 0, 'resume', 1, 0),
  ('resume', 'DATEBEG', 'Дата начала', 'D', NULL, NULL, 10, 0, 'resume', 1, 1),
- ('resume', 'DATEEND', 'Дата окончания', 'D', NULL, NULL, 10, 0, 'resume', 1, 1);
+ ('resume', 'DATEEND', 'Дата окончания', 'D', NULL, NULL, 10, 0, 'resume', 1, 1),
+ ('uchet_info', 'viddejt', 'Вид деятельности', 'C', 'cloked', NULL, 6, 0, 'uchet_info', 1, 0),
+ ('uchet_info', 'pou_type', 'Тип работодателя', 'C', 'clpou_type', NULL, 1, 0, 'uchet_info', 1, 0),
+ ('uchet_info', 'fl_visible', 'Не показывать на портале', 'L', NULL, NULL, 1, 0, 'uchet_info', 1, 0),
+ ('kadrvac', 'NPP', 'Работодатель', 'C', 'uchet_info', NULL, 11, 0, 'kadrvac', 1, 0),
+ ('kadrvac', 'codprof', 'Код профессии', 'C', 'sprprf', NULL, 6, 0, 'kadrvac', 1, 0),
+ ('kadrvac', 'COD_SPEC', 'Специальность', 'C', 'cl_spec', NULL, 10, 0, 'kadrvac', 1, 0),
+ ('kadrvac', 'obraz', 'Образование', 'C', 'cl_total', '$24', 13, 0, 'kadrvac', 1, 0),
+ ('kadrvac', 'zan', 'Постоянство работы', 'C', 'cl_total', '$55', 13, 0, 'kadrvac', 1, 0),
+ ('kadrvac', 'graf', 'График работы', 'C', 'cl_total', '$59', 13, 0, 'kadrvac', 1, 0),
+ ('modresreg', 'POL', 'Пол', 'C', 'cl_total', '$04', 13, 0, 'modresreg', 1, 0),
+ ('modresreg', 'EDUCAT', 'Образование', 'C', 'cl_total', '$24', 10, 0, 'modresreg', 1, 0),
+ ('modresreg', 'COD_SPEC', 'Специальность', 'C', 'cl_spec', NULL, 10, 0, 'modresreg', 1, 0),
+ ('modresreg', 'FL_VO', 'Не показывать резюме на портале', 'L', NULL, NULL, 1, 0, 'modresreg', 1, 0),
+ ('resume', 'COD', 'Код профессии', 'C', 'sprprf', NULL, 6, 0, 'resume', 1, 0),
+ ('resume', 'TYPEJ', 'Постоянство работы', 'C', 'cl_total', '$55', 13, 0, 'resume', 1, 0),
+ ('resume', 'SHEDULE', 'График работы', 'C', 'cl_total', '$59', 13, 0, 'resume', 1, 0);
 
 -- Keys and indexes, as the reindex (Utils.DoReindex) makes them
 CREATE UNIQUE INDEX [CL_CLASS$PK$PK_CL_CLASS] ON [CL_CLASS] (Cl_PREFIX);
