@@ -115,6 +115,9 @@ CREATE TABLE cl_spec (
   CODSPEC VARCHAR(10) NOT NULL PRIMARY KEY, NAMESPEC_R VARCHAR(255) NULL, NAMESPEC_K VARCHAR(255) NULL,
   NAMEKVAL_R VARCHAR(255) NULL, NAMEKVAL_K VARCHAR(255) NULL
 ) ENGINE=InnoDB;
+CREATE TABLE clpou_type (
+  COD VARCHAR(1) NOT NULL PRIMARY KEY, NAME_RUS VARCHAR(255) NULL, NAME_KAZ VARCHAR(255) NULL
+) ENGINE=InnoDB;
 -- Users of the job portal (pass = MD5 of the password)
 CREATE TABLE users (
   uid INT UNSIGNED NOT NULL PRIMARY KEY, name VARCHAR(60) NOT NULL UNIQUE, pass VARCHAR(32) NOT NULL,
@@ -312,6 +315,10 @@ INSERT INTO sprprf (COD, TEXT_R, TEXT_K, NAME_KR_R, NAME_KR_K, PRSOS, DATEIZ, OF
 INSERT INTO cl_spec (CODSPEC, NAMESPEC_R, NAMESPEC_K, NAMEKVAL_R, NAMEKVAL_K) VALUES
  ('1201012', 'Программное обеспечение', 'Бағдарламалық қамтамасыз ету', 'Техник-программист', 'Техник-бағдарламашы'),
  ('5В070300', 'Информационные системы', 'Ақпараттық жүйелер', NULL, NULL);
+INSERT INTO clpou_type (COD, NAME_RUS, NAME_KAZ) VALUES
+ ('1', 'Прямой работодатель', 'Тікелей жұмыс беруші'),
+ ('2', 'Частное агентство', 'Жеке агенттік'),
+ ('3', 'Средство массовой информации', 'Бұқаралық ақпарат құралы');
 
 -- Employers (pou_type 1), an agency (2) and a media card (3) with its source
 INSERT INTO uchet_info (NPP, uid, namepol, namekr, viddejt, region, gorod, address, familyk, namek, otchk, phonek, emailk, rnn, dateiz, datebeg, pou_type, fl_visible, LINE_VER, istochpol, istochkr) VALUES
