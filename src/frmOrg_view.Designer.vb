@@ -183,7 +183,7 @@ Partial Class frmOrg_view
         '
         Me.region.DataPropertyName = "region"
         Me.region.HeaderText = "УОСЗ, передавший сведения"
-        Me.region.Name = "region"
+        Me.region.Name = "REGION"
         Me.region.ReadOnly = True
         Me.region.Visible = False
         Me.region.Width = 72

@@ -11,6 +11,7 @@ Public Class SearchTests
     Private m_sSql As String
     Private m_lCount As Integer
     Private m_Messages As New List(Of String)
+    Private m_bTable As Boolean
 
     Public Sub New()
         obj_Shared.oService = New DalreTroService.DalreTro
@@ -103,7 +104,7 @@ Public Class SearchTests
                 Dim frmWhat As frmWhatOpen = DirectCast(f, frmWhatOpen)
                 m_sSql = frmWhat.m_strSql & frmWhat.m_strOrderBy
                 m_lCount = frmWhat.m_intRec
-                frmWhat.cmdFind.PerformClick()
+                If m_bTable Then frmWhat.cmdTab.PerformClick() Else frmWhat.cmdFind.PerformClick()
                 Exit For
             ElseIf f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                 m_Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
@@ -251,6 +252,28 @@ Public Class SearchTests
             Check.Equal("kadrvacdate_add", frm.lvwList.Items(0).Name, "first sort field")
             Check.Equal("kadrvacoplatafrom", frm.lvwList.Items(1).Name, "second sort field")
         Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Test()> Public Sub TableFormListsTheEmployersAndOpensTheirCard()
+        Dim frm As frmSearch = OpenSearch("POU")
+        Dim frmList As frmOrg_view = Nothing
+        Try
+            m_bTable = True
+            Find(frm)
+            Check.Equal("", String.Join(" | ", m_Messages), "no message")
+            frmList = Application.OpenForms.OfType(Of frmOrg_view)().FirstOrDefault()
+            Check.That(frmList IsNot Nothing, "the list window is open")
+            Check.That(m_lCount > 0, "employers are found")
+            Check.Equal(m_lCount, frmList.dgvPOU.Rows.Count, "the list shows every employer found")
+            frmList.btnEdit.PerformClick()
+            Dim frmCard As frmCardPOU = Application.OpenForms.OfType(Of frmCardPOU)().FirstOrDefault()
+            Check.That(frmCard IsNot Nothing, "the card of the current employer is open")
+            If frmCard IsNot Nothing Then frmCard.Close()
+        Finally
+            m_bTable = False
+            If frmList IsNot Nothing Then frmList.Close()
             frm.Close()
         End Try
     End Sub
