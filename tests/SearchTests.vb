@@ -268,7 +268,8 @@ Public Class SearchTests
             Check.That(m_lCount > 0, "employers are found")
             Check.Equal(m_lCount, frmList.dgvPOU.Rows.Count, "the list shows every employer found")
             frmList.btnEdit.PerformClick()
-            Dim frmCard As frmCardPOU = Application.OpenForms.OfType(Of frmCardPOU)().FirstOrDefault()
+            ' The card opens in the main window, which this test does not show.
+            Dim frmCard As frmCardPOU = PelreTec.My.MyProject.Forms.frmMain.MdiChildren.OfType(Of frmCardPOU)().FirstOrDefault()
             Check.That(frmCard IsNot Nothing, "the card of the current employer is open")
             If frmCard IsNot Nothing Then frmCard.Close()
         Finally
