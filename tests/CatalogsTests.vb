@@ -89,7 +89,7 @@ Public Class CatalogsTests
     ' Отчёт сообщений as the main menu opens it: edit one message, move to the other and delete it,
     ' save through TestService; the local database holds the edit and not the deleted row.
     <Test> Public Sub MessageReportSavesEditAndDelete()
-        Dim sIns As String = "INSERT INTO REPORTMEMO (CODUOZ, NAME, DATEIZ, [TEXT]) VALUES ('1901', ?, ?, ?)"
+        Dim sIns As String = "INSERT INTO REPORTMEMO (CODUOZ, NAME, DATEIZ, [TEXT]) VALUES ('19010', ?, ?, ?)"
         Execute("DELETE FROM REPORTMEMO WHERE NAME IN ('Старое', 'Новое')")
         Execute(sIns, "Старое", New Date(2020, 1, 1), "удалить")
         Execute(sIns, "Новое", New Date(2099, 1, 1), "исходный текст")

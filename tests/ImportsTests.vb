@@ -7,7 +7,7 @@ Imports MySql.Data.MySqlClient
 ''' </summary>
 Public Class ImportsTests
 
-    Private Const OFFICE As String = "1901"
+    Private Const OFFICE As String = "19010"
     Private Const FORM_BIN As String = "990140000123"
 
     ' Answers the message boxes a path under test opens (Yes where asked), and keeps their texts.
@@ -101,7 +101,7 @@ Public Class ImportsTests
 
             Dim card As DataTable = Central("SELECT NPP, namekr, gorod, viddejt FROM uchet_info WHERE rnn = @p0 AND pou_type = '2' AND region = @p1", FORM_BIN, OFFICE)
             Check.Equal(1, card.Rows.Count, "one employer card for the BIN")
-            Check.Equal("1901", CStr(card.Rows(0)("gorod")), "city recoded through the form's clcz sheet")
+            Check.Equal("19010", CStr(card.Rows(0)("gorod")), "city recoded through the form's clcz sheet")
             Dim vac As DataTable = Central("SELECT codprof, kolvak, utprof FROM kadrvac WHERE NPP = @p0 ORDER BY codprof", card.Rows(0)("NPP"))
             Check.Equal(2, vac.Rows.Count, "two vacancies")
             Check.Equal("2411", CStr(vac.Rows(0)("codprof")), "profession code from column B")

@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class LocalDbTests
 
-    Private Const OFFICE As String = "1901"
+    Private Const OFFICE As String = "19010"
     ' OleDbSchemaGuid.Indexes (the name is both in System.Data and in the program's OleDb stand-in).
     Private Shared ReadOnly SCHEMA_INDEXES As New Guid("c8b5222e-5cf3-11ce-ade5-00aa0044773d")
 
@@ -232,7 +232,7 @@ Public Class LocalDbTests
     <Test> Public Sub ExcelFormSheetIsReadAsATable()
         Dim dt As DataTable = Utils.LoadExcelTable(IO.Path.Combine(Application.StartupPath, "..", "..", "data", "excelform.xls"), "clcz", "Microsoft.Jet.OLEDB.4.0", "Excel 8.0;IMEX=1;HDR=YES;")
         Check.That(dt IsNot Nothing AndAlso dt.Columns.Contains("COD"), "sheet with its header row")
-        Check.Equal("1901", CStr(dt.Rows(0)("COD")), "first office code")
+        Check.Equal("19010", CStr(dt.Rows(0)("COD")), "first office code")
     End Sub
 
 End Class

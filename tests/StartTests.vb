@@ -7,7 +7,7 @@ Imports System.Reflection
 ''' </summary>
 Public Class StartTests
     Private Const SERVICE_URL As String = "http://localhost:8085/DalreTro.asmx"
-    Private Const OFFICE As String = "1901"
+    Private Const OFFICE As String = "19010"
     Private Const OTHER_OFFICE As String = "75011"
 
     Private ReadOnly m_DbPath As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DalreTro104.MDB")

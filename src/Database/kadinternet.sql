@@ -290,7 +290,7 @@ INSERT INTO users (uid, name, pass, mail, created, access, login, status, timezo
  (2, 'clerk', MD5('clerk'), 'clerk@localhost', 0, 0, 0, 1, '21600', 'ru', 'clerk@localhost');
 
 INSERT INTO clcz (CODUOZ, NAME_KR_R, NAME_RUS, NAME_KAZ, OBL, uid, PHONE, GOROD, uid_work, LOGIN) VALUES
- ('1901', 'ЦЗ г. Астана', 'Центр занятости г. Астана', 'Астана қ. жұмыспен қамту орталығы', '19', 1, '+7 7172 000000', '19011', 1, 'operator');
+ ('19010', 'ЦЗ г. Астана', 'Центр занятости г. Астана', 'Астана қ. жұмыспен қамту орталығы', '19', 1, '+7 7172 000000', '19011', 1, 'operator');
 
 INSERT INTO cl_total (COD, CODUOZ, PREFIX, ORDERNUM, SHORT_NAME, NAME_RUS, NAME_KAZ, PRIZN_ZAG, DATEIZ, SYSNAME) VALUES
  ('00000$041', '00000', '$04', '1', '1', 'Мужской', 'Ер', 0, '2010-01-01', 'V'),
