@@ -243,7 +243,9 @@ Public Class ImportsTests
         End Try
     End Sub
 
-    ' goJOB: the file's vacancies become uchet_info and kadrvac rows, its resumes modresreg and resume rows.
+    ' goJOB: the file's vacancies become uchet_info and kadrvac rows, its resumes modresreg and resume rows,
+    ' the rubrics recoded through CL_RS or, for «Из рук в руки», CL_IRR_VAK / CL_IRR_RES; a rubric the
+    ' office's classifier lacks is named and its record is not sent.
     <Test> Public Sub GoJobXmlImportSendsVacanciesAndResumes()
         SignIn()
         Dim f As Form1 = Open(Of Form1)()
@@ -253,15 +255,17 @@ Public Class ImportsTests
             f.cmbRegion.SelectedValue = "19011"
             f.txtIstochPol.Text = "Портал goJOB"
             Dim sShown As String = Run(Sub() f.Button1.PerformClick())
-            Check.That(sShown.EndsWith("| Импорт Завершён"), "only the end is reported: " & sShown)
+            Check.That(sShown.Contains("в записи gj-1004 код рубрики вакансий 32 ") AndAlso sShown.EndsWith("| Импорт Завершён"), "the missing rubric is named: " & sShown)
             Dim vac As DataTable = Central("SELECT u.rnn, k.codprof, u.gorod, u.region, u.istochpol FROM kadrvac k JOIN uchet_info u ON u.NPP = k.NPP WHERE u.rnn LIKE 'gj-%' ORDER BY u.rnn")
-            Check.Equal(2, vac.Rows.Count, "two vacancies")
+            Check.Equal(3, vac.Rows.Count, "three vacancies")
             Check.Equal("202", CStr(vac.Rows(0)("codprof")), "rubric recoded through CL_RS")
             Check.Equal(OFFICE, CStr(vac.Rows(0)("gorod")), "region recoded through clcz")
             Check.Equal("19011", CStr(vac.Rows(0)("region")), "the media's location")
-            Dim res As DataTable = Central("SELECT r.COD, r.UTPROF FROM resume r JOIN modresreg m ON m.NPP = r.CODREG WHERE m.LOGIN = 'gj-2001'")
-            Check.Equal(1, res.Rows.Count, "one resume")
+            Check.Equal("201", CStr(vac.Rows(2)("codprof")), "rubric recoded through CL_IRR_VAK")
+            Dim res As DataTable = Central("SELECT r.COD, r.UTPROF FROM resume r JOIN modresreg m ON m.NPP = r.CODREG WHERE m.LOGIN LIKE 'gj-%' ORDER BY m.LOGIN")
+            Check.Equal(2, res.Rows.Count, "two resumes")
             Check.Equal("Водитель", CStr(res.Rows(0)("UTPROF")), "resume profession")
+            Check.Equal("201", CStr(res.Rows(1)("COD")), "rubric recoded through CL_IRR_RES")
         Finally
             f.Close()
             CentralExec("DELETE r FROM resume r JOIN modresreg m ON m.NPP = r.CODREG WHERE m.LOGIN LIKE 'gj-%'")

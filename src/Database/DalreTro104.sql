@@ -474,18 +474,18 @@ INSERT INTO CLKPU_TYPE (COD, NAME_RUS, NAME_KAZ) VALUES
  ('3', 'Средство массовой информации', 'Бұқаралық ақпарат құралы');
 
 -- Recoding tables of the imports: a newspaper's or a site's code, the office, and the
--- region name that the gojob import file gives.
+-- profession code (GOJOB) the record gets; goJOB's rubric codes are at most 3 characters.
 INSERT INTO CL_RS (RS_COD, CODUOZ, NAME_RUS, GOJOB) VALUES
  ('201', '1901', 'Программист', '201'),
  ('202', '1901', 'Бухгалтер', '202');
 
 INSERT INTO CL_IRR_RES (IRR_RES, CODUOZ, NAME_RUS, GOJOB) VALUES
- ('Астана', '1901', 'г. Астана', 'Астана'),
- ('Алматы', '75011', 'г. Алматы', 'Алматы');
+ ('41', '1901', 'Программист', '201'),
+ ('42', '75011', 'Бухгалтер', '202');
 
 INSERT INTO CL_IRR_VAK (IIR_VAK, CODUOZ, NAME_RUS, GOJOB) VALUES
- ('Астана', '1901', 'г. Астана', 'Астана'),
- ('Алматы', '75011', 'г. Алматы', 'Алматы');
+ ('31', '1901', 'Программист', '201'),
+ ('32', '75011', 'Бухгалтер', '202');
 
 INSERT INTO CL_VAO_VAK (VAO_VAK, CODUOZ, NAME_RUS, GOJOB) VALUES
  ('Программист', '1901', 'Программист', '201'),
