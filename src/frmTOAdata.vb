@@ -158,8 +158,11 @@ L_EXIT:
         End If
     End Sub
     Private Function AddTAOVacancy(ByVal dsWDS_TORTEDEX As DalreTroService.WDS_TORTEDEX, ByVal oRow As DataRow, ByVal dtCL_VAO_VAK As DS_CL.CL_VAO_VAKDataTable, ByVal dtCLCZ As DS_CL.clczDataTable) As Boolean
-        ' A row is imported only if column 0 is numeric, so text rows and empty rows are skipped.
-        If Not IsNumeric(oRow.Item(0)) Then
+        ' The code is read with a point, as CLOKED writes it, whatever the regional settings; a number
+        ' cell keeps no leading zero, so 1.11 is read as 01.11.
+        Dim sCod As String = If(TypeOf oRow.Item(0) Is Double, CDbl(oRow.Item(0)).ToString("00.###", Globalization.CultureInfo.InvariantCulture), NzStr(oRow.Item(0)))
+        ' A row is imported only if its code is numeric, so text rows and empty rows are skipped.
+        If Not Double.TryParse(sCod, Globalization.NumberStyles.Any, Globalization.CultureInfo.InvariantCulture, Nothing) Then
             Exit Function
         End If
 
@@ -256,7 +259,7 @@ L_EXIT:
 
         ' Spaces and commas are stripped from the code and it is uppercased before the lookup. If
         ' the code is not found, a message is shown and the row is not added.
-        Dim sCodOKED As String = CheckTAOCode(NzStr(oRow.Item(0)), taSaveUchet_Info.gorod)
+        Dim sCodOKED As String = CheckTAOCode(sCod, taSaveUchet_Info.gorod)
         If sCodOKED = Nothing Then GoTo L_EXIT
 
         taSaveKADRVAC.codprof = sCodOKED

@@ -205,20 +205,24 @@ Public Class ImportsTests
         End Try
     End Sub
 
-    ' "Трудоустройство и Обучение Алматы": rows with an activity code become vacancies of the newspaper.
+    ' "Трудоустройство и Обучение Алматы": rows with an activity code become vacancies of the newspaper,
+    ' under the Russian regional settings: codes as number cells (1.11 shown as 01.11) and as text; a
+    ' code CLOKED lacks is named.
     <Test> Public Sub ToaImportSendsTheNewspaperVacancies()
         SignIn()
+        Dim oCulture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ru-RU")
         Dim f As frmTOAdata = Open(Of frmTOAdata)()
         Try
             f.txtStatDataPath.Text = DataFile("toa.xlsx")
             f.cmbPeriod.SelectedValue = "00000$911M"
             Dim sShown As String = Run(Sub() f.cmdImportData.PerformClick())
-            Check.That(sShown.EndsWith("| Импорт Завершён"), "only the end is reported: " & sShown)
+            Check.That(sShown.Contains("Не могу перекодировать код рубрики 62.09 ") AndAlso sShown.EndsWith("| Импорт Завершён"), "the missing code is named: " & sShown)
             Dim vac As DataTable = Central("SELECT k.codprof, k.oplatafrom, k.oplatato FROM kadrvac k JOIN uchet_info u ON u.NPP = k.NPP WHERE u.avatar = 'toa.jpg' ORDER BY k.utprof")
-            Check.Equal(2, vac.Rows.Count, "two vacancies of the newspaper")
-            Check.Equal("62.01", CStr(vac.Rows(0)("codprof")), "activity code")
-            Check.Equal(150000, CInt(vac.Rows(0)("oplatafrom")), "salary from")
+            Check.Equal("01.11 62.01 62.01", String.Join(" ", vac.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("codprof")))), "activity codes of the three vacancies")
+            Check.Equal(150000, CInt(vac.Rows(1)("oplatafrom")), "salary from")
         Finally
+            Threading.Thread.CurrentThread.CurrentCulture = oCulture
             f.Close()
             DeleteImported("avatar = @p0", "toa.jpg")
         End Try
