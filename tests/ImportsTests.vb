@@ -205,20 +205,24 @@ Public Class ImportsTests
         End Try
     End Sub
 
-    ' "Трудоустройство и Обучение Алматы": rows with an activity code become vacancies of the newspaper.
+    ' "Трудоустройство и Обучение Алматы": rows with an activity code become vacancies of the newspaper,
+    ' under the Russian regional settings: codes as number cells (1.11 shown as 01.11) and as text; a
+    ' code CLOKED lacks is named.
     <Test> Public Sub ToaImportSendsTheNewspaperVacancies()
         SignIn()
+        Dim oCulture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ru-RU")
         Dim f As frmTOAdata = Open(Of frmTOAdata)()
         Try
             f.txtStatDataPath.Text = DataFile("toa.xlsx")
             f.cmbPeriod.SelectedValue = "00000$911M"
             Dim sShown As String = Run(Sub() f.cmdImportData.PerformClick())
-            Check.That(sShown.EndsWith("| Импорт Завершён"), "only the end is reported: " & sShown)
+            Check.That(sShown.Contains("Не могу перекодировать код рубрики 62.09 ") AndAlso sShown.EndsWith("| Импорт Завершён"), "the missing code is named: " & sShown)
             Dim vac As DataTable = Central("SELECT k.codprof, k.oplatafrom, k.oplatato FROM kadrvac k JOIN uchet_info u ON u.NPP = k.NPP WHERE u.avatar = 'toa.jpg' ORDER BY k.utprof")
-            Check.Equal(2, vac.Rows.Count, "two vacancies of the newspaper")
-            Check.Equal("62.01", CStr(vac.Rows(0)("codprof")), "activity code")
-            Check.Equal(150000, CInt(vac.Rows(0)("oplatafrom")), "salary from")
+            Check.Equal("01.11 62.01 62.01", String.Join(" ", vac.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("codprof")))), "activity codes of the three vacancies")
+            Check.Equal(150000, CInt(vac.Rows(1)("oplatafrom")), "salary from")
         Finally
+            Threading.Thread.CurrentThread.CurrentCulture = oCulture
             f.Close()
             DeleteImported("avatar = @p0", "toa.jpg")
         End Try
@@ -243,7 +247,9 @@ Public Class ImportsTests
         End Try
     End Sub
 
-    ' goJOB: the file's vacancies become uchet_info and kadrvac rows, its resumes modresreg and resume rows.
+    ' goJOB: the file's vacancies become uchet_info and kadrvac rows, its resumes modresreg and resume rows,
+    ' the rubrics recoded through CL_RS or, for «Из рук в руки», CL_IRR_VAK / CL_IRR_RES; a rubric the
+    ' office's classifier lacks is named and its record is not sent.
     <Test> Public Sub GoJobXmlImportSendsVacanciesAndResumes()
         SignIn()
         Dim f As Form1 = Open(Of Form1)()
@@ -253,15 +259,17 @@ Public Class ImportsTests
             f.cmbRegion.SelectedValue = "19011"
             f.txtIstochPol.Text = "Портал goJOB"
             Dim sShown As String = Run(Sub() f.Button1.PerformClick())
-            Check.That(sShown.EndsWith("| Импорт Завершён"), "only the end is reported: " & sShown)
+            Check.That(sShown.Contains("в записи gj-1004 код рубрики вакансий 32 ") AndAlso sShown.EndsWith("| Импорт Завершён"), "the missing rubric is named: " & sShown)
             Dim vac As DataTable = Central("SELECT u.rnn, k.codprof, u.gorod, u.region, u.istochpol FROM kadrvac k JOIN uchet_info u ON u.NPP = k.NPP WHERE u.rnn LIKE 'gj-%' ORDER BY u.rnn")
-            Check.Equal(2, vac.Rows.Count, "two vacancies")
+            Check.Equal(3, vac.Rows.Count, "three vacancies")
             Check.Equal("202", CStr(vac.Rows(0)("codprof")), "rubric recoded through CL_RS")
             Check.Equal(OFFICE, CStr(vac.Rows(0)("gorod")), "region recoded through clcz")
             Check.Equal("19011", CStr(vac.Rows(0)("region")), "the media's location")
-            Dim res As DataTable = Central("SELECT r.COD, r.UTPROF FROM resume r JOIN modresreg m ON m.NPP = r.CODREG WHERE m.LOGIN = 'gj-2001'")
-            Check.Equal(1, res.Rows.Count, "one resume")
+            Check.Equal("201", CStr(vac.Rows(2)("codprof")), "rubric recoded through CL_IRR_VAK")
+            Dim res As DataTable = Central("SELECT r.COD, r.UTPROF FROM resume r JOIN modresreg m ON m.NPP = r.CODREG WHERE m.LOGIN LIKE 'gj-%' ORDER BY m.LOGIN")
+            Check.Equal(2, res.Rows.Count, "two resumes")
             Check.Equal("Водитель", CStr(res.Rows(0)("UTPROF")), "resume profession")
+            Check.Equal("201", CStr(res.Rows(1)("COD")), "rubric recoded through CL_IRR_RES")
         Finally
             f.Close()
             CentralExec("DELETE r FROM resume r JOIN modresreg m ON m.NPP = r.CODREG WHERE m.LOGIN LIKE 'gj-%'")
