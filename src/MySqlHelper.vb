@@ -9,6 +9,13 @@ Public NotInheritable Class MySqlHelper
     Private Sub New()
     End Sub
 
+    Shared Sub New()
+        ' MariaDB names the three-byte utf8 "utf8mb3" (its warnings and notes come in it); MySql.Data 6.9
+        ' knows that character set only as utf8, and would end every statement the server warns about.
+        Dim map As IDictionary = GetType(MySqlConnection).Assembly.GetType("MySql.Data.MySqlClient.CharSetMap").GetField("mapping", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        map("utf8mb3") = map("utf8")
+    End Sub
+
     Private Shared Function PrepareCommand(ByVal connection As MySqlConnection, ByVal transaction As MySqlTransaction, ByVal commandType As CommandType, ByVal commandText As String, ByVal commandParameters() As MySqlParameter) As MySqlCommand
         If commandType = CommandType.StoredProcedure Then
             ' A procedure is called with its parameters in the order given, as CALL name(...), so that

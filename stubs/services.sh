@@ -41,15 +41,12 @@ start_db() {
     fi
     mariadb -uroot --socket="$SOCK" --default-character-set=utf8mb4 < "$ROOT/src/Database/kadinternet.sql"
     mariadb -uroot --socket="$SOCK" --default-character-set=utf8mb4 < "$ROOT/src/Database/dalretro.sql"
-    # sql_notes = 0: MySql.Data 6.9 reads the server's notes (SHOW WARNINGS) and cannot decode their
-    # utf8mb3 text, so notes such as "a date's time part dropped" are not kept.
     mariadb -uroot --socket="$SOCK" -e "
         CREATE USER IF NOT EXISTS 'pelretec'@'localhost' IDENTIFIED BY 'pelretec';
         CREATE USER IF NOT EXISTS 'pelretec'@'127.0.0.1' IDENTIFIED BY 'pelretec';
         GRANT ALL ON kadinternet.* TO 'pelretec'@'localhost', 'pelretec'@'127.0.0.1';
         GRANT ALL ON dalretro.* TO 'pelretec'@'localhost', 'pelretec'@'127.0.0.1';
-        FLUSH PRIVILEGES;
-        SET GLOBAL sql_notes = 0;"
+        FLUSH PRIVILEGES;"
 }
 
 start_host() {

@@ -179,4 +179,11 @@ Public Class CentralTests
         Check.Equal("1", Scalar("SELECT COUNT(*) FROM kadrvac WHERE utprof = 'Радио " & m_Mark & "'"), "the second import of the same media card brings no vacancy")
     End Sub
 
+    <Test()> Public Sub ReturnScalarAnswersAStatementTheServerWarnsAbout()
+        ' A date STR_TO_DATE cannot read (warning 1411), as a search's date condition may give it.
+        Dim sql As String = "SELECT COUNT(*) FROM kadrvac WHERE date_add = STR_TO_DATE('15,12,2026', '%d.%m.%Y')"
+        Check.Equal("0", Scalar(sql), "the service answers with the count")
+        Check.Equal("0", TestService.ReturnScalar(sql), "and so does its server side called directly")
+    End Sub
+
 End Class
