@@ -1009,7 +1009,6 @@ Partial Class frmCardPOU
         '
         'cmbATE
         '
-        Me.cmbATE.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.KARTPOUBindingSource, "gorod", True))
         Me.cmbATE.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbATE.FormattingEnabled = True
         resources.ApplyResources(Me.cmbATE, "cmbATE")
@@ -1025,7 +1024,6 @@ Partial Class frmCardPOU
         '
         'txtDateClose
         '
-        Me.txtDateClose.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KARTPOUBindingSource, "DATE_END", True))
         resources.ApplyResources(Me.txtDateClose, "txtDateClose")
         Me.txtDateClose.Name = "txtDateClose"
         '

@@ -17,10 +17,12 @@ Partial Friend Class frmCardVacancies
             If obj_Shared.g_WEB_SERVICE = obj_Shared.WEB_SERVICE.Yes Then
                 DS_VAK1.Merge(obj_Shared.oService.inyazFillByCODVAC(KARTVAK_Row.idvacansy))
             End If
-            ' The grid may start its blank new row while the rows load; that row is not the user's.
+            ' The grid may start its blank new row while the rows load, and under Mono commit it when
+            ' the list is reset; such a row is not the user's.
             JAZBindingSource.CancelEdit()
+            DS_VAK1.inyaz.RejectChanges()
         End If
-        If KARTVAKBindingSource.Count > 0 Then
+        If KARTVAK_Row IsNot Nothing Then
             ' Visibility switches only when it does not match the code: these two codes show
             ' txtNAME_KVAL, the three below show txtdeKVAL. Any other code, or a null code, leaves
             ' both boxes as they were.
@@ -102,6 +104,8 @@ Partial Friend Class frmCardVacancies
                 If TypeOf oMainForm Is frmCardPOU Then
                     KARTVAK_Row.pou_name = CType(oMainForm, frmCardPOU).KARTPOU_Row.namekr
                     KARTVAK_Row.NPP = CType(oMainForm, frmCardPOU).KARTPOU_Row.NPP
+                    ' Under Mono a bound box does not show a value set on its row after the edit ended.
+                    txtPou.Text = KARTVAK_Row.pou_name
                     btnGetPou.Enabled = False
                 Else
                     If enVAK_ANALOG = Utils.VAK_ANALOG.No Then

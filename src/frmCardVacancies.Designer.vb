@@ -590,7 +590,6 @@ Partial Class frmCardVacancies
         'txtNAME_PROEKT
         '
         Me.txtNAME_PROEKT.BackColor = System.Drawing.SystemColors.Window
-        Me.txtNAME_PROEKT.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KARTVAKBindingSource, "NAME_PROEKT", True))
         resources.ApplyResources(Me.txtNAME_PROEKT, "txtNAME_PROEKT")
         Me.txtNAME_PROEKT.Name = "txtNAME_PROEKT"
         Me.txtNAME_PROEKT.ReadOnly = True

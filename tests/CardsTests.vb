@@ -334,4 +334,30 @@ Public Class CardsTests
         End Try
     End Sub
 
+    ' Добавить in the vacancy list of an employer without vacancies opens a new vacancy of that
+    ' employer; saved, it is the employer's in the central database, and the card then closes.
+    <Test> Public Sub EmployerListAddsAVacancy()
+        Dim iLast As Integer = CInt(Central("SELECT MAX(idvacansy) FROM kadrvac"))
+        StartAnswering()
+        Dim p As frmCardPOU = OpenEmployer(3, "POU2")
+        Try
+            Click(p, "cmdVak")
+            Click(Application.OpenForms.OfType(Of frmCardVak_tab)().Last(), "btnAdd")
+            Dim f As frmCardVacancies = Application.OpenForms.OfType(Of frmCardVacancies)().Last()
+            Check.Equal(p.KARTPOU_Row.namekr, Find(Of TextBox)(f, "txtPou").Text, "employer on the new vacancy")
+            Check.Equal("", Find(Of TextBox)(f, "txtNAME_PROEKT").Text, "no project")
+            f.KARTVAK_Row.codprof = "201"
+            f.KARTVAK_Row.prod_hran = "00000$911M"
+            Type(f, "txtVsego", "2")
+            Click(f, "cmdSave")
+            Check.Equal(2, CInt(Central("SELECT kolvak FROM kadrvac WHERE NPP = 3 AND idvacansy > @p0", iLast)), "places of the employer's new vacancy; messages: " & Said)
+            f.Close()
+            Check.That(f.IsDisposed AndAlso Not Said.Contains("Сохранить изменения?"), "the saved card closes without asking: " & Said)
+        Finally
+            p.Close()
+            StopAnswering()
+            Central("DELETE FROM kadrvac WHERE idvacansy > @p0", iLast)
+        End Try
+    End Sub
+
 End Class
