@@ -176,4 +176,26 @@ Public Class StartTests
             obj_Shared.DefaultSettings_CODUOZ = OFFICE
         End Try
     End Sub
+
+    <Test()> Public Sub SettingsKeptForTheNextStart()
+        Dim texts As List(Of String) = Nothing
+        CloseLogin(SignIn(m_DbPath, "operator", "operator", texts))
+        Try
+            texts = SaveSettings(OTHER_OFFICE, "cz@example.kz", "135")
+            Check.That(texts.Count = 1 AndAlso texts(0).Contains("Сохранено"), "saved: " & String.Join(" | ", texts))
+            ' Saved as at the program's exit (SaveMySettingsOnExit), then read as at its next start.
+            My.MySettings.Default.Save()
+            Dim nextStart As New My.MySettings
+            Check.Equal(135, nextStart.CommandTimeoutSetting, "timeout at the next start")
+            Check.Equal("operator", nextStart.Service_Connection_user, "service user at the next start")
+        Finally
+            My.MySettings.Default.CommandTimeoutSetting = 90
+            My.MySettings.Default.Save()
+            obj_Shared.g_iCommandTimeout = 90
+            Dim prm = New DS_CLTableAdapters.cl_totalTableAdapter().Connection.CreateCommand().CreateParameter()
+            prm.Value = OTHER_OFFICE
+            OleDbHelper.ExecuteNonQuery(obj_Shared.ConnectionString, CommandType.Text, "DELETE FROM CL_TOTAL WHERE CODUOZ = ?", prm)
+            obj_Shared.DefaultSettings_CODUOZ = OFFICE
+        End Try
+    End Sub
 End Class
