@@ -764,6 +764,60 @@ L1:     DeleteIndexes = False
         End With
     End Sub
 
+    ''' <summary>
+    ''' Mono's DataGridViewComboBoxCell never looks its value up in its list: it shows the code the
+    ''' row holds, opens its list on the first item and hands the name shown back to the row. Here
+    ''' the grid's combo columns show the DisplayMember of the code, open the list on it, and the
+    ''' name chosen reaches the grid's table as its ValueMember (no choice as DBNull).
+    ''' </summary>
+    Public Sub ComboColumnsByCode(ByVal dgv As DataGridView)
+        Dim table As DataTable = CType(CType(dgv.DataSource, BindingSource).List, DataView).Table
+        Dim toCode As DataColumnChangeEventHandler = Sub(s, e) ComboNameToCode(dgv, e)
+        AddHandler dgv.CellFormatting, AddressOf ComboCellFormatting
+        AddHandler dgv.EditingControlShowing, AddressOf ComboEditingControlShowing
+        AddHandler table.ColumnChanging, toCode
+        AddHandler dgv.Disposed, Sub(s, e) RemoveHandler table.ColumnChanging, toCode
+    End Sub
+
+    Private Function ComboListItem(ByVal col As DataGridViewComboBoxColumn, ByVal sMember As String, ByVal oValue As Object) As DataRowView
+        If oValue Is Nothing OrElse IsDBNull(oValue) Then Return Nothing
+        For Each item As DataRowView In If(TypeOf col.DataSource Is DataTable, CType(col.DataSource, DataTable).DefaultView, CType(col.DataSource, DataView))
+            If item(sMember).ToString = oValue.ToString Then Return item
+        Next
+        Return Nothing
+    End Function
+
+    Private Sub ComboCellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs)
+        Dim col As DataGridViewComboBoxColumn = TryCast(CType(sender, DataGridView).Columns(e.ColumnIndex), DataGridViewComboBoxColumn)
+        Dim item As DataRowView = If(col Is Nothing, Nothing, ComboListItem(col, col.ValueMember, e.Value))
+        If Not item Is Nothing Then
+            e.Value = item(col.DisplayMember)
+            e.FormattingApplied = True
+        End If
+    End Sub
+
+    Private Sub ComboEditingControlShowing(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs)
+        Dim cb As ComboBox = TryCast(e.Control, ComboBox)
+        If cb Is Nothing Then Exit Sub
+        ' Leaving an item for none, a bound list falls back to its first item; asked twice, it shows none.
+        cb.SelectedIndex = -1
+        cb.SelectedIndex = -1
+        cb.SelectedValue = CType(sender, DataGridView).CurrentCell.Value
+    End Sub
+
+    Private Sub ComboNameToCode(ByVal dgv As DataGridView, ByVal e As DataColumnChangeEventArgs)
+        For Each col As DataGridViewComboBoxColumn In dgv.Columns.OfType(Of DataGridViewComboBoxColumn)()
+            If col.DataPropertyName = e.Column.ColumnName AndAlso TypeOf e.ProposedValue Is String Then
+                Dim item As DataRowView = ComboListItem(col, col.DisplayMember, e.ProposedValue)
+                If Not item Is Nothing Then
+                    e.ProposedValue = item(col.ValueMember)
+                ElseIf CStr(e.ProposedValue) = "" Then
+                    e.ProposedValue = DBNull.Value
+                End If
+            End If
+        Next
+    End Sub
+
     Public ReadOnly Property NumberDecimalSeparator() As String
         Get
             NumberDecimalSeparator = CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator()

@@ -374,7 +374,15 @@ Partial Class frmKPU
         End If
     End Sub
 
-    Private Sub DataGridView_JAZ_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles gdJAZ.UserAddedRow
+    Private Sub DataGridView_JAZ_UserAddedRow(ByVal sender As Object, ByVal e As System.EventArgs) Handles gdJAZ.CurrentCellChanged
+        ' Entering the grid's new row adds a language row to the table here, the new row off
+        ' meanwhile: Mono's grid would add it through AddNew, which starts further rows and shows
+        ' the row twice once committed.
+        If Not gdJAZ.ContainsFocus OrElse gdJAZ.CurrentCell Is Nothing OrElse gdJAZ.CurrentCell.RowIndex <> gdJAZ.NewRowIndex Then Exit Sub
+        gdJAZ.AllowUserToAddRows = False
+        DS_KPU.inyazres.Rows.Add(DS_KPU.inyazres.NewRow())
+        gdJAZ.AllowUserToAddRows = True
+        JAZBindingSource.Position = JAZBindingSource.Count - 1
         ' CODRES uses the absolute value of NPP, so a card with NPP -5 links its languages to 5.
         ' DATEIZ starts equal to DATEBEG.
         JAZ_Row.CODRES = Math.Abs(KARTKPU_Row.NPP)

@@ -355,9 +355,11 @@ Partial Friend Class frmKPU
     End Sub
 
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
-        ' AddNew must come before the defaults, because gdPROFUserAddedRow writes to the new
-        ' current row.
-        RESUMEBindingSource.Position = RESUMEBindingSource.IndexOf(RESUMEBindingSource.AddNew())
+        ' The row must be added before the defaults, because gdPROFUserAddedRow writes to the new
+        ' current row. A table row rather than AddNew: Mono's grid shows an AddNew row twice once
+        ' it is committed.
+        DS_KPU.tabresume.Rows.Add(DS_KPU.tabresume.NewRow())
+        RESUMEBindingSource.Position = RESUMEBindingSource.Count - 1
         gdPROFUserAddedRow()
     End Sub
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
@@ -573,7 +575,8 @@ Partial Friend Class frmKPU
     End Sub
 #Region "Обработка кнопок на форме"
     Private Sub cmdProfAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProfAdd.Click
-        RESUMEBindingSource.Position = RESUMEBindingSource.IndexOf(RESUMEBindingSource.AddNew())
+        DS_KPU.tabresume.Rows.Add(DS_KPU.tabresume.NewRow())
+        RESUMEBindingSource.Position = RESUMEBindingSource.Count - 1
         gdPROFUserAddedRow()
     End Sub
 

@@ -218,9 +218,11 @@ Partial Friend Class frmKPU
                     Case Else
 
                         'Иностранные языки
+                        ' Without its new row while the rows load: Mono's grid, standing on that row,
+                        ' would take the first row loaded for a row the user starts.
+                        Me.gdJAZ.AllowUserToAddRows = False
                         Me.DS_KPU.Merge(oService.resume_inyazres_sel_by_CODREG(KARTKPU_Row.NPP))
-                        ' The grid may start its blank new row while the rows load; that row is not the user's.
-                        Me.JAZBindingSource.CancelEdit()
+                        Me.gdJAZ.AllowUserToAddRows = True
 
                         ' The archive is fetched here only when its tab is open. Otherwise it is
                         ' loaded when that tab is first selected.
@@ -306,6 +308,9 @@ Partial Friend Class frmKPU
         m_Stack.Push(Me)
 
         SetMaxLen()
+        ComboColumnsByCode(gdJAZ)
+        ComboColumnsByCode(gdPROF)
+        ComboColumnsByCode(grdArch)
 
         ' Wired here rather than in the constructor, so setting the position during construction
         ' does not fire it. The constructor loads the first record itself.

@@ -52,6 +52,7 @@ Friend Class frmKPU_tabl
 
         ' Lookups load before rows are merged so combo cells can resolve their codes.
         CLS()
+        ComboColumnsByCode(dgvKPU)
         fil_grid()
         Me.BackColor = IIf(enDB_LOCATION = DB_LOCATION.WEB, System.Drawing.SystemColors.Control, COLOR_BUFFER)
     End Sub

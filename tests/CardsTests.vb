@@ -334,4 +334,47 @@ Public Class CardsTests
         End Try
     End Sub
 
+    ' A desired profession added on the seeker card, its sphere chosen in the picker and its combo
+    ' cells chosen by name, is saved with the codes of those names.
+    <Test> Public Sub SeekerCardAddsADesiredProfession()
+        Dim sProf As String = "Бухгалтер " & Now.Ticks
+        Dim picker As New Timer With {.Interval = 100}
+        AddHandler picker.Tick, Sub()
+                                    For Each p As frmGetProf In Application.OpenForms.OfType(Of frmGetProf)().ToList()
+                                        picker.Stop()
+                                        p.tbProf.SelectedIndex = 1
+                                        p.txtSearch_tab.Text = "ухгалтер"
+                                        p.btnSearch_tab.PerformClick()
+                                        p.cmdOK.PerformClick()
+                                    Next
+                                End Sub
+        StartAnswering()
+        Dim f As frmKPU = OpenSeeker(2)
+        Dim grid As DataGridView = Find(Of DataGridView)(f, "gdPROF")
+        Dim choose = Sub(sColumn As String, sText As String)
+                         grid.CurrentCell = grid.CurrentRow.Cells(sColumn)
+                         grid.BeginEdit(True)
+                         If TypeOf grid.EditingControl Is ComboBox Then CType(grid.EditingControl, ComboBox).SelectedIndex = CType(grid.EditingControl, ComboBox).FindStringExact(sText) Else grid.EditingControl.Text = sText
+                         grid.EndEdit()
+                     End Sub
+        Try
+            Click(f, "cmdProfAdd")
+            grid.CurrentCell = grid.CurrentRow.Cells("btnPROF_NAME")
+            picker.Start()
+            GetType(DataGridView).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {New KeyEventArgs(Keys.Space)})
+            choose("UTPROFDataGridViewTextBoxColumn", sProf)
+            choose("cmbGraf", "Сменный график")
+            choose("cmbPostojan", "Сезонная")
+            choose("cmbprod_hran", "1 месяц")
+            Click(f, "cmdSave")
+            Check.Equal("202 00000$593 00000$553", Central("SELECT CONCAT_WS(' ', COD, TYPEJ, SHEDULE) FROM resume WHERE UTPROF = @p0", sProf), "sphere and codes in the central database; messages: " & Said)
+            Check.Equal(1, CInt(Central("SELECT COUNT(*) FROM resume WHERE UTPROF = @p0 AND DATEEND = DATE_ADD(DATEBEG, INTERVAL 1 MONTH)", sProf)), "end date a month on")
+        Finally
+            picker.Dispose()
+            f.Close()
+            StopAnswering()
+            Central("DELETE FROM resume WHERE UTPROF = @p0", sProf)
+        End Try
+    End Sub
+
 End Class
