@@ -563,8 +563,8 @@ INSERT INTO DB_FIELD (DBLINK_COD, NAME_FIELD, NAME_POLN, FIELD_TYPE, CL_NAME, CL
  ('modresreg', 'COD_SPEC', 'Специальность', 'C', 'cl_spec', NULL, 10, 0, 'modresreg', 1, 0),
  ('modresreg', 'FL_VO', 'Не показывать резюме на портале', 'L', NULL, NULL, 1, 0, 'modresreg', 1, 0),
  ('resume', 'COD', 'Код профессии', 'C', 'sprprf', NULL, 6, 0, 'resume', 1, 0),
- ('resume', 'TYPEJ', 'Постоянство работы', 'C', 'cl_total', '$55', 13, 0, 'resume', 1, 0),
- ('resume', 'SHEDULE', 'График работы', 'C', 'cl_total', '$59', 13, 0, 'resume', 1, 0);
+ ('resume', 'TYPEJ', 'График работы', 'C', 'cl_total', '$59', 13, 0, 'resume', 1, 0),
+ ('resume', 'SHEDULE', 'Постоянство работы', 'C', 'cl_total', '$55', 13, 0, 'resume', 1, 0);
 
 -- Keys and indexes, as the reindex (Utils.DoReindex) makes them
 CREATE UNIQUE INDEX [CL_CLASS$PK$PK_CL_CLASS] ON [CL_CLASS] (Cl_PREFIX);
