@@ -81,7 +81,7 @@ Partial Public Class frmSearch
 			Edt.Mask = vbNullString
 			Dim sr As DataRow
 			If fgQ.TextMatrix(fgQ.Row, 7) = "D" Then
-				Edt.Mask = Replace(obj_Shared.EMPTY_DATEMASK, " ", "#")
+				Edt.Mask = Replace(Replace(obj_Shared.EMPTY_DATEMASK, " ", "#"), ".", "\.")
 				If Not Utils.IsEmptyString(sUpdate) Then
 					Edt.Text = sUpdate
 				Else

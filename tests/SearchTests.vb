@@ -121,11 +121,9 @@ Public Class SearchTests
 #End Region
 
     <Test()> Public Sub FindCountsTextNumberAndDateConditions()
-        ' Dates are written with "." on the users' machines, as the editor's date mask writes them.
+        ' The Russian regional settings the program starts with: "," is their decimal separator.
         Dim oCulture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
-        Dim oDotted As Globalization.CultureInfo = CType(Globalization.CultureInfo.InvariantCulture.Clone(), Globalization.CultureInfo)
-        oDotted.DateTimeFormat.DateSeparator = "."
-        Threading.Thread.CurrentThread.CurrentCulture = oDotted
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ru-RU")
         Dim frm As frmSearch = OpenSearch("VAK")
         Try
             Check.That(RowOf(frm, "doljnost") > 0 And RowOf(frm, "namekr") > 0, "the grid holds the group's fields from the local search metadata")
