@@ -130,6 +130,7 @@ Partial Public Class frmSearch
 			Else
 				Edt.Text = sUpdate
 			End If
+			Edt.SelectionStart = 0
 			' Until CompleteEdit runs, bEditNotComplete stops cmdFind_Click from searching.
 			editX.sCod = GetCod("COND_G")
 			editX.bEditNotComplete = True

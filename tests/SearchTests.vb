@@ -159,6 +159,27 @@ Public Class SearchTests
         End Try
     End Sub
 
+    <Test()> Public Sub TextTypedAfterAClickIsTakenAsTyped()
+        Dim frm As frmSearch = OpenSearch("VAK")
+        Try
+            frm.fgQ.Row = RowOf(frm, "utprof")
+            frm.fgQ.Col = 6
+            ' Typed and given up with Escape, then typed again after a click on the cell.
+            For Each sTyped As String In New String() {"Прог", "Бух*"}
+                frm.MSHFlexGridEdit(frm.fgQ, frm.txtEdit, Keys.Space)
+                For Each c As Char In sTyped
+                    GetType(MaskedTextBox).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.txtEdit, New Object() {New KeyPressEventArgs(c)})
+                Next
+                frm.txtEdit_KeyDown(frm.txtEdit, New KeyEventArgs(If(sTyped = "Прог", Keys.Escape, Keys.Enter)))
+            Next
+            Dim sSql As String = Find(frm)
+            Check.That(sSql.Contains("'Бух%'"), "the condition as typed: " & sSql)
+            Check.Equal(Central("SELECT COUNT(*) FROM kadrvac WHERE utprof LIKE 'Бух%'"), m_lCount, "vacancies of that profession")
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
     <Test()> Public Sub NotNegatesATextCondition()
         Dim frm As frmSearch = OpenSearch("VAK")
         Try
