@@ -121,11 +121,9 @@ Public Class SearchTests
 #End Region
 
     <Test()> Public Sub FindCountsTextNumberAndDateConditions()
-        ' Dates are written with "." on the users' machines, as the editor's date mask writes them.
+        ' The Russian regional settings the program starts with: "," is their decimal separator.
         Dim oCulture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
-        Dim oDotted As Globalization.CultureInfo = CType(Globalization.CultureInfo.InvariantCulture.Clone(), Globalization.CultureInfo)
-        oDotted.DateTimeFormat.DateSeparator = "."
-        Threading.Thread.CurrentThread.CurrentCulture = oDotted
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ru-RU")
         Dim frm As frmSearch = OpenSearch("VAK")
         Try
             Check.That(RowOf(frm, "doljnost") > 0 And RowOf(frm, "namekr") > 0, "the grid holds the group's fields from the local search metadata")
@@ -156,6 +154,27 @@ Public Class SearchTests
             Check.Equal("Ошибочная дата !", String.Join(" | ", m_Messages), "the message")
             Check.Equal("", frm.fgQ.get_TextMatrix(frm.fgQ.Row, 6), "the date is not taken")
             frm.txtEdit_KeyDown(frm.txtEdit, New KeyEventArgs(Keys.Escape))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Test()> Public Sub TextTypedAfterAClickIsTakenAsTyped()
+        Dim frm As frmSearch = OpenSearch("VAK")
+        Try
+            frm.fgQ.Row = RowOf(frm, "utprof")
+            frm.fgQ.Col = 6
+            ' Typed and given up with Escape, then typed again after a click on the cell.
+            For Each sTyped As String In New String() {"Прог", "Бух*"}
+                frm.MSHFlexGridEdit(frm.fgQ, frm.txtEdit, Keys.Space)
+                For Each c As Char In sTyped
+                    GetType(MaskedTextBox).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.txtEdit, New Object() {New KeyPressEventArgs(c)})
+                Next
+                frm.txtEdit_KeyDown(frm.txtEdit, New KeyEventArgs(If(sTyped = "Прог", Keys.Escape, Keys.Enter)))
+            Next
+            Dim sSql As String = Find(frm)
+            Check.That(sSql.Contains("'Бух%'"), "the condition as typed: " & sSql)
+            Check.Equal(Central("SELECT COUNT(*) FROM kadrvac WHERE utprof LIKE 'Бух%'"), m_lCount, "vacancies of that profession")
         Finally
             frm.Close()
         End Try
