@@ -56,13 +56,13 @@ Partial Public Class frmSearch
 					PrepareEdit(Edt, fgQ.Text)
 					cmdTempCombo_Click(cmdTempCombo, New System.EventArgs())
 				Else
-					' Keys 1..32 keep the cell's text for editing. Any other key opens an empty
-					' editor and is re-sent, so the typed character becomes the first one in it.
+					' Keys 1..32 keep the cell's text for editing. Any other key opens the editor
+					' with the typed character as its first one and the caret after it.
 					If KeyAscii > 0 And KeyAscii <= 32 Then
 						PrepareEdit(Edt, fgQ.Text)
 					Else
-						PrepareEdit(Edt, vbNullString)
-						System.Windows.Forms.SendKeys.Send(Chr(KeyAscii))
+						PrepareEdit(Edt, Chr(KeyAscii))
+						Edt.SelectionStart = 1
 					End If
 					Edt.Enabled = True
 					Edt.Focus()

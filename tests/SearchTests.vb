@@ -180,6 +180,32 @@ Public Class SearchTests
         End Try
     End Sub
 
+    <Test()> Public Sub TextTypedStraightOntoTheGridIsTakenAsTyped()
+        ' The Russian regional settings, whose ANSI code page the grid's KeyAscii follows.
+        Dim oCulture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ru-RU")
+        Dim frm As frmSearch = OpenSearch("VAK")
+        Try
+            frm.fgQ.Row = RowOf(frm, "utprof")
+            frm.fgQ.Col = 6
+            ' The first letter goes to the grid, which opens the editor; the rest to the editor.
+            m_Timer = New Timer With {.Interval = 100}
+            m_Timer.Start()
+            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.fgQ, New Object() {New KeyPressEventArgs("П"c)})
+            For Each c As Char In "рог*"
+                GetType(MaskedTextBox).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.txtEdit, New Object() {New KeyPressEventArgs(c)})
+            Next
+            frm.txtEdit_KeyDown(frm.txtEdit, New KeyEventArgs(Keys.Enter))
+            m_Timer.Stop()
+            Dim sSql As String = Find(frm)
+            Check.That(sSql.Contains("'Прог%'"), "the condition as typed: " & sSql)
+            Check.Equal(Central("SELECT COUNT(*) FROM kadrvac WHERE utprof LIKE 'Прог%'"), m_lCount, "vacancies of that profession")
+        Finally
+            frm.Close()
+            Threading.Thread.CurrentThread.CurrentCulture = oCulture
+        End Try
+    End Sub
+
     <Test()> Public Sub NotNegatesATextCondition()
         Dim frm As frmSearch = OpenSearch("VAK")
         Try

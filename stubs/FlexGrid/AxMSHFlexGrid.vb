@@ -590,9 +590,10 @@ Namespace Global.AxMSHierarchicalFlexGridLib
             Return lFrom
         End Function
 
+        ''' <summary>KeyPressEvent carries the key's ANSI code, as the ActiveX control's KeyAscii does (Asc, not AscW).</summary>
         Protected Overrides Sub OnKeyPress(ByVal e As System.Windows.Forms.KeyPressEventArgs)
             MyBase.OnKeyPress(e)
-            RaiseEvent KeyPressEvent(Me, New DMSHFlexGridEvents_KeyPressEvent(CShort(AscW(e.KeyChar))))
+            RaiseEvent KeyPressEvent(Me, New DMSHFlexGridEvents_KeyPressEvent(CShort(Asc(e.KeyChar))))
         End Sub
 
     End Class
