@@ -403,4 +403,22 @@ Public Class CardsTests
         End Try
     End Sub
 
+    ' Unchanged, a seeker card with higher education shown on another tab and an agency card
+    ' without a birth date close with Выход without asking.
+    <Test> Public Sub UnchangedSeekerAndAgencyCardsClose()
+        StartAnswering(DialogResult.Cancel, DialogResult.Cancel)
+        Dim f As frmKPU = OpenSeeker(1)
+        Dim a As New frmKPU(obj_Shared.oService.modresregFillFree("SELECT modresreg.*, 0 AS FL_SEL FROM modresreg WHERE NPP = 3").modresreg, "SOISK2")
+        a.Show()
+        Try
+            Click(f, "cmdClose")
+            Click(a, "cmdClose")
+            Check.That(f.IsDisposed AndAlso a.IsDisposed AndAlso Not Said.Contains("Сохранить изменения?"), "both cards close without asking: " & Said)
+        Finally
+            f.Dispose()
+            a.Dispose()
+            StopAnswering()
+        End Try
+    End Sub
+
 End Class
