@@ -12,13 +12,16 @@ Partial Friend Class frmCardVacancies
         txtPou.ReadOnly = False
         If KARTVAK_Row IsNot Nothing Then
             ' Language rows are cleared on every move but refilled only through the web service,
-            ' so otherwise the grid stays empty.
+            ' so otherwise the grid stays empty. The grid is without its new row meanwhile: Mono's
+            ' grid, standing on that row, would show the first row loaded as a blank row of its own.
+            gdJAZ.AllowUserToAddRows = False
             DS_VAK1.inyaz.Clear()
             If obj_Shared.g_WEB_SERVICE = obj_Shared.WEB_SERVICE.Yes Then
                 DS_VAK1.Merge(obj_Shared.oService.inyazFillByCODVAC(KARTVAK_Row.idvacansy))
             End If
-            ' The grid may start its blank new row while the rows load, and under Mono commit it when
-            ' the list is reset; such a row is not the user's.
+            gdJAZ.AllowUserToAddRows = True
+            ' Under Mono the grid may commit a blank new row when the list is reset; such a row is not
+            ' the user's.
             JAZBindingSource.CancelEdit()
             DS_VAK1.inyaz.RejectChanges()
         End If
@@ -145,6 +148,7 @@ Partial Friend Class frmCardVacancies
 
         m_Stack.Push(Me)
         SetMaxLen()
+        ComboColumnsByCode(gdJAZ)
 
         ' Both handlers are removed in FormClosed, which keeps adds and removes paired.
         AddHandler KARTVAKBindingSource.PositionChanged, AddressOf KARTVAKBindingSource_PositionChanged

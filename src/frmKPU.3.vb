@@ -377,8 +377,9 @@ Partial Class frmKPU
     Private Sub DataGridView_JAZ_UserAddedRow(ByVal sender As Object, ByVal e As System.EventArgs) Handles gdJAZ.CurrentCellChanged
         ' Entering the grid's new row adds a language row to the table here, the new row off
         ' meanwhile: Mono's grid would add it through AddNew, which starts further rows and shows
-        ' the row twice once committed.
-        If Not gdJAZ.ContainsFocus OrElse gdJAZ.CurrentCell Is Nothing OrElse gdJAZ.CurrentCell.RowIndex <> gdJAZ.NewRowIndex Then Exit Sub
+        ' the row twice once committed. A click after a message box reaches the grid without the
+        ' focus, with the mouse captured; a grid rebinding as it is first shown has neither.
+        If Not (gdJAZ.ContainsFocus OrElse gdJAZ.Capture) OrElse gdJAZ.CurrentCell Is Nothing OrElse gdJAZ.CurrentCell.RowIndex <> gdJAZ.NewRowIndex Then Exit Sub
         gdJAZ.AllowUserToAddRows = False
         DS_KPU.inyazres.Rows.Add(DS_KPU.inyazres.NewRow())
         gdJAZ.AllowUserToAddRows = True

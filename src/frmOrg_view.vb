@@ -55,6 +55,7 @@ Friend Class frmOrg_view
     Private Sub frmOrg_view_Load(ByVal Sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         m_Stack.Push(Me)
         CLS()
+        ComboColumnsByCode(dgvPOU)
         fil_grid()
         Me.BackColor = IIf(enDB_LOCATION = DB_LOCATION.WEB, System.Drawing.SystemColors.Control, COLOR_BUFFER)
     End Sub

@@ -403,4 +403,39 @@ Public Class CardsTests
         End Try
     End Sub
 
+    ' Two languages with their levels are added on the vacancy card as the user enters the grid's
+    ' new row, saved to the central table of vacancy languages, and one deleted and saved again.
+    <Test> Public Sub VacancyCardAddsAndDeletesLanguages()
+        StartAnswering()
+        Dim f As frmCardVacancies = OpenVacancy(3)
+        Dim grid As DataGridView = Find(Of DataGridView)(f, "gdJAZ")
+        Dim choose = Sub(sColumn As String, sText As String)
+                         grid.CurrentCell = grid.Rows(grid.NewRowIndex - 1).Cells(sColumn)
+                         grid.BeginEdit(True)
+                         CType(grid.EditingControl, ComboBox).SelectedIndex = CType(grid.EditingControl, ComboBox).FindStringExact(sText)
+                         grid.EndEdit()
+                     End Sub
+        Try
+            f.SSTab1.SelectedTab = CType(grid.Parent, TabPage)
+            grid.Focus()
+            For Each pair As String() In {New String() {"Казахский", "Свободно"}, New String() {"Английский", "Со словарём"}}
+                Dim r As Rectangle = grid.GetCellDisplayRectangle(0, grid.NewRowIndex, False)
+                GetType(DataGridView).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0)})
+                choose("cmbLANG", pair(0))
+                choose("cmbVLJAZ", pair(1))
+            Next
+            Click(f, "cmdSave")
+            Check.Equal("00000$461 1, 00000$463 2", Central("SELECT GROUP_CONCAT(CONCAT(LANG, ' ', LEVEL) ORDER BY NPP SEPARATOR ', ') FROM inyaz WHERE CODVAC = 3"), "languages in the central database; messages: " & Said)
+            Check.Equal("Казахский", grid.Rows(0).Cells("cmbLANG").FormattedValue, "the grid shows the language's name")
+            grid.Rows(0).Selected = True
+            GetType(DataGridView).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {New KeyEventArgs(Keys.Delete)})
+            Click(f, "cmdSave")
+            Check.Equal("00000$463 2", Central("SELECT GROUP_CONCAT(CONCAT(LANG, ' ', LEVEL)) FROM inyaz WHERE CODVAC = 3"), "one language left; messages: " & Said)
+        Finally
+            f.Close()
+            StopAnswering()
+            Central("DELETE FROM inyaz WHERE CODVAC = 3")
+        End Try
+    End Sub
+
 End Class
