@@ -802,7 +802,7 @@ L1:     DeleteIndexes = False
         ' Leaving an item for none, a bound list falls back to its first item; asked twice, it shows none.
         cb.SelectedIndex = -1
         cb.SelectedIndex = -1
-        cb.SelectedValue = CType(sender, DataGridView).CurrentCell.Value
+        If Not CType(sender, DataGridView).CurrentCell.Value Is Nothing Then cb.SelectedValue = CType(sender, DataGridView).CurrentCell.Value
     End Sub
 
     Private Sub ComboNameToCode(ByVal dgv As DataGridView, ByVal e As DataColumnChangeEventArgs)
