@@ -388,7 +388,6 @@ Partial Class frmCardPOU
         'TextBox3
         '
         Me.TextBox3.BackColor = System.Drawing.Color.Bisque
-        Me.TextBox3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KARTPOUBindingSource, "deVIDDEJT", True))
         Me.TextBox3.ForeColor = System.Drawing.Color.Maroon
         resources.ApplyResources(Me.TextBox3, "TextBox3")
         Me.TextBox3.Name = "TextBox3"

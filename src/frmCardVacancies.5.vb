@@ -219,6 +219,9 @@ Partial Friend Class frmCardVacancies
         If Asc(e.KeyChar) <> 13 Then e.Handled = True
     End Sub
     Private Sub cmbCODUROBR_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbCODUROBR.Validated
+        ' Closing the form under Mono validates this list also on a tab not shown, where both
+        ' qualification boxes read as hidden; that is no switch of the layout.
+        If Not cmbCODUROBR.Visible Then Exit Sub
         Dim isSpec As Integer
         Dim isProg As Integer
 

@@ -404,7 +404,7 @@ Public Class CardsTests
     End Sub
 
     ' Unchanged, a seeker card with higher education shown on another tab and an agency card
-    ' without a birth date close with Выход without asking.
+    ' without a birth date, on its service tab, close with Выход without asking.
     <Test> Public Sub UnchangedSeekerAndAgencyCardsClose()
         StartAnswering(DialogResult.Cancel, DialogResult.Cancel)
         Dim f As frmKPU = OpenSeeker(1)
@@ -412,6 +412,7 @@ Public Class CardsTests
         a.Show()
         Try
             Click(f, "cmdClose")
+            a.TabControl1.SelectedTab = a.TabPage4
             Click(a, "cmdClose")
             Check.That(f.IsDisposed AndAlso a.IsDisposed AndAlso Not Said.Contains("Сохранить изменения?"), "both cards close without asking: " & Said)
         Finally
@@ -453,6 +454,30 @@ Public Class CardsTests
             f.Close()
             StopAnswering()
             Central("DELETE FROM inyaz WHERE CODVAC = 3")
+        End Try
+    End Sub
+
+    ' An employer card of all employers, whose media box lists the offices, closes with Выход
+    ' without asking after a save, its service tab shown; so does vacancy 2, without a specialty,
+    ' left unchanged on another tab.
+    <Test> Public Sub SavedEmployerAndUnchangedVacancyCardsClose()
+        Dim sOld As String = CStr(Central("SELECT phonek FROM uchet_info WHERE NPP = 2"))
+        StartAnswering(DialogResult.OK, DialogResult.Cancel, DialogResult.Cancel)
+        Dim p As frmCardPOU = OpenEmployer(2, "POU")
+        Dim v As frmCardVacancies = OpenVacancy(2)
+        Try
+            Type(p, "txtPhone1", "+7 7172 222229")
+            Click(p, "cmdSave")
+            p.TabControl1.SelectedIndex = 2
+            Click(p, "cmdClose")
+            v.SSTab1.SelectedIndex = 1
+            Click(v, "cmdClose")
+            Check.That(p.IsDisposed AndAlso v.IsDisposed AndAlso Not Said.Contains("Сохранить изменения?"), "both cards close without asking: " & Said)
+        Finally
+            p.Dispose()
+            v.Dispose()
+            StopAnswering()
+            Central("UPDATE uchet_info SET phonek = @p0 WHERE NPP = 2", sOld)
         End Try
     End Sub
 

@@ -322,9 +322,9 @@ INSERT INTO clpou_type (COD, NAME_RUS, NAME_KAZ) VALUES
 
 -- Employers (pou_type 1), an agency (2) and a media card (3) with its source
 INSERT INTO uchet_info (NPP, uid, namepol, namekr, viddejt, region, gorod, address, familyk, namek, otchk, phonek, emailk, rnn, dateiz, datebeg, pou_type, fl_visible, LINE_VER, istochpol, istochkr) VALUES
- (1, 1, 'ТОО "Астана Софт"', 'Астана Софт', '200', '19', '19011', 'пр. Республики, 1', 'Ахметов', 'Серик', 'Болатович', '+7 7172 111111', 'hr@astanasoft.kz', '620300000001', '2010-02-01', '2010-02-01', '1', 1, 0, NULL, NULL),
- (2, 1, 'ТОО "Торговый дом Есиль"', 'ТД Есиль', '100', '19', '19011', 'ул. Кенесары, 10', 'Иванова', 'Анна', 'Петровна', '+7 7172 222222', 'shop@esil.kz', '620300000002', '2010-02-02', '2010-02-02', '1', 1, 0, NULL, NULL),
- (3, 2, 'ТОО "Кадровое агентство Работа"', 'КА Работа', '100', '19', '19011', 'ул. Абая, 5', 'Смагулов', 'Ержан', NULL, '+7 7172 333333', 'info@rabota.kz', '620300000003', '2010-02-03', '2010-02-03', '2', 1, 0, NULL, NULL),
+ (1, 1, 'ТОО "Астана Софт"', 'Астана Софт', '200', '19010', '19011', 'пр. Республики, 1', 'Ахметов', 'Серик', 'Болатович', '+7 7172 111111', 'hr@astanasoft.kz', '620300000001', '2010-02-01', '2010-02-01', '1', 1, 0, NULL, NULL),
+ (2, 1, 'ТОО "Торговый дом Есиль"', 'ТД Есиль', '100', '19010', '19011', 'ул. Кенесары, 10', 'Иванова', 'Анна', 'Петровна', '+7 7172 222222', 'shop@esil.kz', '620300000002', '2010-02-02', '2010-02-02', '1', 1, 0, NULL, NULL),
+ (3, 2, 'ТОО "Кадровое агентство Работа"', 'КА Работа', '100', '19010', '19011', 'ул. Абая, 5', 'Смагулов', 'Ержан', NULL, '+7 7172 333333', 'info@rabota.kz', '620300000003', '2010-02-03', '2010-02-03', '2', 1, 0, NULL, NULL),
  (4, 1, 'ТОО "Медиа Холдинг"', 'Медиа Холдинг', '200', '19011', '19011', 'ул. Бейбитшилик, 2', 'Ким', 'Ольга', NULL, '+7 7172 444444', 'media@vecher.kz', '620300000004', '2010-02-04', '2010-02-04', '3', 1, 0, 'Газета "Вечерняя Астана"', 'Вечерняя Астана');
 
 INSERT INTO kadrvac (idvacansy, uid, NPP, codprof, utprof, viddejt, graf, doljnost, placerab, zan, oplatafrom, oplatato, kolvak, obraz, stag, pol, vozrastfrom, vozrastto, dolg_obyaz, treb_kval, date_add, date_end, COD_SPEC, COD_KVAL, stagspec, urobr, LINE_VER, DATEIZ, show_count) VALUES
@@ -340,9 +340,9 @@ INSERT INTO inyaz (NPP, CODVAC, LANG, `LEVEL`, DATEIZ, DATEBEG) VALUES
 
 -- Job seekers (PASSWD 1 direct, 2 by an agency) with their resumes and languages
 INSERT INTO modresreg (NPP, FAM, IM, OT, POL, DATERG, REGION, GOROD, ADDRESS, TEL, EMAIL, EDUCAT, LOGIN, PASSWD, DATEIZ, DATEBEG, uid, COD_SPEC, COD_KVAL, LINE_VER, namepol, namekr, fl_show_sex_age, FL_VO) VALUES
- (1, 'Нурланов', 'Асхат', 'Маратович', '00000$041', '1985-04-12', '19', '19011', 'ул. Бейбитшилик, 20', '+7 701 1111111', 'askhat@mail.kz', '00000$24В', 'askhat', '1', '2010-03-05', '2010-03-05', 1, '1201012', '1201012', 0, NULL, NULL, 1, 0),
- (2, 'Петрова', 'Мария', 'Ивановна', '00000$042', '1990-09-01', '19', '19011', 'ул. Победы, 7', '+7 701 2222222', 'maria@mail.kz', '00000$24СП', 'maria', '1', '2010-03-06', '2010-03-06', 1, NULL, NULL, 0, NULL, NULL, 1, 0),
- (3, 'Смагулов', 'Ержан', NULL, NULL, NULL, '19', '19011', 'ул. Абая, 5', '+7 7172 333333', 'info@rabota.kz', NULL, '620300000003', '2', '2010-03-07', '2010-03-07', 2, NULL, NULL, 0, 'ТОО "Кадровое агентство Работа"', 'КА Работа', 0, 0);
+ (1, 'Нурланов', 'Асхат', 'Маратович', '00000$041', '1985-04-12', '19010', '19011', 'ул. Бейбитшилик, 20', '+7 701 1111111', 'askhat@mail.kz', '00000$24В', 'askhat', '1', '2010-03-05', '2010-03-05', 1, '1201012', '1201012', 0, NULL, NULL, 1, 0),
+ (2, 'Петрова', 'Мария', 'Ивановна', '00000$042', '1990-09-01', '19010', '19011', 'ул. Победы, 7', '+7 701 2222222', 'maria@mail.kz', '00000$24СП', 'maria', '1', '2010-03-06', '2010-03-06', 1, NULL, NULL, 0, NULL, NULL, 1, 0),
+ (3, 'Смагулов', 'Ержан', NULL, NULL, NULL, '19010', '19011', 'ул. Абая, 5', '+7 7172 333333', 'info@rabota.kz', NULL, '620300000003', '2', '2010-03-07', '2010-03-07', 2, NULL, NULL, 0, 'ТОО "Кадровое агентство Работа"', 'КА Работа', 0, 0);
 
 INSERT INTO resume (NPP, CODREG, UTPROF, COD, MANY, TYPEJ, SHEDULE, STAG, TEXTRES, DATEIZ, DATEBEG, DATEEND, REGION, uid, COD_SPEC, COD_KVAL, LINE_VER, kolres, show_count) VALUES
  (1, 1, 'Программист', '201', '200000', '00000$591', '00000$551', 60, 'Опыт разработки пять лет', '2010-03-05', '2010-03-05', '2010-06-05', '19', 1, '1201012', '1201012', 0, 1, 0),
