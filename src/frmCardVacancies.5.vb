@@ -324,13 +324,8 @@ Partial Friend Class frmCardVacancies
     End Sub
 
     Private Sub DataGridView_JAZ_UserAddedRow(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gdJAZ.CurrentCellChanged
-        ' Entering the grid's new row adds a language row to the table here, as on the seeker card:
-        ' Mono's grid would add it through AddNew.
-        If Not (gdJAZ.ContainsFocus OrElse gdJAZ.Capture) OrElse gdJAZ.CurrentCell Is Nothing OrElse gdJAZ.CurrentCell.RowIndex <> gdJAZ.NewRowIndex Then Exit Sub
-        gdJAZ.AllowUserToAddRows = False
-        DS_VAK1.inyaz.Rows.Add(DS_VAK1.inyaz.NewRow())
-        gdJAZ.AllowUserToAddRows = True
-        JAZBindingSource.Position = JAZBindingSource.Count - 1
+        ' Entering the grid's new row adds a language row to the table (see AddRowOnNewRow).
+        If Not AddRowOnNewRow(gdJAZ, DS_VAK1.inyaz, JAZBindingSource) Then Exit Sub
         'с этим идентификатором мы работаем и тип у них должен быить
         JAZ_Row.CODVAC = Math.Abs(KARTVAK_Row.idvacansy)
         JAZ_Row.DATEBEG = Date.Now

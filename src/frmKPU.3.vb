@@ -378,15 +378,8 @@ Partial Class frmKPU
     End Sub
 
     Private Sub DataGridView_JAZ_UserAddedRow(ByVal sender As Object, ByVal e As System.EventArgs) Handles gdJAZ.CurrentCellChanged
-        ' Entering the grid's new row adds a language row to the table here, the new row off
-        ' meanwhile: Mono's grid would add it through AddNew, which starts further rows and shows
-        ' the row twice once committed. A click after a message box reaches the grid without the
-        ' focus, with the mouse captured; a grid rebinding as it is first shown has neither.
-        If Not (gdJAZ.ContainsFocus OrElse gdJAZ.Capture) OrElse gdJAZ.CurrentCell Is Nothing OrElse gdJAZ.CurrentCell.RowIndex <> gdJAZ.NewRowIndex Then Exit Sub
-        gdJAZ.AllowUserToAddRows = False
-        DS_KPU.inyazres.Rows.Add(DS_KPU.inyazres.NewRow())
-        gdJAZ.AllowUserToAddRows = True
-        JAZBindingSource.Position = JAZBindingSource.Count - 1
+        ' Entering the grid's new row adds a language row to the table (see AddRowOnNewRow).
+        If Not AddRowOnNewRow(gdJAZ, DS_KPU.inyazres, JAZBindingSource) Then Exit Sub
         ' CODRES uses the absolute value of NPP, so a card with NPP -5 links its languages to 5.
         ' DATEIZ starts equal to DATEBEG.
         JAZ_Row.CODRES = Math.Abs(KARTKPU_Row.NPP)

@@ -83,6 +83,20 @@ Public Class CardsTests
         box.DataBindings(0).WriteValue()
     End Sub
 
+    ''' <summary>Edits a grid cell as the user does: a combo cell takes the item of that name, another cell the text.</summary>
+    Private Shared Sub Choose(ByVal cell As DataGridViewCell, ByVal sText As String)
+        Dim grid As DataGridView = cell.DataGridView
+        grid.CurrentCell = cell
+        grid.BeginEdit(True)
+        If TypeOf grid.EditingControl Is ComboBox Then CType(grid.EditingControl, ComboBox).SelectedIndex = CType(grid.EditingControl, ComboBox).FindStringExact(sText) Else grid.EditingControl.Text = sText
+        grid.EndEdit()
+    End Sub
+
+    ''' <summary>Hands a key to the grid's own key handling, as pressing it does.</summary>
+    Private Shared Sub PressKey(ByVal grid As DataGridView, ByVal key As Keys)
+        GetType(DataGridView).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {New KeyEventArgs(key)})
+    End Sub
+
     ''' <summary>An employer card on one row, opened as the search window opens it.</summary>
     Private Function OpenEmployer(ByVal iNPP As Integer, ByVal sGroup As String) As frmCardPOU
         Dim ds As DalreTroService.WDS_TORTEDEX = obj_Shared.oService.uchet_infoFillFree("SELECT uchet_info.*, 0 AS FL_SEL FROM uchet_info WHERE NPP = " & iNPP)
@@ -377,21 +391,15 @@ Public Class CardsTests
         StartAnswering()
         Dim f As frmKPU = OpenSeeker(2)
         Dim grid As DataGridView = Find(Of DataGridView)(f, "gdPROF")
-        Dim choose = Sub(sColumn As String, sText As String)
-                         grid.CurrentCell = grid.CurrentRow.Cells(sColumn)
-                         grid.BeginEdit(True)
-                         If TypeOf grid.EditingControl Is ComboBox Then CType(grid.EditingControl, ComboBox).SelectedIndex = CType(grid.EditingControl, ComboBox).FindStringExact(sText) Else grid.EditingControl.Text = sText
-                         grid.EndEdit()
-                     End Sub
         Try
             Click(f, "cmdProfAdd")
             grid.CurrentCell = grid.CurrentRow.Cells("btnPROF_NAME")
             picker.Start()
-            GetType(DataGridView).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {New KeyEventArgs(Keys.Space)})
-            choose("UTPROFDataGridViewTextBoxColumn", sProf)
-            choose("cmbGraf", "Сменный график")
-            choose("cmbPostojan", "Сезонная")
-            choose("cmbprod_hran", "1 месяц")
+            PressKey(grid, Keys.Space)
+            Choose(grid.CurrentRow.Cells("UTPROFDataGridViewTextBoxColumn"), sProf)
+            Choose(grid.CurrentRow.Cells("cmbGraf"), "Сменный график")
+            Choose(grid.CurrentRow.Cells("cmbPostojan"), "Сезонная")
+            Choose(grid.CurrentRow.Cells("cmbprod_hran"), "1 месяц")
             Click(f, "cmdSave")
             Check.Equal("202 00000$593 00000$553", Central("SELECT CONCAT_WS(' ', COD, TYPEJ, SHEDULE) FROM resume WHERE UTPROF = @p0", sProf), "sphere and codes in the central database; messages: " & Said)
             Check.Equal(1, CInt(Central("SELECT COUNT(*) FROM resume WHERE UTPROF = @p0 AND DATEEND = DATE_ADD(DATEBEG, INTERVAL 1 MONTH)", sProf)), "end date a month on")
@@ -428,26 +436,20 @@ Public Class CardsTests
         StartAnswering()
         Dim f As frmCardVacancies = OpenVacancy(3)
         Dim grid As DataGridView = Find(Of DataGridView)(f, "gdJAZ")
-        Dim choose = Sub(sColumn As String, sText As String)
-                         grid.CurrentCell = grid.Rows(grid.NewRowIndex - 1).Cells(sColumn)
-                         grid.BeginEdit(True)
-                         CType(grid.EditingControl, ComboBox).SelectedIndex = CType(grid.EditingControl, ComboBox).FindStringExact(sText)
-                         grid.EndEdit()
-                     End Sub
         Try
             f.SSTab1.SelectedTab = CType(grid.Parent, TabPage)
             grid.Focus()
             For Each pair As String() In {New String() {"Казахский", "Свободно"}, New String() {"Английский", "Со словарём"}}
                 Dim r As Rectangle = grid.GetCellDisplayRectangle(0, grid.NewRowIndex, False)
                 GetType(DataGridView).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0)})
-                choose("cmbLANG", pair(0))
-                choose("cmbVLJAZ", pair(1))
+                Choose(grid.Rows(grid.NewRowIndex - 1).Cells("cmbLANG"), pair(0))
+                Choose(grid.Rows(grid.NewRowIndex - 1).Cells("cmbVLJAZ"), pair(1))
             Next
             Click(f, "cmdSave")
             Check.Equal("00000$461 1, 00000$463 2", Central("SELECT GROUP_CONCAT(CONCAT(LANG, ' ', LEVEL) ORDER BY NPP SEPARATOR ', ') FROM inyaz WHERE CODVAC = 3"), "languages in the central database; messages: " & Said)
             Check.Equal("Казахский", grid.Rows(0).Cells("cmbLANG").FormattedValue, "the grid shows the language's name")
             grid.Rows(0).Selected = True
-            GetType(DataGridView).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {New KeyEventArgs(Keys.Delete)})
+            PressKey(grid, Keys.Delete)
             Click(f, "cmdSave")
             Check.Equal("00000$463 2", Central("SELECT GROUP_CONCAT(CONCAT(LANG, ' ', LEVEL)) FROM inyaz WHERE CODVAC = 3"), "one language left; messages: " & Said)
         Finally

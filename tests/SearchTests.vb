@@ -86,6 +86,13 @@ Public Class SearchTests
         m_Timer.Stop()
     End Sub
 
+    ''' <summary>Hands each character to the control's own key press, as typing does.</summary>
+    Private Sub PressKeys(ByVal ctl As Control, ByVal sKeys As String)
+        For Each c As Char In sKeys
+            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, New Object() {New KeyPressEventArgs(c)})
+        Next
+    End Sub
+
     ''' <summary>Runs the search; the "what to open" dialog is answered with a new query, after its SQL and count are read.</summary>
     Private Function Find(ByVal frm As frmSearch) As String
         m_sSql = Nothing
@@ -167,9 +174,7 @@ Public Class SearchTests
             ' Typed and given up with Escape, then typed again after a click on the cell.
             For Each sTyped As String In New String() {"Прог", "Бух*"}
                 frm.MSHFlexGridEdit(frm.fgQ, frm.txtEdit, Keys.Space)
-                For Each c As Char In sTyped
-                    GetType(MaskedTextBox).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.txtEdit, New Object() {New KeyPressEventArgs(c)})
-                Next
+                PressKeys(frm.txtEdit, sTyped)
                 frm.txtEdit_KeyDown(frm.txtEdit, New KeyEventArgs(If(sTyped = "Прог", Keys.Escape, Keys.Enter)))
             Next
             Dim sSql As String = Find(frm)
@@ -191,10 +196,8 @@ Public Class SearchTests
             ' The first letter goes to the grid, which opens the editor; the rest to the editor.
             m_Timer = New Timer With {.Interval = 100}
             m_Timer.Start()
-            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.fgQ, New Object() {New KeyPressEventArgs("П"c)})
-            For Each c As Char In "рог*"
-                GetType(MaskedTextBox).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.txtEdit, New Object() {New KeyPressEventArgs(c)})
-            Next
+            PressKeys(frm.fgQ, "П")
+            PressKeys(frm.txtEdit, "рог*")
             frm.txtEdit_KeyDown(frm.txtEdit, New KeyEventArgs(Keys.Enter))
             m_Timer.Stop()
             Dim sSql As String = Find(frm)

@@ -164,17 +164,22 @@ Public Class StartTests
             Check.Equal(90, obj_Shared.g_iCommandTimeout, "timeout in use")
             Check.Equal(OTHER_OFFICE, obj_Shared.DefaultSettings_CODUOZ, "office kept")
         Finally
-            Dim conn = New DS_CLTableAdapters.cl_totalTableAdapter().Connection
-            conn.Open()
-            Dim cmd = conn.CreateCommand()
-            cmd.CommandText = "DELETE FROM CL_TOTAL WHERE CODUOZ = ?"
-            Dim prm = cmd.CreateParameter()
-            prm.Value = OTHER_OFFICE
-            cmd.Parameters.Add(prm)
-            cmd.ExecuteNonQuery()
-            conn.Close()
-            obj_Shared.DefaultSettings_CODUOZ = OFFICE
+            ForgetOtherOffice()
         End Try
+    End Sub
+
+    ''' <summary>Drops the other office's settings that a test saved, and signs the office back.</summary>
+    Private Sub ForgetOtherOffice()
+        Dim conn = New DS_CLTableAdapters.cl_totalTableAdapter().Connection
+        conn.Open()
+        Dim cmd = conn.CreateCommand()
+        cmd.CommandText = "DELETE FROM CL_TOTAL WHERE CODUOZ = ?"
+        Dim prm = cmd.CreateParameter()
+        prm.Value = OTHER_OFFICE
+        cmd.Parameters.Add(prm)
+        cmd.ExecuteNonQuery()
+        conn.Close()
+        obj_Shared.DefaultSettings_CODUOZ = OFFICE
     End Sub
 
     <Test()> Public Sub SettingsKeptForTheNextStart()
@@ -192,10 +197,7 @@ Public Class StartTests
             My.MySettings.Default.CommandTimeoutSetting = 90
             My.MySettings.Default.Save()
             obj_Shared.g_iCommandTimeout = 90
-            Dim prm = New DS_CLTableAdapters.cl_totalTableAdapter().Connection.CreateCommand().CreateParameter()
-            prm.Value = OTHER_OFFICE
-            OleDbHelper.ExecuteNonQuery(obj_Shared.ConnectionString, CommandType.Text, "DELETE FROM CL_TOTAL WHERE CODUOZ = ?", prm)
-            obj_Shared.DefaultSettings_CODUOZ = OFFICE
+            ForgetOtherOffice()
         End Try
     End Sub
 End Class
