@@ -44,6 +44,7 @@ Partial Friend Class frmCardPOU
     Private Sub KARTPOUData(ByVal DS As DalreTroService.WDS_TORTEDEX, ByVal BS As BindingSource)
 
         DS_POU1 = DS
+        KARTVAKBindingSource.DataSource = DS_POU1
         ' Constraint checks are off so that merging partial rows and clearing tables do not raise
         ' constraint errors.
         DS_POU1.EnforceConstraints = False

@@ -98,7 +98,7 @@ Public Class CardsTests
     End Sub
 
     ''' <summary>An employer card on one row, opened as the search window opens it.</summary>
-    Private Function OpenEmployer(ByVal iNPP As Integer, ByVal sGroup As String) As frmCardPOU
+    Friend Shared Function OpenEmployer(ByVal iNPP As Integer, ByVal sGroup As String) As frmCardPOU
         Dim ds As DalreTroService.WDS_TORTEDEX = obj_Shared.oService.uchet_infoFillFree("SELECT uchet_info.*, 0 AS FL_SEL FROM uchet_info WHERE NPP = " & iNPP)
         Dim f As New frmCardPOU(ds.uchet_info, sGroup)
         f.Show()
@@ -480,6 +480,44 @@ Public Class CardsTests
             v.Dispose()
             StopAnswering()
             Central("UPDATE uchet_info SET phonek = @p0 WHERE NPP = 2", sOld)
+        End Try
+    End Sub
+
+    ' A vacancy deleted from its card takes its language along; an employer deleted from its card
+    ' takes its vacancies and their languages.
+    <Test> Public Sub DeletedVacancyAndEmployerTakeTheirRows()
+        Dim iNPP As Integer = CInt(Central("INSERT INTO uchet_info (uid, namepol, namekr, pou_type, region, gorod, address, datebeg) VALUES (1, 'ТОО ""Снос""', 'Снос', '1', '19010', '19011', 'ул. Абая, 9', CURDATE()); SELECT LAST_INSERT_ID()"))
+        Dim ids As New List(Of Integer)
+        For i As Integer = 1 To 3
+            ids.Add(CInt(Central("INSERT INTO kadrvac (uid, NPP, codprof, kolvak, date_add, date_end) VALUES (1, @p0, '201', 1, CURDATE(), CURDATE()); SELECT LAST_INSERT_ID()", iNPP)))
+            Central("INSERT INTO inyaz (CODVAC, LANG, `LEVEL`, DATEIZ, DATEBEG) VALUES (@p0, '00000$463', '1', CURDATE(), CURDATE())", ids.Last)
+        Next
+        StartAnswering()
+        Try
+            Click(OpenVacancy(ids(0)), "cmdDelete")
+            Check.Equal(0, CInt(Central("SELECT COUNT(*) FROM inyaz WHERE CODVAC = @p0", ids(0))), "the deleted vacancy's language; messages: " & Said)
+            Click(OpenEmployer(iNPP, "POU1"), "cmdDelete")
+            Check.Equal(0, CInt(Central("SELECT COUNT(*) FROM kadrvac WHERE NPP = @p0", iNPP)), "the employer's vacancies; messages: " & Said)
+            Check.Equal(0, CInt(Central("SELECT COUNT(*) FROM inyaz WHERE CODVAC IN (@p0, @p1)", ids(1), ids(2))), "their languages")
+        Finally
+            StopAnswering()
+            Central("DELETE FROM inyaz WHERE CODVAC = @p0; CALL crud_kadrvac_del_by_NPP(@p1); DELETE FROM uchet_info WHERE NPP = @p1", ids(0), iNPP)
+        End Try
+    End Sub
+
+    ' The employer card opened from the list shows the employer's archived vacancy.
+    <Test> Public Sub EmployerCardFromTheListShowsTheArchive()
+        StartAnswering()
+        Dim ds As DalreTroService.WDS_TORTEDEX = obj_Shared.oService.uchet_infoFillFree("SELECT uchet_info.*, 0 AS FL_SEL FROM uchet_info WHERE NPP = 1")
+        Dim f As New frmCardPOU(ds, New BindingSource(ds, "uchet_info"), "POU1")
+        f.Show()
+        Try
+            f.TabControl1.SelectedTab = f.TabPage2
+            Application.DoEvents()
+            Check.Equal(1, f.KARTVAKBindingSource.Count, "archived vacancies on the card; messages: " & Said)
+        Finally
+            f.Close()
+            StopAnswering()
         End Try
     End Sub
 

@@ -207,7 +207,8 @@ Public Class ImportsTests
 
     ' "Трудоустройство и Обучение Алматы": rows with an activity code become vacancies of the newspaper,
     ' under the Russian regional settings: codes as number cells (1.11 shown as 01.11) and as text; a
-    ' code CLOKED lacks is named.
+    ' code CLOKED lacks is named. A record's card shows the office the import gives and closes untouched
+    ' without asking.
     <Test> Public Sub ToaImportSendsTheNewspaperVacancies()
         SignIn()
         Dim oCulture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
@@ -221,6 +222,10 @@ Public Class ImportsTests
             Dim vac As DataTable = Central("SELECT k.codprof, k.oplatafrom, k.oplatato FROM kadrvac k JOIN uchet_info u ON u.NPP = k.NPP WHERE u.avatar = 'toa.jpg' ORDER BY k.utprof")
             Check.Equal("01.11 62.01 62.01", String.Join(" ", vac.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("codprof")))), "activity codes of the three vacancies")
             Check.Equal(150000, CInt(vac.Rows(1)("oplatafrom")), "salary from")
+            Dim pou As frmCardPOU = CardsTests.OpenEmployer(CInt(Central("SELECT MIN(NPP) FROM uchet_info WHERE avatar = 'toa.jpg'").Rows(0)(0)), "POU")
+            Check.Equal("ЦЗ р-на Алмалы", pou.cmbGorod.Text, "the card shows the employer's office")
+            sShown = Run(Sub() pou.Close())
+            Check.That(pou.IsDisposed AndAlso Not sShown.Contains("Сохранить изменения?"), "the untouched card closes without asking: " & sShown)
         Finally
             Threading.Thread.CurrentThread.CurrentCulture = oCulture
             f.Close()

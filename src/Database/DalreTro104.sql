@@ -411,13 +411,15 @@ INSERT INTO CL_TOTAL (COD, CODUOZ, PREFIX, ORDERNUM, SHORT_NAME, NAME_RUS, NAME_
  ('19010$90EMAIL', '19010', '$90', NULL, 'EMAIL', 'cz@astana.kz', 'cz@astana.kz', 0, '2010-01-01 00:00:00', NULL);
 
 -- Offices: 5-character codes (the settings window refuses other lengths); '19010' is the office of
--- the central seed's users; '19   ' and '75   ' are region headings.
+-- the central seed's users; '10100' the one the Almaty newspaper's import gives; '19   ' and '75   '
+-- are region headings.
 INSERT INTO CLCZ (CODUOZ, NAME_KR_R, NAME_RUS, NAME_KAZ, OBL, DATEIZ, uid, GOJOB, OK) VALUES
  ('19   ', 'г. Астана', 'г. Астана', 'Астана қ.', '19', '2010-01-01 00:00:00', NULL, NULL, NULL),
  ('19010', 'ЦЗ г. Астана', 'ЦЗ г. Астана', 'Астана қ. ХОО', '19', '2010-01-01 00:00:00', 1, 'Астана', 'Астана'),
  ('19011', 'ЦЗ р-на Сарыарка', 'ЦЗ района Сарыарка г. Астана', 'Астана қ. Сарыарқа ауданының ХОО', '19', '2010-01-01 00:00:00', NULL, 'Сарыарка', 'Сарыарка'),
  ('75   ', 'г. Алматы', 'г. Алматы', 'Алматы қ.', '75', '2010-01-01 00:00:00', NULL, NULL, NULL),
- ('75011', 'ЦЗ г. Алматы', 'ЦЗ г. Алматы', 'Алматы қ. ХОО', '75', '2010-01-01 00:00:00', NULL, 'Алматы', 'Алматы');
+ ('75011', 'ЦЗ г. Алматы', 'ЦЗ г. Алматы', 'Алматы қ. ХОО', '75', '2010-01-01 00:00:00', NULL, 'Алматы', 'Алматы'),
+ ('10100', 'ЦЗ р-на Алмалы', 'ЦЗ района Алмалы г. Алматы', 'Алматы қ. Алмалы ауданының ХОО', '10', '2010-01-01 00:00:00', NULL, NULL, NULL);
 
 INSERT INTO CLOKED_SEC (SEC, name_sec, name_kaz) VALUES
  ('A', 'Сельское, лесное и рыбное хозяйство', 'Ауыл, орман және балық шаруашылығы'),

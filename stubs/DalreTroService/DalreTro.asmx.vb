@@ -139,14 +139,18 @@ Public Class DalreTro
         Return Fill(CommandType.StoredProcedure, "resume_inyazres_sel_by_CODREG", New String() {"tabresume", "inyazres"}, New MySqlParameter("pCODREG", iCODREG))
     End Function
 
-    ' The table updates: the caller's changes (deletions) to one table, in one transaction.
+    ' The table updates: the caller's changes (deletions) to one table, in one transaction; before a
+    ' row is deleted, sDeleteWith (a statement on @key, the row's sKey) removes what goes with it.
 
-    Private Function SaveTable(ByVal ta As MySqlTableAdapter, ByVal table As DataTable, ByRef sErrorMessage As String) As DataTable
+    Private Function SaveTable(ByVal ta As MySqlTableAdapter, ByVal table As DataTable, ByRef sErrorMessage As String, Optional ByVal sKey As String = Nothing, Optional ByVal sDeleteWith As String = Nothing) As DataTable
         Using connection As New MySqlConnection(ta.Connection.ConnectionString)
             connection.Open()
             Dim transaction As MySql.Data.MySqlClient.MySqlTransaction = connection.BeginTransaction
             Try
                 ta.EnlistInTransaction(transaction)
+                For Each r As DataRow In table.Select("", "", DataViewRowState.Deleted)
+                    If sDeleteWith IsNot Nothing Then MySqlHelper.ExecuteNonQuery(transaction, CommandType.Text, sDeleteWith, New MySqlParameter("@key", r(sKey, DataRowVersion.Original)))
+                Next
                 ta.MyUpdate(table)
                 transaction.Commit()
                 Return table
@@ -160,12 +164,12 @@ Public Class DalreTro
 
     <WebMethod()> _
     Public Function uchet_infoTableUpdate(ByVal table As WDS_TORTEDEX.uchet_infoDataTable, ByRef sErrorMessage As String) As WDS_TORTEDEX.uchet_infoDataTable
-        Return SaveTable(New uchet_infoTableAdapter, table, sErrorMessage)
+        Return SaveTable(New uchet_infoTableAdapter, table, sErrorMessage, "NPP", "CALL crud_kadrvac_del_by_NPP(@key)")
     End Function
 
     <WebMethod()> _
     Public Function KadrvacTableUpdate(ByVal table As WDS_TORTEDEX.kadrvacDataTable, ByRef sErrorMessage As String) As WDS_TORTEDEX.kadrvacDataTable
-        Return SaveTable(New kadrvacTableAdapter, table, sErrorMessage)
+        Return SaveTable(New kadrvacTableAdapter, table, sErrorMessage, "idvacansy", "DELETE FROM inyaz WHERE CODVAC = @key")
     End Function
 
     <WebMethod()> _
