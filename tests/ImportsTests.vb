@@ -109,6 +109,10 @@ Public Class ImportsTests
             Dim res As DataTable = Central("SELECT r.COD, r.kolres FROM resume r JOIN modresreg m ON m.NPP = r.CODREG WHERE m.LOGIN = @p0 AND m.PASSWD = '2' ORDER BY r.COD", FORM_BIN)
             Check.Equal(2, res.Rows.Count, "two resumes")
             Check.Equal("8322", CStr(res.Rows(0)("COD")), "resume profession code")
+            Dim pou As frmCardPOU = CardsTests.OpenEmployer(CInt(card.Rows(0)("NPP")), "POU")
+            Check.Equal("Деятельность агентств по трудоустройству", pou.cmbVIDDEJT.Text, "the card shows the activity the import gives")
+            sShown = Run(Sub() pou.Close())
+            Check.That(pou.IsDisposed AndAlso Not sShown.Contains("Сохранить изменения?"), "the untouched card closes without asking: " & sShown)
 
             sShown = Run(Sub() f.cmdImportData.PerformClick())
             Check.That(sShown.Contains("Импорт успешно завершён"), "the second import reports success: " & sShown)

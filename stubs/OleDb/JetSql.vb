@@ -259,7 +259,7 @@ Namespace Global.System.Data.OleDb
             Inherits SqliteFunction
             Public Overrides Function Invoke(ByVal args() As Object) As Object
                 If IsNothing(args(0)) Then Return Nothing
-                Return CInt(args(0))
+                Return CInt(Val(args(0)))
             End Function
         End Class
 
