@@ -252,7 +252,7 @@ Partial Public Class frmSearch
                         Case "SOISK2"
                             frm.dgvKPU.Columns("namepol").HeaderText = "Название ЧАЗ"
                             frm.dgvKPU.Columns("namepol").Visible = True
-                            frm.dgvKPU.Columns("cmbEducat").Visible = False
+                            frm.dgvKPU.Columns("cmbEDUCAT").Visible = False
                             frm.dgvKPU.Columns("DeSPECDataGridViewTextBoxColumn").Visible = False
                             frm.dgvKPU.Columns("DeKVALDataGridViewTextBoxColumn").Visible = False
 
@@ -263,7 +263,7 @@ Partial Public Class frmSearch
 
                             frm.dgvKPU.Columns("FAMDataGridViewTextBoxColumn").Visible = False
                             frm.dgvKPU.Columns("IMDataGridViewTextBoxColumn").Visible = False
-                            frm.dgvKPU.Columns("cmbEducat").Visible = False
+                            frm.dgvKPU.Columns("cmbEDUCAT").Visible = False
                             frm.dgvKPU.Columns("DeSPECDataGridViewTextBoxColumn").Visible = False
                             frm.dgvKPU.Columns("DeKVALDataGridViewTextBoxColumn").Visible = False
                             frm.dgvKPU.Columns("TELDataGridViewTextBoxColumn").Visible = False

@@ -229,11 +229,11 @@ Partial Public Class frmSearch
                     If Not oLWI Is Nothing Then
                         FromViewToEdit((oLWI), txtEdit)
                         ListViewHide(txtEdit, True)
-                        ' For logical fields, picking a value commits it at once by sending Enter
-                        ' to the editor.
+                        ' For logical fields, picking a value commits it at once by handing Enter
+                        ' to the editor (Mono's SendKeys casts the X focus window to a form).
                         If fgQ.get_TextMatrix(fgQ.Row, 7) = "L" Then
                             'logic change and escape from list
-                            SendKeys.Send("{ENTER}")
+                            txtEdit_KeyDown(txtEdit, New KeyEventArgs(Keys.Enter))
                         End If
                     End If
                 End If
@@ -282,7 +282,7 @@ Partial Public Class frmSearch
                             ListViewHide(txtEdit, True)
                             If fgQ.get_TextMatrix(fgQ.Row, 7) = "L" Then
                                 'logic change and escape from list
-                                SendKeys.Send("{ENTER}")
+                                txtEdit_KeyDown(txtEdit, New KeyEventArgs(Keys.Enter))
                             End If
                         End If
                 End Select
@@ -390,8 +390,7 @@ Partial Public Class frmSearch
         ' modes underneath it.
         SSTab1.Enabled = False
         txtMore.Focus()
-        ' Ctrl+Home puts the caret at the start of the lower bound.
-        SendKeys.Send("^{HOME}")
+        ' PrepareEdit has put the caret at the start of the lower bound; no Ctrl+Home is sent.
         Utils.CloseRS(adoRs)
     End Sub
 

@@ -659,8 +659,8 @@ Partial Public Class frmSearch
 
 
     Private Sub txtEdit_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEdit.Enter
-        ' Ctrl+Home puts the caret at the start of the text on entry.
-        SendKeys.Send("^{HOME}")
+        ' The caret is already at the start of the text (PrepareEdit), or after a character typed onto
+        ' the grid; no Ctrl+Home is sent, since Mono's SendKeys casts the X focus window to a form.
     End Sub
 
     Public Sub txtEdit_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtEdit.KeyDown

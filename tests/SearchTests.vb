@@ -105,6 +105,15 @@ Public Class SearchTests
         Return m_sSql
     End Function
 
+    ' Mono's SendKeys sends to the window that holds the X input focus, taken for a form.
+    Private Declare Function XSetInputFocus Lib "libX11.so.6" (ByVal display As IntPtr, ByVal window As IntPtr, ByVal revertTo As Integer, ByVal time As IntPtr) As Integer
+
+    ''' <summary>Gives the X input focus to a window, as a closed window leaves it to its parent; 1 (PointerRoot) is the start's.</summary>
+    Private Shared Sub FocusX(ByVal window As IntPtr)
+        Dim driver As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUIX11")
+        XSetInputFocus(CType(driver.GetField("DisplayHandle", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), IntPtr), window, 2, IntPtr.Zero)
+    End Sub
+
     Private Sub m_Timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles m_Timer.Tick
         For Each f As Form In Application.OpenForms
             If TypeOf f Is frmWhatOpen AndAlso f.Visible Then
@@ -323,6 +332,78 @@ Public Class SearchTests
         Finally
             m_bTable = False
             If frmList IsNot Nothing Then frmList.Close()
+            frm.Close()
+        End Try
+    End Sub
+
+    <Test()> Public Sub TableFormListsTheSeekersOfAgenciesAndMedia()
+        ' A media seeker (PASSWD 3) beside the seed's agency one (PASSWD 2).
+        Central("INSERT INTO modresreg (NPP, FAM, REGION, GOROD, PASSWD, DATEIZ, DATEBEG, uid, namepol) VALUES (90, 'Газета', '19010', '19011', '3', '2010-03-08', '2010-03-08', 1, 'Вечерняя Астана')")
+        Try
+            For Each sGroup As String In New String() {"SOISK2", "SOISK3"}
+                Dim frm As frmSearch = OpenSearch(sGroup)
+                Dim frmList As frmKPU_tabl = Nothing
+                Try
+                    m_bTable = True
+                    Find(frm)
+                    Check.Equal("", String.Join(" | ", m_Messages), sGroup & ": no message")
+                    frmList = PelreTec.My.MyProject.Forms.frmMain.MdiChildren.OfType(Of frmKPU_tabl)().FirstOrDefault()
+                    Check.That(frmList IsNot Nothing, sGroup & ": the list window is open")
+                    Check.That(m_lCount > 0, sGroup & ": seekers are found")
+                    ' The list fills on showing, which waits for its MDI parent, the main window, not shown here.
+                    frmList.fil_grid()
+                    Check.Equal(m_lCount, frmList.DS_KPU.modresreg.Rows.Count, sGroup & ": the list holds every seeker found")
+                Finally
+                    m_bTable = False
+                    If frmList IsNot Nothing Then frmList.Close()
+                    frm.Close()
+                End Try
+            Next
+        Finally
+            Central("DELETE FROM modresreg WHERE NPP = 90")
+        End Try
+    End Sub
+
+    <Test()> Public Sub ScheduleAndPermanenceNamesFindTheirResumes()
+        ' One resume of part-time, seasonal work for the while of the test.
+        Central("INSERT INTO resume (NPP, CODREG, UTPROF, COD, TYPEJ, SHEDULE, DATEBEG, uid) VALUES (90, 1, 'Оператор', '201', '00000$592', '00000$553', '2010-03-05', 1)")
+        Dim frm As frmSearch = OpenSearch("RES")
+        Try
+            TypeValue(frm, "TYPEJ", "Неполный рабочий день")
+            TypeValue(frm, "SHEDULE", "Сезонная")
+            Dim sSql As String = Find(frm)
+            Check.That(sSql.Contains("LEFT OUTER JOIN cl_total TYPEJ"), "the names are compared through the classifier: " & sSql)
+            Check.Equal(1, m_lCount, "the resume of that schedule and permanence")
+        Finally
+            frm.Close()
+            Central("DELETE FROM resume WHERE NPP = 90")
+        End Try
+    End Sub
+
+    <Test()> Public Sub ConditionCellOpensItsEditorAndListWhereverTheXFocusIs()
+        Dim frm As frmSearch = OpenSearch("VAK")
+        Try
+            FocusX(frm.fgQ.Handle)
+            frm.fgQ.Row = RowOf(frm, "graf")
+            frm.fgQ.Col = 6
+            m_Timer = New Timer With {.Interval = 100}
+            m_Timer.Start()
+            frm.MSHFlexGridEdit(frm.fgQ, frm.txtEdit, Keys.Space)
+            frm.cmdTempCombo.PerformClick()
+            Application.DoEvents()
+            m_Timer.Stop()
+            Check.Equal("", String.Join(" | ", m_Messages), "no message")
+            Check.That(frm.txtEdit.Visible And frm.lvwList.Visible, "the editor and the list of schedules are open")
+            frm.txtEdit_KeyDown(frm.txtEdit, New KeyEventArgs(Keys.Escape))
+
+            ' A yes/no value picked from its list is taken at once.
+            frm.fgQ.Row = RowOf(frm, "fl_visible")
+            frm.cmdTempCombo.PerformClick()
+            frm.lvwList.Items(0).Focused = True
+            PressKeys(frm.lvwList, vbCr)
+            Check.Equal(frm.lvwList.Items(0).Text, frm.fgQ.get_TextMatrix(frm.fgQ.Row, 6), "the yes/no value is taken")
+        Finally
+            FocusX(New IntPtr(1))
             frm.Close()
         End Try
     End Sub
