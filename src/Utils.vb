@@ -795,6 +795,18 @@ L1:     DeleteIndexes = False
         Return True
     End Function
 
+    ''' <summary>
+    ''' Deleting the row its current cell is on, Mono's grid moves that cell on to the next row,
+    ''' from the last one to its blank new row, and starts a row there (or AddRowOnNewRow adds one):
+    ''' the row deleted seems to come back. Delete takes the new row off till the deletion is over.
+    ''' </summary>
+    Public Sub NewRowOffOnDelete(ByVal sender As Object, ByVal e As KeyEventArgs)
+        Dim dgv As DataGridView = CType(sender, DataGridView)
+        If e.KeyCode <> Keys.Delete OrElse Not dgv.AllowUserToAddRows Then Exit Sub
+        dgv.AllowUserToAddRows = False
+        dgv.BeginInvoke(New MethodInvoker(Sub() dgv.AllowUserToAddRows = True))
+    End Sub
+
     Private Function ComboListItem(ByVal col As DataGridViewComboBoxColumn, ByVal sMember As String, ByVal oValue As Object) As DataRowView
         If oValue Is Nothing OrElse IsDBNull(oValue) Then Return Nothing
         For Each item As DataRowView In If(TypeOf col.DataSource Is DataTable, CType(col.DataSource, DataTable).DefaultView, CType(col.DataSource, DataView))

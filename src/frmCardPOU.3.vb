@@ -408,6 +408,8 @@ Partial Friend Class frmCardPOU
 
     Private Sub txtVsego_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtVsego.Validating
         ErrorProvider1.SetError(txtVsego, vbNullString)
+        ' Closing the form under Mono validates this box also on a card left without a row.
+        If KARTPOU_Row Is Nothing Then Exit Sub
         If txtVsego.Text.Trim = vbNullString Then
             If Not KARTPOU_Row.IsoutnumNull Then
                 KARTPOU_Row.SetoutnumNull()
@@ -431,7 +433,7 @@ Partial Friend Class frmCardPOU
 
     Private Sub txtRNN_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtRNN.Validating
         ErrorProvider1.SetError(txtRNN, vbNullString)
-        If txtRNN.Text.Trim = vbNullString Then
+        If txtRNN.Text.Trim = vbNullString AndAlso KARTPOU_Row IsNot Nothing Then
             If Not KARTPOU_Row.IsrnnNull Then
                 KARTPOU_Row.SetrnnNull()
             End If
@@ -456,6 +458,8 @@ Partial Friend Class frmCardPOU
     End Function
 
     Private Sub cmbGorod_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbGorod.Validated
+        ' Closing the form under Mono validates this list also on a card left without a row.
+        If KARTPOU_Row Is Nothing Then Exit Sub
         If Not KARTPOU_Row.IsgorodNull Then
             lblObl.Text = CStr(OleDbHelper.ExecuteScalar(ConnectionString, CommandType.Text, "SELECT NAME_KR_R FROM clcz WHERE coduoz=?", New OleDbParameter("@coduoz", Mid(KARTPOU_Row.gorod, 1, 2))))
         Else

@@ -149,6 +149,7 @@ Partial Friend Class frmCardVacancies
         m_Stack.Push(Me)
         SetMaxLen()
         ComboColumnsByCode(gdJAZ)
+        AddHandler gdJAZ.KeyDown, AddressOf NewRowOffOnDelete
 
         ' Both handlers are removed in FormClosed, which keeps adds and removes paired.
         AddHandler KARTVAKBindingSource.PositionChanged, AddressOf KARTVAKBindingSource_PositionChanged
@@ -482,6 +483,9 @@ Partial Friend Class frmCardVacancies
         If DS_VAK3 Is Nothing Then
             MsgBox(sError & vbNewLine & "    Данные не сохранены!")
         Else
+            ' The row reloaded by the service comes back unmarked; it keeps the card's mark, by
+            ' which a list opening the card on its marked rows shows it.
+            DS_VAK3.kadrvac(0).FL_SEL = KARTVAK_Row.FL_SEL
             ' When the service returns a different idvacansy (a new card given its real key), the
             ' local row is removed first so the merge does not leave two copies of the card.
             If Not DS_VAK1.kadrvac.GetChanges Is Nothing AndAlso CType(DS_VAK1.kadrvac.GetChanges, DalreTroService.WDS_TORTEDEX.kadrvacDataTable)(0).idvacansy <> DS_VAK3.kadrvac(0).idvacansy Then

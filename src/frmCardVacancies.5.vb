@@ -110,8 +110,11 @@ Partial Friend Class frmCardVacancies
 #End Region
 
 #Region "Обработчики полей ввода"
+    ' Closing the form under Mono validates every box, also on a card left without a row; the
+    ' handlers below then leave the row alone.
     Private Sub txtStag_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtStag.Validating
         ErrorProvider1.SetError(txtStag, Nothing)
+        If KARTVAK_Row Is Nothing Then Exit Sub
 
         If txtStag.Text.Trim = Nothing Then
             ' An empty box is accepted, but ClearErrors drops the errors of the whole row, not
@@ -128,6 +131,7 @@ Partial Friend Class frmCardVacancies
 
     Private Sub txtStagMes_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtStagMes.Validating
         ErrorProvider1.SetError(txtStagMes, Nothing)
+        If KARTVAK_Row Is Nothing Then Exit Sub
         If txtStagMes.Text.Trim = Nothing Then
             KARTVAK_Row.ClearErrors()
         Else
@@ -162,6 +166,7 @@ Partial Friend Class frmCardVacancies
 
     Private Sub txtMinZarp_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtMinZarp.Validating
         ErrorProvider1.SetError(txtMinZarp, Nothing)
+        If KARTVAK_Row Is Nothing Then Exit Sub
 
         If txtMinZarp.Text.Trim = Nothing Then
             ' An empty box sets oplatafrom to DBNull, and the column is touched only when it holds
@@ -179,6 +184,7 @@ Partial Friend Class frmCardVacancies
 
     Private Sub txtMaxZarp_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtMaxZarp.Validating
         ErrorProvider1.SetError(txtMaxZarp, Nothing)
+        If KARTVAK_Row Is Nothing Then Exit Sub
 
         If txtMaxZarp.Text.Trim = Nothing Then
             If Not KARTVAK_Row.IsoplatatoNull Then KARTVAK_Row.SetoplatatoNull()
@@ -220,8 +226,9 @@ Partial Friend Class frmCardVacancies
     End Sub
     Private Sub cmbCODUROBR_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbCODUROBR.Validated
         ' Closing the form under Mono validates this list also on a tab not shown, where both
-        ' qualification boxes read as hidden; that is no switch of the layout.
-        If Not cmbCODUROBR.Visible Then Exit Sub
+        ' qualification boxes read as hidden, and on a card left without a row; that is no switch
+        ' of the layout.
+        If Not cmbCODUROBR.Visible OrElse KARTVAK_Row Is Nothing Then Exit Sub
         Dim isSpec As Integer
         Dim isProg As Integer
 
@@ -276,7 +283,7 @@ Partial Friend Class frmCardVacancies
         If Asc(e.KeyChar) <> 13 Then e.Handled = True
     End Sub
     Private Sub cmbPostojan_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cmbPostojan.Validating
-        If cmbPostojan.Text.Trim = Nothing Then
+        If cmbPostojan.Text.Trim = Nothing AndAlso KARTVAK_Row IsNot Nothing Then
             If Not KARTVAK_Row.IszanNull Then KARTVAK_Row.SetzanNull()
         End If
     End Sub
@@ -289,7 +296,7 @@ Partial Friend Class frmCardVacancies
         If Asc(e.KeyChar) <> 13 Then e.Handled = True
     End Sub
     Private Sub cmbGraf_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cmbGraf.Validating
-        If cmbGraf.Text.Trim = Nothing Then
+        If cmbGraf.Text.Trim = Nothing AndAlso KARTVAK_Row IsNot Nothing Then
             If Not KARTVAK_Row.IsgrafNull Then KARTVAK_Row.SetgrafNull()
         End If
     End Sub

@@ -235,8 +235,10 @@ Partial Class frmKPU
         ' The old error is cleared first so that it does not remain after a valid entry.
         Me.ErrorProvider1.SetError(Me.txtDateOfBirth, Nothing)
         ' A text of exactly two characters after removing spaces counts as an empty date: DATERG
-        ' is set to null instead of being validated.
+        ' is set to null instead of being validated (not on a card left without a row, which
+        ' closing the form under Mono validates too).
         If Len(Replace(txtDateOfBirth.Text, " ", Nothing)) = 2 Then
+            If KARTKPU_Row Is Nothing Then Exit Sub
             KARTKPU_Row.SetDATERGNull()
             KARTKPU_Row.ClearErrors()
         Else

@@ -135,6 +135,8 @@ Partial Friend Class frmKPU
     End Function
 
     Private Sub cmbGorod_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbGorod.Validated
+        ' Closing the form under Mono validates this list also on a card left without a row.
+        If KARTKPU_Row Is Nothing Then Exit Sub
         If Not KARTKPU_Row.IsGORODNull Then
             ' The first two characters of the city code are looked up as coduoz in clcz. For
             ' example, GOROD "0512" is looked up as "05".
@@ -601,8 +603,9 @@ Partial Friend Class frmKPU
 
     Private Sub cmbGragdan_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cmbGragdan.Validating
         ' If the citizenship box is emptied, uchet_npp is set to NULL; the field is written only
-        ' when it is not already NULL.
-        If cmbGragdan.Text.Trim = Nothing AndAlso Not KARTKPU_Row.Isuchet_nppNull Then
+        ' when it is not already NULL (and not on a card left without a row, which closing the
+        ' form under Mono validates too).
+        If cmbGragdan.Text.Trim = Nothing AndAlso KARTKPU_Row IsNot Nothing AndAlso Not KARTKPU_Row.Isuchet_nppNull Then
             KARTKPU_Row.Setuchet_nppNull()
         End If
     End Sub

@@ -310,6 +310,7 @@ Partial Friend Class frmKPU
 
         SetMaxLen()
         ComboColumnsByCode(gdJAZ)
+        AddHandler gdJAZ.KeyDown, AddressOf NewRowOffOnDelete
         ComboColumnsByCode(gdPROF)
         ComboColumnsByCode(grdArch)
 

@@ -40,11 +40,18 @@ Public Class CardsTests
         m_Answers = New Queue(Of DialogResult)(answers)
         m_Timer = New Timer With {.Interval = 100}
         m_Timer.Start()
+        AddHandler Application.ThreadException, AddressOf OnError
+    End Sub
+
+    ''' <summary>An error caught by the message loop, which the program does not survive, is kept among the messages.</summary>
+    Private Sub OnError(ByVal sender As Object, ByVal e As Threading.ThreadExceptionEventArgs)
+        m_Messages.Add("Ошибка " & e.Exception.GetType().Name & e.Exception.StackTrace.Split(CChar(vbLf))(0))
     End Sub
 
     Private Sub StopAnswering()
         m_Timer.Stop()
         m_Timer = Nothing
+        RemoveHandler Application.ThreadException, AddressOf OnError
         Threading.Thread.CurrentThread.CurrentCulture = m_Culture
     End Sub
 
@@ -128,6 +135,12 @@ Public Class CardsTests
         f.Show()
         Application.DoEvents()
         Return f
+    End Function
+
+    ''' <summary>A copy of a seeded row with the fields sSet sets, for a test that changes or deletes it; returns its new key.</summary>
+    Private Function CopyRow(ByVal sTable As String, ByVal sKey As String, ByVal iKey As Integer, ByVal sSet As String) As Integer
+        Return CInt(Central("CREATE TEMPORARY TABLE t SELECT * FROM " & sTable & " WHERE " & sKey & " = @p0; UPDATE t SET " & sKey & " = 0, " & sSet & "; " & _
+                            "INSERT INTO " & sTable & " SELECT * FROM t; DROP TEMPORARY TABLE t; SELECT LAST_INSERT_ID()", iKey))
     End Function
 
 #End Region
@@ -374,6 +387,29 @@ Public Class CardsTests
         End Try
     End Sub
 
+    ' A vacancy changed and saved from its employer's list stays shown on its card, which then
+    ' closes with Выход.
+    <Test> Public Sub EmployerListVacancySavedStaysShown()
+        Dim iVak As Integer = CopyRow("kadrvac", "idvacansy", 1, "NPP = 3")
+        StartAnswering()
+        Dim p As frmCardPOU = OpenEmployer(3, "POU2")
+        Try
+            Click(p, "cmdVak")
+            Click(Application.OpenForms.OfType(Of frmCardVak_tab)().Last(), "btnEdit")
+            Dim f As frmCardVacancies = Application.OpenForms.OfType(Of frmCardVacancies)().Last()
+            Type(f, "txtVsego", "5")
+            Click(f, "cmdSave")
+            Check.Equal(5, CInt(Central("SELECT kolvak FROM kadrvac WHERE idvacansy = @p0", iVak)), "places in the central database; messages: " & Said)
+            Check.That(f.KARTVAK_Row IsNot Nothing AndAlso f.KARTVAK_Row.kolvak = 5, "the saved vacancy on its card: " & f.BindingNavigatorCountItem.Text)
+            Click(f, "cmdClose")
+            Check.That(f.IsDisposed AndAlso Not Said.Contains("Ошибка") AndAlso Not Said.Contains("Сохранить изменения?"), "the card closes without asking: " & Said)
+        Finally
+            p.Close()
+            StopAnswering()
+            Central("DELETE FROM kadrvac WHERE idvacansy = @p0", iVak)
+        End Try
+    End Sub
+
     ' A desired profession added on the seeker card, its sphere chosen in the picker and its combo
     ' cells chosen by name, is saved with the codes of those names.
     <Test> Public Sub SeekerCardAddsADesiredProfession()
@@ -459,6 +495,33 @@ Public Class CardsTests
         End Try
     End Sub
 
+    ' On the seeker card a language row added after another and left empty is deleted, its row
+    ' header clicked; the card then saves the other.
+    <Test> Public Sub SeekerCardDeletesAnEmptyLanguageRow()
+        StartAnswering()
+        Dim f As frmKPU = OpenSeeker(2)
+        Dim grid As DataGridView = Find(Of DataGridView)(f, "gdJAZ")
+        Dim clickAt As Action(Of Rectangle) = Sub(r) GetType(DataGridView).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0)})
+        Try
+            f.TabControl1.SelectedTab = CType(grid.Parent, TabPage)
+            grid.Focus()
+            clickAt(grid.GetCellDisplayRectangle(0, grid.NewRowIndex, False))
+            Choose(grid.Rows(0).Cells("cmbLANG"), "Русский")
+            Choose(grid.Rows(0).Cells("cmbVLJAZ"), "Свободно")
+            clickAt(grid.GetCellDisplayRectangle(0, grid.NewRowIndex, False))
+            clickAt(grid.GetRowDisplayRectangle(1, False))
+            PressKey(grid, Keys.Delete)
+            Application.DoEvents()
+            Check.That(f.DS_KPU.inyazres.Rows.Count = 1 AndAlso grid.Rows.Count = 2, "one language row and the new row left: " & f.DS_KPU.inyazres.Rows.Count & ", " & grid.Rows.Count)
+            Click(f, "cmdSave")
+            Check.Equal("00000$462 1", Central("SELECT GROUP_CONCAT(CONCAT(LANG, ' ', LEVEL)) FROM inyazres WHERE CODRES = 2"), "the language in the central database; messages: " & Said)
+        Finally
+            f.Dispose()
+            StopAnswering()
+            Central("DELETE FROM inyazres WHERE CODRES = 2")
+        End Try
+    End Sub
+
     ' An employer card of all employers, whose media box lists the offices, closes with Выход
     ' without asking after a save, its service tab shown; so does vacancy 2, without a specialty,
     ' left unchanged on another tab.
@@ -480,6 +543,30 @@ Public Class CardsTests
             v.Dispose()
             StopAnswering()
             Central("UPDATE uchet_info SET phonek = @p0 WHERE NPP = 2", sOld)
+        End Try
+    End Sub
+
+    ' Deleting the only vacancy, employer or seeker shown in a card takes the row from the central
+    ' database and closes the card.
+    <Test> Public Sub DeletingTheOnlyRowClosesTheCard()
+        Dim iVak As Integer = CopyRow("kadrvac", "idvacansy", 2, "stagspec = NULL, oplatafrom = NULL, oplatato = NULL, zan = NULL, graf = NULL")
+        Dim iPou As Integer = CopyRow("uchet_info", "NPP", 3, "rnn = NULL")
+        Dim iKpu As Integer = CopyRow("modresreg", "NPP", 2, "DATERG = NULL, uchet_npp = NULL")
+        StartAnswering()
+        Dim cards As New List(Of Form)
+        Try
+            cards.Add(OpenVacancy(iVak))
+            Click(cards(0), "cmdDelete")
+            cards.Add(OpenEmployer(iPou, "POU1"))
+            Click(cards(1), "cmdDelete")
+            cards.Add(OpenSeeker(iKpu))
+            Click(cards(2), "cmdDelete")
+            Check.Equal(0, CInt(Central("SELECT (SELECT COUNT(*) FROM kadrvac WHERE idvacansy = @p0) + (SELECT COUNT(*) FROM uchet_info WHERE NPP = @p1) + (SELECT COUNT(*) FROM modresreg WHERE NPP = @p2)", iVak, iPou, iKpu)), "rows left in the central database; messages: " & Said)
+            Check.That(cards.All(Function(f) f.IsDisposed) AndAlso Not Said.Contains("Ошибка"), "the cards closed: " & Said)
+        Finally
+            cards.ForEach(Sub(f) f.Dispose())
+            StopAnswering()
+            Central("DELETE FROM kadrvac WHERE idvacansy = @p0; DELETE FROM uchet_info WHERE NPP = @p1; DELETE FROM modresreg WHERE NPP = @p2", iVak, iPou, iKpu)
         End Try
     End Sub
 
