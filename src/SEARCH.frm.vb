@@ -329,10 +329,6 @@ Partial Public Class frmSearch
 
                 If txtEdit.Visible Then txtEdit.Visible = False
 
-                ' Alt+Down opens the drop-down list. The keys are queued, so they arrive after
-                ' cboEdit takes focus below.
-                System.Windows.Forms.SendKeys.Send("%{DOWN}")
-
                 ' Control keys and space load the stored sign, and an empty sign shows "=".
                 ' m_bInitInProgram marks these changes as coming from code.
                 If KeyAscii > 0 And KeyAscii <= Asc(" ") Then
@@ -359,6 +355,9 @@ Partial Public Class frmSearch
                 editX.lCol = fgQ.Col
                 editX.lRow = fgQ.Row
                 cboEdit.Focus()
+                ' The drop-down list opens once cboEdit has focus (Mono's SendKeys casts the X focus
+                ' window to a form, so no Alt+Down is sent).
+                cboEdit.DroppedDown = True
 
             ElseIf fgQ.Col = 2 Then 'Кнопка отношения
                 If BatchRowOper(OPERTYPE_COUNT, 0, Nothing) > 1 Then

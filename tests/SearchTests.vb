@@ -391,13 +391,20 @@ Public Class SearchTests
             frm.MSHFlexGridEdit(frm.fgQ, frm.txtEdit, Keys.Space)
             frm.cmdTempCombo.PerformClick()
             Application.DoEvents()
-            m_Timer.Stop()
-            Check.Equal("", String.Join(" | ", m_Messages), "no message")
             Check.That(frm.txtEdit.Visible And frm.lvwList.Visible, "the editor and the list of schedules are open")
             frm.txtEdit_KeyDown(frm.txtEdit, New KeyEventArgs(Keys.Escape))
+            ' The sign cell opens its list of signs.
+            frm.fgQ.Col = 4
+            frm.MSHFlexGridEdit(frm.fgQ, frm.txtEdit, Keys.Space)
+            Application.DoEvents()
+            m_Timer.Stop()
+            Check.Equal("", String.Join(" | ", m_Messages), "no message")
+            Check.That(frm.cboEdit.Visible, "the list of signs is open")
+            frm.fgQ.Focus()
 
             ' A yes/no value picked from its list is taken at once.
             frm.fgQ.Row = RowOf(frm, "fl_visible")
+            frm.fgQ.Col = 6
             frm.cmdTempCombo.PerformClick()
             frm.lvwList.Items(0).Focused = True
             PressKeys(frm.lvwList, vbCr)

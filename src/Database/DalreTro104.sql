@@ -552,7 +552,7 @@ INSERT INTO DB_FIELD (DBLINK_COD, NAME_FIELD, NAME_POLN, FIELD_TYPE, CL_NAME, CL
  ('resume', 'TEXTRES', 'Текст резюме', 'M', NULL, NULL, 0, 0, 'resume', 1, 0),
  ('resume', 'DATEBEG', 'Дата начала', 'D', NULL, NULL, 10, 0, 'resume', 1, 1),
  ('resume', 'DATEEND', 'Дата окончания', 'D', NULL, NULL, 10, 0, 'resume', 1, 1),
- ('uchet_info', 'viddejt', 'Вид деятельности', 'C', 'cloked', NULL, 6, 0, 'uchet_info', 1, 0),
+ ('uchet_info', 'viddejt', 'Вид деятельности', 'C', 'cl_sphere', NULL, 6, 0, 'uchet_info', 1, 0),
  ('uchet_info', 'pou_type', 'Тип работодателя', 'C', 'clpou_type', NULL, 1, 0, 'uchet_info', 1, 0),
  ('uchet_info', 'fl_visible', 'Не показывать на портале', 'L', NULL, NULL, 1, 0, 'uchet_info', 1, 0),
  ('kadrvac', 'NPP', 'Работодатель', 'C', 'uchet_info', NULL, 11, 0, 'kadrvac', 1, 0),
