@@ -591,6 +591,7 @@ Module TestService
                     ta.EnlistmodresregInTransaction(oTransaction)
                     ta.MyUpdate(modresregDT)
                     oTransaction.Commit()
+                    MySqlHelper.FillDataset(oClonedConnection, CommandType.StoredProcedure, "crud_modresreg_sel_by_NPP", dsKPU, New String() {"modresreg"}, New MySql.Data.MySqlClient.MySqlParameter("pNPP", dsKPU.modresreg(0).NPP))
                 Case DataRowState.Modified
                     Dim sSQL As String = "UPDATE modresreg SET "
                     Dim oParams As New List(Of MySql.Data.MySqlClient.MySqlParameter)

@@ -285,9 +285,9 @@ Partial Public Class frmSearch
                 oCard.KARTKPU_Row.uid = obj_Shared.DefaultSettings_UID
                 oCard.KARTKPU_Row.LINE_VER = 0
                 oCard.KARTKPU_Row.fl_show_sex_age = 0
-                ' FL_VO starts as True (-1). fl_show_sex_age starts as False, matching its ifnull
-                ' default in the query.
-                oCard.KARTKPU_Row.FL_VO = -1
+                ' FL_VO starts as True (1, as its check box and the search's ДА store it).
+                ' fl_show_sex_age starts as False, matching its ifnull default in the query.
+                oCard.KARTKPU_Row.FL_VO = 1
                 ' права для доступа
                 Select Case Me.m_sGroupName
                     Case "SOISK"

@@ -593,4 +593,43 @@ Public Class CardsTests
         End Try
     End Sub
 
+    ' A seeker and a media card added with F3 from the search window are saved with the portal
+    ' mark the search finds as ДА, and then close with Выход without asking.
+    <Test> Public Sub NewSeekerAndMediaCardsSavedClose()
+        Dim iLast As Integer = CInt(Central("SELECT MAX(NPP) FROM modresreg"))
+        StartAnswering()
+        Dim searches As New List(Of frmSearch)
+        Dim cards As New List(Of frmKPU)
+        Try
+            For Each sGroup As String In {"SOISK1", "SOISK3"}
+                Dim s As New frmSearch With {.m_sGroupName = sGroup, .m_bAdd = False}
+                s.m_sTempTab = "TMP" & sGroup & CStr(s.Handle)
+                s.SEC_TMP = "TMPTMP" & CStr(s.Handle)
+                s.Show()
+                searches.Add(s)
+                s.cmdAddNew.PerformClick()
+                Dim f As frmKPU = Application.OpenForms.OfType(Of frmKPU)().Last()
+                cards.Add(f)
+                Type(f, "txtLastName", "Сейткали")
+                Type(f, "txtFirstName", "Динара")
+                If sGroup = "SOISK3" Then
+                    Type(f, "txtNamePol", "Газета ""Столица""")
+                    Type(f, "txtNamekr", "Столица")
+                    f.KARTKPU_Row._REGION = "19011"
+                Else
+                    f.KARTKPU_Row.GOROD = "19011"
+                End If
+                Click(f, "cmdSave")
+                Click(f, "cmdClose")
+            Next
+            Check.Equal(2, CInt(Central("SELECT COUNT(*) FROM modresreg WHERE NPP > @p0 AND FL_VO = 1", iLast)), "new cards with the portal mark; messages: " & Said)
+            Check.That(cards.All(Function(f) f.IsDisposed) AndAlso Not Said.Contains("Сохранить изменения?"), "both cards close without asking: " & Said)
+        Finally
+            cards.ForEach(Sub(f) f.Dispose())
+            searches.ForEach(Sub(s) s.Close())
+            StopAnswering()
+            Central("DELETE FROM modresreg WHERE NPP > @p0", iLast)
+        End Try
+    End Sub
+
 End Class
