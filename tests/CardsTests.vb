@@ -129,6 +129,13 @@ Public Class CardsTests
         Return f
     End Function
 
+    ''' <summary>The vacancy card that a button of the employer card's vacancy list opens.</summary>
+    Private Shared Function VacancyFromList(ByVal p As frmCardPOU, ByVal sButton As String) As frmCardVacancies
+        Click(p, "cmdVak")
+        Click(Application.OpenForms.OfType(Of frmCardVak_tab)().Last(), sButton)
+        Return Application.OpenForms.OfType(Of frmCardVacancies)().Last()
+    End Function
+
     ''' <summary>A resume card on one row, opened as the search window opens it.</summary>
     Private Function OpenResume(ByVal iNPP As Integer) As frmResume
         Dim f As New frmResume(obj_Shared.oService.tabresumeFillFree("SELECT * FROM v_resume WHERE NPP = " & iNPP).tabresume)
@@ -368,9 +375,7 @@ Public Class CardsTests
         StartAnswering()
         Dim p As frmCardPOU = OpenEmployer(3, "POU2")
         Try
-            Click(p, "cmdVak")
-            Click(Application.OpenForms.OfType(Of frmCardVak_tab)().Last(), "btnAdd")
-            Dim f As frmCardVacancies = Application.OpenForms.OfType(Of frmCardVacancies)().Last()
+            Dim f As frmCardVacancies = VacancyFromList(p, "btnAdd")
             Check.Equal(p.KARTPOU_Row.namekr, Find(Of TextBox)(f, "txtPou").Text, "employer on the new vacancy")
             Check.Equal("", Find(Of TextBox)(f, "txtNAME_PROEKT").Text, "no project")
             f.KARTVAK_Row.codprof = "201"
@@ -394,9 +399,7 @@ Public Class CardsTests
         StartAnswering()
         Dim p As frmCardPOU = OpenEmployer(3, "POU2")
         Try
-            Click(p, "cmdVak")
-            Click(Application.OpenForms.OfType(Of frmCardVak_tab)().Last(), "btnEdit")
-            Dim f As frmCardVacancies = Application.OpenForms.OfType(Of frmCardVacancies)().Last()
+            Dim f As frmCardVacancies = VacancyFromList(p, "btnEdit")
             Type(f, "txtVsego", "5")
             Click(f, "cmdSave")
             Check.Equal(5, CInt(Central("SELECT kolvak FROM kadrvac WHERE idvacansy = @p0", iVak)), "places in the central database; messages: " & Said)
@@ -602,9 +605,7 @@ Public Class CardsTests
         Dim cards As New List(Of frmKPU)
         Try
             For Each sGroup As String In {"SOISK1", "SOISK3"}
-                Dim s As New frmSearch With {.m_sGroupName = sGroup, .m_bAdd = False}
-                s.m_sTempTab = "TMP" & sGroup & CStr(s.Handle)
-                s.SEC_TMP = "TMPTMP" & CStr(s.Handle)
+                Dim s As frmSearch = SearchTests.NewSearch(sGroup)
                 s.Show()
                 searches.Add(s)
                 s.cmdAddNew.PerformClick()

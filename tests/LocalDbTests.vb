@@ -212,11 +212,7 @@ Public Class LocalDbTests
     ' Every register group's search window offers the fields of its central table.
     <Test> Public Sub SearchWindowOffersFieldsForEveryGroup()
         For Each sGroup As String In New String() {"POU", "POU1", "POU2", "POU3", "VAK", "SOISK", "SOISK1", "SOISK2", "SOISK3", "RES"}
-            Dim f As New frmSearch
-            f.m_sGroupName = sGroup
-            f.m_sTempTab = "TMP" & sGroup & CStr(f.Handle)
-            f.SEC_TMP = "TMPTMP" & CStr(f.Handle)
-            f.m_bAdd = False
+            Dim f As frmSearch = SearchTests.NewSearch(sGroup)
             Try
                 f.Show()
                 Application.DoEvents()

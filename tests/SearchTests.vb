@@ -29,12 +29,18 @@ Public Class SearchTests
         Return Reopen(sGroup)
     End Function
 
-    Private Function Reopen(ByVal sGroup As String) As frmSearch
+    ''' <summary>The window of a group with the temporary table names frmMain's menu gives it, not yet shown.</summary>
+    Friend Shared Function NewSearch(ByVal sGroup As String) As frmSearch
         Dim frm As New frmSearch
         frm.m_sGroupName = sGroup
         frm.m_sTempTab = "TMP" + sGroup + CStr(frm.Handle)
         frm.SEC_TMP = "TMPTMP" + CStr(frm.Handle)
         frm.m_bAdd = False
+        Return frm
+    End Function
+
+    Private Function Reopen(ByVal sGroup As String) As frmSearch
+        Dim frm As frmSearch = NewSearch(sGroup)
         m_Messages.Clear()
         m_Timer = New Timer With {.Interval = 100}
         m_Timer.Start()
