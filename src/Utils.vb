@@ -796,6 +796,16 @@ L1:     DeleteIndexes = False
     End Function
 
     ''' <summary>
+    ''' After a message box Mono leaves the keys with no control while the form still counts the grid
+    ''' as its active one, so a click on the grid gives it no focus and Delete goes nowhere. The click
+    ''' gives the grid the focus.
+    ''' </summary>
+    Public Sub FocusOnMouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        Dim dgv As DataGridView = CType(sender, DataGridView)
+        If Not dgv.ContainsFocus Then dgv.Focus()
+    End Sub
+
+    ''' <summary>
     ''' Deleting the row its current cell is on, Mono's grid moves that cell on to the next row,
     ''' from the last one to its blank new row, and starts a row there (or AddRowOnNewRow adds one):
     ''' the row deleted seems to come back. Delete takes the new row off till the deletion is over.

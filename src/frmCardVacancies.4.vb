@@ -150,6 +150,7 @@ Partial Friend Class frmCardVacancies
         SetMaxLen()
         ComboColumnsByCode(gdJAZ)
         AddHandler gdJAZ.KeyDown, AddressOf NewRowOffOnDelete
+        AddHandler gdJAZ.MouseDown, AddressOf FocusOnMouseDown
 
         ' Both handlers are removed in FormClosed, which keeps adds and removes paired.
         AddHandler KARTVAKBindingSource.PositionChanged, AddressOf KARTVAKBindingSource_PositionChanged

@@ -256,8 +256,9 @@ Partial Class frmKPU
     ''' </summary>
     Private Sub cmbCODUROBR_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbCODUROBR.Validated
         ' Closing the form under Mono validates this list also on a tab not shown, where both
-        ' qualification boxes read as hidden; that is no switch of the group.
-        If Not cmbCODUROBR.Visible Then Exit Sub
+        ' qualification boxes read as hidden; that is no switch of the group. Nor is a card left
+        ' without a row.
+        If Not cmbCODUROBR.Visible OrElse KARTKPU_Row Is Nothing Then Exit Sub
         Dim iVisible As Integer
         If KARTKPU_Row.IsEDUCATNull = False AndAlso _
             (KARTKPU_Row.EDUCAT = "00000$24В" _

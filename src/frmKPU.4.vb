@@ -151,7 +151,9 @@ Partial Friend Class frmKPU
         ' The old error is removed first, so a fixed date does not keep showing the message.
         ErrorProvider1.SetError(txtDATEBEG, Nothing)
         ' An empty mask means no date: the field is set to NULL and the row errors are cleared.
+        ' A card left without a row, which closing the form under Mono validates too, is left alone.
         If IsMaskedTextEmpty(txtDATEBEG) Then
+            If KARTKPU_Row Is Nothing Then Exit Sub
             KARTKPU_Row.SetDATEBEGNull()
             KARTKPU_Row.ClearErrors()
             Exit Sub

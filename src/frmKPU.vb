@@ -311,6 +311,7 @@ Partial Friend Class frmKPU
         SetMaxLen()
         ComboColumnsByCode(gdJAZ)
         AddHandler gdJAZ.KeyDown, AddressOf NewRowOffOnDelete
+        AddHandler gdJAZ.MouseDown, AddressOf FocusOnMouseDown
         ComboColumnsByCode(gdPROF)
         ComboColumnsByCode(grdArch)
 

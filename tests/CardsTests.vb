@@ -499,7 +499,8 @@ Public Class CardsTests
     End Sub
 
     ' On the seeker card a language row added after another and left empty is deleted, its row
-    ' header clicked; the card then saves the other.
+    ' header clicked, the grid taking the keys a click after a message box gives it; the card then
+    ' saves the other.
     <Test> Public Sub SeekerCardDeletesAnEmptyLanguageRow()
         StartAnswering()
         Dim f As frmKPU = OpenSeeker(2)
@@ -507,12 +508,13 @@ Public Class CardsTests
         Dim clickAt As Action(Of Rectangle) = Sub(r) GetType(DataGridView).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0)})
         Try
             f.TabControl1.SelectedTab = CType(grid.Parent, TabPage)
-            grid.Focus()
+            Click(f, "cmdSave")
             clickAt(grid.GetCellDisplayRectangle(0, grid.NewRowIndex, False))
             Choose(grid.Rows(0).Cells("cmbLANG"), "Русский")
             Choose(grid.Rows(0).Cells("cmbVLJAZ"), "Свободно")
             clickAt(grid.GetCellDisplayRectangle(0, grid.NewRowIndex, False))
             clickAt(grid.GetRowDisplayRectangle(1, False))
+            Check.That(grid.ContainsFocus, "the grid clicked takes the keys; messages: " & Said)
             PressKey(grid, Keys.Delete)
             Application.DoEvents()
             Check.That(f.DS_KPU.inyazres.Rows.Count = 1 AndAlso grid.Rows.Count = 2, "one language row and the new row left: " & f.DS_KPU.inyazres.Rows.Count & ", " & grid.Rows.Count)
@@ -550,7 +552,7 @@ Public Class CardsTests
     End Sub
 
     ' Deleting the only vacancy, employer or seeker shown in a card closes the card; the vacancy takes
-    ' its language along, the employer its vacancies and their languages.
+    ' its language along, the employer its vacancies and their languages; a seeker goes from any tab.
     <Test> Public Sub DeletedCardsTakeTheirRowsAndClose()
         Dim iNPP As Integer = CInt(Central("INSERT INTO uchet_info (uid, namepol, namekr, pou_type, region, gorod, address, datebeg) VALUES (1, 'ТОО ""Снос""', 'Снос', '1', '19010', '19011', 'ул. Абая, 9', CURDATE()); SELECT LAST_INSERT_ID()"))
         Dim ids As New List(Of Integer)
@@ -558,7 +560,7 @@ Public Class CardsTests
             ids.Add(CInt(Central("INSERT INTO kadrvac (uid, NPP, codprof, kolvak, date_add, date_end) VALUES (1, @p0, '201', 1, CURDATE(), CURDATE()); SELECT LAST_INSERT_ID()", iNPP)))
             Central("INSERT INTO inyaz (CODVAC, LANG, `LEVEL`, DATEIZ, DATEBEG) VALUES (@p0, '00000$463', '1', CURDATE(), CURDATE())", ids.Last)
         Next
-        Dim iKpu As Integer = CopyRow("modresreg", "NPP", 2, "DATERG = NULL, uchet_npp = NULL")
+        Dim kpus As New List(Of Integer)
         StartAnswering()
         Dim cards As New List(Of Form)
         Try
@@ -569,14 +571,22 @@ Public Class CardsTests
             Click(cards(1), "cmdDelete")
             Check.Equal(0, CInt(Central("SELECT COUNT(*) FROM kadrvac WHERE NPP = @p0", iNPP)), "the employer's vacancies; messages: " & Said)
             Check.Equal(0, CInt(Central("SELECT COUNT(*) FROM inyaz WHERE CODVAC IN (@p0, @p1)", ids(1), ids(2))), "their languages")
-            cards.Add(OpenSeeker(iKpu))
-            Click(cards(2), "cmdDelete")
-            Check.Equal(0, CInt(Central("SELECT (SELECT COUNT(*) FROM uchet_info WHERE NPP = @p0) + (SELECT COUNT(*) FROM modresreg WHERE NPP = @p1)", iNPP, iKpu)), "rows left in the central database; messages: " & Said)
+            Dim iTabs As Integer
+            Do
+                kpus.Add(CopyRow("modresreg", "NPP", 2, "DATERG = NULL, uchet_npp = NULL"))
+                Dim f As frmKPU = OpenSeeker(kpus.Last)
+                cards.Add(f)
+                iTabs = f.TabControl1.TabCount
+                f.TabControl1.SelectedIndex = kpus.Count - 1
+                Click(f, "cmdDelete")
+                Check.Equal(0, CInt(Central("SELECT (SELECT COUNT(*) FROM uchet_info WHERE NPP = @p0) + (SELECT COUNT(*) FROM modresreg WHERE NPP = @p1)", iNPP, kpus.Last)), "rows left in the central database, tab " & kpus.Count & "; messages: " & Said)
+            Loop Until kpus.Count = iTabs
             Check.That(cards.All(Function(f) f.IsDisposed) AndAlso Not Said.Contains("Ошибка"), "the cards closed: " & Said)
         Finally
             cards.ForEach(Sub(f) f.Dispose())
             StopAnswering()
-            Central("DELETE FROM inyaz WHERE CODVAC = @p0; CALL crud_kadrvac_del_by_NPP(@p1); DELETE FROM uchet_info WHERE NPP = @p1; DELETE FROM modresreg WHERE NPP = @p2", ids(0), iNPP, iKpu)
+            Central("DELETE FROM inyaz WHERE CODVAC = @p0; CALL crud_kadrvac_del_by_NPP(@p1); DELETE FROM uchet_info WHERE NPP = @p1", ids(0), iNPP)
+            kpus.ForEach(Sub(i) Central("DELETE FROM modresreg WHERE NPP = @p0", i))
         End Try
     End Sub
 

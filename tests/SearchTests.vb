@@ -330,11 +330,15 @@ Public Class SearchTests
             Check.That(frmList IsNot Nothing, "the list window is open")
             Check.That(m_lCount > 0, "employers are found")
             Check.Equal(m_lCount, frmList.dgvPOU.Rows.Count, "the list shows every employer found")
+            Dim sListed As String = CStr(frmList.dgvPOU.CurrentRow.Cells("cmbviddejt").FormattedValue)
             frmList.btnEdit.PerformClick()
             ' The card opens in the main window, which this test does not show.
             Dim frmCard As frmCardPOU = PelreTec.My.MyProject.Forms.frmMain.MdiChildren.OfType(Of frmCardPOU)().FirstOrDefault()
             Check.That(frmCard IsNot Nothing, "the card of the current employer is open")
-            If frmCard IsNot Nothing Then frmCard.Close()
+            If frmCard IsNot Nothing Then
+                Check.That(sListed <> "" AndAlso sListed = frmCard.cmbVIDDEJT.Text, "the list names the activity as the card does: " & sListed & " / " & frmCard.cmbVIDDEJT.Text)
+                frmCard.Close()
+            End If
         Finally
             m_bTable = False
             If frmList IsNot Nothing Then frmList.Close()
