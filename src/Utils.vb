@@ -781,13 +781,13 @@ L1:     DeleteIndexes = False
 
     ''' <summary>
     ''' Mono's grid adds a row started on its blank new row through AddNew, which starts further
-    ''' rows and shows the row twice once committed. When the user enters that row (a click after a
-    ''' message box reaches the grid without the focus, with the mouse captured; a grid rebinding as
-    ''' it is first shown has neither), a row is added to the table instead, the new row off
-    ''' meanwhile, and made current. True when a row was added.
+    ''' rows and shows the row twice once committed. When the user enters that row (the grid has the
+    ''' focus, which FocusOnMouseDown gives a click; a grid rebinding as it is first shown has not),
+    ''' a row is added to the table instead, the new row off meanwhile, and made current. True when
+    ''' a row was added.
     ''' </summary>
     Public Function AddRowOnNewRow(ByVal dgv As DataGridView, ByVal table As DataTable, ByVal bs As BindingSource) As Boolean
-        If Not (dgv.ContainsFocus OrElse dgv.Capture) OrElse dgv.CurrentCell Is Nothing OrElse dgv.CurrentCell.RowIndex <> dgv.NewRowIndex Then Return False
+        If Not dgv.ContainsFocus OrElse dgv.CurrentCell Is Nothing OrElse dgv.CurrentCell.RowIndex <> dgv.NewRowIndex Then Return False
         dgv.AllowUserToAddRows = False
         table.Rows.Add(table.NewRow())
         dgv.AllowUserToAddRows = True
