@@ -65,9 +65,9 @@ Friend Class frmOrg_view
         Me.cmbTypePOU.ValueMember = "COD"
         Me.cmbTypePOU.DisplayMember = "NAME_RUS"
 
-        Me.cmbviddejt.DataSource = obj_Shared.CL_OKED
-        Me.cmbviddejt.ValueMember = "CODOKED"
-        Me.cmbviddejt.DisplayMember = "NAME_OKED"
+        Me.cmbviddejt.DataSource = obj_Shared.CL_SPHERE
+        Me.cmbviddejt.ValueMember = "COD"
+        Me.cmbviddejt.DisplayMember = "NAME_KR_R"
     End Sub
 
 

@@ -29,11 +29,12 @@ Partial Friend Class frmResume
     End Function
     ''' <summary>
     ''' An emptied box stores DBNull, as in Windows Forms (Mono parses the empty text, which a
-    ''' number or date column refuses).
+    ''' number or date column refuses). So does a date box showing only its mask: Mono validates
+    ''' every bound box on closing, also the read-only birth date of a seeker who has none.
     ''' </summary>
     Private Sub EmptyTextAsNull(ByVal c As Control)
         For Each b As Binding In c.DataBindings
-            AddHandler b.Parse, Sub(s, e) If TypeOf e.Value Is String AndAlso CStr(e.Value) = "" Then e.Value = DBNull.Value
+            AddHandler b.Parse, Sub(s, e) If TypeOf e.Value Is String AndAlso (CStr(e.Value) = "" OrElse TypeOf c Is MaskedTextBox AndAlso IsMaskedTextEmpty(c)) Then e.Value = DBNull.Value
         Next
         For Each ch As Control In c.Controls
             EmptyTextAsNull(ch)

@@ -300,6 +300,27 @@ Public Class CardsTests
         End Try
     End Sub
 
+    ' Unchanged, a resume card closes with Выход after its contact tab was shown, whether its seeker
+    ' has a birth date (resume 1) or none (resume 2).
+    <Test> Public Sub UnchangedResumeCardsCloseFromTheContactTab()
+        Central("UPDATE modresreg SET DATERG = NULL WHERE NPP = 2")
+        StartAnswering(DialogResult.Cancel, DialogResult.Cancel)
+        Dim cards As New List(Of frmResume)
+        Try
+            For Each iNPP As Integer In {1, 2}
+                cards.Add(OpenResume(iNPP))
+                cards.Last().TabControl1.SelectedTab = cards.Last().TabPage2
+                Application.DoEvents()
+                Click(cards.Last(), "cmdClose")
+                Check.That(cards.Last().IsDisposed AndAlso Not Said.Contains("Сохранить изменения?"), "resume " & iNPP & " closes without asking: " & Said)
+            Next
+        Finally
+            cards.ForEach(Sub(f) f.Dispose())
+            StopAnswering()
+            Central("UPDATE modresreg SET DATERG = '1990-09-01' WHERE NPP = 2")
+        End Try
+    End Sub
+
     ' Select all marks the seeker's archived professions (-1); restore takes every marked one, and
     ' the save brings it back among the seeker's professions.
     <Test> Public Sub SeekerArchiveSelectAllRestoresOnSave()

@@ -320,6 +320,8 @@ Public Class SearchTests
     End Sub
 
     <Test()> Public Sub TableFormListsTheEmployersAndOpensTheirCard()
+        ' Activities picked on the card (Директор, Программист) beside the seeds' Руководители and Специалисты.
+        Central("UPDATE uchet_info SET viddejt = IF(NPP = 3, '101', '201') WHERE NPP IN (3, 4)")
         Dim frm As frmSearch = OpenSearch("POU")
         Dim frmList As frmOrg_view = Nothing
         Try
@@ -330,6 +332,9 @@ Public Class SearchTests
             Check.That(frmList IsNot Nothing, "the list window is open")
             Check.That(m_lCount > 0, "employers are found")
             Check.Equal(m_lCount, frmList.dgvPOU.Rows.Count, "the list shows every employer found")
+            For Each row As DataGridViewRow In frmList.dgvPOU.Rows
+                Check.That(CStr(row.Cells("cmbviddejt").FormattedValue) <> CStr(row.Cells("cmbviddejt").Value), "the list names activity " & CStr(row.Cells("cmbviddejt").Value))
+            Next
             Dim sListed As String = CStr(frmList.dgvPOU.CurrentRow.Cells("cmbviddejt").FormattedValue)
             frmList.btnEdit.PerformClick()
             ' The card opens in the main window, which this test does not show.
@@ -343,6 +348,7 @@ Public Class SearchTests
             m_bTable = False
             If frmList IsNot Nothing Then frmList.Close()
             frm.Close()
+            Central("UPDATE uchet_info SET viddejt = IF(NPP = 3, '100', '200') WHERE NPP IN (3, 4)")
         End Try
     End Sub
 
