@@ -798,11 +798,15 @@ L1:     DeleteIndexes = False
     ''' <summary>
     ''' After a message box Mono leaves the keys with no control while the form still counts the grid
     ''' as its active one, so a click on the grid gives it no focus and Delete goes nowhere. The click
-    ''' gives the grid the focus.
+    ''' gives the grid the focus. Entering its new row, Mono's grid first sets the list's position to
+    ''' it, which the list holds on its last row: from a row above, the current cell moves there, so
+    ''' AddRowOnNewRow sees no new row and the grid starts one through AddNew. A click on a cell of the
+    ''' new row makes that move before the grid enters it.
     ''' </summary>
     Public Sub FocusOnMouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
         Dim dgv As DataGridView = CType(sender, DataGridView)
         If Not dgv.ContainsFocus Then dgv.Focus()
+        If dgv.HitTest(e.X, e.Y).Type = DataGridViewHitTestType.Cell AndAlso dgv.HitTest(e.X, e.Y).RowIndex = dgv.NewRowIndex Then CType(dgv.DataSource, BindingSource).Position = dgv.NewRowIndex
     End Sub
 
     ''' <summary>

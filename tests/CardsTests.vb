@@ -104,6 +104,23 @@ Public Class CardsTests
         GetType(DataGridView).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {New KeyEventArgs(key)})
     End Sub
 
+    ''' <summary>Presses the mouse on the grid inside the rectangle, as a click does.</summary>
+    Private Shared Sub ClickAt(ByVal grid As DataGridView, ByVal r As Rectangle)
+        GetType(DataGridView).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0)})
+    End Sub
+
+    ''' <summary>
+    ''' On a language grid, as the user does: a click on the new row's language cell, one on the header
+    ''' of the row that adds, Delete, then a click on the first row's language cell.
+    ''' </summary>
+    Private Shared Sub DeleteAnAddedLanguageRow(ByVal grid As DataGridView)
+        ClickAt(grid, grid.GetCellDisplayRectangle(0, grid.NewRowIndex, False))
+        ClickAt(grid, grid.GetRowDisplayRectangle(grid.NewRowIndex - 1, False))
+        PressKey(grid, Keys.Delete)
+        Application.DoEvents()
+        ClickAt(grid, grid.GetCellDisplayRectangle(0, 0, False))
+    End Sub
+
     ''' <summary>An employer card on one row, opened as the search window opens it.</summary>
     Friend Shared Function OpenEmployer(ByVal iNPP As Integer, ByVal sGroup As String) As frmCardPOU
         Dim ds As DalreTroService.WDS_TORTEDEX = obj_Shared.oService.uchet_infoFillFree("SELECT uchet_info.*, 0 AS FL_SEL FROM uchet_info WHERE NPP = " & iNPP)
@@ -470,7 +487,8 @@ Public Class CardsTests
     End Sub
 
     ' Two languages with their levels are added on the vacancy card as the user enters the grid's
-    ' new row, saved to the central table of vacancy languages, and one deleted and saved again.
+    ' new row, saved to the central table of vacancy languages, and one deleted and saved again. With
+    ' two saved languages and with one, a row added and deleted stays gone when another is clicked.
     <Test> Public Sub VacancyCardAddsAndDeletesLanguages()
         StartAnswering()
         Dim f As frmCardVacancies = OpenVacancy(3)
@@ -479,18 +497,23 @@ Public Class CardsTests
             f.SSTab1.SelectedTab = CType(grid.Parent, TabPage)
             grid.Focus()
             For Each pair As String() In {New String() {"Казахский", "Свободно"}, New String() {"Английский", "Со словарём"}}
-                Dim r As Rectangle = grid.GetCellDisplayRectangle(0, grid.NewRowIndex, False)
-                GetType(DataGridView).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0)})
+                ClickAt(grid, grid.GetCellDisplayRectangle(0, grid.NewRowIndex, False))
                 Choose(grid.Rows(grid.NewRowIndex - 1).Cells("cmbLANG"), pair(0))
                 Choose(grid.Rows(grid.NewRowIndex - 1).Cells("cmbVLJAZ"), pair(1))
             Next
             Click(f, "cmdSave")
             Check.Equal("00000$461 1, 00000$463 2", Central("SELECT GROUP_CONCAT(CONCAT(LANG, ' ', LEVEL) ORDER BY NPP SEPARATOR ', ') FROM inyaz WHERE CODVAC = 3"), "languages in the central database; messages: " & Said)
             Check.Equal("Казахский", grid.Rows(0).Cells("cmbLANG").FormattedValue, "the grid shows the language's name")
+            DeleteAnAddedLanguageRow(grid)
+            Click(f, "cmdSave")
+            Check.That(grid.Rows.Count = 3 AndAlso Said.EndsWith("Изменений не было"), "two languages and the new row left: " & grid.Rows.Count & "; messages: " & Said)
             grid.Rows(0).Selected = True
             PressKey(grid, Keys.Delete)
             Click(f, "cmdSave")
             Check.Equal("00000$463 2", Central("SELECT GROUP_CONCAT(CONCAT(LANG, ' ', LEVEL)) FROM inyaz WHERE CODVAC = 3"), "one language left; messages: " & Said)
+            DeleteAnAddedLanguageRow(grid)
+            Click(f, "cmdSave")
+            Check.That(grid.Rows.Count = 2 AndAlso Said.EndsWith("Изменений не было"), "one language and the new row left: " & grid.Rows.Count & "; messages: " & Said)
         Finally
             f.Close()
             StopAnswering()
@@ -498,28 +521,28 @@ Public Class CardsTests
         End Try
     End Sub
 
-    ' On the seeker card a language row added after another and left empty is deleted, its row
-    ' header clicked, the grid taking the keys a click after a message box gives it; the card then
-    ' saves the other.
+    ' On the seeker card with two saved languages, then with one, a language row added and left
+    ' empty is deleted, its row header clicked, the grid taking the keys a click after a message box
+    ' gives it; it stays gone when another row is clicked, and the card has nothing to save.
     <Test> Public Sub SeekerCardDeletesAnEmptyLanguageRow()
+        Central("INSERT INTO inyazres (CODRES, LANG, LEVEL, DATEIZ, DATEBEG, uid) VALUES (2, '00000$463', '1', '2010-03-05', '2010-03-05', 1), (2, '00000$461', '2', '2010-03-05', '2010-03-05', 1)")
         StartAnswering()
         Dim f As frmKPU = OpenSeeker(2)
         Dim grid As DataGridView = Find(Of DataGridView)(f, "gdJAZ")
-        Dim clickAt As Action(Of Rectangle) = Sub(r) GetType(DataGridView).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0)})
         Try
             f.TabControl1.SelectedTab = CType(grid.Parent, TabPage)
             Click(f, "cmdSave")
-            clickAt(grid.GetCellDisplayRectangle(0, grid.NewRowIndex, False))
-            Choose(grid.Rows(0).Cells("cmbLANG"), "Русский")
-            Choose(grid.Rows(0).Cells("cmbVLJAZ"), "Свободно")
-            clickAt(grid.GetCellDisplayRectangle(0, grid.NewRowIndex, False))
-            clickAt(grid.GetRowDisplayRectangle(1, False))
+            DeleteAnAddedLanguageRow(grid)
             Check.That(grid.ContainsFocus, "the grid clicked takes the keys; messages: " & Said)
-            PressKey(grid, Keys.Delete)
-            Application.DoEvents()
-            Check.That(f.DS_KPU.inyazres.Rows.Count = 1 AndAlso grid.Rows.Count = 2, "one language row and the new row left: " & f.DS_KPU.inyazres.Rows.Count & ", " & grid.Rows.Count)
             Click(f, "cmdSave")
-            Check.Equal("00000$462 1", Central("SELECT GROUP_CONCAT(CONCAT(LANG, ' ', LEVEL)) FROM inyazres WHERE CODRES = 2"), "the language in the central database; messages: " & Said)
+            Check.That(grid.Rows.Count = 3 AndAlso Said.EndsWith("Изменений не было"), "two language rows and the new row left: " & grid.Rows.Count & "; messages: " & Said)
+            grid.Rows(0).Selected = True
+            PressKey(grid, Keys.Delete)
+            Click(f, "cmdSave")
+            DeleteAnAddedLanguageRow(grid)
+            Click(f, "cmdSave")
+            Check.That(grid.Rows.Count = 2 AndAlso Said.EndsWith("Изменений не было"), "one language row and the new row left: " & grid.Rows.Count & "; messages: " & Said)
+            Check.Equal("00000$461 2", Central("SELECT GROUP_CONCAT(CONCAT(LANG, ' ', LEVEL)) FROM inyazres WHERE CODRES = 2"), "the language in the central database; messages: " & Said)
         Finally
             f.Dispose()
             StopAnswering()
