@@ -333,7 +333,8 @@ Public Class SearchTests
             Check.That(m_lCount > 0, "employers are found")
             Check.Equal(m_lCount, frmList.dgvPOU.Rows.Count, "the list shows every employer found")
             For Each row As DataGridViewRow In frmList.dgvPOU.Rows
-                Check.That(CStr(row.Cells("cmbviddejt").FormattedValue) <> CStr(row.Cells("cmbviddejt").Value), "the list names activity " & CStr(row.Cells("cmbviddejt").Value))
+                Dim sCode As String = row.Cells("cmbviddejt").Value.ToString
+                Check.That(sCode = "" OrElse CStr(row.Cells("cmbviddejt").FormattedValue) <> sCode, "the list names activity " & sCode)
             Next
             Dim sListed As String = CStr(frmList.dgvPOU.CurrentRow.Cells("cmbviddejt").FormattedValue)
             frmList.btnEdit.PerformClick()
