@@ -806,7 +806,8 @@ L1:     DeleteIndexes = False
     Public Sub FocusOnMouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
         Dim dgv As DataGridView = CType(sender, DataGridView)
         If Not dgv.ContainsFocus Then dgv.Focus()
-        If dgv.HitTest(e.X, e.Y).Type = DataGridViewHitTestType.Cell AndAlso dgv.HitTest(e.X, e.Y).RowIndex = dgv.NewRowIndex Then CType(dgv.DataSource, BindingSource).Position = dgv.NewRowIndex
+        Dim hit As DataGridView.HitTestInfo = dgv.HitTest(e.X, e.Y)
+        If hit.Type = DataGridViewHitTestType.Cell AndAlso hit.RowIndex = dgv.NewRowIndex Then CType(dgv.DataSource, BindingSource).Position = dgv.NewRowIndex
     End Sub
 
     ''' <summary>
