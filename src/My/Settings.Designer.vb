@@ -117,7 +117,7 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("server=db.example;"& _ 
             "User Id"& _ 
             "=root;Persist Security Info=True;database=kadinternet;Character Set=utf8"& _ 
-            "Set=utf8;password=YOUR_PASSWORD")>  _
+            ";password=YOUR_PASSWORD")>  _
         Public ReadOnly Property kadinternetConnectionString() As String
             Get
                 Return CType(Me("kadinternetConnectionString"),String)
