@@ -98,16 +98,18 @@ Module TestService
 
         ta.EnlistKADRVACInTransaction(oTransaction)
         taJaz.EnlistinyazInTransaction(oTransaction)
+        Dim bCommitted As Boolean = False
 
 
         Try
             kadrvacDoUpdate(dsVAK, ta, taJaz, oClonedConnection, oTransaction)
             dsVAK.AcceptChanges()
             oTransaction.Commit()
+            bCommitted = True
             If dsVAK.kadrvac.Rows.Count > 0 Then MySqlHelper.FillDataset(oClonedConnection, CommandType.StoredProcedure, "crud_kadrvac_sel_by_idvacansy", dsVAK, New String() {"kadrvac"}, New MySql.Data.MySqlClient.MySqlParameter("p_idvacansy", dsVAK.kadrvac(0).idvacansy))
             Return dsVAK
         Catch ex As Exception
-            oTransaction.Rollback()
+            If Not bCommitted Then oTransaction.Rollback()
             Throw ex
         Finally
             oTransaction.Dispose()
@@ -405,6 +407,7 @@ Module TestService
         Dim oTransaction As MySql.Data.MySqlClient.MySqlTransaction = Nothing
 
         Dim uchet_infoDT As DalreTroService.WDS_TORTEDEX.uchet_infoDataTable = dsPOU.uchet_info
+        Dim bCommitted As Boolean = False
 
         Dim r As DalreTroService.WDS_TORTEDEX.uchet_infoRow
         Dim c As DataColumn
@@ -496,6 +499,7 @@ Module TestService
                     End If
                     MySqlHelper.ExecuteNonQuery(oTransaction, CommandType.Text, sSQL, oParams.ToArray())
                     oTransaction.Commit()
+                    bCommitted = True
                     If dsPOU.uchet_info.Rows.Count > 0 Then MySqlHelper.FillDataset(oClonedConnection, CommandType.StoredProcedure, "crud_uchet_info_sel_by_NPP", dsPOU, New String() {"uchet_info"}, New MySql.Data.MySqlClient.MySqlParameter("pkNPP", dsPOU.uchet_info(0).NPP))
                 Case Else
                     sErrorMessage = "Неожиданная ошибка. DataRowState.Added = " & uchet_infoDT.Rows(0).RowState
@@ -508,10 +512,10 @@ Module TestService
             Throw New SecondLevelException("Запись была измененена другим пользователем.", ex)
         Catch ex As Exception
             sErrorMessage = ex.Message
-            oTransaction.Rollback()
+            If Not oTransaction Is Nothing AndAlso Not bCommitted Then oTransaction.Rollback()
             Throw ex
         Finally
-            oTransaction.Dispose()
+            If Not oTransaction Is Nothing Then oTransaction.Dispose()
             oClonedConnection.Close()
             oClonedConnection.Dispose()
         End Try
@@ -526,6 +530,7 @@ Module TestService
         Dim oTransaction As MySql.Data.MySqlClient.MySqlTransaction = Nothing
 
         Dim modresregDT As DalreTroService.WDS_TORTEDEX.modresregDataTable = dsKPU.modresreg
+        Dim bCommitted As Boolean = False
 
         Dim r As DalreTroService.WDS_TORTEDEX.modresregRow
         Dim c As DataColumn
@@ -591,6 +596,7 @@ Module TestService
                     ta.EnlistmodresregInTransaction(oTransaction)
                     ta.MyUpdate(modresregDT)
                     oTransaction.Commit()
+                    bCommitted = True
                     MySqlHelper.FillDataset(oClonedConnection, CommandType.StoredProcedure, "crud_modresreg_sel_by_NPP", dsKPU, New String() {"modresreg"}, New MySql.Data.MySqlClient.MySqlParameter("pNPP", dsKPU.modresreg(0).NPP))
                 Case DataRowState.Modified
                     Dim sSQL As String = "UPDATE modresreg SET "
@@ -749,6 +755,7 @@ Module TestService
                     MySqlHelper.ExecuteNonQuery(oTransaction, CommandType.Text, sSQL, oParams.ToArray())
 
                     oTransaction.Commit()
+                    bCommitted = True
                     If dsKPU.modresreg.Rows.Count > 0 Then MySqlHelper.FillDataset(oClonedConnection, CommandType.StoredProcedure, "crud_modresreg_sel_by_NPP", dsKPU, New String() {"modresreg"}, New MySql.Data.MySqlClient.MySqlParameter("pNPP", dsKPU.modresreg(0).NPP))
                 Case Else
                     sErrorMessage = "Неожиданная ошибка. DataRowState.Added = " & modresregDT.Rows(0).RowState
@@ -761,10 +768,10 @@ Module TestService
             Throw New SecondLevelException("Запись была измененена другим пользователем.", ex)
         Catch ex As Exception
             sErrorMessage = ex.Message
-            oTransaction.Rollback()
+            If Not oTransaction Is Nothing AndAlso Not bCommitted Then oTransaction.Rollback()
             Throw ex
         Finally
-            oTransaction.Dispose()
+            If Not oTransaction Is Nothing Then oTransaction.Dispose()
             oClonedConnection.Close()
             oClonedConnection.Dispose()
         End Try
@@ -800,16 +807,18 @@ Module TestService
         taJAZ.EnlistinyazresInTransaction(oTransaction)
         taRESUME.EnlisttabresumeInTransaction(oTransaction)
         taARCHIV_RES.Enlistarchiv_resInTransaction(oTransaction)
+        Dim bCommitted As Boolean = False
 
 
         Try
             modresregDoUpdate(dsKPU, ta, taJAZ, taRESUME, taARCHIV_RES, oClonedConnection, oTransaction)
             dsKPU.AcceptChanges()
             oTransaction.Commit()
+            bCommitted = True
             If dsKPU.modresreg.Rows.Count > 0 Then MySqlHelper.FillDataset(oClonedConnection, CommandType.StoredProcedure, "crud_modresreg_sel_by_NPP", dsKPU, New String() {"modresreg"}, New MySql.Data.MySqlClient.MySqlParameter("pNPP", dsKPU.modresreg(0).NPP))
             Return dsKPU
         Catch ex As Exception
-            oTransaction.Rollback()
+            If Not bCommitted Then oTransaction.Rollback()
             Throw ex
         Finally
             oTransaction.Dispose()
@@ -889,18 +898,20 @@ Module TestService
         ta.EnlistUCHET_INFOInTransaction(oTransaction)
         taKADRVAC.EnlistKADRVACInTransaction(oTransaction)
         taARCHIV_VAC.EnlistARCHIV_VACInTransaction(oTransaction)
+        Dim bCommitted As Boolean = False
 
         Try
             uchet_infoDoUpdate(dsPOU, ta, taKADRVAC, taARCHIV_VAC, oClonedConnection, oTransaction)
             dsPOU.AcceptChanges()
             oTransaction.Commit()
+            bCommitted = True
             If dsPOU.uchet_info.Rows.Count > 0 Then
                 dsPOU.EnforceConstraints = False ' MUST  to REFRESH everything
                 MySqlHelper.FillDataset(oClonedConnection, CommandType.StoredProcedure, "crud_uchet_info_sel_by_NPP", dsPOU, New String() {"uchet_info"}, New MySql.Data.MySqlClient.MySqlParameter("pkNPP", dsPOU.uchet_info(0).NPP))
             End If
             Return dsPOU
         Catch ex As Exception
-            oTransaction.Rollback()
+            If Not bCommitted Then oTransaction.Rollback()
             Throw ex
         Finally
             oTransaction.Dispose()
@@ -1029,7 +1040,7 @@ Module TestService
             ta.Connection = oClonedConnection
             oTransaction = oClonedConnection.BeginTransaction
 
-            For Each r As WDS_TORTEDEX_TEST.kartpouRow In table.Rows
+            For Each r As DalreTroService.WDS_TORTEDEX.uchet_infoRow In table.Rows
                 If Not (r.RowState = DataRowState.Deleted) Then
                     For Each c As DataColumn In table.Columns
                         If c.DataType Is GetType(String) AndAlso r.Item(c.ColumnName).ToString.Trim = vbNullString And Not IsDBNull(r.Item(c.ColumnName)) Then r.Item(c.ColumnName) = DBNull.Value
@@ -1044,10 +1055,10 @@ Module TestService
             oTransaction.Rollback()
             Throw New SecondLevelException("Запись была измененена другим пользователем.", ex)
         Catch ex As Exception
-            oTransaction.Rollback()
+            If Not oTransaction Is Nothing Then oTransaction.Rollback()
             Throw ex
         Finally
-            oTransaction.Dispose()
+            If Not oTransaction Is Nothing Then oTransaction.Dispose()
             oClonedConnection.Close()
             oClonedConnection.Dispose()
         End Try
@@ -1079,17 +1090,19 @@ Module TestService
 
             Dim myDT As DalreTroService.WDS_TORTEDEX.kartorgDataTable = table.GetChanges(Not DataRowState.Unchanged)
             If Not myDT Is Nothing Then
-                For Each r As DalreTroService.WDS_TORTEDEX.kartorgRow In myDT
+                Dim aRows(myDT.Rows.Count - 1) As DalreTroService.WDS_TORTEDEX.kartorgRow
+                myDT.Rows.CopyTo(aRows, 0)
+                For Each r As DalreTroService.WDS_TORTEDEX.kartorgRow In aRows
                     ta.Update(r)
                 Next
             End If
             oTransaction.Commit()
             Return table
         Catch ex As Exception
-            oTransaction.Rollback()
+            If Not oTransaction Is Nothing Then oTransaction.Rollback()
             Throw ex
         Finally
-            oTransaction.Dispose()
+            If Not oTransaction Is Nothing Then oTransaction.Dispose()
             oClonedConnection.Close()
             oClonedConnection.Dispose()
         End Try
@@ -1214,11 +1227,13 @@ Module TestService
         End If
         ta.EnlistUCHET_INFOInTransaction(oTransaction)
         taKOLVAKRES.EnlistKOLVAKRESInTransaction(oTransaction)
+        Dim bCommitted As Boolean = False
 
         Try
             UchetVakResDoUpdate(oDS, ta, taKOLVAKRES, oClonedConnection, oTransaction)
             oDS.AcceptChanges()
             oTransaction.Commit()
+            bCommitted = True
             If oDS.uchet_info.Rows.Count > 0 Then
                 Dim kodELNOLIN As Integer = 0
                 kodELNOLIN = oDS.uchet_info(0).NPP
@@ -1232,7 +1247,7 @@ Module TestService
             End If
             Return True
         Catch ex As Exception
-            oTransaction.Rollback()
+            If Not bCommitted Then oTransaction.Rollback()
             Throw ex
         Finally
             oTransaction.Dispose()
@@ -1271,16 +1286,19 @@ Module TestService
         myHttpWebRequest.MaximumResponseHeadersLength = 4
         myHttpWebRequest.Method = "GET"
         myHttpWebResponse = myHttpWebRequest.GetResponse
+        Try
 
-        myWebStream = myHttpWebResponse.GetResponseStream()
-
-
-        myStream = New System.IO.StreamReader(myWebStream, System.Text.Encoding.UTF8)
+            myWebStream = myHttpWebResponse.GetResponseStream()
 
 
-        CheckDrupalPassword = CInt(StripTags(myStream.ReadToEnd()))
-        myStream.Close()
-        myHttpWebResponse.Close()
+            myStream = New System.IO.StreamReader(myWebStream, System.Text.Encoding.UTF8)
+
+
+            CheckDrupalPassword = CInt(StripTags(myStream.ReadToEnd()))
+        Finally
+            If Not myStream Is Nothing Then myStream.Close()
+            myHttpWebResponse.Close()
+        End Try
     End Function
     Function StripTags(ByVal html As String) As String
         ' Удаляем все теги
@@ -1410,7 +1428,7 @@ Module TestService
                                 myRow.NPP = UchetInfo_Row.NPP
                             Next
                         End If
-                    Else
+                    ElseIf Not KADRVAC_Added Is Nothing Then
                         Dim aData() As DalreTroService.WDS_TORTEDEX.kadrvacRow = KADRVAC_Added.Copy.Select("(NPP = " & UchetInfo_Row.NPP & ")")
                         If aData.Length > 0 Then
                             For Each myRow As DalreTroService.WDS_TORTEDEX.kadrvacRow In aData
@@ -1451,7 +1469,7 @@ Module TestService
                                 myRow.CODREG = modresreg_Row.NPP
                             Next
                         End If
-                    Else
+                    ElseIf Not RESUME_Added Is Nothing Then
                         Dim aData() As DalreTroService.WDS_TORTEDEX.tabresumeRow = RESUME_Added.Copy.Select("(CODREG = " & modresreg_Row.NPP & ")")
                         If aData.Length > 0 Then
                             For Each myRow As DalreTroService.WDS_TORTEDEX.tabresumeRow In aData
@@ -1609,10 +1627,10 @@ Module TestService
             Throw New SecondLevelException("Запись была измененена другим пользователем.", ex)
         Catch ex As Exception
             sErrorMessage = ex.Message
-            oTransaction.Rollback()
+            If Not oTransaction Is Nothing Then oTransaction.Rollback()
             Throw ex
         Finally
-            oTransaction.Dispose()
+            If Not oTransaction Is Nothing Then oTransaction.Dispose()
             oClonedConnection.Close()
             oClonedConnection.Dispose()
         End Try
@@ -1639,11 +1657,13 @@ Module TestService
         End If
         ta.EnlisttabresumeInTransaction(oTransaction)
         taMODRESREG.EnlistmodresregInTransaction(oTransaction)
+        Dim bCommitted As Boolean = False
 
         Try
             TabResumeDoUpdate(dsRESUME, ta, taMODRESREG, oClonedConnection, oTransaction)
             dsRESUME.AcceptChanges()
             oTransaction.Commit()
+            bCommitted = True
             If dsRESUME.tabresume.Rows.Count > 0 Then
                 Dim kod As Integer
                 kod = dsRESUME.tabresume(0).NPP
@@ -1652,7 +1672,7 @@ Module TestService
             End If
             Return dsRESUME
         Catch ex As Exception
-            oTransaction.Rollback()
+            If Not bCommitted Then oTransaction.Rollback()
             Throw ex
         Finally
             oTransaction.Dispose()
