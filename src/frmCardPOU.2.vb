@@ -339,7 +339,7 @@ Partial Friend Class frmCardPOU
         End If
 
         'проверка даты создания карточки
-        If KARTPOU_Row.datebeg > DateTime.Now Then
+        If Not KARTPOU_Row.IsdatebegNull AndAlso KARTPOU_Row.datebeg > DateTime.Now Then
             MsgBox("Дата создания записи не может быть больше текущей даты")
             Me.TabControl1.SelectedTab = Me.TabControl1.TabPages(txtDATEBEG.Parent.Parent.Name)
             Me.txtDATEBEG.Focus()
@@ -348,7 +348,7 @@ Partial Friend Class frmCardPOU
 
         '20140912
         If KARTPOU_Row.RowState = DataRowState.Added Then
-            KARTPOU_Row.dateiz = KARTPOU_Row.datebeg
+            If Not KARTPOU_Row.IsdatebegNull Then KARTPOU_Row.dateiz = KARTPOU_Row.datebeg
         ElseIf DS_POU1.GetChanges IsNot Nothing Then
             KARTPOU_Row.dateiz = System.DateTime.Now
             If KARTPOU_Row.IsuidNull Then KARTPOU_Row.uid = DefaultSettings_UID
@@ -443,9 +443,9 @@ Partial Friend Class frmCardPOU
         End If
 
         DS = New DalreTroService.WDS_TORTEDEX
-        ' The outgoing dataset always carries the current row. POU3 sends only this header row,
+        ' The outgoing dataset carries the current row, if any. POU3 sends only this header row,
         ' while the other groups also add every pending change from DS_POU1.
-        DS.Merge(DS_POU1.uchet_info.Select("NPP = " & KARTPOU_Row.NPP.ToString))
+        If Not KARTPOU_Row Is Nothing Then DS.Merge(DS_POU1.uchet_info.Select("NPP = " & KARTPOU_Row.NPP.ToString))
 
         Select Case m_sGroupName
             Case "POU3"
@@ -464,6 +464,7 @@ Partial Friend Class frmCardPOU
                 End If
             Case Else
                 MsgBox("Неожиданная ошибка. m_sGroupName = " + m_sGroupName)
+                Exit Function
         End Select
 
         ' Nothing means the service call failed. Local changes are kept, and the function returns
