@@ -86,6 +86,8 @@ Partial Friend Class frmCardPOU
 
                         MsgBox("Удалено")
                     Catch ex
+                        DS_POU1.uchet_info.RejectChanges()
+                        KARTPOUBindingSource.Position = BsPos
                         MsgBox(ex.Message)
                     End Try
 
@@ -125,6 +127,8 @@ Partial Friend Class frmCardPOU
 
                         MsgBox("Удалено")
                     Catch ex
+                        DS_POU1.uchet_info.RejectChanges()
+                        KARTPOUBindingSource.Position = BsPos
                         MsgBox(ex.Message)
                     End Try
                 End If
@@ -260,6 +264,8 @@ Partial Friend Class frmCardPOU
             Case "POU", "POU1", "POU3_3" 'точка приема заявок, агентство занятости, Учреждение СМИ
                 If g_WEB_SERVICE = WEB_SERVICE.Yes Then
                     kadrvacDT = oService.kadrvacFillbyNPP(KARTPOU_Row.NPP)
+                Else
+                    kadrvacDT = TestService.kadrvacFillFree(strSQL & " WHERE kadrvac.NPP = " & KARTPOU_Row.NPP).kadrvac
                 End If
 
             Case "POU2" 'Предприятие
@@ -420,7 +426,7 @@ Partial Friend Class frmCardPOU
                 e.Cancel = True
                 ErrorProvider1.SetError(txtVsego, "Поле должно быть числовым")
             Else
-                If Val(txtVsego.Text) <= 0 OrElse Val(txtVsego.Text) <> CInt(txtVsego.Text) Then
+                If CDbl(txtVsego.Text) <= 0 OrElse CDbl(txtVsego.Text) > Integer.MaxValue OrElse CDbl(txtVsego.Text) <> CInt(txtVsego.Text) Then
                     e.Cancel = True
                     ErrorProvider1.SetError(txtVsego, "Поле должно быть целым и больше 0")
                 End If
@@ -496,7 +502,7 @@ Partial Friend Class frmCardPOU
 " uchet_info.LINE_VER , uchet_info.url , uchet_info.avatar , 0 AS FL_SEL ," &
 " uchet_info.istochnpp , uchet_info.istochpol , uchet_info.istochkr " &
 " FROM  uchet_info   WHERE uchet_info.pou_type = '" & 3 & "' AND uchet_info.uid = '" & KARTPOU_Row.uid &
-"' AND uchet_info.region = '" & SqlText(KARTPOU_Row._region) & "' AND uchet_info.istochpol = '" & SqlText(KARTPOU_Row.istochpol) & "'"
+"' AND uchet_info.region = '" & SqlText(If(KARTPOU_Row.Is_regionNull, vbNullString, KARTPOU_Row._region)) & "' AND uchet_info.istochpol = '" & SqlText(If(KARTPOU_Row.IsistochpolNull, vbNullString, KARTPOU_Row.istochpol)) & "'"
         Dim uchet_infoDT As WDS_TORTEDEX = Nothing
         If g_WEB_SERVICE = WEB_SERVICE.Yes Then uchet_infoDT = oService.uchet_infoFillFree(strSQL)
         Dim frmOrg_view As frmOrg_view = New frmOrg_view(uchet_infoDT.uchet_info, "POU3_3")
