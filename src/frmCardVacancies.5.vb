@@ -43,7 +43,10 @@ Partial Friend Class frmCardVacancies
                 ' Deleted row from the table.
                 DS_VAK1.kadrvac.AcceptChanges()
             Catch Ex As Exception
+                DS_VAK1.kadrvac.RejectChanges()
                 MsgBox(Ex.Message)
+                KARTVAKBindingSource.Position = intpos
+                Exit Sub
             End Try
             KARTVAKPositionChanged()
             ' With no current row left, the card closes.
@@ -96,6 +99,7 @@ Partial Friend Class frmCardVacancies
             ' This builds the same text as prof_name so the box matches the row without a rebind.
             txtProf.Text = Utils.deDejat(Mid$(frm_input.ProfCod, 1, Len(frm_input.ProfCod) - 2) & "00") & " ->" & frm_input.ProfDeCod
         End If
+        frm_input.Dispose()
     End Sub
 #End Region
 
@@ -461,6 +465,7 @@ Partial Friend Class frmCardVacancies
             End If
 
         End If
+        f.Dispose()
     End Sub
 
 #End Region
