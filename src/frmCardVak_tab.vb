@@ -46,6 +46,9 @@ Public Class frmCardVak_tab
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         Me.Validate()
+        If DS_VAK1.kadrvac.Select("FL_SEL <> 0").Length = 0 Then
+            KARTVAKBindingSource.RemoveFilter()
+        End If
 
         If KARTVAK_Row Is Nothing Then
             MsgBox("Отсутствует запись")
