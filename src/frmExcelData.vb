@@ -90,7 +90,7 @@ Public Class frmExcelData
     Private Sub InputExcelData(ByVal sDataPath As String)
         Dim dtCLCZ As System.Data.DataTable
         Dim xlApp As Microsoft.Office.Interop.Excel.Application = Nothing
-        Dim xlBook As Workbook
+        Dim xlBook As Workbook = Nothing
         Dim xlSheet As Worksheet
         Dim oPodrazdAndManagersView As DalreTroService.WDS_TORTEDEX.modresregDataTable
         Dim oKARTORGView As DalreTroService.WDS_TORTEDEX.uchet_infoDataTable
@@ -193,7 +193,7 @@ ExitSub:
             Exit Sub
 
         Catch ex As Exception
-            xlApp.Workbooks(Utils.GetFileName(sDataPath)).Close(False)
+            If xlBook IsNot Nothing Then xlBook.Close(False)
 
             MsgBox(ex.Message)
             Exit Sub
@@ -423,15 +423,14 @@ ExitSub:
                 oModifyTortedexDS.Merge(oTabResumeView.GetChanges())
             End If
             sError = Nothing
-            Dim bResult As Boolean = True
-            obj_Shared.oService.UpdateUchetModRes(oModifyTortedexDS, bResult, sError)
+            Dim bResult As Boolean = obj_Shared.oService.UpdateUchetModRes(oModifyTortedexDS, True, sError) IsNot Nothing
 
 
             ProgressBar1.PerformStep()
 
             oModifyTortedexDS.Clear()
 
-            If Not oModifyTortedexDS Is Nothing Then
+            If bResult Then
                 Utils.MsgBoxRK("Импорт успешно завершён.", "Импорттау табысты аяқталды", MsgBoxStyle.OkOnly, Nothing, Nothing)
             Else
                 MsgBox(sError)
@@ -974,7 +973,7 @@ ExitSub:
     Private Function CRCExcelData(ByVal sDataPath As String) As String
         Dim iFNum As Integer
         Dim xlApp As Microsoft.Office.Interop.Excel.Application = Nothing
-        Dim xlBook As Workbook
+        Dim xlBook As Workbook = Nothing
         Dim xlSheet As Worksheet
         Dim sTmpFile As String
         CRCExcelData = Nothing
@@ -1029,7 +1028,7 @@ ExitSub:
         Finally
             Me.Cursor = Cursors.Default
             xlSheet = Nothing
-            xlApp.Workbooks(Utils.GetFileName(sDataPath)).Close(False)
+            If xlBook IsNot Nothing Then xlBook.Close(False)
             xlApp = Nothing
         End Try
 
