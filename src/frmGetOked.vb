@@ -87,6 +87,9 @@ Partial Friend Class frmGetOked
         Dim nd As TreeNode
         b = False
         nd = RootNode.FirstNode()
+        If nd Is Nothing Then
+            Exit Sub
+        End If
         Do
             ' A node matches when its tag is a prefix of the wanted code. The search then descends
             ' into that node until the tag equals the code.
