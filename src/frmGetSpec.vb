@@ -244,9 +244,9 @@ Friend Class frmGetSpec
             Node.EnsureVisible()
             Node.TreeView.SelectedNode = Node
 
-            ' Descends until it reaches a node whose Tag equals Spec and that has no children. If
+            ' Descends until it reaches a node that has no children. If
             ' no sibling matches, the last matched node stays selected.
-            If Node.Tag.ToString <> Spec Or Node.Nodes.Count > 0 Then
+            If Node.Nodes.Count > 0 Then
 
                 SearchSpec(Spec, Node)
 
@@ -432,12 +432,12 @@ Friend Class frmGetSpec
             If Len(CL_SPEC_Row.CODSPEC) > 7 And InStr(1, "В-D-М", Mid(CL_SPEC_Row.CODSPEC, 2, 1)) = 0 Then
 
                 SearchSpec(Microsoft.VisualBasic.Left(CL_SPEC_Row.CODSPEC, 7), treSpec0.Nodes(0))
-                If Not SetProperties() Then Exit Sub
+                If treSpec0.SelectedNode Is Nothing OrElse Not SetProperties() Then Exit Sub
                 ' Must come after SetProperties, which resets SpecialDeCod to Nothing.
                 SpecialDeCod = CL_SPEC_Row.CODSPEC & " " & CL_SPEC_Row.NAMESPEC_R
             Else
                 SearchSpec(CL_SPEC_Row.CODSPEC, treSpec0.Nodes(0))
-                If Not SetProperties() Then Exit Sub
+                If treSpec0.SelectedNode Is Nothing OrElse Not SetProperties() Then Exit Sub
             End If
 
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
