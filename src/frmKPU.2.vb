@@ -63,7 +63,6 @@ Partial Class frmKPU
         ' it is empty.
         If KARTKPU_Row.RowState <> DataRowState.Added AndAlso KARTKPU_Row.IsDATEBEGNull Then
             MsgBox("Не заполнено поле Дата создания записи.", MsgBoxStyle.Exclamation, "Обязательные поля")
-            TabControl1.SelectedTab = TabControl1.TabPages(txtDATEBEG.Parent.Parent.Name)
             txtDATEBEG.Focus()
             Exit Function
         End If
@@ -170,13 +169,12 @@ Partial Class frmKPU
         ' A new card takes its change date from the creation date. An existing card with pending
         ' changes is stamped with the current time, and gets the default uid if it has none. This
         ' runs before the changes are collected for sending.
-        If KARTKPU_Row.DATEBEG > Now Then
+        If Not KARTKPU_Row.IsDATEBEGNull AndAlso KARTKPU_Row.DATEBEG > Now Then
             MsgBox("Дата создания записи не может быть больше текущей даты")
-            TabControl1.SelectedTab = TabControl1.TabPages(txtDATEBEG.Parent.Name)
             txtDATEBEG.Focus()
             Exit Function
         ElseIf KARTKPU_Row.RowState = DataRowState.Added Then
-            KARTKPU_Row.DATEIZ = KARTKPU_Row.DATEBEG
+            If Not KARTKPU_Row.IsDATEBEGNull Then KARTKPU_Row.DATEIZ = KARTKPU_Row.DATEBEG
         ElseIf Not DS_KPU.GetChanges Is Nothing Then
             KARTKPU_Row.DATEIZ = Now
             If KARTKPU_Row.IsuidNull Then
@@ -372,6 +370,7 @@ Partial Class frmKPU
 
             Case Else
                 MsgBox("Неожиданная ошибка. m_sGroupName = " & m_sGroupName)
+                Exit Function
         End Select
 
 
