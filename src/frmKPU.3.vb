@@ -183,6 +183,8 @@ Partial Class frmKPU
                         Me.DS_KPU.modresreg.AcceptChanges()
                         MsgBox("Запись успешно удалена")
                     Catch ex As Exception
+                        Me.DS_KPU.modresreg.RejectChanges()
+                        Me.KARTKPUBindingSource.Position = iPos
                         MsgBox(ex.Message)
                     End Try
                 End If
@@ -210,6 +212,8 @@ Partial Class frmKPU
                         Me.DS_KPU.modresreg.AcceptChanges()
                         MsgBox("Запись успешно удалена")
                     Catch ex As Exception
+                        Me.DS_KPU.modresreg.RejectChanges()
+                        Me.KARTKPUBindingSource.Position = iPos
                         MsgBox(ex.Message)
                     End Try
                 End If
@@ -485,6 +489,7 @@ Partial Class frmKPU
                     Utils.SetBindToRow(KARTKPUBindingSource, "NPP = " & iNPP.ToString)
             End If
         End If
+        frmGetSpec.Dispose()
     End Sub
 
     ''' <summary>
