@@ -284,7 +284,7 @@ Partial Friend Class frmKPU
             Case "TabPage6" 'Архив
                 ' An empty archive table is taken to mean not yet loaded, so a record with no
                 ' archived resumes is queried again on every switch to this tab.
-                If Me.DS_KPU.archiv_res.Rows.Count = 0 Then
+                If Me.DS_KPU.archiv_res.Rows.Count = 0 AndAlso Me.KARTKPU_Row IsNot Nothing Then
                     Me.DS_KPU.archiv_res.Merge(oService.archiv_resFillbyCODREG(Me.KARTKPU_Row.NPP))
                 End If
 
