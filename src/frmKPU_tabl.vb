@@ -79,7 +79,7 @@ Friend Class frmKPU_tabl
             Me.DS_KPU.modresreg.Rows.Clear()
             Me.DS_KPU.modresreg.Merge(SearchTable)
         Else
-            Dim SearchTable As modresregDataTable = Nothing
+            Dim SearchTable As modresregDataTable = New modresregDataTable
             Me.DS_KPU.modresreg.Merge(SearchTable)
         End If
     End Sub
@@ -120,6 +120,9 @@ Friend Class frmKPU_tabl
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         ' Validate pushes the pending cell edit into the row before changes are checked.
         Me.Validate()
+        If Me.DS_KPU.modresreg.Select("FL_SEL <> 0").Length = 0 Then
+            KARTKPUBindingSource.RemoveFilter()
+        End If
 
         If KARTKPU_Row Is Nothing Then
             MsgBox("Записей нет")
@@ -172,7 +175,9 @@ Friend Class frmKPU_tabl
             Case "SOISK", "SOISK1", "SOISK2", "SOISK3"
 
             Case "SOISK2_5", "SOISK3_6"
-                fCardKPU.lblNameInfo.Text = KARTKPU_Row.namepol
+                If KARTKPU_Row IsNot Nothing Then
+                    fCardKPU.lblNameInfo.Text = KARTKPU_Row.namepol
+                End If
 
             Case Else
                 ' The card still opens after this message.
