@@ -67,6 +67,7 @@ Public Class frmMain
         connectionCB = New OleDbConnection
         connectionCB.ConnectionString = obj_Shared.ConnectionString
         connectionCB.Open()
+        Try
 
         ' With all four restrictions set to Nothing, the schema rowset lists every table, view and
         ' system table in the database.
@@ -84,8 +85,10 @@ Public Class frmMain
         Next
 
         bRes = DoReindex(connectionCB)
-        connectionCB.Close()
-        connectionCB.Dispose()
+        Finally
+            connectionCB.Close()
+            connectionCB.Dispose()
+        End Try
         ' The success message appears only when DoReindex returns True. Otherwise nothing is shown
         ' here.
         If bRes = True Then MsgBox("Переиндексация завершена успешно.")
@@ -195,8 +198,9 @@ Public Class frmMain
 
     Private Sub СправочникиToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles СправочникиToolStripMenuItem1.Click
         Dim CheckListF As New frmCL_TOTAL
-        CheckListF.ShowDialog()
+        CheckListF.StartPosition = FormStartPosition.Manual
         CheckListF.SetBounds(0, 0, Me.ClientRectangle.Width - 44, Me.ClientRectangle.Height - Me.sbStatusBar.Height - Me.MainMenu.Height - 4)
+        CheckListF.ShowDialog()
     End Sub
 
     Private Sub СоискателиToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles СоискателиToolStripMenuItem.Click
