@@ -97,16 +97,16 @@ Public Class frmOKdata
             MsgBoxRK("Файл не найден", "Файл табылған жоқ")
             Exit Function
         End If
+        Dim stream As Stream = Nothing
+        Dim excelReader As IExcelDataReader = Nothing
         Try
 
-            Dim stream = File.Open(txtStatDataPath.Text, FileMode.Open, FileAccess.Read)
-            Dim excelReader As IExcelDataReader = Excel.ExcelReaderFactory.CreateOpenXmlReader(stream)
+            stream = File.Open(txtStatDataPath.Text, FileMode.Open, FileAccess.Read)
+            excelReader = Excel.ExcelReaderFactory.CreateOpenXmlReader(stream)
             ' Table 0 is the first sheet. The header row comes in as an ordinary data row and is
             ' dropped in AddOKVacancy.
             Dim result As DataSet = excelReader.AsDataSet()
             dtOK = result.Tables(0)
-            excelReader.Close()
-            stream.Close()
             If dtOK Is Nothing Then Exit Try
             grdVao.DataSource = dtOK
             grdVao.Columns(1).AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
@@ -115,6 +115,9 @@ Public Class frmOKdata
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If excelReader IsNot Nothing Then excelReader.Close()
+            If stream IsNot Nothing Then stream.Close()
         End Try
         Return bRetVal
     End Function
@@ -168,6 +171,14 @@ Public Class frmOKdata
 
             End Try
         Next
+        Try
+            SendToSite(dsWDS_TORTEDEX, n)
+            dsWDS_TORTEDEX.Clear()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            ProgressBar1.Value = 0
+            Exit Sub
+        End Try
         ProgressBar1.Value = 0
         MsgBox("Импорт Завершён")
     End Sub
@@ -266,6 +277,7 @@ Public Class frmOKdata
             ' E-mails are lowercased and joined with commas up to 60 characters. Any that do not
             ' fit are dropped.
             For Each s1 As String In sMailsArray
+                s1 = Trim(s1)
                 If druchet_info.IsemailkNull Then
                     druchet_info.emailk = Microsoft.VisualBasic.Left(LCase(s1), 60)
                 ElseIf Len(druchet_info.emailk & "," & LCase(s1)) <= 60 Then
