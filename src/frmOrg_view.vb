@@ -78,7 +78,7 @@ Friend Class frmOrg_view
             WDS_TORTEDEX1.uchet_info.Rows.Clear()
             WDS_TORTEDEX1.uchet_info.Merge(SearchTable)
         Else
-            Dim tempTable As DalreTroService.WDS_TORTEDEX.uchet_infoDataTable = Nothing
+            Dim tempTable As DalreTroService.WDS_TORTEDEX.uchet_infoDataTable = New DalreTroService.WDS_TORTEDEX.uchet_infoDataTable()
             WDS_TORTEDEX1.uchet_info.Merge(tempTable)
         End If
     End Sub
@@ -151,6 +151,9 @@ Friend Class frmOrg_view
         ' Validate commits a checkbox the user has just clicked, so the tick is in the row before
         ' the filter below is built.
         Me.Validate()
+        If Me.WDS_TORTEDEX1.uchet_info.Select("FL_SEL <> 0").Length = 0 Then
+            KartpouBindingSource.RemoveFilter()
+        End If
         If Not Me.Kartpou_Row Is Nothing Then
             If Not (Me.WDS_TORTEDEX1.GetChanges) Is Nothing Then
 
