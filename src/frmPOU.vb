@@ -206,7 +206,7 @@ Friend Class frmPOU
                 ' Any exception only shows a message, and the function returns False.
                 Return KARTPOUCommonSave()
             Catch ex As Exception
-                MsgBox("!!")
+                MsgBox(ex.Message)
             End Try
         Else
             MsgBox("Изменений не было")
