@@ -62,9 +62,10 @@ Public Class frmReportMemo
         ' pending so the user can retry.
         dtSql = TestService.REPORTMEMOTableUpdate(DS_CL1.REPORTMEMO.GetChanges(), sMessage)
         If dtSql Is Nothing Then MsgBox(sMessage + vbCrLf + "    Данные не сохранены!") : Return False
-        For Each r As DS_TORTEDEX.REPORTMEMORow In CType(DS_CL1.REPORTMEMO.GetChanges(), DS_TORTEDEX.REPORTMEMODataTable)
-            If r.RowState = DataRowState.Added Then r.Delete()
+        For Each r As DataRow In DS_CL1.REPORTMEMO.Select(Nothing, Nothing, DataViewRowState.Added)
+            r.Delete()
         Next : DS_CL1.REPORTMEMO.AcceptChanges()
+        DS_CL1.REPORTMEMO.Merge(dtSql) : DS_CL1.REPORTMEMO.AcceptChanges()
         MsgBox("Cохранено.", MsgBoxStyle.Information, "Сохранение Справочника") : isSave = True
         Return True
     End Function
@@ -104,6 +105,8 @@ Public Class frmReportMemo
             myWdObj.ShowDialog()
         Catch ex As Exception
             MsgBox(ex.Message())
+        Finally
+            myWdObj.Dispose()
         End Try
         Exit Sub
     End Sub
