@@ -24,9 +24,9 @@ Partial Friend Class frmResume
                 ErrorProvider1.SetError(txtStag, "Поле должно быть числовым")
                 Exit Sub
             End If
-            ' IsNumeric accepts fractions, and CInt rounds them, so "2.5" gives Val 2.5 against
+            ' IsNumeric accepts fractions, and CInt rounds them, so "2.5" gives CDbl 2.5 against
             ' CInt 2 and is rejected. Whole numbers match and pass.
-            If Val(txtStag.Text) < 0 OrElse Val(txtStag.Text) <> CInt(txtStag.Text) Then
+            If CDbl(txtStag.Text) < 0 OrElse CDbl(txtStag.Text) > Integer.MaxValue OrElse CDbl(txtStag.Text) <> CInt(txtStag.Text) Then
                 e.Cancel = True
                 ErrorProvider1.SetError(txtStag, "Поле должно быть целым и больше или равно 0")
             End If
@@ -47,7 +47,7 @@ Partial Friend Class frmResume
                 ErrorProvider1.SetError(txtStagMes, "Поле должно быть числовым")
                 Exit Sub
             End If
-            If Val(txtStagMes.Text) < 0 OrElse Val(txtStagMes.Text) <> CInt(txtStagMes.Text) Then
+            If CDbl(txtStagMes.Text) < 0 OrElse CDbl(txtStagMes.Text) > Integer.MaxValue OrElse CDbl(txtStagMes.Text) <> CInt(txtStagMes.Text) Then
                 e.Cancel = True
                 ErrorProvider1.SetError(txtStagMes, "Поле должно быть целым и больше или равно 0")
                 Exit Sub
@@ -76,7 +76,7 @@ Partial Friend Class frmResume
                 ErrorProvider1.SetError(txtMinZarp, "Поле должно быть числовым")
                 Exit Sub
             End If
-            If Val(txtMinZarp.Text) < 0 OrElse Val(txtMinZarp.Text) <> CInt(txtMinZarp.Text) Then
+            If CDbl(txtMinZarp.Text) < 0 OrElse CDbl(txtMinZarp.Text) > Integer.MaxValue OrElse CDbl(txtMinZarp.Text) <> CInt(txtMinZarp.Text) Then
                 e.Cancel = True
                 ErrorProvider1.SetError(txtMinZarp, "Поле должно быть целым и больше или равно 0")
             End If
@@ -97,7 +97,7 @@ Partial Friend Class frmResume
                 ErrorProvider1.SetError(txtKolRes, "Поле должно быть числовым")
                 Exit Sub
             End If
-            If Val(txtKolRes.Text) < 0 OrElse Val(txtKolRes.Text) <> CInt(txtKolRes.Text) Then
+            If CDbl(txtKolRes.Text) < 0 OrElse CDbl(txtKolRes.Text) > Integer.MaxValue OrElse CDbl(txtKolRes.Text) <> CInt(txtKolRes.Text) Then
                 e.Cancel = True
                 ErrorProvider1.SetError(txtKolRes, "Поле должно быть целым и больше или равно 0")
             End If
