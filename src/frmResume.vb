@@ -602,7 +602,10 @@ Partial Friend Class frmResume
                 DS_RESUME.tabresume.AcceptChanges()
                 MsgBox("Запись успешно удалена", MsgBoxStyle.OkOnly, "")
             Catch ex As Exception
+                DS_RESUME.tabresume.RejectChanges()
                 MsgBox(ex.Message)
+                RESUMEBindingSource.Position = nPosition
+                Exit Sub
             End Try
 
         End If
@@ -722,6 +725,7 @@ Partial Friend Class frmResume
             RESUME_Row.COD = frmProf.ProfCod
             txtProf.Text = frmProf.ProfDeCod
         End If
+        frmProf.Dispose()
 
     End Sub
 
