@@ -37,6 +37,9 @@ Public Class frmResume_tab
     ' Просмотр
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         Me.Validate()
+        If DS_RESUME.tabresume.Select("FL_SEL <> 0").Length = 0 Then
+            RESUMEBindingSource.RemoveFilter()
+        End If
         ' This is Nothing when the binding source has no rows.
         If Me.RESUME_Row IsNot Nothing Then
             Try
