@@ -51,7 +51,7 @@ Partial Public Class frmSearch
                 "uchet_info.istochkr , " & _
                 "1 AS FL_SEL  " & _
                 "FROM uchet_info WHERE 1=0")
-                Dim ds As WDS_TORTEDEX = Nothing
+                Dim ds As WDS_TORTEDEX = New WDS_TORTEDEX()
                 If obj_Shared.g_WEB_SERVICE = obj_Shared.WEB_SERVICE.Yes Then
                     ds = obj_Shared.oService.uchet_infoFillFree(sSql)
                 End If
@@ -196,7 +196,7 @@ Partial Public Class frmSearch
                 " LEFT JOIN sprprf as cloked on rpad( mid(kadrvac.Codprof, 1, length(kadrvac.Codprof) - 2),length(kadrvac.Codprof),'0') = cloked.Cod" & _
                 " WHERE 1=0")
 
-                Dim ds As WDS_TORTEDEX = Nothing
+                Dim ds As WDS_TORTEDEX = New WDS_TORTEDEX()
                 If obj_Shared.g_WEB_SERVICE = obj_Shared.WEB_SERVICE.Yes Then
                     ds = obj_Shared.oService.kadrvacFillFree(sSql)
                 End If
@@ -273,7 +273,7 @@ Partial Public Class frmSearch
                 " LEFT JOIN cl_spec AS SPEC ON SPEC.CODSPEC = modresreg.COD_SPEC" & _
                 " LEFT JOIN cl_spec AS KVAL ON KVAL.CODSPEC = modresreg.COD_KVAL" & _
                 " WHERE 1=0")
-                Dim ds As WDS_TORTEDEX = Nothing
+                Dim ds As WDS_TORTEDEX = New WDS_TORTEDEX()
                 If obj_Shared.g_WEB_SERVICE = obj_Shared.WEB_SERVICE.Yes Then
                     ds = obj_Shared.oService.modresregFillFree(sSql)
                 End If
