@@ -275,6 +275,7 @@ Partial Public Class frmSearch
                             ListViewHide(txtEdit, True)
                         End If
                     Case System.Windows.Forms.Keys.Enter
+                        If lvwList.FocusedItem Is Nothing Then Exit Select
                         If fmDouble.Visible Then
                             InputInFrame((lvwList.FocusedItem.Text))
                         Else
