@@ -183,7 +183,7 @@ Partial Public Class frmSearch
     End Sub
 
     Private Sub TimeSimple(ByRef adoRS As OleDbDataReader, ByRef sExpr As String)
-        sExpr = sExpr & CStr(IIf(adoRS.Item("FL_NOT"), "(NOT", Nothing)) & "(MID(CSTR(" & CStr(adoRS.Item("BASE_ALIAS")) & "." & CStr(adoRS.Item("NAME_FIELD")) & "), 12, 5) " & CStr(adoRS.Item("ZNAKZAPROS")) & " '" & SqlText(CStr(adoRS.Item("COND_1"))) & "')" & CStr(IIf(adoRS.Item("FL_NOT"), ")", Nothing))
+        sExpr = sExpr & CStr(IIf(adoRS.Item("FL_NOT"), "(NOT", Nothing)) & "(DATE_FORMAT(" & CStr(adoRS.Item("BASE_ALIAS")) & "." & CStr(adoRS.Item("NAME_FIELD")) & ", '%H:%i') " & CStr(adoRS.Item("ZNAKZAPROS")) & " '" & SqlText(CStr(adoRS.Item("COND_1"))) & "')" & CStr(IIf(adoRS.Item("FL_NOT"), ")", Nothing))
     End Sub
 
     Private Sub LogicalSimple(ByRef adoRS As OleDbDataReader, ByRef sExpr As String)
