@@ -89,10 +89,14 @@ Partial Public Class frmSearch
             iCount = iCount + 1
         Loop
         'финальная доводка частей Select expression
-        sOrderPart = Mid(sOrderPart, 1, Len(sOrderPart) - 1)
+        If Len(sOrderPart) > 0 Then
+            sOrderPart = Mid(sOrderPart, 1, Len(sOrderPart) - 1)
 
-        'Select expression
-        sOrderBy = " ORDER BY " & sOrderPart
+            'Select expression
+            sOrderBy = " ORDER BY " & sOrderPart
+        Else
+            sOrderBy = vbNullString
+        End If
         ' sExpr is returned unchanged; the sort order reaches the caller only through sOrderBy.
         CheckSortInfo = sExpr
     End Function
@@ -147,7 +151,9 @@ Partial Public Class frmSearch
                         fgQ.Row = iCount
                     Loop
                 Else
-                    iCount = iCount + 1
+                    Do
+                        iCount = iCount + 1
+                    Loop While iCount < fgQ.Rows AndAlso sTempExpression = (fgQ.get_TextMatrix(iCount, 8) & fgQ.get_TextMatrix(iCount, 9))
                 End If
             Loop
         Else
