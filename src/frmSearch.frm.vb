@@ -305,13 +305,13 @@ Partial Public Class frmSearch
         If lStepX > 0 Then
             ' схлопывание столбца
             If fgQ.get_ColWidth(6) < lTwipOnCol * 5 Then
-                newScrollValue = CType(fgQ.get_ColWidth(1) / lTwipOnCol, Double)
+                HScroll1.Value = CInt(fgQ.get_ColWidth(1) / lTwipOnCol)
                 Exit Sub
             End If
         Else
             ' Увеличение столбца
             If fgQ.get_ColWidth(1) < lTwipOnCol * 5 Then
-                newScrollValue = CType(fgQ.get_ColWidth(1) / lTwipOnCol, Double)
+                HScroll1.Value = CInt(fgQ.get_ColWidth(1) / lTwipOnCol)
                 Exit Sub
             End If
         End If
@@ -334,6 +334,7 @@ Partial Public Class frmSearch
     End Sub
 
     Private Sub lvwFields_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvwFields.SelectedIndexChanged
+        If lvwFields.FocusedItem Is Nothing Then Exit Sub
         With lvwFields.FocusedItem
             lblField.Text = .SubItems(1).Text & ". " & .SubItems(2).Text
         End With
@@ -617,7 +618,8 @@ Partial Public Class frmSearch
                 " AND SORTDATA.NAME_FIELD = DB_FIELD.NAME_FIELD" & _
                 " WHERE (SORTDATA.COD_GROUP = ?) " & _
                 "AND (SORTDATA.NUMSORT = 1) " & _
-                "AND (SORTDATA.CODINSP = ?) "
+                "AND (SORTDATA.CODINSP = ?) " & _
+                "ORDER BY SORTDATA.NPPSORT"
             CloseRS(rs1)
             rs1 = OleDbHelper.ExecuteReader(obj_Shared.ConnectionString, CommandType.Text, strSelect, _
                 New OleDbParameter("@COD_GROUP", If(m_sGroupName, "")), _
