@@ -79,10 +79,12 @@ Public Class frmTOAdata
         If IsEmptyString(txtStatDataPath.Text) Then MsgBoxRK("Укажите файл Excel.", "Excel файлын көрсетіңіз") : Exit Function
         If Not FileExists(txtStatDataPath.Text) Then MsgBoxRK("Файл не найден", "Файл табылған жоқ") : Exit Function
 
+        Dim FileStream As System.IO.FileStream = Nothing
+        Dim excelReader As Excel.IExcelDataReader = Nothing
         Try
 
-            Dim FileStream As System.IO.FileStream = System.IO.File.Open(txtStatDataPath.Text, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-            Dim excelReader As Excel.IExcelDataReader = Excel.ExcelReaderFactory.CreateOpenXmlReader(FileStream)
+            FileStream = System.IO.File.Open(txtStatDataPath.Text, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+            excelReader = Excel.ExcelReaderFactory.CreateOpenXmlReader(FileStream)
             Dim ds As DataSet = excelReader.AsDataSet
             ' Only the first sheet is read. Columns are taken by position, in the order given by
             ' the SPHERE constants.
@@ -101,6 +103,8 @@ Public Class frmTOAdata
 L_EXIT:
             PreViewData = False
         Catch ex As Exception
+            If excelReader IsNot Nothing Then excelReader.Close()
+            If FileStream IsNot Nothing Then FileStream.Close()
             MsgBox(ex.Message)
             PreViewData = False
         End Try
@@ -142,6 +146,14 @@ L_EXIT:
                 MsgBox(ex.Message)
             End Try
         Next
+        Try
+            Call SendToSite(dsWDS_TORTEDEX, iRowMAX)
+            dsWDS_TORTEDEX.Clear()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            ProgressBar1.Value = 0
+            Exit Sub
+        End Try
         ProgressBar1.Value = 0
         MsgBox("Импорт Завершён")
     End Sub
@@ -206,6 +218,7 @@ L_EXIT:
             ' Emails are lowercased and packed into emailk up to 60 characters. Any address that
             ' would go past that is dropped.
             For Each sEmail As String In arrEmail
+                sEmail = Trim(sEmail)
                 If taSaveUchet_Info.IsemailkNull Then
                     taSaveUchet_Info.emailk = Microsoft.VisualBasic.Left(LCase(sEmail), 60)
                 ElseIf Len(taSaveUchet_Info.emailk & "," & LCase(sEmail)) <= 60 Then
