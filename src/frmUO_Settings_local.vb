@@ -28,12 +28,15 @@ Public Class frmUO_Settings_local
             If Trim(sCODUOZ) = Nothing Then
                 txtName.Text = Nothing
                 cmbELNOLIN.SelectedIndex = -1
+                frmUOSettingsLoad(sCODUOZ)
             Else
+                Dim iPrevIndex As Integer = cmbELNOLIN.SelectedIndex
+                ' Selecting the office loads its data through SelectedIndexChanged; load here only
+                ' when that handler did not run or skipped the load.
                 cmbELNOLIN.SelectedValue = sCODUOZ
-                txtName.Text = obj_Shared.DefaultSettings_CODUOZ_Name
+                If cmbELNOLIN.SelectedIndex = iPrevIndex OrElse Trim(cmbELNOLIN.Text) = Nothing Then frmUOSettingsLoad(sCODUOZ)
+                If Me.Cl1.cl_total.FindByCOD(sCODUOZ & "$90NAMER") Is Nothing Then txtName.Text = obj_Shared.DefaultSettings_CODUOZ_Name
             End If
-
-            frmUOSettingsLoad(sCODUOZ)
 
             SetMaxLen()
         Catch ex As Exception
