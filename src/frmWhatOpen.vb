@@ -39,6 +39,7 @@ Friend Class frmWhatOpen
 	Private Sub cmdAddQ_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdAddQ.Click
 		
 		' Only place m_bAdd is set; a new query closes and leaves it unchanged.
+		If Not cmdAddQ.Enabled Then Exit Sub
 		m_bAdd = True
 		Me.Close()
 		
@@ -49,6 +50,7 @@ Friend Class frmWhatOpen
 	End Sub
 	
 	Private Sub cmdForm_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdForm.Click
+		If Not cmdForm.Enabled Then Exit Sub
 		m_objDummy.sX2 = "2" 'карточная форма
 		Me.Close()
 	End Sub
@@ -60,6 +62,7 @@ Friend Class frmWhatOpen
 	End Sub
 	
 	Private Sub cmdTab_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdTab.Click
+		If Not cmdTab.Enabled Then Exit Sub
 		m_objDummy.sX2 = "1" 'в ExpReport просится табличный отчет
 		Me.Close()
 	End Sub
