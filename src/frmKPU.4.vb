@@ -230,6 +230,7 @@ Partial Friend Class frmKPU
                     RESUME_Row.prof_name = ozProf.ProfDeCod
                     RESUME_Row.COD = ozProf.ProfCod
                 End If
+                ozProf.Dispose()
 
         End Select
     End Sub

@@ -347,6 +347,7 @@ RespFail:
             editX.sCod = frmProf.ProfCod
             txtEdit.Focus()
         End If
+        frmProf.Dispose()
     End Sub
 
     Private Sub OpenKARTPOU()
