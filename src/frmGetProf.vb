@@ -93,9 +93,12 @@ Friend Class frmGetProf
 
         Key = False
         Nod1 = RootNode.FirstNode
+        If Nod1 Is Nothing Then
+            Exit Sub
+        End If
         Do
             ' Compares the tag with the same-length prefix of the padded search code, so one test
-            ' works at both levels. RootNode must have at least one child.
+            ' works at both levels.
             If Nod1.Tag.ToString = Strings.Left(Padl(Prof, 4, " "c), Len(Nod1.Tag)) Then
                 Key = True
                 Exit Do
