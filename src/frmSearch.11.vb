@@ -37,8 +37,8 @@ Partial Public Class frmSearch
                             "uchet_info.LINE_VER , uchet_info.url , " + _
                             "uchet_info.avatar , " + _
                             "0 AS FL_SEL , uchet_info.istochnpp , uchet_info.istochpol , uchet_info.istochkr  " + _
-                            "FROM ( " + sSql + " " + sOrderBy + ") AS T  " + _
-                            "INNER JOIN uchet_info ON uchet_info.NPP = T.NPP "
+                            "FROM ( " + sSql + ") AS T  " + _
+                            "INNER JOIN uchet_info ON uchet_info.NPP = T.NPP " + sOrderBy
 
                     Dim oWDS_TORTEDEX As DalreTroService.WDS_TORTEDEX = Nothing
 
@@ -164,7 +164,7 @@ Partial Public Class frmSearch
                                 "END) AS prod_hran " + _
                             ", uchet_info.gorod AS pou_gorod " + _
                             ", uchet_info.region AS pou_region " + _
-                            " FROM ( " + sSql + " " + sOrderBy + ") AS T  " + _
+                            " FROM ( " + sSql + ") AS T  " + _
                             "INNER JOIN kadrvac ON kadrvac.IDVACANSY = T.IDVACANSY  " + _
                             "LEFT JOIN uchet_info ON kadrvac.NPP = uchet_info.NPP " + _
                             "LEFT JOIN cl_spec AS SPEC  " + _
@@ -172,7 +172,7 @@ Partial Public Class frmSearch
                             "LEFT JOIN cl_spec AS KVAL " + _
                             "ON KVAL.CODSPEC = kadrvac.COD_KVAL  " + _
                             "LEFT JOIN sprprf ON kadrvac.codprof = sprprf.COD  " + _
-                            "LEFT JOIN sprprf AS cloked ON rpad(mid(kadrvac.codprof, 1, length(kadrvac.codprof) - 2), length(kadrvac.codprof), '0') = cloked.COD"
+                            "LEFT JOIN sprprf AS cloked ON rpad(mid(kadrvac.codprof, 1, length(kadrvac.codprof) - 2), length(kadrvac.codprof), '0') = cloked.COD" + sOrderBy
 
                     Dim oWDS_TORTEDEX As DalreTroService.WDS_TORTEDEX = Nothing
 
@@ -231,10 +231,10 @@ Partial Public Class frmSearch
                             " , 0 AS FL_SEL     " + _
                             " , concat(ifnull(KVAL.codspec,''), ' ', ifnull(KVAL.NAMEKVAL_R, ''), ' ', ifnull(modresreg.NAME_KVAL, '')) AS deKVAL     " + _
                             " , concat(ifnull(SPEC.codspec,''), '  ', ifnull(SPEC.NAMESPEC_R,'')) AS deSPEC " + _
-                            " FROM ( " + sSql + " " + sOrderBy + ") AS T  " + _
+                            " FROM ( " + sSql + ") AS T  " + _
                             "INNER JOIN modresreg ON modresreg.NPP = T.NPP " + _
                             "LEFT JOIN cl_spec AS SPEC ON SPEC.CODSPEC = modresreg.COD_SPEC " + _
-                            "LEFT JOIN cl_spec AS KVAL ON KVAL.CODSPEC = modresreg.COD_KVAL"
+                            "LEFT JOIN cl_spec AS KVAL ON KVAL.CODSPEC = modresreg.COD_KVAL" + sOrderBy
 
                     Dim oWDS_TORTEDEX As DalreTroService.WDS_TORTEDEX = Nothing
 
@@ -326,7 +326,7 @@ Partial Public Class frmSearch
                             ", 0 AS FL_SEL  " + _
                             ", resume.STAG DIV 12 AS stag_let  " + _
                             ", resume.STAG MOD 12 AS stag_mes  " + _
-                            ", concat(ifnull(KVAL.codspec,''), ' ', ifnull(KVAL.NAMEKVAL_R, ''), ' ', ifnull(modresreg.NAME_KVAL, '')) AS deKVAL  " + _
+                            ", concat(ifnull(KVAL.codspec,''), ' ', ifnull(KVAL.NAMEKVAL_R, ''), ' ', ifnull(resume.NAME_KVAL, '')) AS deKVAL  " + _
                             ", concat(ifnull(SPEC.codspec,''), '  ', ifnull(SPEC.NAMESPEC_R,'')) AS deSPEC  " + _
                             ", (  " + _
                                   "CASE  " + _
@@ -363,13 +363,13 @@ Partial Public Class frmSearch
                             ", concat(ifnull(modresreg.FAM,''), ' ', ifnull(modresreg.IM,''), ' ', ifnull(modresreg.OT, '')) AS FIO  " + _
                             ", modresreg.gorod as modresreg_gorod  " + _
                             ", modresreg.region as modresreg_region  " + _
-                            "FROM ( " + sSql + " " + sOrderBy + ") AS T  " + _
+                            "FROM ( " + sSql + ") AS T  " + _
                             "INNER JOIN resume ON resume.NPP = T.NPP " + _
                             "LEFT JOIN sprprf ON resume.cod = sprprf.COD " + _
                             "LEFT JOIN modresreg ON modresreg.npp = resume.CODREG " + _
-                            "LEFT JOIN cl_spec AS SPEC ON SPEC.CODSPEC = modresreg.COD_SPEC " + _
-                            "LEFT JOIN cl_spec AS KVAL ON KVAL.CODSPEC = modresreg.COD_KVAL " + _
-                            "LEFT JOIN sprprf AS cloked ON rpad(mid(resume.cod, 1, length(resume.cod) - 2), length(resume.cod), '0') = cloked.COD"
+                            "LEFT JOIN cl_spec AS SPEC ON SPEC.CODSPEC = resume.COD_SPEC " + _
+                            "LEFT JOIN cl_spec AS KVAL ON KVAL.CODSPEC = resume.COD_KVAL " + _
+                            "LEFT JOIN sprprf AS cloked ON rpad(mid(resume.cod, 1, length(resume.cod) - 2), length(resume.cod), '0') = cloked.COD" + sOrderBy
 
                     Dim oWDS_TORTEDEX As DalreTroService.WDS_TORTEDEX = Nothing
 
