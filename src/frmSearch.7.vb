@@ -207,12 +207,12 @@ Partial Public Class frmSearch
                                                " ELSE DATE(" & adoRS("BASE_ALIAS") & "." & adoRS("NAME_FIELD") & ")" & _
                                                " END " & sZnachkon & " STR_TO_DATE('" & SqlText(adoRS("COND_2")) & "', " & dmYDateFormat() & "))" & _
                                                VB.IIf(adoRS("FL_NOT"), ")", vbNullString)
-                ' Characters 12 to 16 of a "yyyy-MM-dd HH:mm:ss" text are HH:mm. They are
-                ' compared as text, so both bounds must be zero-padded, as in 08:30.
+                ' DATE_FORMAT gives the time as HH:mm text. It is compared as text, so both bounds
+                ' must be zero-padded, as in 08:30.
                 Case "T"
-                    sExpr = sExpr & VB.IIf(adoRS("FL_NOT"), "(NOT", vbNullString) & "(MID(CSTR(" & adoRS("BASE_ALIAS") & "." & adoRS("NAME_FIELD") & _
-                                         "), 12, 5) " & sZnaok & " '" & SqlText(adoRS("COND_1")) & "' AND MID(CSTR(" & adoRS("BASE_ALIAS") & "." & adoRS("NAME_FIELD") & _
-                                         "), 12, 5) " & sZnachkon & " '" & SqlText(adoRS("COND_2")) & "')" & _
+                    sExpr = sExpr & VB.IIf(adoRS("FL_NOT"), "(NOT", vbNullString) & "(DATE_FORMAT(" & adoRS("BASE_ALIAS") & "." & adoRS("NAME_FIELD") & _
+                                         ", '%H:%i') " & sZnaok & " '" & SqlText(adoRS("COND_1")) & "' AND DATE_FORMAT(" & adoRS("BASE_ALIAS") & "." & adoRS("NAME_FIELD") & _
+                                         ", '%H:%i') " & sZnachkon & " '" & SqlText(adoRS("COND_2")) & "')" & _
                                          VB.IIf(adoRS("FL_NOT"), ")", vbNullString)
             End Select
         End If
