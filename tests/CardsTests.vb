@@ -206,14 +206,29 @@ Public Class CardsTests
     End Sub
 
     ' An edited vacancy is saved through the service; its storage code "3 months" sets the end date
-    ' three months after the placement date.
+    ' three months after the placement date. A profession chosen in the picker is named after its
+    ' group.
     <Test> Public Sub VacancyCardSaveReachesTheDatabase()
         Dim iOld As Integer = CInt(Central("SELECT kolvak FROM kadrvac WHERE idvacansy = 1"))
         Dim dEnd As Date = CDate(Central("SELECT date_end FROM kadrvac WHERE idvacansy = 1"))
+        Dim sProf As String = CStr(Central("SELECT codprof FROM kadrvac WHERE idvacansy = 1"))
+        Dim picker As New Timer With {.Interval = 100}
+        AddHandler picker.Tick, Sub()
+                                    For Each p As frmGetProf In Application.OpenForms.OfType(Of frmGetProf)().ToList()
+                                        picker.Stop()
+                                        p.tbProf.SelectedIndex = 1
+                                        p.txtSearch_tab.Text = "ухгалтер"
+                                        p.btnSearch_tab.PerformClick()
+                                        p.cmdOK.PerformClick()
+                                    Next
+                                End Sub
         StartAnswering()
         Dim f As frmCardVacancies = OpenVacancy(1)
         Try
             Check.Equal("00000$913M", f.KARTVAK_Row.prod_hran, "storage code of the vacancy")
+            picker.Start()
+            Click(f, "btnProf")
+            Check.Equal("Специалисты ->202 Бухгалтер", Find(Of TextBox)(f, "txtProf").Text, "profession chosen in the picker")
             Type(f, "txtVsego", "7")
             Click(f, "cmdSave")
             Check.Equal(7, CInt(Central("SELECT kolvak FROM kadrvac WHERE idvacansy = 1")), "places in the central database; messages: " & Said)
@@ -222,9 +237,10 @@ Public Class CardsTests
             f = OpenVacancy(1)
             Check.Equal("7", Find(Of TextBox)(f, "txtVsego").Text, "places on the card opened anew")
         Finally
+            picker.Dispose()
             f.Close()
             StopAnswering()
-            Central("UPDATE kadrvac SET kolvak = @p0, date_end = @p1 WHERE idvacansy = 1", iOld, dEnd)
+            Central("UPDATE kadrvac SET kolvak = @p0, date_end = @p1, codprof = @p2 WHERE idvacansy = 1", iOld, dEnd, sProf)
         End Try
     End Sub
 

@@ -425,7 +425,8 @@ INSERT INTO CLOKED_SEC (SEC, name_sec, name_kaz) VALUES
  ('A', 'Сельское, лесное и рыбное хозяйство', 'Ауыл, орман және балық шаруашылығы'),
  ('J', 'Информация и связь', 'Ақпарат және байланыс');
 
--- Activities down to the six-character codes the activity picker lets one choose (62.010 under 62.01).
+-- Activities down to the six-character codes the activity picker lets one choose (62.010 under 62.01),
+-- and the profession groups of SPRPRF, whose names the vacancy card puts before the chosen profession.
 INSERT INTO CLOKED (CodOKED, SEC, name_oked, name_kaz) VALUES
  ('01', 'A', 'Растениеводство и животноводство', 'Өсімдік шаруашылығы және мал шаруашылығы'),
  ('01.1', 'A', 'Выращивание одно- или двухлетних культур', 'Бір немесе екі жылдық дақылдарды өсіру'),
@@ -434,7 +435,10 @@ INSERT INTO CLOKED (CodOKED, SEC, name_oked, name_kaz) VALUES
  ('62', 'J', 'Компьютерное программирование и консультации', 'Компьютерлік бағдарламалау және кеңес беру'),
  ('62.0', 'J', 'Компьютерное программирование и консультации', 'Компьютерлік бағдарламалау және кеңес беру'),
  ('62.01', 'J', 'Компьютерное программирование', 'Компьютерлік бағдарламалау'),
- ('62.010', 'J', 'Компьютерное программирование', 'Компьютерлік бағдарламалау');
+ ('62.010', 'J', 'Компьютерное программирование', 'Компьютерлік бағдарламалау'),
+ ('100', NULL, 'Руководители', 'Басшылар'),
+ ('200', NULL, 'Специалисты', 'Мамандар'),
+ ('78.100', NULL, 'Деятельность агентств по трудоустройству', 'Жұмысқа орналастыру агенттіктерінің қызметі');
 
 INSERT INTO CL_SPEC (NUMPP, PREFIX, CODMSKO, CODGKZ, CODSPEC, NAMESPEC_R, NAMEKVAL_R, NAMESPEC_K, NAMEKVAL_K, PRIM) VALUES
  ('1', 'S', NULL, NULL, '12', 'Информатика и вычислительная техника', NULL, 'Информатика және есептеу техникасы', NULL, NULL),
