@@ -87,10 +87,11 @@ Public Class CatalogsTests
     End Sub
 
     ' Отчёт сообщений as the main menu opens it: edit one message, move to the other and delete it,
-    ' save through TestService; the local database holds the edit and not the deleted row.
+    ' save through TestService; the local database holds the edit and not the deleted row. A message
+    ' added then is saved once and gets its key; saving again finds nothing to save.
     <Test> Public Sub MessageReportSavesEditAndDelete()
         Dim sIns As String = "INSERT INTO REPORTMEMO (CODUOZ, NAME, DATEIZ, [TEXT]) VALUES ('19010', ?, ?, ?)"
-        Execute("DELETE FROM REPORTMEMO WHERE NAME IN ('Старое', 'Новое')")
+        Execute("DELETE FROM REPORTMEMO WHERE NAME IN ('Старое', 'Новое', 'Добавленное')")
         Execute(sIns, "Старое", New Date(2020, 1, 1), "удалить")
         Execute(sIns, "Новое", New Date(2099, 1, 1), "исходный текст")
 
@@ -106,6 +107,17 @@ Public Class CatalogsTests
             f.BindingNavigatorDeleteItem.PerformClick()
             f.btnSAVE.PerformClick()
             Check.Equal("Cохранено.", m_Messages.FirstOrDefault(), "save message")
+
+            m_Messages.Clear()
+            Dim added As DataRowView = CType(f.REPORTMEMOBindingSource.AddNew(), DataRowView)
+            added("CODUOZ") = "19010" : added("NAME") = "Добавленное" : added("DATEIZ") = New Date(2099, 1, 2) : added("TEXT") = "новый текст" : added.EndEdit()
+            f.btnSAVE.PerformClick()
+            Check.Equal("Cохранено.", m_Messages.FirstOrDefault(), "save message of the added message")
+            Dim rows() As DataRow = f.DS_CL1.REPORTMEMO.Select("NAME = 'Добавленное'")
+            Check.Equal(1, rows.Length, "the added message stays in the window")
+            Check.Equal(TestService.REPORTMEMOFillFree("SELECT * FROM REPORTMEMO WHERE NAME = 'Добавленное'")(0).CODREP, rows(0)("CODREP"), "with the database's key")
+            f.btnSAVE.PerformClick()
+            Check.Equal("Изменений не было", m_Messages.LastOrDefault(), "second save")
         Finally
             StopClosingMessageBoxes()
             f.Dispose()
@@ -114,6 +126,7 @@ Public Class CatalogsTests
         Dim dt As DS_TORTEDEX.REPORTMEMODataTable = TestService.REPORTMEMOFillFree("SELECT * FROM REPORTMEMO ")
         Check.Equal(1, dt.Select("NAME = 'Новое' AND [TEXT] = 'исправленный текст'").Length, "edited message saved")
         Check.Equal(0, dt.Select("NAME = 'Старое'").Length, "deleted message gone")
+        Check.Equal(1, dt.Select("NAME = 'Добавленное'").Length, "added message saved once")
     End Sub
 
     ' Серверные отчеты as the main menu opens them: a report chosen in the list, its parameters, and
