@@ -382,16 +382,26 @@ Public Class SearchTests
     End Sub
 
     <Test()> Public Sub ScheduleAndPermanenceNamesFindTheirResumes()
-        ' One resume of part-time, seasonal work for the while of the test.
-        Central("INSERT INTO resume (NPP, CODREG, UTPROF, COD, TYPEJ, SHEDULE, DATEBEG, uid) VALUES (90, 1, 'Оператор', '201', '00000$592', '00000$553', '2010-03-05', 1)")
+        ' One resume of part-time, seasonal work for the while of the test, of another specialty than its seeker's (1201012).
+        Central("INSERT INTO resume (NPP, CODREG, UTPROF, COD, TYPEJ, SHEDULE, DATEBEG, uid, COD_SPEC) VALUES (90, 1, 'Оператор', '201', '00000$592', '00000$553', '2010-03-05', 1, '5В070300')")
         Dim frm As frmSearch = OpenSearch("RES")
+        Dim frmList As frmResume_tab = Nothing
         Try
             TypeValue(frm, "TYPEJ", "Неполный рабочий день")
             TypeValue(frm, "SHEDULE", "Сезонная")
             Dim sSql As String = Find(frm)
             Check.That(sSql.Contains("LEFT OUTER JOIN cl_total TYPEJ"), "the names are compared through the classifier: " & sSql)
             Check.Equal(1, m_lCount, "the resume of that schedule and permanence")
+
+            m_bTable = True
+            Find(frm)
+            frmList = PelreTec.My.MyProject.Forms.frmMain.MdiChildren.OfType(Of frmResume_tab)().FirstOrDefault()
+            Check.That(frmList IsNot Nothing, "the list window is open")
+            ' The grid fills on showing, which waits for its MDI parent, the main window, not shown here; its rows are read.
+            Check.Equal("5В070300  Информационные системы", frmList.DS_RESUME.tabresume(0).deSPEC, "the list names the resume's own specialty")
         Finally
+            m_bTable = False
+            If frmList IsNot Nothing Then frmList.Close()
             frm.Close()
             Central("DELETE FROM resume WHERE NPP = 90")
         End Try
