@@ -177,6 +177,31 @@ Public Class CentralTests
             svc.UpdateUchetModRes(ds, False, sError)
         Next
         Check.Equal("1", Scalar("SELECT COUNT(*) FROM kadrvac WHERE utprof = 'Радио " & m_Mark & "'"), "the second import of the same media card brings no vacancy")
+
+        ' The known card again without any vacancy (its server side called directly, as this build has it).
+        Dim cardOnly As New DalreTroService.WDS_TORTEDEX
+        NewCard(cardOnly, -1, "Радио " & m_Mark)
+        Check.That(TestService.UpdateUchetModRes(cardOnly, False, sError) IsNot Nothing, "the import of the card alone is done")
+        Check.Equal("1", Scalar("SELECT COUNT(*) FROM uchet_info WHERE rnn = '" & m_Mark & "'"), "and stores no second card")
+    End Sub
+
+    <Test()> Public Sub UpdateUchetModResTakesAKnownSeekerWithoutResumes()
+        Dim sError As String = Nothing
+        Dim first As New DalreTroService.WDS_TORTEDEX
+        Dim seeker As DalreTroService.WDS_TORTEDEX.modresregRow = NewSeeker(first, -1, "")
+        seeker.PASSWD = "3" : seeker.LOGIN = m_Mark
+        Dim r As DalreTroService.WDS_TORTEDEX.tabresumeRow = first.tabresume.NewtabresumeRow
+        r.NPP = -1 : r.CODREG = -1 : r.UTPROF = m_Mark : r.LINE_VER = 0 : r.FL_SEL = 0 : r.prof_name = "" : r.deKVAL = "" : r.deSPEC = "" : r.FIO = ""
+        first.tabresume.AddtabresumeRow(r)
+        TestService.UpdateUchetModRes(first, False, sError)
+        Check.Equal("1", Scalar("SELECT COUNT(*) FROM resume WHERE UTPROF = '" & m_Mark & "'"), "the seeker is imported with the resume")
+
+        ' The same seeker again without any resume.
+        Dim again As New DalreTroService.WDS_TORTEDEX
+        seeker = NewSeeker(again, -1, "")
+        seeker.PASSWD = "3" : seeker.LOGIN = m_Mark
+        Check.That(TestService.UpdateUchetModRes(again, False, sError) IsNot Nothing, "the import of the seeker alone is done")
+        Check.Equal("1", Scalar("SELECT COUNT(*) FROM modresreg WHERE FAM = '" & m_Mark & "'"), "and stores no second seeker")
     End Sub
 
     <Test()> Public Sub ReturnScalarAnswersAStatementTheServerWarnsAbout()
