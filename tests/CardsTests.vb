@@ -279,8 +279,10 @@ Public Class CardsTests
         End Try
     End Sub
 
-    ' A new seeker card saved without a surname is refused by the card's own check.
+    ' A new seeker card saved without a surname is refused by the card's own check; with the surname
+    ' given, it is saved though its creation date is left empty, which that check lets through.
     <Test> Public Sub SeekerCardAddedWithoutSurnameIsRefused()
+        Dim sName As String = "Проверкина " & Now.Ticks
         Dim iCount As Integer = CInt(Central("SELECT COUNT(*) FROM modresreg"))
         StartAnswering(DialogResult.OK, DialogResult.No)
         Dim f As frmKPU = OpenSeeker(2)
@@ -290,9 +292,15 @@ Public Class CardsTests
             Click(f, "cmdSave")
             Check.That(Said.Contains("Не заполнено поле Фамилия."), "the card names the empty field: " & Said)
             Check.Equal(iCount, CInt(Central("SELECT COUNT(*) FROM modresreg")), "no seeker added to the central database")
+            Type(f, "txtLastName", sName)
+            Type(f, "txtDATEBEG", "")
+            f.KARTKPU_Row.GOROD = "19011"
+            Click(f, "cmdSave")
+            Check.Equal(1, CInt(Central("SELECT COUNT(*) FROM modresreg WHERE FAM = @p0 AND DATEBEG IS NULL", sName)), "the seeker without a creation date in the central database; messages: " & Said)
         Finally
             f.Close()
             StopAnswering()
+            Central("DELETE FROM modresreg WHERE FAM = @p0", sName)
         End Try
     End Sub
 
@@ -305,6 +313,22 @@ Public Class CardsTests
             Click(f, "cmdSave")
             Check.That(Said.Contains("Не заполнено поле Фамилия."), "the card names the empty field: " & Said)
             Check.Equal("Петрова", Central("SELECT FAM FROM modresreg WHERE NPP = 2"), "surname kept in the central database")
+        Finally
+            f.Close()
+            StopAnswering()
+        End Try
+    End Sub
+
+    ' A seeker whose creation date is set later than today is refused with the card's message alone.
+    <Test> Public Sub SeekerCardCreatedAfterTodayIsRefused()
+        Dim dOld As Date = CDate(Central("SELECT DATEBEG FROM modresreg WHERE NPP = 2"))
+        StartAnswering(DialogResult.OK, DialogResult.No)
+        Dim f As frmKPU = OpenSeeker(2)
+        Try
+            Type(f, "txtDATEBEG", Today.AddDays(1).ToString("dd.MM.yyyy"))
+            Click(f, "cmdSave")
+            Check.Equal("Дата создания записи не может быть больше текущей даты", Said, "the card's messages")
+            Check.Equal(dOld, CDate(Central("SELECT DATEBEG FROM modresreg WHERE NPP = 2")), "creation date kept in the central database")
         Finally
             f.Close()
             StopAnswering()
