@@ -425,13 +425,17 @@ Public Class CardsTests
         End Try
     End Sub
 
-    ' From a list, the card opens on the marked rows only.
+    ' From a list, the card opens on the marked rows only; with the marks then taken off, opened
+    ' again, on all rows, from the resume list and from the seeker list.
     <Test> Public Sub ListOpensTheCardOnTheMarkedRows()
         StartAnswering()
         Dim f As New frmResume_tab(obj_Shared.oService.tabresumeFillFree("SELECT resume.*, 1 AS FL_SEL FROM resume WHERE NPP IN (1, 2) ORDER BY NPP").tabresume)
         f.Show()
         Application.DoEvents()
+        Dim k As New frmKPU_tabl(obj_Shared.oService.modresregFillFree("SELECT modresreg.*, 0 AS FL_SEL FROM modresreg WHERE NPP IN (1, 2) ORDER BY NPP").modresreg, "SOISK1")
+        k.Show()
         Dim card As frmResume = Nothing
+        Dim seeker As frmKPU = Nothing
         Try
             Click(f, "btnUnSel_ALL")
             f.DS_RESUME.tabresume.FindByNPP(2).FL_SEL = -1
@@ -439,9 +443,23 @@ Public Class CardsTests
             card = Application.OpenForms.OfType(Of frmResume)().Last()
             Check.Equal(1, card.RESUMEBindingSource.Count, "one marked row on the card")
             Check.Equal(2, card.RESUME_Row.NPP, "the marked resume")
+            card.Close()
+            Click(f, "btnUnSel_ALL")
+            Click(f, "btnEdit")
+            card = Application.OpenForms.OfType(Of frmResume)().LastOrDefault()
+            Check.Equal(2, card?.RESUMEBindingSource.Count, "rows on the resume card opened with no mark; messages: " & Said)
+            k.DS_KPU.modresreg.FindByNPP(2).FL_SEL = -1
+            Click(k, "btnEdit")
+            PelreTec.My.MyProject.Forms.frmMain.MdiChildren.OfType(Of frmKPU)().Last().Close()
+            Click(k, "btnUnSel_ALL")
+            Click(k, "btnEdit")
+            seeker = PelreTec.My.MyProject.Forms.frmMain.MdiChildren.OfType(Of frmKPU)().LastOrDefault()
+            Check.Equal(2, seeker?.KARTKPUBindingSource.Count, "rows on the seeker card opened with no mark; messages: " & Said)
         Finally
-            If card IsNot Nothing Then card.Close()
+            If card IsNot Nothing Then card.Dispose()
+            If seeker IsNot Nothing Then seeker.Dispose()
             f.Close()
+            k.Close()
             StopAnswering()
         End Try
     End Sub
