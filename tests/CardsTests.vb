@@ -105,6 +105,22 @@ Public Class CardsTests
     End Sub
 
     ''' <summary>Presses the mouse on the grid inside the rectangle, as a click does.</summary>
+    ' A timer that answers the profession picker once it opens: it searches the classifier for
+    ' sText and chooses the first profession found.
+    Private Shared Function ProfessionPicker(ByVal sText As String) As Timer
+        Dim picker As New Timer With {.Interval = 100}
+        AddHandler picker.Tick, Sub()
+                                    For Each p As frmGetProf In Application.OpenForms.OfType(Of frmGetProf)().ToList()
+                                        picker.Stop()
+                                        p.tbProf.SelectedIndex = 1
+                                        p.txtSearch_tab.Text = sText
+                                        p.btnSearch_tab.PerformClick()
+                                        p.cmdOK.PerformClick()
+                                    Next
+                                End Sub
+        Return picker
+    End Function
+
     Private Shared Sub ClickAt(ByVal grid As DataGridView, ByVal r As Rectangle)
         GetType(DataGridView).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0)})
     End Sub
@@ -212,16 +228,7 @@ Public Class CardsTests
         Dim iOld As Integer = CInt(Central("SELECT kolvak FROM kadrvac WHERE idvacansy = 1"))
         Dim dEnd As Date = CDate(Central("SELECT date_end FROM kadrvac WHERE idvacansy = 1"))
         Dim sProf As String = CStr(Central("SELECT codprof FROM kadrvac WHERE idvacansy = 1"))
-        Dim picker As New Timer With {.Interval = 100}
-        AddHandler picker.Tick, Sub()
-                                    For Each p As frmGetProf In Application.OpenForms.OfType(Of frmGetProf)().ToList()
-                                        picker.Stop()
-                                        p.tbProf.SelectedIndex = 1
-                                        p.txtSearch_tab.Text = "ухгалтер"
-                                        p.btnSearch_tab.PerformClick()
-                                        p.cmdOK.PerformClick()
-                                    Next
-                                End Sub
+        Dim picker As Timer = ProfessionPicker("ухгалтер")
         StartAnswering()
         Dim f As frmCardVacancies = OpenVacancy(1)
         Try
@@ -513,20 +520,12 @@ Public Class CardsTests
     ' cells chosen by name, is saved with the codes of those names.
     <Test> Public Sub SeekerCardAddsADesiredProfession()
         Dim sProf As String = "Бухгалтер " & Now.Ticks
-        Dim picker As New Timer With {.Interval = 100}
-        AddHandler picker.Tick, Sub()
-                                    For Each p As frmGetProf In Application.OpenForms.OfType(Of frmGetProf)().ToList()
-                                        picker.Stop()
-                                        p.tbProf.SelectedIndex = 1
-                                        p.txtSearch_tab.Text = "ухгалтер"
-                                        p.btnSearch_tab.PerformClick()
-                                        p.cmdOK.PerformClick()
-                                    Next
-                                End Sub
+        Dim picker As Timer = ProfessionPicker("ухгалтер")
         StartAnswering()
         Dim f As frmKPU = OpenSeeker(2)
         Dim grid As DataGridView = Find(Of DataGridView)(f, "gdPROF")
         Try
+            f.TabControl1.SelectedTab = f.TabPage5
             Click(f, "cmdProfAdd")
             grid.CurrentCell = grid.CurrentRow.Cells("btnPROF_NAME")
             picker.Start()
