@@ -49,7 +49,7 @@ Public Class frmGetPou
 
         Dim sSQL As String
         Dim s00 As String = " "
-        If InStr(1, "_1_40_", "_" & DefaultSettings_UID & "_") <= 0 Then
+        If InStr(1, "_" & FULL_ACCESS_UID & "_", "_" & DefaultSettings_UID & "_") <= 0 Then
             s00 = " WHERE uchet_info.uid =  " & DefaultSettings_UID
         End If
         sSQL = "SELECT sprprf.COD, sprprf.NAME_KR_R FROM sprprf INNER JOIN " & _
@@ -91,7 +91,7 @@ Public Class frmGetPou
         Dim sVidDeatel As String
         Dim s00 As String = " WHERE  NPP = " & Pou
 
-        If InStr(1, "_1_40_", "_" & DefaultSettings_UID & "_") <= 0 Then
+        If InStr(1, "_" & FULL_ACCESS_UID & "_", "_" & DefaultSettings_UID & "_") <= 0 Then
             s00 = s00 & " and uchet_info.uid =  " & DefaultSettings_UID
         End If
 
@@ -155,7 +155,7 @@ Public Class frmGetPou
             Node.Nodes.Remove(oNodeBlank)
             DS_POU2.uchet_info.Clear()
             If g_WEB_SERVICE = WEB_SERVICE.Yes Then
-                DS_POU2.uchet_info.Merge(oService.uchet_infoFillByVIDDEJT(Node.Tag.ToString, IIf(InStr(1, "_1_40_", "_" & DefaultSettings_UID & "_") > 0, 0, DefaultSettings_UID)))
+                DS_POU2.uchet_info.Merge(oService.uchet_infoFillByVIDDEJT(Node.Tag.ToString, IIf(InStr(1, "_" & FULL_ACCESS_UID & "_", "_" & DefaultSettings_UID & "_") > 0, 0, DefaultSettings_UID)))
             End If
             For Each crowPou In DS_POU2.uchet_info.Rows
                 oNode = Node.Nodes.Add(crowPou.namekr)
@@ -180,7 +180,7 @@ Public Class frmGetPou
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         DS_POU1.uchet_info.Clear()
         If g_WEB_SERVICE = WEB_SERVICE.Yes Then
-            DS_POU1.uchet_info.Merge(oService.uchet_infoFillByName("%" & Trim(txtSearch_tab.Text) & "%", IIf(InStr(1, "_1_40_", "_" & DefaultSettings_UID & "_") > 0, 0, DefaultSettings_UID)))
+            DS_POU1.uchet_info.Merge(oService.uchet_infoFillByName("%" & Trim(txtSearch_tab.Text) & "%", IIf(InStr(1, "_" & FULL_ACCESS_UID & "_", "_" & DefaultSettings_UID & "_") > 0, 0, DefaultSettings_UID)))
         End If
     End Sub
 
