@@ -389,11 +389,11 @@ Public Class Form1
         Dim FS As New OpenFileDialog
         ' Start in the last used folder, or in the folder of the current file if it still exists;
         ' otherwise fall back to My Documents.
-        If Not IsEmptyString(get_RegSetting("S_DIR_XML_DATA")) AndAlso DirExists(get_RegSetting("S_DIR_XML_DATA")) Then
+        If Not IsEmptyString(get_RegSetting(S_DIR_XML_DATA)) AndAlso DirExists(get_RegSetting(S_DIR_XML_DATA)) Then
             If Not IsEmptyString(Me.txtStatDataPath.Text) AndAlso FileExists(Me.txtStatDataPath.Text) Then
                 FS.InitialDirectory = GetDirFromPath(Me.txtStatDataPath.Text)
             Else
-                FS.InitialDirectory = get_RegSetting("S_DIR_XML_DATA")
+                FS.InitialDirectory = get_RegSetting(S_DIR_XML_DATA)
             End If
         Else
             FS.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
@@ -405,7 +405,7 @@ Public Class Form1
             If FileExists(sFileName) Then
                 Me.txtStatDataPath.Text = sFileName
                 ' The folder is remembered for the next time the dialog opens.
-                set_RegSetting("S_DIR_XML_DATA", , GetDirFromPath(Me.txtStatDataPath.Text))
+                set_RegSetting(S_DIR_XML_DATA, , GetDirFromPath(Me.txtStatDataPath.Text))
             Else
                 MsgBoxRK("Файл не найден", "Файл табылған жоқ", MsgBoxStyle.OkOnly)
             End If

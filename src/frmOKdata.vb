@@ -19,7 +19,7 @@ Public Class frmOKdata
 
 #End Region
     ' What differs for the other newspaper made from this form (frmVaoData).
-    Protected S_DIR_EXCEL_DATA As String = "S_DIR_EXCEL_OK_DATA"
+    Protected S_DIR_EXCEL_DATA As String = S_DIR_EXCEL_OK_DATA
     Protected sSMI As String = "Отдел кадров"
     Protected sAvatar As String = "ok.jpg"
 

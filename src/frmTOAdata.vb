@@ -20,11 +20,11 @@ Public Class frmTOAdata
         Dim sPath As String
         ' The folder of the current file is used first, then the saved folder, then My Documents.
         ' The saved folder must exist for either of the first two to be used.
-        If Not IsEmptyString(get_RegSetting("S_DIR_EXCEL_TAO_DATA", Nothing)) AndAlso DirExists(get_RegSetting("S_DIR_EXCEL_TAO_DATA", Nothing)) Then
+        If Not IsEmptyString(get_RegSetting(S_DIR_EXCEL_TAO_DATA, Nothing)) AndAlso DirExists(get_RegSetting(S_DIR_EXCEL_TAO_DATA, Nothing)) Then
             If Not IsEmptyString(txtStatDataPath.Text) AndAlso FileExists(txtStatDataPath.Text) Then
                 dlg.InitialDirectory = GetDirFromPath(txtStatDataPath.Text)
             Else
-                dlg.InitialDirectory = get_RegSetting("S_DIR_EXCEL_TAO_DATA", Nothing)
+                dlg.InitialDirectory = get_RegSetting(S_DIR_EXCEL_TAO_DATA, Nothing)
             End If
         Else
             dlg.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
@@ -36,7 +36,7 @@ Public Class frmTOAdata
             If FileExists(sPath) Then
                 txtStatDataPath.Text = sPath
                 ' The folder is remembered so the next dialog opens there.
-                set_RegSetting("S_DIR_EXCEL_TAO_DATA", Nothing, GetDirFromPath(txtStatDataPath.Text))
+                set_RegSetting(S_DIR_EXCEL_TAO_DATA, Nothing, GetDirFromPath(txtStatDataPath.Text))
             Else
                 MsgBoxRK("Файл не найден", "Файл табылған жоқ")
             End If

@@ -10,7 +10,7 @@ Public Class frmVaoData
     Public Sub New()
         MyBase.New()
         Text = "Импорт данных из электронной формы СМИ Вакансии и обучение Астаны"
-        S_DIR_EXCEL_DATA = "S_DIR_EXCEL_VAO_DATA"
+        S_DIR_EXCEL_DATA = S_DIR_EXCEL_VAO_DATA
         sSMI = "Вакансии и обучение Астаны"
         sAvatar = "vao.jpg"
     End Sub
