@@ -25,15 +25,15 @@ Friend Class clsParam
 
             ' The type letter picks how the stored text is converted back.
             Select Case Left(lstrCOD, 1)
-                Case "N" : Return Utils.NzInt(lstrVAL)
+                Case PAR_TYPE_NUMBER : Return Utils.NzInt(lstrVAL)
 
-                Case "D" : Return Utils.NzDate(lstrVAL)
+                Case PAR_TYPE_DATE : Return Utils.NzDate(lstrVAL)
 
-                Case "T" : Return lstrVAL
+                Case PAR_TYPE_TEXT : Return lstrVAL
 
-                Case "L" : Return CBool(Utils.Nz(lstrVAL, 0))
+                Case PAR_TYPE_BOOL : Return CBool(Utils.Nz(lstrVAL, 0))
 
-                Case "P" : Return Utils.GetPathValid(lstrVAL)
+                Case PAR_TYPE_PATH : Return Utils.GetPathValid(lstrVAL)
 
             End Select
         End Get
@@ -44,12 +44,12 @@ Friend Class clsParam
             Dim lstrVAL As String
 
             Select Case Left(lstrCOD, 1)
-                Case "N", "T", "L" : lstrVAL = Value
+                Case PAR_TYPE_NUMBER, PAR_TYPE_TEXT, PAR_TYPE_BOOL : lstrVAL = Value
 
                 ' Dates are stored as text in dd.MM.yyyy form.
-                Case "D" : lstrVAL = Format(Value, "dd.MM.yyyy")
+                Case PAR_TYPE_DATE : lstrVAL = Format(Value, "dd.MM.yyyy")
 
-                Case "P" : lstrVAL = Utils.GetPathValid(Value)
+                Case PAR_TYPE_PATH : lstrVAL = Utils.GetPathValid(Value)
 
             End Select
 
