@@ -69,7 +69,7 @@ Partial Public Class frmSearch
                 ' Shift uses the bit values 1 = Shift, 2 = Ctrl, 4 = Alt. Alt+Down gives KeyData
                 ' &H40028, and &H40028 \ &H10000 = 4, so Alt+Down opens the hint list instead of
                 ' moving rows.
-                If CBool(Shift And 4) Then
+                If CBool(Shift And VB6_ShiftConstants.AltMask) Then
                     cmdTempCombo_Click(cmdTempCombo, New System.EventArgs())
                 Else
                     If Not OneLineSQL(Edt, KeyCode) Then
@@ -454,7 +454,7 @@ Partial Public Class frmSearch
             Case System.Windows.Forms.Keys.Escape
                 CloseDouble(True)
             Case System.Windows.Forms.Keys.Down
-                If CBool(Shift And 4) Then
+                If CBool(Shift And VB6_ShiftConstants.AltMask) Then
                     cmdTempCombo_Click(cmdTempCombo, New System.EventArgs())
                 End If
             Case System.Windows.Forms.Keys.Enter

@@ -34,7 +34,7 @@ Partial Public Class frmSearch
 			Case System.Windows.Forms.Keys.Escape
 				CloseDouble(True)
 			Case System.Windows.Forms.Keys.Down 'При необходимости открыть формочку со всякими годами, месяцами и прочее... только по ControlPress+DownArrow
-				If (Shift And 4) > 0 Then
+				If (Shift And VB6_ShiftConstants.AltMask) > 0 Then
 					cmdTempCombo_Click(cmdTempCombo, New System.EventArgs())
 				End If
 			Case System.Windows.Forms.Keys.Enter

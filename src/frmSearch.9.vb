@@ -294,7 +294,7 @@ Partial Public Class frmSearch
         If cmdTempCombo.Visible = True Then
             If e.keyCode = System.Windows.Forms.Keys.Down Then
                 ' Bit 4 of the shift mask is Alt, so this reacts to Alt+Down.
-                If (e.shift And 4) <> 0 Then
+                If (e.shift And VB6_ShiftConstants.AltMask) <> 0 Then
                     ' A "[]" condition opens the range frame instead of the list.
                     If fgQ.get_TextMatrix(fgQ.Row, 4) = "[]" And fmDouble.Visible = False Then
                         System.Windows.Forms.SendKeys.Send("%{DOWN}")
@@ -307,7 +307,7 @@ Partial Public Class frmSearch
         Else
             If fgQ.Col = 4 Then
                 If e.keyCode = System.Windows.Forms.Keys.Down Then
-                    If (e.shift And 4) <> 0 Then
+                    If (e.shift And VB6_ShiftConstants.AltMask) <> 0 Then
                         MSHFlexGridEdit(fgQ, txtEdit, System.Windows.Forms.Keys.Enter)
                     End If
                 End If

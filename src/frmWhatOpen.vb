@@ -84,7 +84,7 @@ Friend Class frmWhatOpen
 		' Alt+Shift gives 5 and matches no case.
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Select Case Shift
-			Case 4 'ALT
+			Case VB6_ShiftConstants.AltMask 'ALT
 				Select Case KeyCode
 					Case System.Windows.Forms.Keys.Y 'Y
 						' Zeroing KeyCode stops the F-key and Escape checks below from also firing
