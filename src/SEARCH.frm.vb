@@ -248,7 +248,7 @@ Partial Public Class frmSearch
 
         'подгоняем к правильному значению, если выход за пределы диапазона
         If fgQ.TextMatrix(fgQ.Row, 7) = "D" Then
-            If VB.Trim(obj_Shared.EMPTY_DATEMASK) = VB.Trim(sEadr) Then sEadr = "01.01.1753"
+            If VB.Trim(obj_Shared.EMPTY_DATEMASK) = VB.Trim(sEadr) Then sEadr = mdlConst.S_MIN_DATE
             If VB.Trim(obj_Shared.EMPTY_DATEMASK) = VB.Trim(sBadr) Then sBadr = sEadr
         ElseIf fgQ.TextMatrix(fgQ.Row, 7) = "T" Then
             If VB.Trim(obj_Shared.EMPTY_TIMEMASK) = VB.Trim(sEadr) Then sEadr = VB.Mid(obj_Shared.S_MIN_TIME, 1, 5)
