@@ -469,7 +469,7 @@ L1:     DeleteIndexes = False
         strPath = Trim(strPathString)
         ' A blank path stays "", with no backslash added. Example: " C:\Data " becomes "C:\Data\".
         If Len(strPath) <> 0 Then
-            If Right(strPath, 1) <> "\" Then strPath = strPath & "\"   'adds the trailing backslash if missing
+            If Right(strPath, 1) <> S_SEP_DIR Then strPath = strPath & S_SEP_DIR   'adds the trailing backslash if missing
         End If
         GetValidPath = strPath
     End Function
@@ -493,8 +493,8 @@ L1:     DeleteIndexes = False
     Public Function CheckDirSep(ByRef sPath As String) As String
         CheckDirSep = sPath
         ' Not trimmed, unlike GetValidPath. An empty string or Nothing becomes "\".
-        If Right(sPath, 1) <> "\" Then  'adds the trailing backslash if missing
-            CheckDirSep = sPath & "\"
+        If Right(sPath, 1) <> S_SEP_DIR Then  'adds the trailing backslash if missing
+            CheckDirSep = sPath & S_SEP_DIR
         End If
     End Function
 
@@ -531,7 +531,7 @@ L1:     DeleteIndexes = False
         Dim strPath As String
         strPath = Trim(sPath)
         If Len(strPath) <> 0 Then
-            If Right(strPath, 1) <> "\" Then strPath = strPath & "\"   'adds the trailing backslash if missing
+            If Right(strPath, 1) <> S_SEP_DIR Then strPath = strPath & S_SEP_DIR   'adds the trailing backslash if missing
         End If
         GetPathValid = strPath
     End Function
