@@ -62,11 +62,11 @@ Public Class frmChaz
                     If ddd.RowState = DataRowState.Deleted Then
                         ' A deleted row has no current version, so its REC_TYPE can only be read
                         ' from the Original version.
-                        If CInt(ddd("REC_TYPE", DataRowVersion.Original)) = 1 Then
+                        If CInt(ddd("REC_TYPE", DataRowVersion.Original)) = enREC_TYPE.VAK Then
                             Vakans.ImportRow(ddd)
                         End If
                     Else
-                        If ddd.REC_TYPE = 1 Then
+                        If ddd.REC_TYPE = enREC_TYPE.VAK Then
                             Vakans.ImportRow(ddd)
                         End If
                     End If
@@ -97,11 +97,11 @@ Public Class frmChaz
 
             For Each ddd In CType(WdS_TORTEDEX1.kolvakres, WDS_TORTEDEX.kolvakresDataTable)
                 If ddd.RowState = DataRowState.Deleted Then
-                    If CInt(ddd("REC_TYPE", DataRowVersion.Original)) = 2 Then
+                    If CInt(ddd("REC_TYPE", DataRowVersion.Original)) = enREC_TYPE.RES Then
                         otherRows.ImportRow(ddd)
                     End If
                 Else
-                    If ddd.REC_TYPE = 2 Then
+                    If ddd.REC_TYPE = enREC_TYPE.RES Then
                         otherRows.ImportRow(ddd)
                     End If
                 End If
@@ -129,11 +129,11 @@ Public Class frmChaz
             If Not WdS_TORTEDEX1.kolvakres.GetChanges() Is Nothing Then
                 For Each ddd In CType(WdS_TORTEDEX1.kolvakres.GetChanges(), WDS_TORTEDEX.kolvakresDataTable)
                     If ddd.RowState = DataRowState.Deleted Then
-                        If CInt(ddd("REC_TYPE", DataRowVersion.Original)) = 2 Then
+                        If CInt(ddd("REC_TYPE", DataRowVersion.Original)) = enREC_TYPE.RES Then
                             Vakans.ImportRow(ddd)
                         End If
                     Else
-                        If ddd.REC_TYPE = 2 Then
+                        If ddd.REC_TYPE = enREC_TYPE.RES Then
                             Vakans.ImportRow(ddd)
                         End If
                     End If
@@ -163,11 +163,11 @@ Public Class frmChaz
 
             For Each ddd In CType(WdS_TORTEDEX1.kolvakres, WDS_TORTEDEX.kolvakresDataTable)
                 If ddd.RowState = DataRowState.Deleted Then
-                    If CInt(ddd("REC_TYPE", DataRowVersion.Original)) = 1 Then
+                    If CInt(ddd("REC_TYPE", DataRowVersion.Original)) = enREC_TYPE.VAK Then
                         otherRows.ImportRow(ddd)
                     End If
                 Else
-                    If ddd.REC_TYPE = 1 Then
+                    If ddd.REC_TYPE = enREC_TYPE.VAK Then
                         otherRows.ImportRow(ddd)
                     End If
                 End If
@@ -274,7 +274,7 @@ Public Class frmChaz
             KOLRES_Row.LINE_VER = 0
             ' REC_TYPE must be 2 to match the KOLRESBindingSource filter "REC_TYPE = 2". With any
             ' other value the new row would drop out of the grid.
-            KOLRES_Row.REC_TYPE = 2
+            KOLRES_Row.REC_TYPE = enREC_TYPE.RES
             KOLRES_Row.DATEIZ = Now
         End If
 
@@ -289,7 +289,7 @@ Public Class frmChaz
             KOLVAK_Row.NPP = uchet_info_Row.NPP
             KOLVAK_Row.LINE_VER = 0
             ' REC_TYPE must be 1 to match the KOLVAKBindingSource filter.
-            KOLVAK_Row.REC_TYPE = 1
+            KOLVAK_Row.REC_TYPE = enREC_TYPE.VAK
             KOLVAK_Row.DATEIZ = Now
         End If
     End Sub

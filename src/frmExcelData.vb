@@ -311,7 +311,7 @@ ExitSub:
                     Dim row As DS_TORTEDEX.kolvakresRow = CType(oKOLVAKRESTemp.NewRow, DS_TORTEDEX.kolvakresRow)
 
                     row.NPP = oKARTORGView(0).NPP
-                    row.REC_TYPE = 1 'вакансии
+                    row.REC_TYPE = enREC_TYPE.VAK 'вакансии
                     row.PRIM = CType(xlSheet.Cells(I, 3), Range).Value
                     row.KOLVAK = CType(xlSheet.Cells(I, 4), Range).Value
                     row.DATE_SVED = DATEVAK
@@ -348,7 +348,7 @@ ExitSub:
                     Dim oRow As DS_TORTEDEX.kolvakresRow = CType(oKOLVAKRESTemp.NewRow, DS_TORTEDEX.kolvakresRow)
                     ' Résumés are tied to the modresreg row's NPP, not to the card's NPP.
                     oRow.NPP = oPodrazdAndManagersView(0).NPP
-                    oRow.REC_TYPE = 2 'резюме
+                    oRow.REC_TYPE = enREC_TYPE.RES 'резюме
 
                     oRow.PRIM = CType(xlSheet.Cells(I, 3), Range).Value
                     oRow.KOLRES = CType(xlSheet.Cells(I, 4), Range).Value
@@ -379,7 +379,7 @@ ExitSub:
 
             For Each oRow As DS_TORTEDEX.kolvakresRow In oKOLVAKRESTemp
 
-                If oRow.REC_TYPE = 1 Then
+                If oRow.REC_TYPE = enREC_TYPE.VAK Then
                     'Вакансии
                     Dim oKadrvacRowtr As DalreTroService.WDS_TORTEDEX.kadrvacRow
                     oKadrvacRowtr = CType(oKadrvacView.NewRow, DalreTroService.WDS_TORTEDEX.kadrvacRow)
