@@ -230,12 +230,12 @@ Public Class frmOKdata
         druchet_info.fl_visible = 0
         druchet_info.pou_type = 3
         '-------------- обработка телефонов-------------------
-        If Not IsEmptyString(NzStr(oRow(7))) Then
+        If Not IsEmptyString(NzStr(oRow(F_7_TEL))) Then
             Dim sMailsArray() As String
             ' Numbers may be split by ";" or ",". They fill phonek up to 60 characters and then
             ' mobilk. Each number tries phonek first, so a short one can still go to phonek after
             ' mobilk has started. A number that fits neither is dropped.
-            sMailsArray = Split(Replace(oRow(7), ";", ","), ",")
+            sMailsArray = Split(Replace(oRow(F_7_TEL), ";", ","), ",")
             For Each sTelNum As String In sMailsArray
                 sTelNum = Trim(sTelNum)
                 If druchet_info.IsphonekNull Then
@@ -251,12 +251,12 @@ Public Class frmOKdata
         End If
 
         '------------------------------
-        If Not IsEmptyString(NzStr(oRow(8))) Then
+        If Not IsEmptyString(NzStr(oRow(F_8_LITSO))) Then
             Dim sLitso() As String
             ' Words are split on single spaces into family name, name and patronymic, 20
             ' characters each. Words after the third are dropped. Two spaces in a row give an
             ' empty word, and it still takes a slot.
-            sLitso = Split(oRow(8), " ")
+            sLitso = Split(oRow(F_8_LITSO), " ")
             For Each sLico As String In sLitso
                 sLico = Trim(sLico)
                 If druchet_info.IsfamilykNull Then
@@ -271,9 +271,9 @@ Public Class frmOKdata
 
 
         '-------------- обработка e-mail-------------------
-        If Not IsEmptyString(NzStr(oRow(6))) Then
+        If Not IsEmptyString(NzStr(oRow(F_6_EMAIL))) Then
             Dim sMailsArray() As String
-            sMailsArray = Split(Replace(oRow(6), ";", ","), ",")
+            sMailsArray = Split(Replace(oRow(F_6_EMAIL), ";", ","), ",")
             ' E-mails are lowercased and joined with commas up to 60 characters. Any that do not
             ' fit are dropped.
             For Each s1 As String In sMailsArray
@@ -288,7 +288,7 @@ Public Class frmOKdata
         '-------------------------------------------
 
         '2 преобразуем код региона в соответствии со справочником
-        druchet_info.gorod = ReCodeCZ(dtCLCZ, NzStr(oRow(3)))
+        druchet_info.gorod = ReCodeCZ(dtCLCZ, NzStr(oRow(F_3_GOROD)))
         ' ReCodeCZ returns Nothing for an unknown region, and the row is dropped here. Because
         ' nothing has been added to the dataset yet, an early exit leaves no partial rows.
         If druchet_info.IsgorodNull Then
@@ -300,23 +300,23 @@ Public Class frmOKdata
         ' NPP ties the vacancy to its uchet_info row. Both rows are added together at the end of
         ' this function.
         drkadrvac.NPP = druchet_info.NPP
-        If Not IsEmptyString(NzStr(oRow(0))) Then
-            drkadrvac.utprof = Microsoft.VisualBasic.Left(oRow(0), 255)
+        If Not IsEmptyString(NzStr(oRow(F_0_UTPROF))) Then
+            drkadrvac.utprof = Microsoft.VisualBasic.Left(oRow(F_0_UTPROF), 255)
         End If
         '*используем в качестве доп. инф-и*
-        If Not IsEmptyString(NzStr(oRow(4))) Then
-            drkadrvac.dolg_znat = oRow(4)
+        If Not IsEmptyString(NzStr(oRow(F_4_USLOV))) Then
+            drkadrvac.dolg_znat = oRow(F_4_USLOV)
         End If
 
         '*используем в качестве требований*
-        If Not IsEmptyString(NzStr(oRow(5))) Then
-            drkadrvac.treb_kval = oRow(5)
+        If Not IsEmptyString(NzStr(oRow(F_5_TREBOV))) Then
+            drkadrvac.treb_kval = oRow(F_5_TREBOV)
         End If
 
-        If Not IsEmptyString(NzStr(oRow(2))) Then
+        If Not IsEmptyString(NzStr(oRow(F_2_ZPT_OT))) Then
             ' Val reads only the leading number and ignores blanks: "150 000 тг" gives 150000,
             ' while "от 100" gives 0.
-            drkadrvac.oplatafrom = Val(oRow(2))
+            drkadrvac.oplatafrom = Val(oRow(F_2_ZPT_OT))
         End If
 
         drkadrvac.date_add = Now
@@ -348,7 +348,7 @@ Public Class frmOKdata
                 Exit Function
         End Select
         '*заполняем код рубрики газеты согласно справочника (ОК-СД-Город)*
-        skadrvac_gorod = ReCodeOK(oRow(1), dtCL_OK_VAK, druchet_info.gorod)
+        skadrvac_gorod = ReCodeOK(oRow(F_1_DEJTDATA), dtCL_OK_VAK, druchet_info.gorod)
         ' Comparing with Nothing is also true for an empty GOJOB, so such rows are skipped as
         ' well.
         If skadrvac_gorod = Nothing Then
