@@ -172,7 +172,7 @@ L_EXIT:
     Private Function AddTAOVacancy(ByVal dsWDS_TORTEDEX As DalreTroService.WDS_TORTEDEX, ByVal oRow As DataRow, ByVal dtCL_VAO_VAK As DS_CL.CL_VAO_VAKDataTable, ByVal dtCLCZ As DS_CL.clczDataTable) As Boolean
         ' The code is read with a point, as CLOKED writes it, whatever the regional settings; a number
         ' cell keeps no leading zero, so 1.11 is read as 01.11.
-        Dim sCod As String = If(TypeOf oRow.Item(0) Is Double, CDbl(oRow.Item(0)).ToString("00.###", Globalization.CultureInfo.InvariantCulture), NzStr(oRow.Item(0)))
+        Dim sCod As String = If(TypeOf oRow.Item(SPHERE_0_CODE) Is Double, CDbl(oRow.Item(SPHERE_0_CODE)).ToString("00.###", Globalization.CultureInfo.InvariantCulture), NzStr(oRow.Item(SPHERE_0_CODE)))
         ' A row is imported only if its code is numeric, so text rows and empty rows are skipped.
         If Not Double.TryParse(sCod, Globalization.NumberStyles.Any, Globalization.CultureInfo.InvariantCulture, Nothing) Then
             Exit Function
@@ -195,11 +195,11 @@ L_EXIT:
             .pou_type = 3
         End With
 
-        If Not IsEmptyString(NzStr(oRow.Item(4))) Then
+        If Not IsEmptyString(NzStr(oRow.Item(SPHERE_4_TEL))) Then
             ' Phones may be separated by ";" or ",". They fill phonek up to 60 characters, then
             ' overflow into mobilk. Any phone that fits in neither is dropped, and a single phone
             ' is cut to 60 characters.
-            Dim arr() As String = Split(Replace(oRow.Item(4), ";", ","), ",")
+            Dim arr() As String = Split(Replace(oRow.Item(SPHERE_4_TEL), ";", ","), ",")
             For Each sTel As String In arr
                 sTel = Trim(sTel)
                 If taSaveUchet_Info.IsphonekNull Then
@@ -213,8 +213,8 @@ L_EXIT:
                 End If
             Next
         End If
-        If Not IsEmptyString(NzStr(oRow.Item(5))) Then
-            Dim arrEmail() As String = Split(Replace(oRow.Item(5), ";", ","), ",")
+        If Not IsEmptyString(NzStr(oRow.Item(SPHERE_5_EMAIL))) Then
+            Dim arrEmail() As String = Split(Replace(oRow.Item(SPHERE_5_EMAIL), ";", ","), ",")
             ' Emails are lowercased and packed into emailk up to 60 characters. Any address that
             ' would go past that is dropped.
             For Each sEmail As String In arrEmail
@@ -236,12 +236,12 @@ L_EXIT:
         taSaveKADRVAC.NPP = taSaveUchet_Info.NPP
 
         ' The profession text is cut to 255 characters.
-        If Not IsEmptyString(NzStr(oRow.Item(2))) Then taSaveKADRVAC.utprof = Microsoft.VisualBasic.Left(oRow.Item(2), 255)
-        If Not IsEmptyString(NzStr(oRow.Item(3))) Then taSaveKADRVAC.treb_kval = oRow.Item(3)
+        If Not IsEmptyString(NzStr(oRow.Item(SPHERE_2_UTPROF))) Then taSaveKADRVAC.utprof = Microsoft.VisualBasic.Left(oRow.Item(SPHERE_2_UTPROF), 255)
+        If Not IsEmptyString(NzStr(oRow.Item(SPHERE_3_TREBOV))) Then taSaveKADRVAC.treb_kval = oRow.Item(SPHERE_3_TREBOV)
         ' Val reads the leading number and ignores spaces, so "150 000тг" gives 150000 and text
         ' with no number gives 0.
-        If Not IsEmptyString(NzStr(oRow.Item(6))) Then taSaveKADRVAC.oplatafrom = Val(oRow.Item(6))
-        If Not IsEmptyString(NzStr(oRow.Item(7))) Then taSaveKADRVAC.oplatato = Val(oRow.Item(7))
+        If Not IsEmptyString(NzStr(oRow.Item(SPHERE_6_ZPT_OT))) Then taSaveKADRVAC.oplatafrom = Val(oRow.Item(SPHERE_6_ZPT_OT))
+        If Not IsEmptyString(NzStr(oRow.Item(SPHERE_7_ZPT_DO))) Then taSaveKADRVAC.oplatato = Val(oRow.Item(SPHERE_7_ZPT_DO))
         taSaveKADRVAC.date_add = Now
         taSaveKADRVAC.DATEIZ = taSaveKADRVAC.date_add
         taSaveKADRVAC.kolvak = 1
