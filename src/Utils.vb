@@ -521,7 +521,7 @@ L1:     DeleteIndexes = False
         Dim oHostUri As New Uri(obj_Shared.oService.Url)
         sUOZCODE = obj_Shared.DefaultSettings_CODUOZ + "   " + obj_Shared.DefaultSettings_CODUOZ_Name
         oParam = New clsParam
-        Dim cap As String = oHostUri.Host & " Вакансии и резюме Online 1.04 " & CStr(oParam(mdlConst.enTAB_NASTR.PAR_BD_VERSION)) & " Пользователь: " & CStr(obj_Shared.DefaultSettings_UID) & "." & My.Settings.Service_Connection_user & " Регион: " & sUOZCODE
+        Dim cap As String = oHostUri.Host & " Вакансии и резюме Online 1.04 " & CStr(oParam(mdlConst.enTAB_NASTR.PAR_BD_VERSION)) & " Пользователь: " & obj_Shared.DefaultSettings_UID & "." & My.Settings.Service_Connection_user & " Регион: " & sUOZCODE
         frmMain.Text = cap
         oParam = Nothing
     End Sub

@@ -141,7 +141,7 @@ Friend Class frmLogin
             End If
 
             DefaultSettings_UID = UID
-            If InStr(1, "_" & FULL_ACCESS_UID & "_", "_" & CStr(DefaultSettings_UID) & "_") > 0 Then
+            If InStr(1, "_" & FULL_ACCESS_UID & "_", "_" & DefaultSettings_UID & "_") > 0 Then
                 IsFullAccess = True
             Else
                 IsFullAccess = False

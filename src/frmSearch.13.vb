@@ -202,12 +202,12 @@ Partial Public Class frmSearch
 
             'Проверка: находится ли определение группы в одной и той же таблице?
             'SvediaTel, SvediaPrd, SvediaPrm, SvediaRab, ComDir, TipOb, VidOb, GruppaOb
-            If InStr(1, "_" & FULL_ACCESS_UID & "_", "_" & CStr(DefaultSettings_UID) & "_") <= 0 Then
+            If InStr(1, "_" & FULL_ACCESS_UID & "_", "_" & DefaultSettings_UID & "_") <= 0 Then
                 Dim strMainDb As String = Convert.ToString(OleDbHelper.ExecuteScalar(ConnectionString, CommandType.Text, "SELECT BASE_ALIAS FROM DB_LINK WHERE (COD_GROUP = ?) AND (LINK_EXPR IS NULL) ", New OleDbParameter() { _
                     New OleDbParameter("@COD_GROUP", If(m_sGroupName, String.Empty))}))
                 If strMainDb <> Nothing Then
                     If strWhere <> Nothing Then strWhere = strWhere & " AND "
-                    strWhere = strWhere & "(" & strMainDb & ".uid = " & CStr(DefaultSettings_UID) & " )"
+                    strWhere = strWhere & "(" & strMainDb & ".uid = " & DefaultSettings_UID & " )"
                 End If
             End If
 
