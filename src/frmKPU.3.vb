@@ -49,23 +49,23 @@ Partial Class frmKPU
                     Dim row As DalreTroService.WDS_TORTEDEX.modresregRow = DS_KPUToRestore.Item(0)
                     ' namepol and GOROD are copied without a null test, so the source card must
                     ' have both. CheckedBeforeMassOperation demands the same pair for SOISK2.
-                    KARTKPU_Row.namepol = CType(row.namepol, String)
-                    If row.IsnamekrNull = False Then KARTKPU_Row.namekr = CType(row.namekr, String)
-                    If row.IsFAMNull = False Then KARTKPU_Row.FAM = CType(row.FAM, String)
-                    If row.IsIMNull = False Then KARTKPU_Row.IM = CType(row.IM, String)
-                    If row.IsOTNull = False Then KARTKPU_Row.OT = CType(row.OT, String)
-                    If row.IsDATERGNull = False Then KARTKPU_Row.DATERG = CType(row.DATERG, Date)
+                    KARTKPU_Row.namepol = row.namepol
+                    If row.IsnamekrNull = False Then KARTKPU_Row.namekr = row.namekr
+                    If row.IsFAMNull = False Then KARTKPU_Row.FAM = row.FAM
+                    If row.IsIMNull = False Then KARTKPU_Row.IM = row.IM
+                    If row.IsOTNull = False Then KARTKPU_Row.OT = row.OT
+                    If row.IsDATERGNull = False Then KARTKPU_Row.DATERG = row.DATERG
                     If row.IsPOLNull = False Then KARTKPU_Row.POL = row.POL
                     KARTKPU_Row.GOROD = row.GOROD
-                    If row.IsADDRESSNull = False Then KARTKPU_Row.ADDRESS = CType(row.ADDRESS, String)
-                    If row.IsicqNull = False Then KARTKPU_Row.icq = CType(row.icq, String)
-                    If row.IsagentNull = False Then KARTKPU_Row.agent = CType(row.agent, String)
-                    If row.IsskypeNull = False Then KARTKPU_Row.skype = CType(row.skype, String)
-                    If row.IsadrwwwNull = False Then KARTKPU_Row.adrwww = CType(row.adrwww, String)
-                    If row.IsTELNull = False Then KARTKPU_Row.TEL = CType(row.TEL, String)
-                    If row.IsMOBILNull = False Then KARTKPU_Row.MOBIL = CType(row.MOBIL, String)
-                    If row.IsFAXNull = False Then KARTKPU_Row.FAX = CType(row.FAX, String)
-                    If row.IsdescriptNull = False Then KARTKPU_Row.descript = CType(row.descript, String)
+                    If row.IsADDRESSNull = False Then KARTKPU_Row.ADDRESS = row.ADDRESS
+                    If row.IsicqNull = False Then KARTKPU_Row.icq = row.icq
+                    If row.IsagentNull = False Then KARTKPU_Row.agent = row.agent
+                    If row.IsskypeNull = False Then KARTKPU_Row.skype = row.skype
+                    If row.IsadrwwwNull = False Then KARTKPU_Row.adrwww = row.adrwww
+                    If row.IsTELNull = False Then KARTKPU_Row.TEL = row.TEL
+                    If row.IsMOBILNull = False Then KARTKPU_Row.MOBIL = row.MOBIL
+                    If row.IsFAXNull = False Then KARTKPU_Row.FAX = row.FAX
+                    If row.IsdescriptNull = False Then KARTKPU_Row.descript = row.descript
                 Case "SOISK3"
                     KARTKPU_Row.PASSWD = 3
                 Case "SOISK3_6"
@@ -73,10 +73,10 @@ Partial Class frmKPU
                     Dim row As DalreTroService.WDS_TORTEDEX.modresregRow = DS_KPUToRestore.Item(0)
                     ' _REGION and namepol are copied without a null test, matching the fields that
                     ' CheckedBeforeMassOperation requires for SOISK3.
-                    KARTKPU_Row._REGION = CType(row._REGION, String)
-                    KARTKPU_Row.namepol = CType(row.namepol, String)
-                    If row.IsnamekrNull = False Then KARTKPU_Row.namekr = CType(row.namekr, String)
-                    If row.IsdescriptNull = False Then KARTKPU_Row.descript = CType(row.descript, String)
+                    KARTKPU_Row._REGION = row._REGION
+                    KARTKPU_Row.namepol = row.namepol
+                    If row.IsnamekrNull = False Then KARTKPU_Row.namekr = row.namekr
+                    If row.IsdescriptNull = False Then KARTKPU_Row.descript = row.descript
                 Case Else
                     MsgBox("Неожиданная ошибка. sGroupName = " & m_sGroupName)
             End Select
