@@ -455,12 +455,12 @@ L1:     DeleteIndexes = False
 
     Public Function DirExists(ByVal strDirName As String) As Boolean
         'checks if directory exists
-        DirExists = CBool(System.IO.Directory.Exists(strDirName))
+        DirExists = System.IO.Directory.Exists(strDirName)
     End Function
 
     Public Function FileExists(ByVal strFileName As String) As Boolean
         'checks if file exists
-        FileExists = CBool(System.IO.File.Exists(strFileName))
+        FileExists = System.IO.File.Exists(strFileName)
     End Function
 
     Public Function GetValidPath(ByVal strPathString As String) As String

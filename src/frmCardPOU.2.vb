@@ -486,7 +486,7 @@ Partial Friend Class frmCardPOU
 
             ' After this, GetChanges returns Nothing, so closing the form no longer asks to save.
             DS_POU1.AcceptChanges()
-            SetBindToRow(KARTPOUBindingSource, "NPP = " & CType(DS.uchet_info(0), DalreTroService.WDS_TORTEDEX.uchet_infoRow).NPP.ToString)
+            SetBindToRow(KARTPOUBindingSource, "NPP = " & DS.uchet_info(0).NPP.ToString)
 
             MsgBox("Cохранено.", MsgBoxStyle.Information, "Сохранение карточки")
 

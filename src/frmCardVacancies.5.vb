@@ -369,7 +369,7 @@ Partial Friend Class frmCardVacancies
             ' Merge with the default preserveChanges of False overwrites this row's local values
             ' with the copy from the service. AcceptChanges then marks the row unchanged, so the
             ' user's unsaved edits to it are dropped.
-            DS_VAK1.kadrvac.Merge(CType(obj_Shared.oService.kadrvacFillbyidvacansy(KARTVAK_Row.idvacansy), DataTable))
+            DS_VAK1.kadrvac.Merge(obj_Shared.oService.kadrvacFillbyidvacansy(KARTVAK_Row.idvacansy))
             DS_VAK1.kadrvac.AcceptChanges()
             ' This puts the form back on the row with the same id after the merge.
             Utils.SetBindToRow(KARTVAKBindingSource, "idvacansy = " & KARTVAK_Row.idvacansy)
@@ -504,7 +504,7 @@ Start:
 
         err_trening = False
         For i = 0 To rowsKV.Length - 1
-            With CType(rowsKV(i), DalreTroService.WDS_TORTEDEX.inyazRow)
+            With rowsKV(i)
                 ' Errors are cleared first so a language that is no longer repeated loses its old
                 ' mark.
                 .ClearErrors()

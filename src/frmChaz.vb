@@ -95,7 +95,7 @@ Public Class frmChaz
             ' pending résumé edits and deletes survive the reload.
             Dim otherRows As New DS_TORTEDEX.kolvakresDataTable
 
-            For Each ddd In CType(WdS_TORTEDEX1.kolvakres, WDS_TORTEDEX.kolvakresDataTable)
+            For Each ddd In WdS_TORTEDEX1.kolvakres
                 If ddd.RowState = DataRowState.Deleted Then
                     If CInt(ddd("REC_TYPE", DataRowVersion.Original)) = enREC_TYPE.RES Then
                         otherRows.ImportRow(ddd)
@@ -161,7 +161,7 @@ Public Class frmChaz
             ' are kept and résumé rows are dropped.
             Dim otherRows As New DS_TORTEDEX.kolvakresDataTable
 
-            For Each ddd In CType(WdS_TORTEDEX1.kolvakres, WDS_TORTEDEX.kolvakresDataTable)
+            For Each ddd In WdS_TORTEDEX1.kolvakres
                 If ddd.RowState = DataRowState.Deleted Then
                     If CInt(ddd("REC_TYPE", DataRowVersion.Original)) = enREC_TYPE.VAK Then
                         otherRows.ImportRow(ddd)

@@ -538,7 +538,7 @@ Partial Class frmKPU
                                MsgBoxStyle.Exclamation, "Обязательные поля")
                         ' The tab is found by the name of txtNamePol's grandparent, so the text
                         ' box must sit in a container placed directly on a tab page.
-                        Me.TabControl1.SelectedTab = Me.TabControl1.TabPages(CType(txtNamePol.Parent, Control).Parent.Name)
+                        Me.TabControl1.SelectedTab = Me.TabControl1.TabPages(txtNamePol.Parent.Parent.Name)
                         txtNamePol.Focus()
                     ElseIf KARTKPU_Row.IsGORODNull Then
                         MsgBox("Заполните поле регион")
@@ -549,7 +549,7 @@ Partial Class frmKPU
                     If KARTKPU_Row.IsnamepolNull Then
                         MsgBox("Не заполнено поле полное наименование СМИ.", _
                                MsgBoxStyle.Exclamation, "Обязательные поля")
-                        Me.TabControl1.SelectedTab = Me.TabControl1.TabPages(CType(txtNamePol.Parent, Control).Parent.Name)
+                        Me.TabControl1.SelectedTab = Me.TabControl1.TabPages(txtNamePol.Parent.Parent.Name)
                         txtNamePol.Focus()
                     ElseIf KARTKPU_Row.Is_REGIONNull Then
                         MsgBox("Заполните поле расположение СМИ")
