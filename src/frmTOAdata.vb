@@ -129,8 +129,7 @@ L_EXIT:
         Dim iRowMAX As Integer = dtVAO.Rows.Count - 1
         ProgressBar1.Minimum = 0
         ProgressBar1.Maximum = iRowMAX
-        Dim ip As Integer = 0
-        For i As Integer = ip To iRowMAX
+        For i As Integer = 0 To iRowMAX
             Try
                 Dim oRow As DataRow = dtVAO.Rows(i)
                 Call AddTAOVacancy(dsWDS_TORTEDEX, oRow, dtCL_VAO_VAK, dtCLCZ)
