@@ -162,7 +162,7 @@ Partial Public Class frmSearch
 		frmWhat.m_strOrderBy = strSqlOrder 'Для фильтров и группировок
 		frmWhat.m_intRec = lCountX 'Выводим сколько записей
 		frmWhat.m_strGroupName = m_sGroupName
-		frmWhat.m_objDummy = objResultingTable 'Выходной параметр WhatOpen. 0 - Не открывать, 1 - Таблица, 2 - Карточка
+		frmWhat.m_objResultingTable = objResultingTable 'Выходной параметр WhatOpen. 0 - Не открывать, 1 - Таблица, 2 - Карточка
 		frmWhat.ShowDialog()
 		m_bAdd = frmWhat.m_bAdd
 		If m_bAdd Then

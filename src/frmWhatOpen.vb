@@ -1,5 +1,5 @@
 ''' <summary>
-''' Dialog result for the caller: m_bAdd set means continue the query, m_objDummy.sX2 is "1" for
+''' Dialog result for the caller: m_bAdd set means continue the query, m_objResultingTable.sX2 is "1" for
 ''' table, "2" for cards, "0" for neither.
 ''' </summary>
 Friend Class frmWhatOpen
@@ -9,7 +9,7 @@ Friend Class frmWhatOpen
 	Shared m_InitializingDefInstance As Boolean
 	
 	Public m_objStack As VbCollection
-	Public m_objDummy As ResultingTable
+	Public m_objResultingTable As ResultingTable
 	Public m_intRec As Integer
 	Public m_strSql As String
 	Public m_strOrderBy As String
@@ -51,7 +51,7 @@ Friend Class frmWhatOpen
 	
 	Private Sub cmdForm_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdForm.Click
 		If Not cmdForm.Enabled Then Exit Sub
-		m_objDummy.sX2 = "2" 'карточная форма
+		m_objResultingTable.sX2 = "2" 'карточная форма
 		Me.Close()
 	End Sub
 	
@@ -63,7 +63,7 @@ Friend Class frmWhatOpen
 	
 	Private Sub cmdTab_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdTab.Click
 		If Not cmdTab.Enabled Then Exit Sub
-		m_objDummy.sX2 = "1" 'в ExpReport просится табличный отчет
+		m_objResultingTable.sX2 = "1" 'в ExpReport просится табличный отчет
 		Me.Close()
 	End Sub
 	
@@ -130,8 +130,8 @@ Friend Class frmWhatOpen
 	Private Sub frmWhatOpen_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Me.Text = "Найдено " & m_intRec & " Записей "
         ' Reset on every load so that closing by new query or continue leaves sX2 at "0".
-        m_objDummy.sX1 = "0"
-        m_objDummy.sX2 = "0"
+        m_objResultingTable.sX1 = "0"
+        m_objResultingTable.sX2 = "0"
         Me.cmdAddQ.Enabled = Not CBool(m_blbAddDisabled)
 		' Keep the NAZVYP check after this block, otherwise this block would override it.
 		If m_intRec = 0 Then
@@ -149,7 +149,7 @@ Friend Class frmWhatOpen
 
     Private Sub frmWhatOpen_Closed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Closed
         ' The reference is cleared on close, so callers read sX2 through their own reference.
-        m_objDummy = Nothing
+        m_objResultingTable = Nothing
         m_objStack = Nothing
     End Sub
 	
