@@ -54,20 +54,20 @@ Public Class frmChaz
 
         If columnname = "SELBUTTON" Then
             Dim Vakans As New DS_TORTEDEX.kolvakresDataTable
-            Dim ddd As WDS_TORTEDEX.kolvakresRow
+            Dim oRow As WDS_TORTEDEX.kolvakresRow
 
             ' GetChanges returns Nothing when the table has no pending changes.
             If Not WdS_TORTEDEX1.kolvakres.GetChanges() Is Nothing Then
-                For Each ddd In CType(WdS_TORTEDEX1.kolvakres.GetChanges(), WDS_TORTEDEX.kolvakresDataTable)
-                    If ddd.RowState = DataRowState.Deleted Then
+                For Each oRow In CType(WdS_TORTEDEX1.kolvakres.GetChanges(), WDS_TORTEDEX.kolvakresDataTable)
+                    If oRow.RowState = DataRowState.Deleted Then
                         ' A deleted row has no current version, so its REC_TYPE can only be read
                         ' from the Original version.
-                        If CInt(ddd("REC_TYPE", DataRowVersion.Original)) = enREC_TYPE.VAK Then
-                            Vakans.ImportRow(ddd)
+                        If CInt(oRow("REC_TYPE", DataRowVersion.Original)) = enREC_TYPE.VAK Then
+                            Vakans.ImportRow(oRow)
                         End If
                     Else
-                        If ddd.REC_TYPE = enREC_TYPE.VAK Then
-                            Vakans.ImportRow(ddd)
+                        If oRow.REC_TYPE = enREC_TYPE.VAK Then
+                            Vakans.ImportRow(oRow)
                         End If
                     End If
                 Next
@@ -95,14 +95,14 @@ Public Class frmChaz
             ' pending résumé edits and deletes survive the reload.
             Dim otherRows As New DS_TORTEDEX.kolvakresDataTable
 
-            For Each ddd In WdS_TORTEDEX1.kolvakres
-                If ddd.RowState = DataRowState.Deleted Then
-                    If CInt(ddd("REC_TYPE", DataRowVersion.Original)) = enREC_TYPE.RES Then
-                        otherRows.ImportRow(ddd)
+            For Each oRow In WdS_TORTEDEX1.kolvakres
+                If oRow.RowState = DataRowState.Deleted Then
+                    If CInt(oRow("REC_TYPE", DataRowVersion.Original)) = enREC_TYPE.RES Then
+                        otherRows.ImportRow(oRow)
                     End If
                 Else
-                    If ddd.REC_TYPE = enREC_TYPE.RES Then
-                        otherRows.ImportRow(ddd)
+                    If oRow.REC_TYPE = enREC_TYPE.RES Then
+                        otherRows.ImportRow(oRow)
                     End If
                 End If
             Next
@@ -124,17 +124,17 @@ Public Class frmChaz
 
         If columnname = "SELBUTTON" Then
             Dim Vakans As New DS_TORTEDEX.kolvakresDataTable
-            Dim ddd As WDS_TORTEDEX.kolvakresRow
+            Dim oRow As WDS_TORTEDEX.kolvakresRow
 
             If Not WdS_TORTEDEX1.kolvakres.GetChanges() Is Nothing Then
-                For Each ddd In CType(WdS_TORTEDEX1.kolvakres.GetChanges(), WDS_TORTEDEX.kolvakresDataTable)
-                    If ddd.RowState = DataRowState.Deleted Then
-                        If CInt(ddd("REC_TYPE", DataRowVersion.Original)) = enREC_TYPE.RES Then
-                            Vakans.ImportRow(ddd)
+                For Each oRow In CType(WdS_TORTEDEX1.kolvakres.GetChanges(), WDS_TORTEDEX.kolvakresDataTable)
+                    If oRow.RowState = DataRowState.Deleted Then
+                        If CInt(oRow("REC_TYPE", DataRowVersion.Original)) = enREC_TYPE.RES Then
+                            Vakans.ImportRow(oRow)
                         End If
                     Else
-                        If ddd.REC_TYPE = enREC_TYPE.RES Then
-                            Vakans.ImportRow(ddd)
+                        If oRow.REC_TYPE = enREC_TYPE.RES Then
+                            Vakans.ImportRow(oRow)
                         End If
                     End If
                 Next
@@ -161,14 +161,14 @@ Public Class frmChaz
             ' are kept and résumé rows are dropped.
             Dim otherRows As New DS_TORTEDEX.kolvakresDataTable
 
-            For Each ddd In WdS_TORTEDEX1.kolvakres
-                If ddd.RowState = DataRowState.Deleted Then
-                    If CInt(ddd("REC_TYPE", DataRowVersion.Original)) = enREC_TYPE.VAK Then
-                        otherRows.ImportRow(ddd)
+            For Each oRow In WdS_TORTEDEX1.kolvakres
+                If oRow.RowState = DataRowState.Deleted Then
+                    If CInt(oRow("REC_TYPE", DataRowVersion.Original)) = enREC_TYPE.VAK Then
+                        otherRows.ImportRow(oRow)
                     End If
                 Else
-                    If ddd.REC_TYPE = enREC_TYPE.VAK Then
-                        otherRows.ImportRow(ddd)
+                    If oRow.REC_TYPE = enREC_TYPE.VAK Then
+                        otherRows.ImportRow(oRow)
                     End If
                 End If
             Next
