@@ -33,7 +33,7 @@ Partial Public Class frmSearch
 				
 			Case System.Windows.Forms.Keys.Escape
 				CloseDouble(True)
-			Case System.Windows.Forms.Keys.Down 'При необходимости открыть формочку со всякими годами, месяцами и прочее... только по ControlPress+DownArrow
+			Case System.Windows.Forms.Keys.Down 'При необходимости открыть формочку со всякими годами, месяцами и прочее... только по Alt+DownArrow
 				If (Shift And VB6_ShiftConstants.AltMask) > 0 Then
 					cmdTempCombo_Click(cmdTempCombo, New System.EventArgs())
 				End If
