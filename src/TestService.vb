@@ -1279,8 +1279,8 @@ Module TestService
         Dim myWebStream As System.IO.Stream
         Dim myStream As System.IO.StreamReader
         Dim sUrl As String = "http://www.jobportal.example/user_exist.php" & _
-        "?login=" & sUser & _
-        "&pass=" & sPassword
+        "?login=" & Uri.EscapeDataString(sUser) & _
+        "&pass=" & Uri.EscapeDataString(sPassword)
         myHttpWebRequest = System.Net.HttpWebRequest.Create(New System.Uri(sUrl))
         myHttpWebRequest.MaximumAutomaticRedirections = 4
         myHttpWebRequest.MaximumResponseHeadersLength = 4
@@ -1561,6 +1561,16 @@ Module TestService
             oClonedConnection.Dispose()
         End Try
 
+    End Function
+    Public Function uchet_infoFillFree(ByVal sSqlExpresion As String) As DalreTroService.WDS_TORTEDEX
+        If Not sSqlExpresion.ToUpper.Substring(0, 6) = "SELECT" Then Return Nothing
+
+        Dim ta As New WDS_TORTEDEX_TESTTableAdapters.uchet_infoTableAdapter
+        Dim DS As New DalreTroService.WDS_TORTEDEX
+        DS.EnforceConstraints = False
+        MySqlHelper.FillDataset(ta.Connection.ConnectionString, CommandType.Text, sSqlExpresion, DS, New String() {"uchet_info"})
+        ta.Dispose()
+        Return DS
     End Function
     Public Function kadrvacFillFree(ByVal sSqlExpresion As String) As DalreTroService.WDS_TORTEDEX
         If Not sSqlExpresion.ToUpper.Substring(0, 6) = "SELECT" Then Return Nothing

@@ -504,7 +504,7 @@ Partial Friend Class frmCardPOU
 " FROM  uchet_info   WHERE uchet_info.pou_type = '" & 3 & "' AND uchet_info.uid = '" & KARTPOU_Row.uid &
 "' AND uchet_info.region = '" & SqlText(If(KARTPOU_Row.Is_regionNull, vbNullString, KARTPOU_Row._region)) & "' AND uchet_info.istochpol = '" & SqlText(If(KARTPOU_Row.IsistochpolNull, vbNullString, KARTPOU_Row.istochpol)) & "'"
         Dim uchet_infoDT As WDS_TORTEDEX = Nothing
-        If g_WEB_SERVICE = WEB_SERVICE.Yes Then uchet_infoDT = oService.uchet_infoFillFree(strSQL)
+        If g_WEB_SERVICE = WEB_SERVICE.Yes Then uchet_infoDT = oService.uchet_infoFillFree(strSQL) Else uchet_infoDT = TestService.uchet_infoFillFree(strSQL)
         Dim frmOrg_view As frmOrg_view = New frmOrg_view(uchet_infoDT.uchet_info, "POU3_3")
         Select Case Me.m_sGroupName
             Case "POU3"

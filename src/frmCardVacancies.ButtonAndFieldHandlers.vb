@@ -25,10 +25,14 @@ Partial Friend Class frmCardVacancies
             KARTVAK_Row.Delete()
             Try
                 If DS_VAK1.kadrvac.GetChanges IsNot Nothing Then
+                    ' A Nothing result, from the web service or the local TestService, takes the
+                    ' rollback branch below.
                     If obj_Shared.g_WEB_SERVICE = obj_Shared.WEB_SERVICE.Yes Then
-                        ' rpi stays Nothing unless g_WEB_SERVICE is Yes, and a Nothing result
-                        ' takes the rollback branch below.
                         rpi = obj_Shared.oService.KadrvacTableUpdate(DS_VAK1.kadrvac.GetChanges, s_LastError)
+                    Else
+                        Dim oDS As New DalreTroService.WDS_TORTEDEX
+                        oDS.Merge(DS_VAK1.kadrvac.GetChanges)
+                        If TestService.KadrvacUpdate(oDS, s_LastError) IsNot Nothing Then rpi = oDS.kadrvac
                     End If
                     If rpi Is Nothing Then
                         ' RejectChanges restores the deleted row and also discards every other

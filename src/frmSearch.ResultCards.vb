@@ -44,6 +44,8 @@ Partial Public Class frmSearch
                     Dim dsShema As DalreTroService.WDS_TORTEDEX = Nothing
                     If obj_Shared.g_WEB_SERVICE = obj_Shared.WEB_SERVICE.Yes Then
                         dsShema = obj_Shared.oService.uchet_infoFillFree(sSelect)
+                    Else
+                        dsShema = TestService.uchet_infoFillFree(sSelect)
                     End If
                     Dim oCard As New frmCardPOU(dsShema.uchet_info, m_sGroupName)
                     oCard.MdiParent = Me.MdiParent
@@ -152,6 +154,8 @@ Partial Public Class frmSearch
                     Dim dsShema As DalreTroService.WDS_TORTEDEX = Nothing
                     If obj_Shared.g_WEB_SERVICE = obj_Shared.WEB_SERVICE.Yes Then
                         dsShema = obj_Shared.oService.kadrvacFillFree(sSelect)
+                    Else
+                        dsShema = TestService.kadrvacFillFree(sSelect)
                     End If
                     Dim oCard As New frmCardVacancies(dsShema.kadrvac, m_sGroupName)
                     oCard.MdiParent = Me.MdiParent
@@ -211,6 +215,8 @@ Partial Public Class frmSearch
                     Dim dsShema As DalreTroService.WDS_TORTEDEX = Nothing
                     If obj_Shared.g_WEB_SERVICE = obj_Shared.WEB_SERVICE.Yes Then
                         dsShema = obj_Shared.oService.modresregFillFree(sSelect)
+                    Else
+                        dsShema = TestService.modresregFillFree(sSelect)
                     End If
                     Dim oCard As New frmKPU(dsShema.modresreg, m_sGroupName)
                     oCard.MdiParent = Me.MdiParent
@@ -306,6 +312,8 @@ Partial Public Class frmSearch
                     Dim dsShema As DalreTroService.WDS_TORTEDEX = Nothing
                     If obj_Shared.g_WEB_SERVICE = obj_Shared.WEB_SERVICE.Yes Then
                         dsShema = obj_Shared.oService.tabresumeFillFree(sSelect)
+                    Else
+                        dsShema = TestService.tabresumeFillFree(sSelect)
                     End If
                     Dim oCard As New frmResume(dsShema.tabresume)
                     oCard.MdiParent = Me.MdiParent

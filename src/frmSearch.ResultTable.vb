@@ -44,6 +44,8 @@ Partial Public Class frmSearch
 
                     If g_WEB_SERVICE = WEB_SERVICE.Yes Then
                         oWDS_TORTEDEX = oService.uchet_infoFillFree(sSelect1)
+                    Else
+                        oWDS_TORTEDEX = TestService.uchet_infoFillFree(sSelect1)
                     End If
 
                     Dim frm As New frmOrg_view(oWDS_TORTEDEX.uchet_info, Me.m_sGroupName)
@@ -178,6 +180,8 @@ Partial Public Class frmSearch
 
                     If g_WEB_SERVICE = WEB_SERVICE.Yes Then
                         oWDS_TORTEDEX = oService.kadrvacFillFree(sSelect1)
+                    Else
+                        oWDS_TORTEDEX = TestService.kadrvacFillFree(sSelect1)
                     End If
 
                     Dim frm As New frmCardVak_tab(oWDS_TORTEDEX.kadrvac, Me.m_sGroupName)
@@ -240,6 +244,8 @@ Partial Public Class frmSearch
 
                     If g_WEB_SERVICE = WEB_SERVICE.Yes Then
                         oWDS_TORTEDEX = oService.modresregFillFree(sSelect1)
+                    Else
+                        oWDS_TORTEDEX = TestService.modresregFillFree(sSelect1)
                     End If
 
                     Dim frm As New frmKPU_tabl(oWDS_TORTEDEX.modresreg, m_sGroupName)
@@ -375,6 +381,8 @@ Partial Public Class frmSearch
 
                     If g_WEB_SERVICE = WEB_SERVICE.Yes Then
                         oWDS_TORTEDEX = oService.tabresumeFillFree(sSelect1)
+                    Else
+                        oWDS_TORTEDEX = TestService.tabresumeFillFree(sSelect1)
                     End If
 
                     Dim frm As New frmResume_tab(oWDS_TORTEDEX.tabresume)

@@ -56,8 +56,7 @@ Public Class DalreTro
 
     <WebMethod()> _
     Public Function uchet_infoFillFree(ByVal sSqlExpresion As String) As WDS_TORTEDEX
-        If Not sSqlExpresion.ToUpper.Substring(0, 6) = "SELECT" Then Return Nothing
-        Return Fill(CommandType.Text, sSqlExpresion, New String() {"uchet_info"})
+        Return TestService.uchet_infoFillFree(sSqlExpresion)
     End Function
 
     <WebMethod()> _
