@@ -110,18 +110,21 @@ Partial Public Class frmSearch
     End Sub
 
     Private Sub CodOnly(ByRef adoRS As OleDb.OleDbDataReader, ByRef sExpr As String, ByRef bEqualSign As Boolean)
+        Dim bNot As Boolean
         Dim sCondition As String
         sCondition = SqlText(adoRS("COND_1"))
         sCondition = VB.Replace(sCondition, "*", "%")
         ' LIKE is used only when the caller passes bEqualSign and the value holds a pattern
-        ' character. Otherwise ZNAKZAPROS is the operator.
+        ' character. Otherwise ZNAKZAPROS is the operator. LIKE has no "<>", so "<>" goes into
+        ' the NOT wrapper together with FL_NOT, as in StringEqualSign.
         If bEqualSign And (InStr(1, sCondition, "%") > 0 Or InStr(1, sCondition, "_") > 0 Or InStr(1, sCondition, "[") > 0 Or InStr(1, sCondition, "^") > 0) Then
+            bNot = (CBool(adoRS("FL_NOT")) And CStr(adoRS("ZNAKZAPROS")) = "=") Or (Not CBool(adoRS("FL_NOT")) And CStr(adoRS("ZNAKZAPROS")) = "<>")
             If InStr(1, "clcz-sprprf-kartpou-CL_SPEC", adoRS("CL_NAME")) Then
-                sExpr = sExpr & VB.IIf(adoRS("FL_NOT"), "(NOT", vbNullString) & "(" & adoRS("base_alias") & "." & adoRS("NAME_FIELD") & _
-                                                 "  LIKE  '" & sCondition & "')" & VB.IIf(adoRS("FL_NOT"), ")", vbNullString)
+                sExpr = sExpr & VB.IIf(bNot, "(NOT", vbNullString) & "(" & adoRS("base_alias") & "." & adoRS("NAME_FIELD") & _
+                                                 "  LIKE  '" & sCondition & "')" & VB.IIf(bNot, ")", vbNullString)
             Else
-                sExpr = sExpr & VB.IIf(adoRS("FL_NOT"), "(NOT", vbNullString) & "(" & adoRS("base_alias") & "." & adoRS("NAME_FIELD") & _
-                                                 "  LIKE  '" & sCondition & "')" & VB.IIf(adoRS("FL_NOT"), ")", vbNullString)
+                sExpr = sExpr & VB.IIf(bNot, "(NOT", vbNullString) & "(" & adoRS("base_alias") & "." & adoRS("NAME_FIELD") & _
+                                                 "  LIKE  '" & sCondition & "')" & VB.IIf(bNot, ")", vbNullString)
             End If
         Else
             If InStr(1, "clcz-sprprf-kartpou-CL_SPEC", adoRS("CL_NAME")) Then

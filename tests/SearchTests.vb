@@ -281,6 +281,18 @@ Public Class SearchTests
             sSql = Find(frm)
             Check.That(sSql.Contains("LEFT OUTER JOIN sprprf codprof1 ON kadrvac.codprof = codprof1.COD"), "the classifier is joined: " & sSql)
             Check.Equal(Central("SELECT COUNT(*) FROM kadrvac INNER JOIN sprprf ON kadrvac.codprof = sprprf.COD WHERE sprprf.NAME_KR_R = 'Бухгалтер'"), m_lCount, "vacancies whose profession has that name")
+
+            ' Back on the code, "<>" with a pattern leaves out the codes it matches.
+            frm.fgQ.Col = 5
+            frm.MSHFlexGridEdit(frm.fgQ, frm.txtEdit, Keys.Space)
+            frm.fgQ.Col = 4
+            frm.MSHFlexGridEdit(frm.fgQ, frm.txtEdit, Keys.Space)
+            frm.cboEdit.Text = "<>"
+            frm.EditKeyCodeCb(frm.fgQ, frm.cboEdit, Keys.Enter, 0)
+            TypeValue(frm, "codprof", "202*")
+            sSql = Find(frm)
+            Check.That(sSql.Contains("(NOT(kadrvac.codprof  LIKE  '202%'))"), "the pattern is negated: " & sSql)
+            Check.Equal(Central("SELECT COUNT(*) FROM kadrvac WHERE NOT codprof LIKE '202%'"), m_lCount, "vacancies of other professions")
         Finally
             frm.Close()
         End Try
