@@ -189,6 +189,7 @@ Public Class Form1
 
             Case Else
                 MsgBox("Неизвестный источник")
+                Exit Function
         End Select
         ' The same media name from the form is stamped on every imported record.
         newRowuchet_info.istochpol = txtIstochPol.Text
@@ -273,6 +274,7 @@ Public Class Form1
 
             Case Else
                 MsgBox("Неизвестный источник")
+                Exit Function
         End Select
 
         newRowmodresreg._REGION = cmbRegion.SelectedValue

@@ -269,6 +269,7 @@ Public Class ImportsTests
             f.txtIstochPol.Text = "Портал goJOB"
             Dim sShown As String = Run(Sub() f.Button1.PerformClick())
             Check.That(sShown.Contains("в записи gj-1004 код рубрики вакансий 32 ") AndAlso sShown.EndsWith("| Импорт Завершён"), "the missing rubric is named: " & sShown)
+            Check.Equal(2, sShown.Split({"Неизвестный источник"}, StringSplitOptions.None).Length - 1, "the unknown paper of gj-1005 and gj-2003 is reported: " & sShown)
             Dim vac As DataTable = Central("SELECT u.rnn, k.codprof, u.gorod, u.region, u.istochpol FROM kadrvac k JOIN uchet_info u ON u.NPP = k.NPP WHERE u.rnn LIKE 'gj-%' ORDER BY u.rnn")
             Check.Equal(3, vac.Rows.Count, "three vacancies")
             Check.Equal("202", CStr(vac.Rows(0)("codprof")), "rubric recoded through CL_RS")
