@@ -290,9 +290,9 @@ Partial Class frmKPU
         Dim oREZULT As New DalreTroService.WDS_TORTEDEX
         Dim sError As String = Nothing
 
-        ' Only the current card's header row is copied. For SOISK2/SOISK3 this is all that is
-        ' sent.
-        oREZULT.Merge(DS_KPU.modresreg.Select("NPP = " & KARTKPU_Row.NPP.ToString()))
+        ' Only the current card's header row is copied, when there is one. For SOISK2/SOISK3
+        ' this is all that is sent.
+        If Not KARTKPU_Row Is Nothing Then oREZULT.Merge(DS_KPU.modresreg.Select("NPP = " & KARTKPU_Row.NPP.ToString()))
 
         Select Case m_sGroupName
             Case "SOISK2", "SOISK3"

@@ -545,6 +545,30 @@ Public Class CardsTests
         End Try
     End Sub
 
+    ' A seeker card opened from the list on its marked row has no row once the list's marks are
+    ' taken off; Сохранить then saves the marks changed.
+    <Test> Public Sub SeekerCardLeftWithoutARowSaves()
+        StartAnswering()
+        Dim k As New frmKPU_tabl(obj_Shared.oService.modresregFillFree("SELECT modresreg.*, 0 AS FL_SEL FROM modresreg WHERE NPP IN (1, 2) ORDER BY NPP").modresreg, "SOISK1")
+        k.Show()
+        Dim seeker As frmKPU = Nothing
+        Try
+            ' Marked and opened as Просмотр of the list does, outside the main window.
+            k.DS_KPU.modresreg.FindByNPP(2).FL_SEL = -1
+            k.DS_KPU.modresreg.AcceptChanges()
+            k.KARTKPUBindingSource.Filter = "FL_SEL <> 0"
+            seeker = New frmKPU(k.DS_KPU, k.KARTKPUBindingSource, "SOISK1")
+            seeker.Show()
+            Click(k, "btnUnSel_ALL")
+            Click(seeker, "cmdSave")
+            Check.That(seeker.KARTKPU_Row Is Nothing AndAlso Said.EndsWith("охранено."), "the card without a row saves: " & Said)
+        Finally
+            If seeker IsNot Nothing Then seeker.Dispose()
+            k.Close()
+            StopAnswering()
+        End Try
+    End Sub
+
     ' Unchanged, a seeker card with higher education shown on another tab and an agency card
     ' without a birth date, on its service tab, close with Выход without asking.
     <Test> Public Sub UnchangedSeekerAndAgencyCardsClose()
